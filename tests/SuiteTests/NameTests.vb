@@ -1,0 +1,13 @@
+Imports MinoNix
+Imports Xunit
+
+''' <summary>Splitting a full name into its parts, as the contact import and the name field do.</summary>
+Public Class NameTests
+    <Fact>
+    Public Sub FullNameSplitsIntoFirstLastAndSalutation()
+        Dim n As New cls_Name
+        Assert.Equal("John", n.FirstName("Dr. John Smith"))
+        Assert.Equal("Smith", n.LastName("Dr. John Smith"))
+        Assert.Equal("Tom", n.FirstName("HANKS, Tom", True))
+    End Sub
+End Class
