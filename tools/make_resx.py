@@ -1,0 +1,65 @@
+#!/usr/bin/env python3
+"""Writes the .resx files that the forms' designers and My.Resources read: for every Designer file that makes a
+ComponentResourceManager, X.Designer.resx next to it with each key it reads; for My/Resources/Resources.Designer.vb,
+Resources.resx with each resource it names. Images get a blank 1x1 placeholder, icons a blank 16x16 icon, strings
+the plain value below (or an empty string), an image list stream nothing (an empty image list).
+Usage: python3 tools/make_resx.py   (from the root; rewrites the files)"""
+import fnmatch, os, re, sys
+PNG = "iVBORw0KGgoAAAANSUhEUgAAAAEAAAABCAYAAAAfFcSJAAAABGdBTUEAALGPC/xhBQAAAAFzUkdCAK7OHOkAAAAgY0hSTQAAeiYAAICEAAD6AAAAgOgAAHUwAADqYAAAOpgAABdwnLpRPAAAAAtJREFUCJljYAACAAAFAAFiVTKIAAAAAElFTkSuQmCC"
+ICO = "AAABAAEAEBAAAAAAIABoBAAAFgAAACgAAAAQAAAAIAAAAAEAIAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAA=="
+# An empty Microsoft.VisualBasic.Collection, binary-serialized.
+COLLECTION = "AAEAAAD/////AQAAAAAAAAAMAgAAAFlNaWNyb3NvZnQuVmlzdWFsQmFzaWMsIFZlcnNpb249MTAuMC4wLjAsIEN1bHR1cmU9bmV1dHJhbCwgUHVibGljS2V5VG9rZW49YjAzZjVmN2YxMWQ1MGEzYQUBAAAAIE1pY3Jvc29mdC5WaXN1YWxCYXNpYy5Db2xsZWN0aW9uAgAAAARLZXlzBlZhbHVlcwYFAgAAAAkDAAAACQQAAAARAwAAAAAAAAAQBAAAAAAAAAAL"
+STRINGS = {
+    "Script_Recipients": "Gatekeeper\r\nDecision maker\r\nInfluencer\r\nUser\r\nVoicemail",
+    "AboutWord": "<html><body><h3>Word Manager</h3><p>Version X</p></body></html>",
+}
+HEAD = '''<?xml version="1.0" encoding="utf-8"?>
+<root>
+  <resheader name="resmimetype"><value>text/microsoft-resx</value></resheader>
+  <resheader name="version"><value>2.0</value></resheader>
+  <resheader name="reader"><value>System.Resources.ResXResourceReader, System.Windows.Forms, Version=4.0.0.0, Culture=neutral, PublicKeyToken=b77a5c561934e089</value></resheader>
+  <resheader name="writer"><value>System.Resources.ResXResourceWriter, System.Windows.Forms, Version=4.0.0.0, Culture=neutral, PublicKeyToken=b77a5c561934e089</value></resheader>
+'''
+def esc(s): return s.replace("&", "&amp;").replace("<", "&lt;").replace(">", "&gt;")
+def entry(key, kind):
+    if kind == "image":
+        return f'  <data name="{key}" type="System.Drawing.Bitmap, System.Drawing" mimetype="application/x-microsoft.net.object.bytearray.base64"><value>{PNG}</value></data>\n'
+    if kind == "icon":
+        return f'  <data name="{key}" type="System.Drawing.Icon, System.Drawing" mimetype="application/x-microsoft.net.object.bytearray.base64"><value>{ICO}</value></data>\n'
+    if kind == "collection":
+        return f'  <data name="{key}" mimetype="application/x-microsoft.net.object.binary.base64"><value>{COLLECTION}</value></data>\n'
+    return f'  <data name="{key}" xml:space="preserve"><value>{esc(STRINGS.get(key, ""))}</value></data>\n'
+def kind_of(typename):
+    t = typename.split(".")[-1]
+    if t in ("Image", "Bitmap"): return "image"
+    if t == "Icon": return "icon"
+    if t == "Collection": return "collection"
+    if t == "ImageListStreamer": return None
+    return "string"
+def write(path, keys):
+    body = "".join(entry(k, v) for k, v in sorted(keys.items()) if v)
+    new = HEAD + body + "</root>\n"
+    if not os.path.exists(path) or open(path).read() != new:
+        open(path, "w").write(new)
+        print("wrote", path)
+def kept_out_for_good(path):
+    """The older copies that App.vbproj keeps out of the build for good get no resources."""
+    proj = "002_MinoNix/src/App.vbproj"; rel = os.path.relpath(path, "002_MinoNix/src")
+    block = open(proj).read().split("Kept out for good")[1].split("</ItemGroup>")[0]
+    return any(fnmatch.fnmatch(rel, g) for g in re.findall(r'Compile Remove="([^"]+)"', block))
+for top in ("001_MinoNix/src", "002_MinoNix/src", "003_SalesOfficeAdministrator/src"):
+    for root, dirs, files in os.walk(top):
+        dirs[:] = [d for d in dirs if d not in ("bin", "obj")]
+        for n in files:
+            if not n.endswith(".vb"): continue
+            p = os.path.join(root, n); s = open(p, encoding="utf-8", errors="replace").read()
+            keys = {}
+            if "ComponentResourceManager(GetType(" in s and not kept_out_for_good(p):
+                for m in re.finditer(r'CType\(resources\.GetObject\("([^"]+)"\),\s*([\w.]+)\)', s): keys[m.group(1)] = kind_of(m.group(2))
+                for m in re.finditer(r'resources\.GetObject\("([^"]+)"\)', s): keys.setdefault(m.group(1), "image")
+                for m in re.finditer(r'resources\.GetString\("([^"]+)"\)', s): keys[m.group(1)] = "string"
+                write(p[:-3] + ".resx", keys)
+            elif n == "Resources.Designer.vb" and root.endswith("My/Resources"):
+                for m in re.finditer(r'Property (\w+)\(\) As ([\w.]+)\s+Get\s+Dim obj As Object = ResourceManager\.GetObject\("([^"]+)"', s): keys[m.group(3)] = kind_of(m.group(2))
+                for m in re.finditer(r'ResourceManager\.GetString\("([^"]+)"', s): keys[m.group(1)] = "string"
+                write(os.path.join(root, "Resources.resx"), keys)
