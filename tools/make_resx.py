@@ -20,7 +20,7 @@ HEAD = '''<?xml version="1.0" encoding="utf-8"?>
   <resheader name="reader"><value>System.Resources.ResXResourceReader, System.Windows.Forms, Version=4.0.0.0, Culture=neutral, PublicKeyToken=b77a5c561934e089</value></resheader>
   <resheader name="writer"><value>System.Resources.ResXResourceWriter, System.Windows.Forms, Version=4.0.0.0, Culture=neutral, PublicKeyToken=b77a5c561934e089</value></resheader>
 '''
-def esc(s): return s.replace("&", "&amp;").replace("<", "&lt;").replace(">", "&gt;")
+def esc(s): return s.replace("&", "&amp;").replace("<", "&lt;").replace(">", "&gt;").replace("\r", "&#13;")
 def entry(key, kind):
     if kind == "image":
         return f'  <data name="{key}" type="System.Drawing.Bitmap, System.Drawing" mimetype="application/x-microsoft.net.object.bytearray.base64"><value>{PNG}</value></data>\n'
@@ -39,8 +39,8 @@ def kind_of(typename):
 def write(path, keys):
     body = "".join(entry(k, v) for k, v in sorted(keys.items()) if v)
     new = HEAD + body + "</root>\n"
-    if not os.path.exists(path) or open(path).read() != new:
-        open(path, "w").write(new)
+    if not os.path.exists(path) or open(path, newline="").read() != new:
+        open(path, "w", newline="").write(new)
         print("wrote", path)
 def kept_out_for_good(path):
     """The older copies that App.vbproj keeps out of the build for good get no resources."""
