@@ -64,9 +64,9 @@ Partial Public Class control_TemplateManager
             g.Contact_Template.ClearProperties()
             ' One dataset feeds both templates. Only the two flags differ between the contact and
             ' deal loads.
-            g.Contact_Template.LoadFromDataSet(TheData, False, True)
+            g.Contact_Template.FromDataSet(TheData, False, True)
             g.Deal_Template.ClearProperties()
-            g.Deal_Template.LoadFromDataSet(TheData, True, False)
+            g.Deal_Template.FromDataSet(TheData, True, False)
             ' Display runs first so the controls hold the new properties. Then the first contact
             ' tab and the ContactName field are selected so the ribbon shows a real field.
             Me.Display()
@@ -102,9 +102,9 @@ Partial Public Class control_TemplateManager
             Exit Sub
         End Try
         g.Contact_Template.ClearProperties()
-        g.Contact_Template.LoadFromDataSet(TheData, False, True)
+        g.Contact_Template.FromDataSet(TheData, False, True)
         g.Deal_Template.ClearProperties()
-        g.Deal_Template.LoadFromDataSet(TheData, True, False)
+        g.Deal_Template.FromDataSet(TheData, True, False)
         Me.Display()
         Me.SuperTabControl1.SelectedTab = tab_Contact_1
         MultiField_Selected(MultiField_ContactName)
@@ -152,21 +152,21 @@ Partial Public Class control_TemplateManager
         If UpdateContactProperties Then
             ' Name and version are written into both templates, but Display reads them back from
             ' the contact template only.
-            g.Contact_Template.TemplateProperty(eTemplateProperty.template_Name) = Me.txt_TemplateName.Text
-            g.Contact_Template.TemplateProperty(eTemplateProperty.template_Version) = Me.txt_TemplateVersion.Text
-            g.Contact_Template.TemplateProperty(eTemplateProperty.tab_Contact1) = Me.tab_Contact_1.Text
-            g.Contact_Template.TemplateProperty(eTemplateProperty.tab_Contact2) = Me.tab_Contact_2.Text
-            g.Contact_Template.TemplateProperty(eTemplateProperty.tab_Contact3) = Me.tab_Contact_3.Text
+            g.Contact_Template.TemplateProperty(cls_Template.TemplateIndexes.TemplateName) = Me.txt_TemplateName.Text
+            g.Contact_Template.TemplateProperty(cls_Template.TemplateIndexes.TemplateVersion) = Me.txt_TemplateVersion.Text
+            g.Contact_Template.TemplateProperty(cls_Template.TemplateIndexes.TabContactLabel1) = Me.tab_Contact_1.Text
+            g.Contact_Template.TemplateProperty(cls_Template.TemplateIndexes.TabContactLabel2) = Me.tab_Contact_2.Text
+            g.Contact_Template.TemplateProperty(cls_Template.TemplateIndexes.TabContactLabel3) = Me.tab_Contact_3.Text
             ' The keywords tab title is stored as the fixed text "Keywords", not the tab's text.
-            g.Contact_Template.TemplateProperty(eTemplateProperty.tab_ContactKeywords_Journal) = "Keywords"
+            g.Contact_Template.TemplateProperty(cls_Template.TemplateIndexes.TabContactLabel4) = "Keywords"
         End If
         If UpdatedDealProperties Then
-            g.Deal_Template.TemplateProperty(eTemplateProperty.template_Name) = Me.txt_TemplateName.Text
-            g.Deal_Template.TemplateProperty(eTemplateProperty.template_Version) = Me.txt_TemplateVersion.Text
-            g.Deal_Template.TemplateProperty(eTemplateProperty.tab_Deal1) = Me.tab_Deal_1.Text
-            g.Deal_Template.TemplateProperty(eTemplateProperty.tab_Deal2) = Me.tab_Deal_2.Text
-            g.Deal_Template.TemplateProperty(eTemplateProperty.tab_Deal3) = Me.tab_Deal_3.Text
-            g.Deal_Template.TemplateProperty(eTemplateProperty.tab_Deal_keywords) = "Keywords"
+            g.Deal_Template.TemplateProperty(cls_Template.TemplateIndexes.TemplateName) = Me.txt_TemplateName.Text
+            g.Deal_Template.TemplateProperty(cls_Template.TemplateIndexes.TemplateVersion) = Me.txt_TemplateVersion.Text
+            g.Deal_Template.TemplateProperty(cls_Template.TemplateIndexes.TabDealLabel1) = Me.tab_Deal_1.Text
+            g.Deal_Template.TemplateProperty(cls_Template.TemplateIndexes.TabDealLabel2) = Me.tab_Deal_2.Text
+            g.Deal_Template.TemplateProperty(cls_Template.TemplateIndexes.TabDealLabel3) = Me.tab_Deal_3.Text
+            g.Deal_Template.TemplateProperty(cls_Template.TemplateIndexes.TabDealLabel4) = "Keywords"
         End If
     End Sub
 
@@ -190,10 +190,10 @@ Partial Public Class control_TemplateManager
                     '------- Now we have 2 template classes one for deals and one for contacts. each all it's own properties and field properties.
                     '-------- Load the template properties and the contact field properties into the contact class
                     g.Contact_Template.ClearProperties()
-                    g.Contact_Template.LoadFromDataSet(TheTemplate, False, True)
+                    g.Contact_Template.FromDataSet(TheTemplate, False, True)
                     '-------- Load the template properties and deal field properties into the deal class
                     g.Deal_Template.ClearProperties()
-                    g.Deal_Template.LoadFromDataSet(TheTemplate, True, False)
+                    g.Deal_Template.FromDataSet(TheTemplate, True, False)
                 End If
             Catch ex As Exception
                 Me.ErrorMessage = "Error reading " + TemplateFile + vbCrLf + "Error message: " + ex.Message
@@ -457,8 +457,8 @@ Partial Public Class control_TemplateManager
 
 
         ' Name and version come from the contact template only.
-        Me.txt_TemplateName.Text = g.Contact_Template.TemplateProperty(eTemplateProperty.template_Name)
-        Me.txt_TemplateVersion.Text = g.Contact_Template.TemplateProperty(eTemplateProperty.template_Version)
+        Me.txt_TemplateName.Text = g.Contact_Template.TemplateProperty(cls_Template.TemplateIndexes.TemplateName)
+        Me.txt_TemplateVersion.Text = g.Contact_Template.TemplateProperty(cls_Template.TemplateIndexes.TemplateVersion)
         'N  O  W      D I S P L A Y     E A C H    F I E L D 
         Dim ctlControl As Control = Me.GetNextControl(Me, True)
         Do While ctlControl IsNot Nothing
@@ -488,9 +488,9 @@ Partial Public Class control_TemplateManager
 
 
         'Now     update    the    tabs    and    other    controls
-        tab_Contact_1.Text = g.Contact_Template.TemplateProperty(eTemplateProperty.tab_Contact1)
-        tab_Contact_2.Text = g.Contact_Template.TemplateProperty(eTemplateProperty.tab_Contact2)
-        tab_Contact_3.Text = g.Contact_Template.TemplateProperty(eTemplateProperty.tab_Contact3)
+        tab_Contact_1.Text = g.Contact_Template.TemplateProperty(cls_Template.TemplateIndexes.TabContactLabel1)
+        tab_Contact_2.Text = g.Contact_Template.TemplateProperty(cls_Template.TemplateIndexes.TabContactLabel2)
+        tab_Contact_3.Text = g.Contact_Template.TemplateProperty(cls_Template.TemplateIndexes.TabContactLabel3)
         ' "&&" shows a single ampersand on the tab. A single "&" would be taken as a mnemonic
         ' marker.
         tab_Contact_KeyWords_Journal.Text = "Keywords && Journals"
@@ -500,9 +500,9 @@ Partial Public Class control_TemplateManager
         Control_Slider_Deal_Progress.FieldProperties = g.Deal_Template.FieldProperties.Item((6).ToString)
         Control_Slider_Deal_Probability.FieldProperties = g.Deal_Template.FieldProperties.Item((102).ToString)
 
-        tab_Deal_1.Text = g.Deal_Template.TemplateProperty(eTemplateProperty.tab_Deal1)
-        tab_Deal_2.Text = g.Deal_Template.TemplateProperty(eTemplateProperty.tab_Deal2)
-        tab_Deal_3.Text = g.Deal_Template.TemplateProperty(eTemplateProperty.tab_Deal3)
+        tab_Deal_1.Text = g.Deal_Template.TemplateProperty(cls_Template.TemplateIndexes.TabDealLabel1)
+        tab_Deal_2.Text = g.Deal_Template.TemplateProperty(cls_Template.TemplateIndexes.TabDealLabel2)
+        tab_Deal_3.Text = g.Deal_Template.TemplateProperty(cls_Template.TemplateIndexes.TabDealLabel3)
         tab_Deal_Keywords.Text = "Keywords && Journals"
     End Sub
 

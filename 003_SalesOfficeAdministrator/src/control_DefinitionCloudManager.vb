@@ -88,10 +88,10 @@ Partial Public Class control_DefinitionCloudManager
                     ' The contact and deal templates are both filled from the one parsed dataset,
                     ' each cleared first, with the two Boolean arguments reversed between the
                     ' calls.
-                    g.Contact_Template.LoadFromDataSet(DS, False, True)
+                    g.Contact_Template.FromDataSet(DS, False, True)
 
                     g.Deal_Template.ClearProperties()
-                    g.Deal_Template.LoadFromDataSet(DS, True, False)
+                    g.Deal_Template.FromDataSet(DS, True, False)
 
                     'DISPOSE...
                     DS.Dispose()

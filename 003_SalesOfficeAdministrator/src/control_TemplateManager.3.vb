@@ -190,9 +190,9 @@ Partial Public Class control_TemplateManager
         ' Each template is cleared before loading so no properties from the previous template
         ' survive.
         g.Contact_Template.ClearProperties()
-        g.Contact_Template.LoadFromDataSet(OpenDialog, False, True)
+        g.Contact_Template.FromDataSet(OpenDialog, False, True)
         g.Deal_Template.ClearProperties()
-        g.Deal_Template.LoadFromDataSet(OpenDialog, True, False)
+        g.Deal_Template.FromDataSet(OpenDialog, True, False)
         Display()
 
         SuperTabControl1.SelectedTab = tab_Contact_1

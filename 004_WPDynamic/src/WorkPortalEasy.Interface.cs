@@ -216,6 +216,9 @@ internal IWPMemoInt Memo()
 {
 TCOMEditDataCommand editCmd;
 
+// Stand-in engine: the control hands in its managed editor's interface, so the window message below is not sent.
+if (aMemo == null) aMemo = Parent.StandInMemo(Editor);
+
 // The memo interface is fetched once and then cached; every wrapper member below goes through this
 // call, so a failed fetch repeats on each access.
 if(aMemo == null)

@@ -50,6 +50,7 @@ Public Class RegistrySettings
     ' Wheelhouse
     Public WheelhouseName As String = ""
     Public WheelhousePassword As String = ""
+    Public WheelHouseEmail As String = ""
     ' Fiscal Year
     Public FY_Start_Month As Integer = 1
     Public FY_Start_Day As Integer = 1
@@ -214,6 +215,7 @@ Public Class RegistrySettings
         ' Wheelhouse
         Registry.SaveSetting("Wheelhouse", "Name", WheelhouseName)
         Registry.SaveSetting("Wheelhouse", "Password", WheelhousePassword)
+        Registry.SaveSetting("Wheelhouse", "Email", WheelHouseEmail)
 
         ' Journal
         Registry.SaveSetting("Journal", "DateFormat", Journal_DateStampFormat.ToString)
@@ -298,6 +300,7 @@ Public Class RegistrySettings
 
         Me.WheelhouseName = Registry.GetSetting("Wheelhouse", "Name", "")
         Me.WheelhousePassword = Registry.GetSetting("Wheelhouse", "Password", "")
+        Me.WheelHouseEmail = Registry.GetSetting("Wheelhouse", "Email", "")
         myTempJournal_DateStampFormat = Registry.GetSetting("Journal", "DateFormat", "Short")
         ' Reading maps only the exact text "None" or "LongFormat". Anything else, including the
         ' fallback "Short", becomes ShortFormat. SaveSettings writes the enum name with ToString,

@@ -115,7 +115,7 @@ Public Class clsSettings
     End Function
 
     Public Function SaveSettingsToFile(Optional ByVal FileName As String = "") As Boolean
-        Dim FullFileName As String = Environment.GetFolderPath(Environment.SpecialFolder.Templates) & "\" & Me.DefaultFileName
+        Dim FullFileName As String = Environment.GetFolderPath(Environment.SpecialFolder.Templates) & "/" & Me.DefaultFileName
         Dim Retval As Boolean = _SaveSettingsToFile(FullFileName)
         Return Retval
     End Function
@@ -172,6 +172,8 @@ Public Class clsSettings
         End If
 
         Try
+            ' The Templates folder need not exist yet (a fresh user profile on Mono has none).
+            IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(FileName))
             ds.WriteXml(FileName)
             IO.File.SetAttributes(FileName, IO.FileAttributes.Hidden)
             Retval = True

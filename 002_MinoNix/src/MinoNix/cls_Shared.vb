@@ -37,6 +37,17 @@ Public Class cls_Shared
     End Enum
     Public DateFormat As String = "yyyy/MM/dd"
     Public Storage As New cls_Storage
+    ''' <summary>
+    ''' The campaign in use. It is common.Current_Campaign, so both names always give the same object.
+    ''' </summary>
+    Public Property Campaign As cls_Campaign
+        Get
+            Return common.Current_Campaign
+        End Get
+        Set(value As cls_Campaign)
+            common.Current_Campaign = value
+        End Set
+    End Property
     Public JudgementComparer As System.Collections.IComparer
     ''' <summary>
     ''' This separates fields; recorddelim separates records.
@@ -264,6 +275,78 @@ Public Class cls_Shared
 
         common.g.Storage.LogDisplay.Add("Program Error", Message, SystemInfo)
     End Sub
+
+    ''' <summary>
+    ''' Where SendMessage delivers messages and error reports for the vendor.
+    ''' </summary>
+    Public Const VendorMessageAddress As String = "support@sender.example"
+
+    ''' <summary>
+    ''' Sends a message or an error report to the vendor through the user's outgoing mail (SMTP)
+    ''' account in Options, the same way the program sends its other mail. With
+    ''' IncludeSystemInfo the program, system and user details are added below the message.
+    ''' Returns True once the mail server has taken the message.
+    ''' </summary>
+    Public Function SendMessage(ByVal Topic As String, ByVal Message As String, ByVal IncludeSystemInfo As Boolean) As Boolean
+        If Not SMTP_IsReady() Then
+            MessageBoxEx.Show("Your outgoing mail (SMTP) account is not set up. Enter it in Options to send a message.", "Send message...", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Return False
+        End If
+
+        Dim Body As String = Message
+        If IncludeSystemInfo Then
+            Body &= vbCrLf & vbCrLf & "----------------System and User Information ---------------------------" & vbCrLf
+            Body &= "Product: " & My.Application.Info.ProductName & vbCrLf
+            Body &= "Version: " & My.Application.Info.Version.ToString & vbCrLf
+            Body &= "Operating System: " & My.Computer.Info.OSFullName & vbCrLf
+            Body &= "Culture: " & My.Computer.Info.InstalledUICulture.EnglishName & vbCrLf
+            Body &= "DSO Name: " & Settings.UserInfo.Name & vbCrLf
+            Body &= "DSO User Company: " & Settings.UserInfo.Company & vbCrLf
+            Body &= "DSO User Email: " & Settings.UserInfo.Email & vbCrLf
+        End If
+
+        Try
+            Dim Mail As New CDO.MessageClass
+            Dim Configuration As New CDO.ConfigurationClass
+            With Configuration
+                ' 2 sends through the SMTP server named in the settings, not a pickup folder.
+                .Fields("http://schemas.microsoft.com/cdo/configuration/sendusing").Value = "2"
+                .Fields("http://schemas.microsoft.com/cdo/configuration/smtpserver").Value = Settings.UserInfo.SMTP_Mail_Server
+                .Fields("http://schemas.microsoft.com/cdo/configuration/smtpserverport").Value = Settings.UserInfo.SMTP_Port
+                If Settings.UserInfo.SMTP_ServerRequiresAuthentication Then
+                    .Fields("http://schemas.microsoft.com/cdo/configuration/smtpauthenticate").Value = "1"
+                    .Fields("http://schemas.microsoft.com/cdo/configuration/sendusername").Value = Settings.UserInfo.SMTP_Server_AccountName
+                    .Fields("http://schemas.microsoft.com/cdo/configuration/sendpassword").Value = Settings.UserInfo.SMTP_Server_Password
+                Else
+                    .Fields("http://schemas.microsoft.com/cdo/configuration/smtpauthenticate").Value = "0"
+                End If
+                If Settings.UserInfo.SMTP_EncryptedSSL Then
+                    .Fields("http://schemas.microsoft.com/cdo/configuration/smtpusessl").Value = True
+                End If
+                .Fields.Update()
+            End With
+            With Mail
+                .To = VendorMessageAddress
+                .From = Settings.UserInfo.Email
+                .Subject = Topic
+                .TextBody = Body
+                .Configuration = Configuration
+                .Send()
+            End With
+            Return True
+        Catch ex As Exception
+            MessageBoxEx.Show("Unable to send your message: " & ex.Message, "Send message...", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' The text after LinesBefore empty lines, ending with a line break, e.g. the heading line of a
+    ''' summary that a StringBuilder then adds lines to.
+    ''' </summary>
+    Public Function CRLF(ByVal LinesBefore As Integer, ByVal Text As String) As String
+        Return String.Concat(Enumerable.Repeat(vbCrLf, Math.Max(LinesBefore, 0))) & Text & vbCrLf
+    End Function
 
     ''' <summary>
     ''' A URL is opened by the shell with its default handler. A failure is shown as a warning and

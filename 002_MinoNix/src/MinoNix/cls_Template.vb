@@ -447,6 +447,18 @@ Public Class cls_Template
     End Property
 
     '======================================================================
+    Public ReadOnly Property Validation(ByVal Index As Integer) As cls_FieldProperty.ValidationMethod
+        Get
+            ' For an unknown index this returns ValidationMethod.None.
+            Validation = cls_FieldProperty.ValidationMethod.None
+            If FieldProperties.Contains(Index.ToString) Then
+                Validation = CType(FieldProperties(Index.ToString), cls_FieldProperty).Validation
+            End If
+            Return Validation
+        End Get
+    End Property
+
+    '======================================================================
     Public Property TypeByString(ByVal Index As Integer) As String
         Get
             TypeByString = ""

@@ -69,9 +69,9 @@ Public Class control_DefinitionCloudManager
                         ds_template.ReadXml(System.Xml.XmlReader.Create(sr, New System.Xml.XmlReaderSettings With {.DtdProcessing = System.Xml.DtdProcessing.Ignore, .XmlResolver = Nothing}))
                         g.Contact_Template.ClearProperties()
                         ' One downloaded dataset fills both the contact and the deal template.
-                        g.Contact_Template.LoadFromDataSet(ds_template, False, True)
+                        g.Contact_Template.FromDataSet(ds_template, False, True)
                         g.Deal_Template.ClearProperties()
-                        g.Deal_Template.LoadFromDataSet(ds_template, True, False)
+                        g.Deal_Template.FromDataSet(ds_template, True, False)
                         ds_template.Dispose()
                         ' Raised only after both templates have loaded, and before the
                         ' confirmation appears.

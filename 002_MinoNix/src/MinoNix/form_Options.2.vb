@@ -193,7 +193,7 @@ Partial Public Class form_Options
         ' template name after the reset.
         _Template_Campaign_ShowSettings()
         RaiseEvent TemplateChanged()
-        MessageBoxEx.Show("The template has been reset to " & common.g.Contact_Template.Template_Name,
+        MessageBoxEx.Show("The template has been reset to " & common.g.Contact_Template.TemplateName,
                            "R e s e t   T e m p l a t e...",
                            MessageBoxButtons.OK, MessageBoxIcon.Information)
 
@@ -222,9 +222,9 @@ Partial Public Class form_Options
         End Try
         'Initialize the template with the defaults and then overload it with the settings as given
         common.g.Contact_Template.ClearProperties()
-        common.g.Contact_Template.LoadFromDataSet(oData, False, True)
+        common.g.Contact_Template.FromDataSet(oData, False, True)
         common.g.Deal_Template.ClearProperties()
-        common.g.Deal_Template.LoadFromDataSet(oData, True, False)
+        common.g.Deal_Template.FromDataSet(oData, True, False)
         _Template_Campaign_ShowSettings()
         If common.g.Contact_Template.Install(oData) Then
             RaiseEvent TemplateChanged()

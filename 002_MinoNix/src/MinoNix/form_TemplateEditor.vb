@@ -111,15 +111,15 @@ Public Class form_TemplateEditor
 
                 ' Deal tab names use TemplateTab slots 7 to 10. The contact tab names below use
                 ' slots 3 to 6, matching the Load mapping.
-                g.Deal_Template.TemplateTab(7) = txt_Deal_TabName_1.Text
-                g.Deal_Template.TemplateTab(8) = txt_Deal_TabName_2.Text
-                g.Deal_Template.TemplateTab(9) = txt_Deal_TabName_3.Text
-                g.Deal_Template.TemplateTab(10) = txt_Deal_TabName_4.Text
+                g.Deal_Template.TemplateProperty(7) = txt_Deal_TabName_1.Text
+                g.Deal_Template.TemplateProperty(8) = txt_Deal_TabName_2.Text
+                g.Deal_Template.TemplateProperty(9) = txt_Deal_TabName_3.Text
+                g.Deal_Template.TemplateProperty(10) = txt_Deal_TabName_4.Text
 
-                g.Deal_Template.TemplateTab(3) = txt_Contact_TabName_1.Text
-                g.Deal_Template.TemplateTab(4) = txt_Contact_TabName_2.Text
-                g.Deal_Template.TemplateTab(5) = txt_Contact_TabName_3.Text
-                g.Deal_Template.TemplateTab(6) = txt_Contact_TabName_4.Text
+                g.Deal_Template.TemplateProperty(3) = txt_Contact_TabName_1.Text
+                g.Deal_Template.TemplateProperty(4) = txt_Contact_TabName_2.Text
+                g.Deal_Template.TemplateProperty(5) = txt_Contact_TabName_3.Text
+                g.Deal_Template.TemplateProperty(6) = txt_Contact_TabName_4.Text
 
                 For Each myProperty In changedProperties
                     If myProperty.IsContact Then
@@ -228,15 +228,15 @@ Public Class form_TemplateEditor
         txt_HelpURL.Text = g.Contact_Template.HelpURL()
 
         ' Tab names
-        txt_Deal_TabName_1.Text = g.Deal_Template.TemplateTab(7)
-        txt_Deal_TabName_2.Text = g.Deal_Template.TemplateTab(8)
-        txt_Deal_TabName_3.Text = g.Deal_Template.TemplateTab(9)
-        txt_Deal_TabName_4.Text = g.Deal_Template.TemplateTab(10)
+        txt_Deal_TabName_1.Text = g.Deal_Template.TemplateProperty(7)
+        txt_Deal_TabName_2.Text = g.Deal_Template.TemplateProperty(8)
+        txt_Deal_TabName_3.Text = g.Deal_Template.TemplateProperty(9)
+        txt_Deal_TabName_4.Text = g.Deal_Template.TemplateProperty(10)
 
-        txt_Contact_TabName_1.Text = g.Contact_Template.TemplateTab(3)
-        txt_Contact_TabName_2.Text = g.Contact_Template.TemplateTab(4)
-        txt_Contact_TabName_3.Text = g.Contact_Template.TemplateTab(5)
-        txt_Contact_TabName_4.Text = g.Contact_Template.TemplateTab(6)
+        txt_Contact_TabName_1.Text = g.Contact_Template.TemplateProperty(3)
+        txt_Contact_TabName_2.Text = g.Contact_Template.TemplateProperty(4)
+        txt_Contact_TabName_3.Text = g.Contact_Template.TemplateProperty(5)
+        txt_Contact_TabName_4.Text = g.Contact_Template.TemplateProperty(6)
 
     End Sub
 

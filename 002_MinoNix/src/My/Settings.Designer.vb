@@ -127,6 +127,252 @@ Namespace My
                 Me("VersionInstalled") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property CloudList_Enabled() As String
+            Get
+                Return CType(Me("CloudList_Enabled"),String)
+            End Get
+            Set
+                Me("CloudList_Enabled") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Business")>  _
+        Public Property Call_WhichPhone() As String
+            Get
+                Return CType(Me("Call_WhichPhone"),String)
+            End Get
+            Set
+                Me("Call_WhichPhone") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Manual")>  _
+        Public Property CallPortName() As String
+            Get
+                Return CType(Me("CallPortName"),String)
+            End Get
+            Set
+                Me("CallPortName") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("True")>  _
+        Public Property Call_AutoTime() As Boolean
+            Get
+                Return CType(Me("Call_AutoTime"),Boolean)
+            End Get
+            Set
+                Me("Call_AutoTime") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property Call_AreaCode() As String
+            Get
+                Return CType(Me("Call_AreaCode"),String)
+            End Get
+            Set
+                Me("Call_AreaCode") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("1")>  _
+        Public Property Call_LDPrefix() As String
+            Get
+                Return CType(Me("Call_LDPrefix"),String)
+            End Get
+            Set
+                Me("Call_LDPrefix") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property Call_OutsideLine() As String
+            Get
+                Return CType(Me("Call_OutsideLine"),String)
+            End Get
+            Set
+                Me("Call_OutsideLine") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Black")>  _
+        Public Property Call_Script1_Forecolor() As Global.System.Drawing.Color
+            Get
+                Return CType(Me("Call_Script1_Forecolor"),Global.System.Drawing.Color)
+            End Get
+            Set
+                Me("Call_Script1_Forecolor") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("White")>  _
+        Public Property Call_Script1_Backcolor() As Global.System.Drawing.Color
+            Get
+                Return CType(Me("Call_Script1_Backcolor"),Global.System.Drawing.Color)
+            End Get
+            Set
+                Me("Call_Script1_Backcolor") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Black")>  _
+        Public Property Call_Script2_Forecolor() As Global.System.Drawing.Color
+            Get
+                Return CType(Me("Call_Script2_Forecolor"),Global.System.Drawing.Color)
+            End Get
+            Set
+                Me("Call_Script2_Forecolor") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("White")>  _
+        Public Property Call_Script2_BackColor() As Global.System.Drawing.Color
+            Get
+                Return CType(Me("Call_Script2_BackColor"),Global.System.Drawing.Color)
+            End Get
+            Set
+                Me("Call_Script2_BackColor") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Black")>  _
+        Public Property Call_Script3_Forecolor() As Global.System.Drawing.Color
+            Get
+                Return CType(Me("Call_Script3_Forecolor"),Global.System.Drawing.Color)
+            End Get
+            Set
+                Me("Call_Script3_Forecolor") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("White")>  _
+        Public Property Call_Script3_BackColor() As Global.System.Drawing.Color
+            Get
+                Return CType(Me("Call_Script3_BackColor"),Global.System.Drawing.Color)
+            End Get
+            Set
+                Me("Call_Script3_BackColor") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property StrikeIronUserID() As String
+            Get
+                Return CType(Me("StrikeIronUserID"),String)
+            End Get
+            Set
+                Me("StrikeIronUserID") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property StrikeIronPassword() As String
+            Get
+                Return CType(Me("StrikeIronPassword"),String)
+            End Get
+            Set
+                Me("StrikeIronPassword") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("True")>  _
+        Public Property Pipeline_Display_Info_Expanded() As Boolean
+            Get
+                Return CType(Me("Pipeline_Display_Info_Expanded"),Boolean)
+            End Get
+            Set
+                Me("Pipeline_Display_Info_Expanded") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Vista")>  _
+        Public Property OfficeBaseStyle() As String
+            Get
+                Return CType(Me("OfficeBaseStyle"),String)
+            End Get
+            Set
+                Me("OfficeBaseStyle") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
+        Public Property OfficeCustomColor() As Integer
+            Get
+                Return CType(Me("OfficeCustomColor"),Integer)
+            End Get
+            Set
+                Me("OfficeCustomColor") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://ws.strikeiron.com/StrikeIron/emailverify_3_0/EmailVerification")>  _
+        Public ReadOnly Property Library_StrikeIron_Email_Verification_EmailVerification() As String
+            Get
+                Return CType(Me("Library_StrikeIron_Email_Verification_EmailVerification"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://ws.strikeiron.com/StrikeIron/donotcall2_5/DoNotCallRegistry")>  _
+        Public ReadOnly Property Library_StrikeIronDoNotCall_DoNotCallRegistry() As String
+            Get
+                Return CType(Me("Library_StrikeIronDoNotCall_DoNotCallRegistry"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8731/wheelhouse_services.asmx")>  _
+        Public ReadOnly Property Library_Wheelhouse_Web_Services_wheelhouse_services() As String
+            Get
+                Return CType(Me("Library_Wheelhouse_Web_Services_wheelhouse_services"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

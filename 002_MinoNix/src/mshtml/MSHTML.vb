@@ -55,4 +55,34 @@ Namespace mshtml
         <DispId(0)>
         Function item(<[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal name As Object, <[In](), [Optional](), MarshalAs(UnmanagedType.Struct)> ByVal index As Object) As <MarshalAs(UnmanagedType.IDispatch)> Object
     End Interface
+
+    ' The three coclass interfaces below are cast from HtmlElement.DomElement; each shares the GUID of its
+    ' default dispinterface.
+    <
+        ComImport(),
+        InterfaceType(ComInterfaceType.InterfaceIsIDispatch),
+        Guid("3050F532-98B5-11CF-BB82-00AA00BDCE0B")
+    >
+    Public Interface HTMLTable
+        Inherits DispHTMLTable
+    End Interface
+
+    <
+        ComImport(),
+        InterfaceType(ComInterfaceType.InterfaceIsIDispatch),
+        Guid("3050F535-98B5-11CF-BB82-00AA00BDCE0B")
+    >
+    Public Interface HTMLTableRow
+        Inherits DispHTMLTableRow
+    End Interface
+
+    <
+        ComImport(),
+        InterfaceType(ComInterfaceType.InterfaceIsIDispatch),
+        Guid("3050F536-98B5-11CF-BB82-00AA00BDCE0B")
+    >
+    Public Interface HTMLTableCell
+        <DispId(-2147418038)>
+        ReadOnly Property style() As <MarshalAs(UnmanagedType.Interface)> IHTMLStyle
+    End Interface
 End Namespace

@@ -6,7 +6,7 @@ Namespace Cloud_WebServices
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.Runtime.Serialization.DataContractAttribute(Namespace:="http://services.example/wheelhouse/")>  _
+     System.Runtime.Serialization.DataContractAttribute(Namespace:="http://vendor.example/wheelhouse/")>  _
     Public Class List_GetBatchRequestBody
         
         ''' <summary>
@@ -70,7 +70,7 @@ Namespace Cloud_WebServices
         ''' The reply is matched on both the Name and the Namespace. If either differs from what the
         ''' service sends, Body stays Nothing.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Name:="List_GetBatchResponse", Namespace:="http://services.example/wheelhouse/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="List_GetBatchResponse", Namespace:="http://vendor.example/wheelhouse/", Order:=0)>  _
         Public Body As List_GetBatchResponseBody
         
         Public Sub New()
@@ -85,7 +85,7 @@ Namespace Cloud_WebServices
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.Runtime.Serialization.DataContractAttribute(Namespace:="http://services.example/wheelhouse/")>  _
+     System.Runtime.Serialization.DataContractAttribute(Namespace:="http://vendor.example/wheelhouse/")>  _
     Public Class List_GetBatchResponseBody
         
         ''' <summary>
@@ -118,7 +118,7 @@ Namespace Cloud_WebServices
         ''' The Name must stay "List_Get_ByOwner" in this namespace, because the service dispatches
         ''' on the body element's name and namespace.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Name:="List_Get_ByOwner", Namespace:="http://services.example/wheelhouse/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="List_Get_ByOwner", Namespace:="http://vendor.example/wheelhouse/", Order:=0)>  _
         Public Body As List_Get_ByOwnerRequestBody
         
         Public Sub New()
@@ -133,7 +133,7 @@ Namespace Cloud_WebServices
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.Runtime.Serialization.DataContractAttribute(Namespace:="http://services.example/wheelhouse/")>  _
+     System.Runtime.Serialization.DataContractAttribute(Namespace:="http://vendor.example/wheelhouse/")>  _
     Public Class List_Get_ByOwnerRequestBody
         
         <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
@@ -169,7 +169,7 @@ Namespace Cloud_WebServices
         ''' <summary>
         ''' A reply element with a different name or namespace leaves Body as Nothing.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Name:="List_Get_ByOwnerResponse", Namespace:="http://services.example/wheelhouse/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="List_Get_ByOwnerResponse", Namespace:="http://vendor.example/wheelhouse/", Order:=0)>  _
         Public Body As List_Get_ByOwnerResponseBody
         
         Public Sub New()
@@ -184,7 +184,7 @@ Namespace Cloud_WebServices
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.Runtime.Serialization.DataContractAttribute(Namespace:="http://services.example/wheelhouse/")>  _
+     System.Runtime.Serialization.DataContractAttribute(Namespace:="http://vendor.example/wheelhouse/")>  _
     Public Class List_Get_ByOwnerResponseBody
         
         ''' <summary>
@@ -213,7 +213,7 @@ Namespace Cloud_WebServices
         ''' The Name must stay "List_Get", because it is the outer body element that the service
         ''' matches on.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Name:="List_Get", Namespace:="http://services.example/wheelhouse/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="List_Get", Namespace:="http://vendor.example/wheelhouse/", Order:=0)>  _
         Public Body As List_GetRequestBody
         
         Public Sub New()
@@ -228,7 +228,7 @@ Namespace Cloud_WebServices
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.Runtime.Serialization.DataContractAttribute(Namespace:="http://services.example/wheelhouse/")>  _
+     System.Runtime.Serialization.DataContractAttribute(Namespace:="http://vendor.example/wheelhouse/")>  _
     Public Class List_GetRequestBody
         
         ''' <summary>
@@ -255,7 +255,7 @@ Namespace Cloud_WebServices
         ''' <summary>
         ''' A reply element with a different name or namespace leaves Body as Nothing.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Name:="List_GetResponse", Namespace:="http://services.example/wheelhouse/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="List_GetResponse", Namespace:="http://vendor.example/wheelhouse/", Order:=0)>  _
         Public Body As List_GetResponseBody
         
         Public Sub New()
@@ -270,7 +270,7 @@ Namespace Cloud_WebServices
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.Runtime.Serialization.DataContractAttribute(Namespace:="http://services.example/wheelhouse/")>  _
+     System.Runtime.Serialization.DataContractAttribute(Namespace:="http://vendor.example/wheelhouse/")>  _
     Public Class List_GetResponseBody
         
         ''' <summary>
@@ -298,7 +298,7 @@ Namespace Cloud_WebServices
         ''' The Name must stay "List_Put", because it is the outer body element that the service
         ''' matches on.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Name:="List_Put", Namespace:="http://services.example/wheelhouse/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="List_Put", Namespace:="http://vendor.example/wheelhouse/", Order:=0)>  _
         Public Body As List_PutRequestBody
         
         Public Sub New()
@@ -313,7 +313,7 @@ Namespace Cloud_WebServices
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.Runtime.Serialization.DataContractAttribute(Namespace:="http://services.example/wheelhouse/")>  _
+     System.Runtime.Serialization.DataContractAttribute(Namespace:="http://vendor.example/wheelhouse/")>  _
     Public Class List_PutRequestBody
         
         <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
@@ -349,7 +349,7 @@ Namespace Cloud_WebServices
         ''' <summary>
         ''' A reply element with a different name or namespace leaves Body as Nothing.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Name:="List_PutResponse", Namespace:="http://services.example/wheelhouse/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="List_PutResponse", Namespace:="http://vendor.example/wheelhouse/", Order:=0)>  _
         Public Body As List_PutResponseBody
         
         Public Sub New()
@@ -364,7 +364,7 @@ Namespace Cloud_WebServices
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.Runtime.Serialization.DataContractAttribute(Namespace:="http://services.example/wheelhouse/")>  _
+     System.Runtime.Serialization.DataContractAttribute(Namespace:="http://vendor.example/wheelhouse/")>  _
     Public Class List_PutResponseBody
         
         ''' <summary>
@@ -393,7 +393,7 @@ Namespace Cloud_WebServices
         ''' The Name must stay "ItemsDelete_ByOwner", because it is the outer body element that the
         ''' service matches on.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Name:="ItemsDelete_ByOwner", Namespace:="http://services.example/wheelhouse/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="ItemsDelete_ByOwner", Namespace:="http://vendor.example/wheelhouse/", Order:=0)>  _
         Public Body As ItemsDelete_ByOwnerRequestBody
         
         Public Sub New()
@@ -408,7 +408,7 @@ Namespace Cloud_WebServices
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.Runtime.Serialization.DataContractAttribute(Namespace:="http://services.example/wheelhouse/")>  _
+     System.Runtime.Serialization.DataContractAttribute(Namespace:="http://vendor.example/wheelhouse/")>  _
     Public Class ItemsDelete_ByOwnerRequestBody
         
         <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
@@ -441,7 +441,7 @@ Namespace Cloud_WebServices
      System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
     Public Class ItemsDelete_ByOwnerResponse
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Name:="ItemsDelete_ByOwnerResponse", Namespace:="http://services.example/wheelhouse/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="ItemsDelete_ByOwnerResponse", Namespace:="http://vendor.example/wheelhouse/", Order:=0)>  _
         Public Body As ItemsDelete_ByOwnerResponseBody
         
         Public Sub New()
@@ -477,7 +477,7 @@ Namespace Cloud_WebServices
         ''' The Name must stay "List_Clear", because it is the outer body element that the service
         ''' matches on.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Name:="List_Clear", Namespace:="http://services.example/wheelhouse/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="List_Clear", Namespace:="http://vendor.example/wheelhouse/", Order:=0)>  _
         Public Body As List_ClearRequestBody
         
         Public Sub New()
@@ -492,7 +492,7 @@ Namespace Cloud_WebServices
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.Runtime.Serialization.DataContractAttribute(Namespace:="http://services.example/wheelhouse/")>  _
+     System.Runtime.Serialization.DataContractAttribute(Namespace:="http://vendor.example/wheelhouse/")>  _
     Public Class List_ClearRequestBody
         
         ''' <summary>
@@ -516,7 +516,7 @@ Namespace Cloud_WebServices
      System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
     Public Class List_ClearResponse
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Name:="List_ClearResponse", Namespace:="http://services.example/wheelhouse/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="List_ClearResponse", Namespace:="http://vendor.example/wheelhouse/", Order:=0)>  _
         Public Body As List_ClearResponseBody
         
         Public Sub New()
@@ -552,7 +552,7 @@ Namespace Cloud_WebServices
         ''' The Name must stay "List_Delete", because it is the outer body element that the service
         ''' matches on.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Name:="List_Delete", Namespace:="http://services.example/wheelhouse/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="List_Delete", Namespace:="http://vendor.example/wheelhouse/", Order:=0)>  _
         Public Body As List_DeleteRequestBody
         
         Public Sub New()
@@ -567,7 +567,7 @@ Namespace Cloud_WebServices
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.Runtime.Serialization.DataContractAttribute(Namespace:="http://services.example/wheelhouse/")>  _
+     System.Runtime.Serialization.DataContractAttribute(Namespace:="http://vendor.example/wheelhouse/")>  _
     Public Class List_DeleteRequestBody
         
         ''' <summary>
@@ -591,7 +591,7 @@ Namespace Cloud_WebServices
      System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
     Public Class List_DeleteResponse
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Name:="List_DeleteResponse", Namespace:="http://services.example/wheelhouse/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="List_DeleteResponse", Namespace:="http://vendor.example/wheelhouse/", Order:=0)>  _
         Public Body As List_DeleteResponseBody
         
         Public Sub New()
@@ -627,7 +627,7 @@ Namespace Cloud_WebServices
         ''' The Name must stay "List_Backup_Delete", because it is the outer body element that the
         ''' service matches on.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Name:="List_Backup_Delete", Namespace:="http://services.example/wheelhouse/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="List_Backup_Delete", Namespace:="http://vendor.example/wheelhouse/", Order:=0)>  _
         Public Body As List_Backup_DeleteRequestBody
         
         Public Sub New()
@@ -642,7 +642,7 @@ Namespace Cloud_WebServices
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.Runtime.Serialization.DataContractAttribute(Namespace:="http://services.example/wheelhouse/")>  _
+     System.Runtime.Serialization.DataContractAttribute(Namespace:="http://vendor.example/wheelhouse/")>  _
     Public Class List_Backup_DeleteRequestBody
         
         ''' <summary>
@@ -667,7 +667,7 @@ Namespace Cloud_WebServices
      System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
     Public Class List_Backup_DeleteResponse
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Name:="List_Backup_DeleteResponse", Namespace:="http://services.example/wheelhouse/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="List_Backup_DeleteResponse", Namespace:="http://vendor.example/wheelhouse/", Order:=0)>  _
         Public Body As List_Backup_DeleteResponseBody
         
         Public Sub New()
@@ -703,7 +703,7 @@ Namespace Cloud_WebServices
         ''' The Name must stay "List_DeleteByLicenseKey", because it is the outer body element that
         ''' the service matches on.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Name:="List_DeleteByLicenseKey", Namespace:="http://services.example/wheelhouse/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="List_DeleteByLicenseKey", Namespace:="http://vendor.example/wheelhouse/", Order:=0)>  _
         Public Body As List_DeleteByLicenseKeyRequestBody
         
         Public Sub New()
@@ -718,7 +718,7 @@ Namespace Cloud_WebServices
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.Runtime.Serialization.DataContractAttribute(Namespace:="http://services.example/wheelhouse/")>  _
+     System.Runtime.Serialization.DataContractAttribute(Namespace:="http://vendor.example/wheelhouse/")>  _
     Public Class List_DeleteByLicenseKeyRequestBody
         
         ''' <summary>
@@ -743,7 +743,7 @@ Namespace Cloud_WebServices
      System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
     Public Class List_DeleteByLicenseKeyResponse
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Name:="List_DeleteByLicenseKeyResponse", Namespace:="http://services.example/wheelhouse/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="List_DeleteByLicenseKeyResponse", Namespace:="http://vendor.example/wheelhouse/", Order:=0)>  _
         Public Body As List_DeleteByLicenseKeyResponseBody
         
         Public Sub New()
@@ -779,7 +779,7 @@ Namespace Cloud_WebServices
         ''' The Name must stay "List_Backup", because it is the outer body element that the service
         ''' matches on.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Name:="List_Backup", Namespace:="http://services.example/wheelhouse/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="List_Backup", Namespace:="http://vendor.example/wheelhouse/", Order:=0)>  _
         Public Body As List_BackupRequestBody
         
         Public Sub New()
@@ -794,7 +794,7 @@ Namespace Cloud_WebServices
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.Runtime.Serialization.DataContractAttribute(Namespace:="http://services.example/wheelhouse/")>  _
+     System.Runtime.Serialization.DataContractAttribute(Namespace:="http://vendor.example/wheelhouse/")>  _
     Public Class List_BackupRequestBody
         
         ''' <summary>
@@ -818,7 +818,7 @@ Namespace Cloud_WebServices
      System.ServiceModel.MessageContractAttribute(IsWrapped:=false)>  _
     Public Class List_BackupResponse
         
-        <System.ServiceModel.MessageBodyMemberAttribute(Name:="List_BackupResponse", Namespace:="http://services.example/wheelhouse/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="List_BackupResponse", Namespace:="http://vendor.example/wheelhouse/", Order:=0)>  _
         Public Body As List_BackupResponseBody
         
         Public Sub New()
@@ -833,7 +833,7 @@ Namespace Cloud_WebServices
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.Runtime.Serialization.DataContractAttribute(Namespace:="http://services.example/wheelhouse/")>  _
+     System.Runtime.Serialization.DataContractAttribute(Namespace:="http://vendor.example/wheelhouse/")>  _
     Public Class List_BackupResponseBody
         
         ''' <summary>
@@ -863,7 +863,7 @@ Namespace Cloud_WebServices
         ''' The Name must stay "List_Backup_Restore", because it is the outer body element that the
         ''' service matches on.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Name:="List_Backup_Restore", Namespace:="http://services.example/wheelhouse/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="List_Backup_Restore", Namespace:="http://vendor.example/wheelhouse/", Order:=0)>  _
         Public Body As List_Backup_RestoreRequestBody
         
         Public Sub New()
@@ -878,7 +878,7 @@ Namespace Cloud_WebServices
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.Runtime.Serialization.DataContractAttribute(Namespace:="http://services.example/wheelhouse/")>  _
+     System.Runtime.Serialization.DataContractAttribute(Namespace:="http://vendor.example/wheelhouse/")>  _
     Public Class List_Backup_RestoreRequestBody
         
         ''' <summary>
@@ -906,7 +906,7 @@ Namespace Cloud_WebServices
         ''' <summary>
         ''' A reply element with a different name or namespace leaves Body as Nothing.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Name:="List_Backup_RestoreResponse", Namespace:="http://services.example/wheelhouse/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="List_Backup_RestoreResponse", Namespace:="http://vendor.example/wheelhouse/", Order:=0)>  _
         Public Body As List_Backup_RestoreResponseBody
         
         Public Sub New()
@@ -921,7 +921,7 @@ Namespace Cloud_WebServices
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.Runtime.Serialization.DataContractAttribute(Namespace:="http://services.example/wheelhouse/")>  _
+     System.Runtime.Serialization.DataContractAttribute(Namespace:="http://vendor.example/wheelhouse/")>  _
     Public Class List_Backup_RestoreResponseBody
         
         ''' <summary>
@@ -950,7 +950,7 @@ Namespace Cloud_WebServices
         ''' The Name must stay "List_Create", because it is the outer body element that the service
         ''' matches on.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Name:="List_Create", Namespace:="http://services.example/wheelhouse/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="List_Create", Namespace:="http://vendor.example/wheelhouse/", Order:=0)>  _
         Public Body As List_CreateRequestBody
         
         Public Sub New()
@@ -969,7 +969,7 @@ Namespace Cloud_WebServices
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.Runtime.Serialization.DataContractAttribute(Namespace:="http://services.example/wheelhouse/")>  _
+     System.Runtime.Serialization.DataContractAttribute(Namespace:="http://vendor.example/wheelhouse/")>  _
     Public Class List_CreateRequestBody
         
         <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
@@ -1017,7 +1017,7 @@ Namespace Cloud_WebServices
         ''' <summary>
         ''' A reply element with a different name or namespace leaves Body as Nothing.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Name:="List_CreateResponse", Namespace:="http://services.example/wheelhouse/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="List_CreateResponse", Namespace:="http://vendor.example/wheelhouse/", Order:=0)>  _
         Public Body As List_CreateResponseBody
         
         Public Sub New()
@@ -1032,7 +1032,7 @@ Namespace Cloud_WebServices
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.Runtime.Serialization.DataContractAttribute(Namespace:="http://services.example/wheelhouse/")>  _
+     System.Runtime.Serialization.DataContractAttribute(Namespace:="http://vendor.example/wheelhouse/")>  _
     Public Class List_CreateResponseBody
         
         ''' <summary>
@@ -1060,7 +1060,7 @@ Namespace Cloud_WebServices
         ''' The Name must stay "Items_Put", because it is the outer body element that the service
         ''' matches on.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Name:="Items_Put", Namespace:="http://services.example/wheelhouse/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="Items_Put", Namespace:="http://vendor.example/wheelhouse/", Order:=0)>  _
         Public Body As Items_PutRequestBody
         
         Public Sub New()
@@ -1075,7 +1075,7 @@ Namespace Cloud_WebServices
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.Runtime.Serialization.DataContractAttribute(Namespace:="http://services.example/wheelhouse/")>  _
+     System.Runtime.Serialization.DataContractAttribute(Namespace:="http://vendor.example/wheelhouse/")>  _
     Public Class Items_PutRequestBody
         
         <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
@@ -1112,7 +1112,7 @@ Namespace Cloud_WebServices
         ''' The reply is read only if its body element is named "Items_PutResponse" in this
         ''' namespace. Otherwise Body stays Nothing.
         ''' </summary>
-        <System.ServiceModel.MessageBodyMemberAttribute(Name:="Items_PutResponse", Namespace:="http://services.example/wheelhouse/", Order:=0)>  _
+        <System.ServiceModel.MessageBodyMemberAttribute(Name:="Items_PutResponse", Namespace:="http://vendor.example/wheelhouse/", Order:=0)>  _
         Public Body As Items_PutResponseBody
         
         Public Sub New()

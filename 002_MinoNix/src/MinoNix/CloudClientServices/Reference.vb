@@ -243,6 +243,8 @@ Namespace MinoNix.Product_Registration
     Partial Public Class PingCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
+        Private results() As Object
+        
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
             Me.results = results

@@ -1600,6 +1600,15 @@ Namespace MinoNix.Wheelhouse_Web_Services
         End Sub
         
         ''' <summary>
+        ''' Items_View limited to the items of the sales owners named in Owner.
+        ''' </summary>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://minonix.net/wheelhouse/Items_View_ByOwner", RequestNamespace:="http://minonix.net/wheelhouse/", ResponseNamespace:="http://minonix.net/wheelhouse/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function Items_View_ByOwner(ByVal ListName As String, ByVal Owner As String, ByVal ItemType As Integer, ByVal SortFieldIndex As Integer, ByVal StartItem As Integer, ByVal EndItem As Integer) As String
+            Dim results() As Object = Me.Invoke("Items_View_ByOwner", New Object() {ListName, Owner, ItemType, SortFieldIndex, StartItem, EndItem})
+            Return CType(results(0),String)
+        End Function
+        
+        ''' <summary>
         ''' ItemType is a Short here and in Sum, while the other item operations take an Integer.
         ''' Values outside -32768 to 32767 cannot be passed, and switching to Integer would change
         ''' the request's XML schema type.

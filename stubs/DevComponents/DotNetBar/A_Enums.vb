@@ -1,0 +1,469 @@
+' Stand-in for DevComponents DotNetBar (enumerations of DevComponents.DotNetBar and .Rendering).
+' Own code written from the callers; holds only the values the program uses (plus the obvious neighbours).
+
+Namespace DevComponents.DotNetBar
+
+    Public Enum eAlertAnimation
+        None
+        BottomToTop
+        TopToBottom
+        LeftToRight
+        RightToLeft
+    End Enum
+
+    Public Enum eBackgroundImagePosition
+        Stretch
+        Center
+        Tile
+        TopLeft
+        TopRight
+        BottomLeft
+        BottomRight
+        CenterLeft
+        CenterRight
+        Left
+        Right
+        Far
+        RightMiddle
+        TopLeftCorner
+    End Enum
+
+    Public Enum eBallonStyle
+        Balloon
+        Alert
+    End Enum
+
+    Public Enum eBarType
+        Toolbar
+        Menu
+        StatusBar
+        DockWindow
+    End Enum
+
+    <Flags>
+    Public Enum eBorderSide
+        None = 0
+        Left = 1
+        Right = 2
+        Top = 4
+        Bottom = 8
+        All = Left Or Right Or Top Or Bottom
+    End Enum
+
+    Public Enum eBorderType
+        None
+        SingleLine
+        DoubleLine
+        Etched
+        RaisedInner
+        RaisedOuter
+        Raised
+        Sunken
+        Bump
+        RoundRectangle
+    End Enum
+
+    Public Enum eButtonColor
+        Flat
+        Blue
+        BlueWithBackground
+        Magenta
+        MagentaWithBackground
+        Orange
+        OrangeWithBackground
+        Office2007WithBackground
+        Office2010WithBackground
+    End Enum
+
+    Public Enum eButtonImageListSelection
+        NotSet
+        [Default]
+        Medium
+        Large
+    End Enum
+
+    Public Enum eButtonStyle
+        [Default]
+        TextOnlyAlways
+        ImageAndText
+    End Enum
+
+    Public Enum eButtonTextAlignment
+        Center
+        Left
+        Right
+    End Enum
+
+    Public Enum eCheckBoxPosition
+        Left
+        Right
+        Top
+        Bottom
+    End Enum
+
+    Public Enum eCheckBoxStyle
+        CheckBox
+        RadioButton
+    End Enum
+
+    Public Enum eCircularProgressType
+        Line
+        Dot
+        Pie
+        Spoke
+        Donut
+    End Enum
+
+    Public Enum eCollapseDirection
+        LeftToRight
+        RightToLeft
+        TopToBottom
+        BottomToTop
+    End Enum
+
+    Public Enum eColorSchemePart
+        None
+        BarBackground
+        BarBackground2
+        BarCaptionBackground
+        BarCaptionBackground2
+        BarCaptionText
+        BarDockedBorder
+        BarDockedText
+        BarFloatingBorder
+        ItemBackground
+        ItemBackground2
+        ItemBorder
+        ItemText
+        ItemHotBackground
+        ItemHotBackground2
+        ItemHotBorder
+        ItemHotText
+        ItemPressedBackground
+        ItemPressedBackground2
+        ItemPressedBorder
+        ItemPressedText
+        PanelBackground
+        PanelBackground2
+        PanelBorder
+        PanelText
+        Custom
+    End Enum
+
+    Public Enum eCornerType
+        Inherit
+        Square
+        Rounded
+        Diagonal
+    End Enum
+
+    Public Enum eDockSide
+        None
+        Left
+        Right
+        Top
+        Bottom
+        Document
+    End Enum
+
+    Public Enum eDotNetBarStyle
+        OfficeXP
+        Office2000
+        Office2003
+        VS2005
+        Office2007
+        Windows7
+        Office2010
+        VS2012
+        Metro
+        StyleManager
+        StyleManagerControlled
+    End Enum
+
+    Public Enum eGrabHandleStyle
+        None
+        Caption
+        ResizeHandle
+    End Enum
+
+    Public Enum eHorizontalItemsAlignment
+        Left
+        Near
+        Center
+        Right
+        Far
+    End Enum
+
+    Public Enum eHotTrackingStyle
+        [Default]
+        None
+        Color
+        Image
+    End Enum
+
+    Public Enum eImagePosition
+        Left
+        Right
+        Top
+        Bottom
+    End Enum
+
+    Public Enum eItemAlignment
+        Near
+        Center
+        Far
+    End Enum
+
+    Public Enum eLayoutType
+        Toolbar
+        DockContainer
+        TaskList
+    End Enum
+
+    Public Enum eMenuVisibility
+        VisibleIfRecentlyUsed
+        VisibleAlways
+    End Enum
+
+    Public Enum eOrientation
+        Horizontal
+        Vertical
+    End Enum
+
+    Public Enum ePropertyGridHelpType
+        None
+        Panel
+        SuperTooltip
+    End Enum
+
+    Public Enum ePropertySort
+        NoSort
+        Alphabetical
+        Categorized
+        CategorizedAlphabetical
+    End Enum
+
+    Public Enum eRibbonTabGroupColor
+        [Default]
+        Orange
+        Magenta
+        Green
+        Red
+        Blue
+    End Enum
+
+    Public Enum eShortcut
+        None = 0
+        Ins = Keys.Insert
+        Del = Keys.Delete
+        F1 = Keys.F1
+        F2 = Keys.F2
+        CtrlA = Keys.Control Or Keys.A
+        CtrlC = Keys.Control Or Keys.C
+        CtrlN = Keys.Control Or Keys.N
+        CtrlV = Keys.Control Or Keys.V
+        CtrlX = Keys.Control Or Keys.X
+        CtrlY = Keys.Control Or Keys.Y
+        CtrlZ = Keys.Control Or Keys.Z
+        AltDown = Keys.Alt Or Keys.Down
+    End Enum
+
+    Public Enum eSliderLabelPosition
+        Left
+        Right
+        Top
+        Bottom
+        Far
+    End Enum
+
+    Public Enum eSplitterStyle
+        [Default]
+        Office2003
+        Office2007
+        Mozilla
+    End Enum
+
+    Public Enum eStyle
+        Office2007Blue
+        Office2007Silver
+        Office2007Black
+        Office2010Blue
+        Office2010Silver
+        Office2010Black
+        Windows7Blue
+        VisualStudio2012Light
+        Metro
+    End Enum
+
+    Public Enum eStyleBackgroundImage
+        Stretch
+        Center
+        Tile
+        TopLeft
+        TopRight
+        BottomLeft
+        BottomRight
+    End Enum
+
+    Public Enum eStyleBorderType
+        None
+        Solid
+        Dash
+        Dot
+        DashDot
+        DashDotDot
+        [Double]
+        Etched
+    End Enum
+
+    Public Enum eStyleTextAlignment
+        Near
+        Center
+        Far
+    End Enum
+
+    Public Enum eSuperTabLayoutType
+        SingleLine
+        SingleLineFit
+        MultiLine
+        MultiLineFit
+    End Enum
+
+    Public Enum eSuperTabStyle
+        Office2007
+        Office2010BackstageBlue
+        Office2010Dockside
+        VisualStudio2008Document
+        WinMediaPlayer12
+    End Enum
+
+    Public Enum eTabLayoutType
+        FitContainer
+        FixedWithNavigationBox
+        MultilineWithNavigationBox
+        MultilineNoNavigationBox
+    End Enum
+
+    Public Enum eTabStripAlignment
+        Top
+        Bottom
+        Left
+        Right
+    End Enum
+
+    Public Enum eTabStripStyle
+        Flat
+        Office2003
+        OneNote
+        VS2005
+        Office2007Document
+        Office2007Dock
+        Metro
+    End Enum
+
+    <Flags>
+    Public Enum eTaskDialogButton
+        None = 0
+        Ok = 1
+        Yes = 2
+        No = 4
+        Cancel = 8
+        Close = 16
+        YesNo = Yes Or No
+        YesNoCancel = Yes Or No Or Cancel
+        OkCancel = Ok Or Cancel
+    End Enum
+
+    Public Enum eTaskDialogIcon
+        None
+        Information
+        Help
+        Exclamation
+        StopOrError
+        Delete
+    End Enum
+
+    Public Enum eTaskDialogResult
+        None
+        Ok
+        Yes
+        No
+        Cancel
+        Close
+    End Enum
+
+    Public Enum eTitleImagePosition
+        Left
+        Center
+        Right
+    End Enum
+
+    Public Enum eToastPosition
+        TopLeft
+        TopCenter
+        TopRight
+        MiddleLeft
+        MiddleCenter
+        MiddleRight
+        BottomLeft
+        BottomCenter
+        BottomRight
+    End Enum
+
+    Public Enum eTooltipColor
+        [Default]
+        System
+        Gray
+        Yellow
+        Lemon
+        Blue
+        Green
+        Red
+    End Enum
+
+    Public Enum eVerticalItemsAlignment
+        Top
+        Middle
+        Bottom
+    End Enum
+
+    Public Enum eWatermarkBehavior
+        HideOnFocus
+        HideNonEmpty
+    End Enum
+
+    Public Enum eWizardButtonState
+        Auto
+        [True]
+        [False]
+    End Enum
+
+    Public Enum eWizardFormAcceptButton
+        FinishAndNext
+        Finish
+        [Next]
+        None
+    End Enum
+
+    Public Enum eWizardStyle
+        [Default]
+        Office2007
+    End Enum
+
+    Public Enum eWizardTitleImageAlignment
+        Right
+        Left
+    End Enum
+
+End Namespace
+
+Namespace DevComponents.DotNetBar.Rendering
+
+    Public Enum eOffice2007ColorScheme
+        Blue
+        Black
+        Silver
+        VistaGlass
+    End Enum
+
+End Namespace

@@ -1,0 +1,436 @@
+' Stand-in for DevComponents DotNetBar (the ribbon: RibbonControl, RibbonTabItem, RibbonPanel, RibbonBar,
+' RibbonBarMergeContainer, ...). Own code written from the callers. The ribbon shows a row of tab buttons
+' (after the quick-access items) and the selected tab's panel; its RibbonBars show their items as WinForms
+' controls. Colours and styles are kept, not drawn.
+
+Imports System.Collections.ObjectModel
+Imports System.ComponentModel
+
+Namespace DevComponents.DotNetBar
+
+    ''' <summary>An Office-style ribbon: tabs (RibbonTabItem) each with a RibbonPanel that holds RibbonBars.</summary>
+    Public Class RibbonControl
+        Inherits Control
+
+        Private ReadOnly _items As SubItemsCollection
+        Private ReadOnly _quickItems As SubItemsCollection
+        Private ReadOnly _tabGroups As New RibbonTabItemGroupCollection()
+        Private ReadOnly _backgroundStyle As New ElementStyle()
+        Private ReadOnly _strip As New FlowLayoutPanel() With {.Dock = DockStyle.Top, .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .WrapContents = False}
+        Private ReadOnly _quickPanel As New ItemLayoutPanel()
+        Private ReadOnly _tabsPanel As New ItemLayoutPanel()
+        Private _selected As RibbonTabItem
+
+        Public Event SelectedRibbonTabChanged As EventHandler
+
+        Public Sub New()
+            _items = New SubItemsCollection(Nothing) With {.ContainerControl = Me}
+            _quickItems = New SubItemsCollection(Nothing) With {.ContainerControl = Me}
+            AddHandler _items.Changed, Sub(s, e) ShowSelectedPanel()
+            _quickPanel.Margin = New Padding(0, 0, 12, 0)
+            _strip.Controls.Add(_quickPanel)
+            _strip.Controls.Add(_tabsPanel)
+            Controls.Add(_strip)
+            _quickPanel.Bind(_quickItems)
+            _tabsPanel.Bind(_items)
+        End Sub
+
+        ''' <summary>The tabs (and any other items of the tab row).</summary>
+        Public ReadOnly Property Items As SubItemsCollection
+            Get
+                Return _items
+            End Get
+        End Property
+
+        Public ReadOnly Property QuickToolbarItems As SubItemsCollection
+            Get
+                Return _quickItems
+            End Get
+        End Property
+
+        Public ReadOnly Property TabGroups As RibbonTabItemGroupCollection
+            Get
+                Return _tabGroups
+            End Get
+        End Property
+
+        Public ReadOnly Property BackgroundStyle As ElementStyle
+            Get
+                Return _backgroundStyle
+            End Get
+        End Property
+
+        Public Property CaptionVisible As Boolean
+        Public Property KeyTipsFont As Font
+        Public Property MdiSystemItemVisible As Boolean = True
+        Public Property Office2007ColorTable As Rendering.eOffice2007ColorScheme = Rendering.eOffice2007ColorScheme.Blue
+        Public Property Style As eDotNetBarStyle = eDotNetBarStyle.Office2007
+        Public Property TabGroupHeight As Integer = 14
+        Public Property TabGroupsVisible As Boolean = True
+
+        ''' <summary>The selected tab; setting it shows that tab's panel.</summary>
+        Public Property SelectedRibbonTabItem As RibbonTabItem
+            Get
+                Return _selected
+            End Get
+            Set(value As RibbonTabItem)
+                SelectTab(value)
+            End Set
+        End Property
+
+        Private Iterator Function Tabs() As IEnumerable(Of RibbonTabItem)
+            For Each it In _items
+                Dim t = TryCast(it, RibbonTabItem)
+                If t IsNot Nothing Then Yield t
+            Next
+        End Function
+
+        ''' <summary>Checks the tab, unchecks the others and shows only its panel.</summary>
+        Friend Sub SelectTab(tab As RibbonTabItem)
+            Dim changed = tab IsNot _selected
+            _selected = tab
+            For Each t In Tabs()
+                t.SetTabChecked(t Is tab)
+            Next
+            ShowSelectedPanel()
+            If changed Then RaiseEvent SelectedRibbonTabChanged(Me, EventArgs.Empty)
+        End Sub
+
+        Friend Sub ShowSelectedPanel()
+            If _selected IsNot Nothing AndAlso Not _items.Contains(_selected) Then _selected = Nothing
+            For Each t In Tabs()
+                If t.Panel IsNot Nothing Then
+                    If t.Panel.Parent Is Nothing Then Controls.Add(t.Panel)
+                    t.Panel.Visible = (t Is _selected)
+                End If
+            Next
+        End Sub
+
+        Protected Overrides Sub OnCreateControl()
+            MyBase.OnCreateControl()
+            If _selected Is Nothing Then
+                Dim first = Tabs().FirstOrDefault(Function(t) t.Checked)
+                If first Is Nothing Then first = Tabs().FirstOrDefault(Function(t) t.Visible)
+                If first IsNot Nothing Then SelectTab(first)
+            End If
+        End Sub
+
+        Protected Overrides Sub OnControlAdded(e As ControlEventArgs)
+            MyBase.OnControlAdded(e)
+            ' The tab row docks first, so the panels fill the rest.
+            If e.Control IsNot _strip Then _strip.SendToBack()
+        End Sub
+    End Class
+
+    ''' <summary>A tab of the ribbon; Panel is what it shows when selected.</summary>
+    Public Class RibbonTabItem
+        Inherits ButtonItem
+
+        Private _panel As RibbonPanel
+
+        Public Property Group As RibbonTabItemGroup
+
+        Public Property Panel As RibbonPanel
+            Get
+                Return _panel
+            End Get
+            Set(value As RibbonPanel)
+                _panel = value
+                Dim ribbon = TryCast(ContainerControl, RibbonControl)
+                If ribbon IsNot Nothing Then ribbon.ShowSelectedPanel()
+            End Set
+        End Property
+
+        ''' <summary>Setting it True selects the tab in its ribbon.</summary>
+        Public Overrides Property Checked As Boolean
+            Get
+                Return MyBase.Checked
+            End Get
+            Set(value As Boolean)
+                Dim ribbon = TryCast(ContainerControl, RibbonControl)
+                If value AndAlso ribbon IsNot Nothing Then
+                    ribbon.SelectTab(Me)
+                Else
+                    MyBase.Checked = value
+                End If
+            End Set
+        End Property
+
+        Friend Sub SetTabChecked(value As Boolean)
+            MyBase.Checked = value
+        End Sub
+
+        ''' <summary>A click selects the tab, then raises Click.</summary>
+        Protected Overrides Sub OnClick(e As EventArgs)
+            If Not Enabled Then Return
+            Dim ribbon = TryCast(ContainerControl, RibbonControl)
+            If ribbon IsNot Nothing Then ribbon.SelectTab(Me)
+            MyBase.OnClick(e)
+        End Sub
+    End Class
+
+    ''' <summary>A coloured group over several ribbon tabs (kept).</summary>
+    <ToolboxItem(False), DesignTimeVisible(False)>
+    Public Class RibbonTabItemGroup
+        Inherits Component
+
+        Private ReadOnly _style As New ElementStyle()
+
+        Public Property Name As String = ""
+        Public Property GroupTitle As String = ""
+        Public Property Color As eRibbonTabGroupColor = eRibbonTabGroupColor.Default
+
+        Public ReadOnly Property Style As ElementStyle
+            Get
+                Return _style
+            End Get
+        End Property
+    End Class
+
+    Public Class RibbonTabItemGroupCollection
+        Inherits Collection(Of RibbonTabItemGroup)
+
+        Public Sub AddRange(groups As RibbonTabItemGroup())
+            If groups Is Nothing Then Return
+            For Each g In groups
+                Add(g)
+            Next
+        End Sub
+    End Class
+
+    ''' <summary>The panel of a ribbon tab; holds RibbonBars.</summary>
+    Public Class RibbonPanel
+        Inherits Panel
+
+        Private ReadOnly _style As New ElementStyle()
+        Private ReadOnly _styleMouseDown As New ElementStyle()
+        Private ReadOnly _styleMouseOver As New ElementStyle()
+
+        Public Property ColorSchemeStyle As eDotNetBarStyle = eDotNetBarStyle.Office2007
+
+        Public ReadOnly Property Style As ElementStyle
+            Get
+                Return _style
+            End Get
+        End Property
+
+        Public ReadOnly Property StyleMouseDown As ElementStyle
+            Get
+                Return _styleMouseDown
+            End Get
+        End Property
+
+        Public ReadOnly Property StyleMouseOver As ElementStyle
+            Get
+                Return _styleMouseOver
+            End Get
+        End Property
+    End Class
+
+    ''' <summary>A group of items on a ribbon panel, with its title below.</summary>
+    Public Class RibbonBar
+        Inherits Control
+        Implements IItemClickSink
+
+        Private ReadOnly _items As SubItemsCollection
+        Private ReadOnly _panel As New ItemLayoutPanel() With {.AutoSize = False, .Dock = DockStyle.Fill, .WrapContents = True}
+        Private ReadOnly _titleRow As New Panel() With {.Dock = DockStyle.Bottom, .Height = 18}
+        Private ReadOnly _title As New Label() With {.Dock = DockStyle.Fill, .TextAlign = ContentAlignment.MiddleCenter}
+        Private ReadOnly _launcher As New Button() With {.Dock = DockStyle.Right, .Width = 18, .Text = ChrW(&H2198), .FlatStyle = FlatStyle.Flat, .Visible = False}
+        Private ReadOnly _backgroundStyle As New ElementStyle()
+        Private ReadOnly _backgroundMouseOverStyle As New ElementStyle()
+        Private ReadOnly _titleStyle As New ElementStyle()
+        Private ReadOnly _titleStyleMouseOver As New ElementStyle()
+        Private _orientation As eOrientation = eOrientation.Horizontal
+
+        ''' <summary>Raised by the small button at the right of the title.</summary>
+        Public Event LaunchDialog As EventHandler
+        ''' <summary>Raised after any item of the bar is clicked; sender is the item.</summary>
+        Public Event ItemClick As EventHandler
+
+        Public Sub New()
+            _items = New SubItemsCollection(Nothing) With {.ContainerControl = Me}
+            _launcher.FlatAppearance.BorderSize = 0
+            AddHandler _launcher.Click, Sub(s, e) RaiseEvent LaunchDialog(Me, EventArgs.Empty)
+            _titleRow.Controls.Add(_title)
+            _titleRow.Controls.Add(_launcher)
+            Controls.Add(_panel)
+            Controls.Add(_titleRow)
+            _panel.Bind(_items)
+        End Sub
+
+        Public ReadOnly Property Items As SubItemsCollection
+            Get
+                Return _items
+            End Get
+        End Property
+
+        Public ReadOnly Property BackgroundStyle As ElementStyle
+            Get
+                Return _backgroundStyle
+            End Get
+        End Property
+
+        Public ReadOnly Property BackgroundMouseOverStyle As ElementStyle
+            Get
+                Return _backgroundMouseOverStyle
+            End Get
+        End Property
+
+        Public ReadOnly Property TitleStyle As ElementStyle
+            Get
+                Return _titleStyle
+            End Get
+        End Property
+
+        Public ReadOnly Property TitleStyleMouseOver As ElementStyle
+            Get
+                Return _titleStyleMouseOver
+            End Get
+        End Property
+
+        Public Property AutoOverflowEnabled As Boolean = True
+        Public Property ContainerControlProcessDialogKey As Boolean
+        Public Property HorizontalItemAlignment As eHorizontalItemsAlignment = eHorizontalItemsAlignment.Left
+        Public Property VerticalItemAlignment As eVerticalItemsAlignment = eVerticalItemsAlignment.Top
+        Public Property Images As ImageList
+        Public Property ItemSpacing As Integer
+        Public Property LicenseKey As String = ""
+        Public Property ResizeItemsToFit As Boolean = True
+        Public Property ResizeOrderIndex As Integer
+        Public Property Style As eDotNetBarStyle = eDotNetBarStyle.Office2007
+
+        Public Property DialogLauncherVisible As Boolean
+            Get
+                Return _launcher.Visible
+            End Get
+            Set(value As Boolean)
+                _launcher.Visible = value
+            End Set
+        End Property
+
+        Public Property LayoutOrientation As eOrientation
+            Get
+                Return _orientation
+            End Get
+            Set(value As eOrientation)
+                _orientation = value
+                _panel.SetOrientation(value)
+            End Set
+        End Property
+
+        ''' <summary>Raises LaunchDialog, as the title's button does.</summary>
+        Public Sub PerformLaunchDialog()
+            RaiseEvent LaunchDialog(Me, EventArgs.Empty)
+        End Sub
+
+        ''' <summary>The height that shows all items and the title.</summary>
+        Public Function GetAutoSizeHeight() As Integer
+            Dim itemsHeight = 0
+            For Each c As Control In _panel.Controls
+                If c.Visible Then itemsHeight = Math.Max(itemsHeight, c.Bottom + c.Margin.Bottom)
+            Next
+            If itemsHeight = 0 Then itemsHeight = _panel.GetPreferredSize(New Size(Width, 0)).Height
+            Return itemsHeight + _titleRow.Height + Padding.Vertical
+        End Function
+
+        ''' <summary>Lays the items out again (after items were shown, hidden or changed).</summary>
+        Public Sub RecalcLayout()
+            For Each it In _items
+                it.Refresh()
+            Next
+            _panel.Rebuild()
+            PerformLayout()
+        End Sub
+
+        Protected Overrides Sub OnTextChanged(e As EventArgs)
+            MyBase.OnTextChanged(e)
+            _title.Text = BaseItem.StripHtml(Text)
+        End Sub
+
+        Private Sub OnItemClick(item As BaseItem) Implements IItemClickSink.OnItemClick
+            RaiseEvent ItemClick(item, EventArgs.Empty)
+        End Sub
+    End Class
+
+    ''' <summary>Holds RibbonBars on a user control until MergeRibbonBars moves them onto a tab of a ribbon.</summary>
+    Public Class RibbonBarMergeContainer
+        Inherits RibbonPanel
+
+        Private ReadOnly _moved As New List(Of Tuple(Of Control, Integer))
+        Private _mergedInto As RibbonPanel
+
+        ''' <summary>Name of the RibbonTabItem whose panel receives the bars.</summary>
+        Public Property MergeIntoRibbonTabItemName As String = ""
+
+        ''' <summary>True after MergeRibbonBars and before UnmergeRibbonBars.</summary>
+        Public ReadOnly Property IsMerged As Boolean
+            Get
+                Return _mergedInto IsNot Nothing
+            End Get
+        End Property
+
+        ''' <summary>Moves this container's RibbonBars onto the panel of the ribbon's tab named MergeIntoRibbonTabItemName,
+        ''' after the bars already there.</summary>
+        Public Sub MergeRibbonBars(ribbon As RibbonControl)
+            If ribbon Is Nothing OrElse IsMerged Then Return
+            Dim tab As RibbonTabItem = Nothing
+            For Each it In ribbon.Items
+                Dim t = TryCast(it, RibbonTabItem)
+                If t IsNot Nothing AndAlso String.Equals(t.Name, MergeIntoRibbonTabItemName, StringComparison.OrdinalIgnoreCase) Then tab = t : Exit For
+            Next
+            If tab Is Nothing OrElse tab.Panel Is Nothing Then Return
+            Dim target = tab.Panel
+            Dim bars = Controls.Cast(Of Control)().ToList()
+            target.SuspendLayout()
+            ' Last first, each to the front: keeps their order and puts them after (to the right of) the bars already there.
+            For i = bars.Count - 1 To 0 Step -1
+                Dim bar = bars(i)
+                _moved.Insert(0, Tuple.Create(bar, i))
+                target.Controls.Add(bar)
+                bar.BringToFront()
+            Next
+            target.ResumeLayout(True)
+            _mergedInto = target
+        End Sub
+
+        ''' <summary>Moves the merged bars back into this container.</summary>
+        Public Sub UnmergeRibbonBars()
+            If Not IsMerged Then Return
+            SuspendLayout()
+            For Each m In _moved
+                Controls.Add(m.Item1)
+                Controls.SetChildIndex(m.Item1, Math.Min(m.Item2, Controls.Count - 1))
+            Next
+            ResumeLayout(True)
+            _moved.Clear()
+            _mergedInto = Nothing
+        End Sub
+
+        Public Sub UnmergeRibbonBars(ribbon As RibbonControl)
+            UnmergeRibbonBars()
+        End Sub
+    End Class
+
+    ''' <summary>The round application button of an Office 2007 ribbon; its sub-items are the application menu.</summary>
+    Public Class Office2007StartButton
+        Inherits ButtonItem
+
+        Public Sub New()
+            AutoExpandOnClick = True
+        End Sub
+
+        Public Property CanCustomize As Boolean = True
+        Public Property ShowSubItems As Boolean = True
+    End Class
+
+    ''' <summary>Ribbon colour-scheme helpers. The stand-in draws no colour schemes, so a change is accepted and not drawn.</summary>
+    Public NotInheritable Class RibbonPredefinedColorSchemes
+        Private Sub New()
+        End Sub
+
+        Public Shared Sub ChangeOffice2007ColorTable(owner As Control, scheme As Rendering.eOffice2007ColorScheme, baseColor As Color)
+        End Sub
+    End Class
+
+End Namespace

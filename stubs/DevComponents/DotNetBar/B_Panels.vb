@@ -1,0 +1,277 @@
+' Stand-in for DevComponents DotNetBar: panels (PanelEx, ExpandablePanel, ExpandedChangeEventArgs, ExpandableSplitter).
+' Own code written from the program's callers. PanelEx shows its Text; ExpandablePanel has a title bar that collapses
+' and expands it. Styles, colour schemes and colours are kept, not drawn.
+
+Imports System.ComponentModel
+
+Namespace DevComponents.DotNetBar
+
+    ''' <summary>A panel that shows its Text, aligned as Style says.</summary>
+    Public Class PanelEx
+        Inherits Panel
+
+        Private ReadOnly m_Style As New ItemStyle()
+        Private ReadOnly m_ColorScheme As New ColorScheme()
+
+        Public Sub New()
+            MyBase.New()
+            SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer, True)
+        End Sub
+
+        Public Property CanvasColor As Color = SystemColors.Control
+        Public Property ColorSchemeStyle As eDotNetBarStyle = eDotNetBarStyle.Office2007
+
+        Public ReadOnly Property Style As ItemStyle
+            Get
+                Return m_Style
+            End Get
+        End Property
+
+        Public ReadOnly Property ColorScheme As ColorScheme
+            Get
+                Return m_ColorScheme
+            End Get
+        End Property
+
+        Protected Overrides Sub OnTextChanged(e As EventArgs)
+            MyBase.OnTextChanged(e)
+            Invalidate()
+        End Sub
+
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            If String.IsNullOrEmpty(Text) Then Return
+            Dim r = ClientRectangle
+            r = New Rectangle(r.Left + Padding.Left + m_Style.MarginLeft, r.Top + Padding.Top + m_Style.MarginTop,
+                              r.Width - Padding.Horizontal - m_Style.MarginLeft - m_Style.MarginRight,
+                              r.Height - Padding.Vertical - m_Style.MarginTop - m_Style.MarginBottom)
+            Dim fore = If(m_Style.ForeColor.Color.IsEmpty, ForeColor, m_Style.ForeColor.Color)
+            Using sf As New StringFormat()
+                sf.Alignment = m_Style.Alignment
+                sf.LineAlignment = m_Style.LineAlignment
+                sf.Trimming = m_Style.TextTrimming
+                If Not m_Style.WordWrap Then sf.FormatFlags = StringFormatFlags.NoWrap
+                Using b As New SolidBrush(fore)
+                    e.Graphics.DrawString(BaseItem.StripHtml(Text), If(m_Style.Font, Font), b, r, sf)
+                End Using
+            End Using
+        End Sub
+    End Class
+
+    Public Class ExpandedChangeEventArgs
+        Inherits EventArgs
+    End Class
+
+    ''' <summary>A panel with a title bar; clicking the title's button (or the title, with ExpandOnTitleClick) collapses it to the title.</summary>
+    Public Class ExpandablePanel
+        Inherits Panel
+
+        Private ReadOnly m_Style As New ItemStyle()
+        Private ReadOnly m_TitleStyle As New ItemStyle()
+        Private ReadOnly m_ColorScheme As New ColorScheme()
+        Private m_TitleText As String = ""
+        Private m_TitleHeight As Integer = 26
+        Private m_Expanded As Boolean = True
+        Private m_ExpandedSize As Integer = -1
+        Private m_ExpandButtonVisible As Boolean = True
+        Private m_CollapseDirection As eCollapseDirection = eCollapseDirection.BottomToTop
+
+        Public Event ExpandedChanged(sender As Object, e As ExpandedChangeEventArgs)
+
+        Public Sub New()
+            MyBase.New()
+            SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer, True)
+        End Sub
+
+        Public Property CanvasColor As Color = SystemColors.Control
+        Public Property ColorSchemeStyle As eDotNetBarStyle = eDotNetBarStyle.Office2007
+        Public Property ExpandOnTitleClick As Boolean
+
+        Public ReadOnly Property Style As ItemStyle
+            Get
+                Return m_Style
+            End Get
+        End Property
+
+        Public ReadOnly Property TitleStyle As ItemStyle
+            Get
+                Return m_TitleStyle
+            End Get
+        End Property
+
+        Public ReadOnly Property ColorScheme As ColorScheme
+            Get
+                Return m_ColorScheme
+            End Get
+        End Property
+
+        Public Property TitleText As String
+            Get
+                Return m_TitleText
+            End Get
+            Set(value As String)
+                m_TitleText = If(value, "")
+                Invalidate(TitleRect)
+            End Set
+        End Property
+
+        Public Property TitleHeight As Integer
+            Get
+                Return m_TitleHeight
+            End Get
+            Set(value As Integer)
+                m_TitleHeight = Math.Max(0, value)
+                If Not m_Expanded Then ApplyCollapsedSize()
+                PerformLayout()
+                Invalidate()
+            End Set
+        End Property
+
+        Public Property ExpandButtonVisible As Boolean
+            Get
+                Return m_ExpandButtonVisible
+            End Get
+            Set(value As Boolean)
+                m_ExpandButtonVisible = value
+                Invalidate(TitleRect)
+            End Set
+        End Property
+
+        Public Property CollapseDirection As eCollapseDirection
+            Get
+                Return m_CollapseDirection
+            End Get
+            Set(value As eCollapseDirection)
+                m_CollapseDirection = value
+                If Not m_Expanded Then ApplyCollapsedSize()
+            End Set
+        End Property
+
+        Private ReadOnly Property CollapsesWidth As Boolean
+            Get
+                Return m_CollapseDirection = eCollapseDirection.LeftToRight OrElse m_CollapseDirection = eCollapseDirection.RightToLeft
+            End Get
+        End Property
+
+        ''' <summary>True shows the whole panel; False shrinks it to its title.</summary>
+        Public Property Expanded As Boolean
+            Get
+                Return m_Expanded
+            End Get
+            Set(value As Boolean)
+                If value = m_Expanded Then Return
+                If Not value Then m_ExpandedSize = If(CollapsesWidth, Width, Height)
+                m_Expanded = value
+                If value Then
+                    If m_ExpandedSize >= 0 Then
+                        If CollapsesWidth Then Width = m_ExpandedSize Else Height = m_ExpandedSize
+                    End If
+                Else
+                    ApplyCollapsedSize()
+                End If
+                Invalidate()
+                RaiseEvent ExpandedChanged(Me, New ExpandedChangeEventArgs())
+            End Set
+        End Property
+
+        Private Sub ApplyCollapsedSize()
+            If CollapsesWidth Then Width = m_TitleHeight Else Height = m_TitleHeight
+        End Sub
+
+        ''' <summary>While collapsed, a size asked for is kept for the next expand and the panel stays at its title's size.</summary>
+        Protected Overrides Sub SetBoundsCore(x As Integer, y As Integer, width As Integer, height As Integer, specified As BoundsSpecified)
+            If Not m_Expanded Then
+                If CollapsesWidth Then
+                    If (specified And BoundsSpecified.Width) <> 0 AndAlso width <> m_TitleHeight Then m_ExpandedSize = width
+                    width = m_TitleHeight
+                Else
+                    If (specified And BoundsSpecified.Height) <> 0 AndAlso height <> m_TitleHeight Then m_ExpandedSize = height
+                    height = m_TitleHeight
+                End If
+            End If
+            MyBase.SetBoundsCore(x, y, width, height, specified)
+        End Sub
+
+        Private ReadOnly Property TitleRect As Rectangle
+            Get
+                Return New Rectangle(0, 0, ClientSize.Width, m_TitleHeight)
+            End Get
+        End Property
+
+        Private ReadOnly Property ButtonRect As Rectangle
+            Get
+                Return New Rectangle(ClientSize.Width - m_TitleHeight, 0, m_TitleHeight, m_TitleHeight)
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property DisplayRectangle As Rectangle
+            Get
+                Dim r = MyBase.DisplayRectangle
+                Return New Rectangle(r.Left, r.Top + m_TitleHeight, r.Width, Math.Max(0, r.Height - m_TitleHeight))
+            End Get
+        End Property
+
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            Dim t = TitleRect
+            If t.Height <= 0 Then Return
+            Dim back = If(m_TitleStyle.BackColor1.Color.IsEmpty, SystemColors.ControlLight, m_TitleStyle.BackColor1.Color)
+            Using b As New SolidBrush(back)
+                e.Graphics.FillRectangle(b, t)
+            End Using
+            Dim fore = If(m_TitleStyle.ForeColor.Color.IsEmpty, SystemColors.ControlText, m_TitleStyle.ForeColor.Color)
+            Dim textRect = New Rectangle(t.Left + 4 + m_TitleStyle.MarginLeft, t.Top, t.Width - 8 - If(m_ExpandButtonVisible, m_TitleHeight, 0), t.Height)
+            TextRenderer.DrawText(e.Graphics, BaseItem.StripHtml(m_TitleText), If(m_TitleStyle.Font, Font), textRect, fore,
+                                  TextFormatFlags.VerticalCenter Or TextFormatFlags.Left Or TextFormatFlags.EndEllipsis Or TextFormatFlags.SingleLine)
+            If m_ExpandButtonVisible Then
+                TextRenderer.DrawText(e.Graphics, If(m_Expanded, "▲", "▼"), Font, ButtonRect, fore,
+                                      TextFormatFlags.VerticalCenter Or TextFormatFlags.HorizontalCenter)
+            End If
+        End Sub
+
+        Protected Overrides Sub OnMouseClick(e As MouseEventArgs)
+            MyBase.OnMouseClick(e)
+            If e.Button <> MouseButtons.Left OrElse Not TitleRect.Contains(e.Location) Then Return
+            If ExpandOnTitleClick OrElse (m_ExpandButtonVisible AndAlso ButtonRect.Contains(e.Location)) Then Expanded = Not m_Expanded
+        End Sub
+    End Class
+
+    ''' <summary>A WinForms splitter with DotNetBar's colour settings (kept, not drawn).</summary>
+    Public Class ExpandableSplitter
+        Inherits Splitter
+
+        Public Sub New()
+            MyBase.New()
+        End Sub
+
+        Public Property Style As eSplitterStyle
+        Public Property Expandable As Boolean = True
+        Public Property ExpandActionClick As Boolean = True
+        Public Property Expanded As Boolean = True
+
+        Public Property BackColor2 As Color = Color.Empty
+        Public Property BackColorSchemePart As eColorSchemePart
+        Public Property BackColor2SchemePart As eColorSchemePart
+        Public Property ExpandFillColor As Color = Color.Empty
+        Public Property ExpandFillColorSchemePart As eColorSchemePart
+        Public Property ExpandLineColor As Color = Color.Empty
+        Public Property ExpandLineColorSchemePart As eColorSchemePart
+        Public Property GripDarkColor As Color = Color.Empty
+        Public Property GripDarkColorSchemePart As eColorSchemePart
+        Public Property GripLightColor As Color = Color.Empty
+        Public Property GripLightColorSchemePart As eColorSchemePart
+        Public Property HotBackColor As Color = Color.Empty
+        Public Property HotBackColorSchemePart As eColorSchemePart
+        Public Property HotBackColor2 As Color = Color.Empty
+        Public Property HotBackColor2SchemePart As eColorSchemePart
+        Public Property HotExpandFillColor As Color = Color.Empty
+        Public Property HotExpandFillColorSchemePart As eColorSchemePart
+        Public Property HotExpandLineColor As Color = Color.Empty
+        Public Property HotExpandLineColorSchemePart As eColorSchemePart
+        Public Property HotGripDarkColor As Color = Color.Empty
+        Public Property HotGripDarkColorSchemePart As eColorSchemePart
+        Public Property HotGripLightColor As Color = Color.Empty
+        Public Property HotGripLightColorSchemePart As eColorSchemePart
+    End Class
+
+End Namespace
