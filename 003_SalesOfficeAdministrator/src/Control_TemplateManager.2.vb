@@ -175,7 +175,7 @@ Partial Public Class control_TemplateManager
         'read the template from the computer installed so that it can be manipulated
         Dim Returnbool As Boolean = True
         Me.ErrorMessage = ""
-        Dim TemplateFile As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) + "\template.template"
+        Dim TemplateFile As String = g.Contact_Template.InstalledTemplateFilename()
         ' A missing file leaves Returnbool True, so this returns True whether or not the embedded
         ' fallback was loaded.
         If File.Exists(TemplateFile) Then

@@ -77,7 +77,7 @@ Public Class cls_Template
     Public Function InstalledTemplateFilename() As String
         ' The file sits in the user's Templates folder under a fixed name, so each user has
         ' exactly one installed template.
-        InstalledTemplateFilename = Environment.GetFolderPath(Environment.SpecialFolder.Templates) + "\" + WorkingTemplateName
+        InstalledTemplateFilename = Environment.GetFolderPath(Environment.SpecialFolder.Templates) + "/" + WorkingTemplateName
     End Function
 
     '======================================================================
