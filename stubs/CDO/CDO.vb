@@ -118,6 +118,7 @@ Namespace CDO
                 Using Client As New SmtpClient
                     Client.DeliveryMethod = SmtpDeliveryMethod.Network
                     Client.Host = CStr(If(Fields.Committed(Schema & "smtpserver"), ""))
+                    If Client.Host.Trim.Length = 0 Then Throw New InvalidOperationException("No SMTP server is set in the configuration.")
                     Dim Port As Object = Fields.Committed(Schema & "smtpserverport")
                     Client.Port = If(Port Is Nothing OrElse CStr(Port) = "", 25, CInt(Port))
                     Dim Timeout As Object = Fields.Committed(Schema & "smtpconnectiontimeout")

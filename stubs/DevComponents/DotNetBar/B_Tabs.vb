@@ -115,6 +115,7 @@ Namespace DevComponents.DotNetBar
         Private ReadOnly m_Tabs As TabsCollection
         Private m_Selected As TabItem
         Private m_PendingIndex As Integer = -1
+        Private m_AutoSelected As Boolean
         Private m_Initializing As Boolean
         Private m_TabAlignment As eTabStripAlignment = eTabStripAlignment.Top
         Private m_TabsVisible As Boolean = True
@@ -194,6 +195,8 @@ Namespace DevComponents.DotNetBar
         End Property
 
         Private Sub SelectTab(tab As TabItem, raise As Boolean)
+            m_AutoSelected = False
+            m_PendingIndex = -1
             If tab Is m_Selected Then ApplySelection() : Return
             m_Selected = tab
             ApplySelection()
@@ -207,11 +210,15 @@ Namespace DevComponents.DotNetBar
 
         ''' <summary>Shows the selected tab's panel and hides the others.</summary>
         Private Sub ApplySelection()
-            If m_Selected Is Nothing AndAlso m_Tabs.Count > 0 Then
+            ' A SelectedTabIndex given before its tab was added wins over the first tab picked meanwhile.
+            If m_Selected Is Nothing OrElse m_AutoSelected Then
                 If m_PendingIndex >= 0 AndAlso m_PendingIndex < m_Tabs.Count Then
                     m_Selected = m_Tabs(m_PendingIndex)
-                Else
+                    m_AutoSelected = False
+                    m_PendingIndex = -1
+                ElseIf m_Selected Is Nothing Then
                     m_Selected = m_Tabs.FirstOrDefault(Function(t) t.Visible)
+                    m_AutoSelected = m_Selected IsNot Nothing
                 End If
             End If
             For Each t In m_Tabs
@@ -340,8 +347,19 @@ Namespace DevComponents.DotNetBar
 
         Friend Property Parent As TabControl
 
+        Private m_AttachedControl As Control
+
         Public Property Name As String = ""
+
         Public Property AttachedControl As Control
+            Get
+                Return m_AttachedControl
+            End Get
+            Set(value As Control)
+                m_AttachedControl = value
+                Changed()
+            End Set
+        End Property
 
         Public Property Text As String
             Get
@@ -417,6 +435,7 @@ Namespace DevComponents.DotNetBar
         Private ReadOnly m_ControlBox As New SuperTabControlBox()
         Private m_Selected As SuperTabItem
         Private m_PendingIndex As Integer = -1
+        Private m_AutoSelected As Boolean
         Private m_Initializing As Boolean
         Private m_TabAlignment As eTabStripAlignment = eTabStripAlignment.Top
         Private m_TabFont As Font
@@ -505,6 +524,8 @@ Namespace DevComponents.DotNetBar
         End Property
 
         Friend Sub SelectTab(tab As SuperTabItem, raise As Boolean)
+            m_AutoSelected = False
+            m_PendingIndex = -1
             If tab Is m_Selected Then ApplySelection() : Return
             m_Selected = tab
             ApplySelection()
@@ -519,11 +540,15 @@ Namespace DevComponents.DotNetBar
         ''' <summary>Shows the selected tab's panel and hides the others.</summary>
         Private Sub ApplySelection()
             Dim items = m_Tabs.OfType(Of SuperTabItem)().ToList()
-            If m_Selected Is Nothing AndAlso items.Count > 0 Then
+            ' A SelectedTabIndex given before its tab was added wins over the first tab picked meanwhile.
+            If m_Selected Is Nothing OrElse m_AutoSelected Then
                 If m_PendingIndex >= 0 AndAlso m_PendingIndex < m_Tabs.Count AndAlso TypeOf m_Tabs(m_PendingIndex) Is SuperTabItem Then
                     m_Selected = DirectCast(m_Tabs(m_PendingIndex), SuperTabItem)
-                Else
+                    m_AutoSelected = False
+                    m_PendingIndex = -1
+                ElseIf m_Selected Is Nothing Then
                     m_Selected = items.FirstOrDefault(Function(t) t.Visible)
+                    m_AutoSelected = m_Selected IsNot Nothing
                 End If
             End If
             For Each t In items
@@ -607,7 +632,18 @@ Namespace DevComponents.DotNetBar
             MyBase.New()
         End Sub
 
+        Private m_AttachedControl As Control
+
         Public Property AttachedControl As Control
+            Get
+                Return m_AttachedControl
+            End Get
+            Set(value As Control)
+                m_AttachedControl = value
+                If OwnerControl IsNot Nothing Then OwnerControl.TabsChanged()
+            End Set
+        End Property
+
         Public Property Category As String = ""
 
         Private ReadOnly Property OwnerControl As SuperTabControl

@@ -426,6 +426,14 @@ Namespace DevComponents.DotNetBar.Controls
             End Set
         End Property
 
+        ''' <summary>The masked text box that the control shows.</summary>
+        <Browsable(False)>
+        Public ReadOnly Property MaskedTextBox As MaskedTextBox
+            Get
+                Return _box
+            End Get
+        End Property
+
         Public Property Mask As String
             Get
                 Return _box.Mask
