@@ -1,6 +1,6 @@
 Option Strict Off
 Option Explicit On
-Namespace Library
+Namespace MinoNix
 Public Class clsFolderProfile
 	Public Name As String
 	Public EntryID As String

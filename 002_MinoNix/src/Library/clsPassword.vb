@@ -6,7 +6,7 @@ Imports System.IO
 Imports System.Security.Cryptography
 Imports System.Text
 
-Namespace Library
+Namespace MinoNix
 Public Class clsPassword
 	' key and iv vars to be used in encryption 
 	Private m_des As New TripleDESCryptoServiceProvider

@@ -1,6 +1,6 @@
 Option Strict Off
 Option Explicit On
-Namespace Library
+Namespace MinoNix
 Public Class clsPostOfficeSummary
 	Private myName As String = "" '      the name of the post office - should be unique
 	Private myPassword As String = "" '  the password of the respective post office

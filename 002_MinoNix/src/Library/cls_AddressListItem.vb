@@ -1,4 +1,4 @@
-Namespace Library
+Namespace MinoNix
 Public Class cls_AddressListItem
     Public Name As String
     Public ID As String

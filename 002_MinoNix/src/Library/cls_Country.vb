@@ -1,4 +1,4 @@
-Namespace Library
+Namespace MinoNix
 Public Class cls_Country
     Public Name As String = ""
     Public ContinentCode As String = ""

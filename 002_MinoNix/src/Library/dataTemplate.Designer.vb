@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 
-Namespace Library
+Namespace MinoNix
 <Serializable(),  _
  System.ComponentModel.DesignerCategoryAttribute("code"),  _
  System.ComponentModel.ToolboxItem(true),  _

@@ -9,7 +9,7 @@ Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
 
-Namespace Library.StrikeIronDoNotCall
+Namespace MinoNix.StrikeIronDoNotCall
     
     '''<remarks/>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "2.0.50727.42"),  _

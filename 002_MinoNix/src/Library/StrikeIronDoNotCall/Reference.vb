@@ -8,7 +8,7 @@ Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports System.Xml.Serialization
 
-Namespace Library.StrikeIronDoNotCall
+Namespace MinoNix.StrikeIronDoNotCall
     
     ''' <summary>
     ''' A SOAP client for the registry. One instance carries header state between calls, so use a
