@@ -126,10 +126,10 @@ Public Class form_TemplateEditor
                         ' Any entry stored under this field's Index key is removed first, so the
                         ' edited property replaces it.
                         If g.Contact_Template.FieldProperties.Contains(myProperty.Index.ToString) Then g.Contact_Template.FieldProperties.Remove(myProperty.Index.ToString)
-                        g.Contact_Template.FieldProperties.Add(myProperty)
+                        g.Contact_Template.FieldProperties.Add(myProperty, myProperty.Index.ToString)
                     Else
                         If g.Deal_Template.FieldProperties.Contains(myProperty.Index.ToString) Then g.Deal_Template.FieldProperties.Remove(myProperty.Index.ToString)
-                        g.Deal_Template.FieldProperties.Add(myProperty)
+                        g.Deal_Template.FieldProperties.Add(myProperty, myProperty.Index.ToString)
                     End If
                 Next
 
