@@ -770,7 +770,8 @@ Public Class cls_Template
         ' The default country follows the current Windows region, so this template's Country
         ' default differs between machines.
         Dim TheCountry As String = System.Globalization.RegionInfo.CurrentRegion.ThreeLetterISORegionName
-        TheCountry = m_address.CountryNames(TheCountry)
+        ' A region that the country list does not hold (the invariant one, say) gives no default.
+        If m_address.CountryNames.ContainsKey(TheCountry) Then TheCountry = m_address.CountryNames(TheCountry) Else TheCountry = ""
         _addFieldProperty(112, False, False, 58, "Country", cls_FieldProperty.TypeOfField.ListOfChoices,
             m_address.DelimitedCountryList, TheCountry, False, False, True, True, "Country")
         _addFieldProperty(113, False, False, 100, "Mobile", cls_FieldProperty.TypeOfField.Text,
