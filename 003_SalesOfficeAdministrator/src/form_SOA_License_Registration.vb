@@ -14,7 +14,7 @@ Public Class form_SOA_License_Registration
     ''' </summary>
     Public Function Register(ByVal TheKey As String) As Boolean
         Dim License As Licenser = common.g.Settings.License_SalesOfficeAdmin
-        TheKey = Replace(Replace(Trim(TheKey), "-", ""), " ", "")
+        TheKey = Trim(TheKey).Replace("-", "").Replace(" ", "")
         lbl_Message.Text = ""
 
         If TheKey.Length = 0 Then
