@@ -342,7 +342,7 @@ Public Class cls_FieldProperty
     ''' </summary>
     Public Property DelimitedList() As String
         Get
-            Return Join(m_Items.ToArray(), ListDelimiter)
+            Return String.Join(ListDelimiter, m_Items.ToArray())
         End Get
         Set(ByVal value As String)
             m_Items = New ArrayList

@@ -7,13 +7,13 @@ Public Class form_ListEditor
 
     Public Property DelimitedList As String
         Get
-            Return Join(_Choices().ToArray, "^")
+            Return String.Join("^", _Choices())
         End Get
         Set(ByVal value As String)
             If value Is Nothing OrElse value.Length = 0 Then
                 txt_List.Text = ""
             Else
-                txt_List.Text = Join(Split(value, "^"), vbCrLf)
+                txt_List.Text = String.Join(vbCrLf, Split(value, "^"))
             End If
         End Set
     End Property
@@ -33,7 +33,7 @@ Public Class form_ListEditor
                     l.Add(CStr(o))
                 Next
             End If
-            txt_List.Text = Join(l.ToArray, vbCrLf)
+            txt_List.Text = String.Join(vbCrLf, l)
         End Set
     End Property
 
