@@ -167,7 +167,7 @@ Public Class form_TemplateEditor
 
         AdvTreeContacts.Nodes.Clear()
         sortedList = New SortedList
-        For Each myProperty In g.Contact_Template.FieldProperties
+        For Each myProperty As cls_FieldProperty In g.Contact_Template.FieldProperties
             ' The key is the Index padded to three digits, so string order matches numeric order:
             ' 7 becomes "007" and sorts before "012". Two fields with the same Index make
             ' SortedList.Add throw. An Index of 1000 or more sorts out of numeric order, since
@@ -192,7 +192,7 @@ Public Class form_TemplateEditor
         AdvTreeDeals.Nodes.Clear()
         sortedList = New SortedList
 
-        For Each myProperty In g.Deal_Template.FieldProperties
+        For Each myProperty As cls_FieldProperty In g.Deal_Template.FieldProperties
             sortedList.Add(myProperty.Index.ToString("D3"), myProperty)
         Next
 
