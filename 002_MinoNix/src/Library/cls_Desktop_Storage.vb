@@ -1,13 +1,17 @@
-Imports Library.COMMON
-Namespace Library
+Namespace MinoNix
 ''' <summary>
-''' Appointments are kept as XML in the user's isolated storage for the domain. Load, Save, Add and
-''' Update always use the fixed FileName; the FileName_or_FolderID argument is never read.
+''' Appointments and tasks are kept as XML (dataset_AppointmentsTasks) in the user's isolated storage
+''' for the domain, or in Folder when it is set. Load, Save, Add and Update always use the fixed
+''' FileName; the FileName_or_FolderID argument is never read.
 ''' </summary>
 Public Class cls_Desktop_Storage
     Implements Calendar_Storage
 
     Private FileName As String = "Calendar.XML"
+    ''' <summary>
+    ''' The folder of Calendar.XML; empty keeps it in the user's isolated storage.
+    ''' </summary>
+    Public Folder As String = ""
     Private myAppt As New cls_Appointment()
     Public ErrorStatus As Boolean = False
     Public ErrorMessage As String = ""
@@ -16,17 +20,20 @@ Public Class cls_Desktop_Storage
     ''' Rewrites the whole file from the collection passed in. Every item must be a cls_Appointment,
     ''' or the For Each throws InvalidCastException.
     ''' </summary>
-    Public Function Appointments_Save(ByVal Appointments As Collection, Optional ByVal FileName_or_FolderID As String = "") As Boolean Implements Calendar_Storage.Appointments_Save
-        Dim tempds As New dataset_Appointments
+    Public Function Appointments_Save(ByRef Appointments As Collection, Optional ByVal FileName_or_FolderID As String = "") As Boolean Implements Calendar_Storage.TaskAppointments_Save
+        Dim tempds As New dataset_AppointmentsTasks
 
         For Each o As cls_Appointment In Appointments
-            Dim row As dataset_Appointments.AppointmentRow = tempds.Appointment.NewAppointmentRow
+            If o.Type = cls_Appointment.AppointmentType.Task Then
+                _Task_2_Row(o, tempds)
+                Continue For
+            End If
+            Dim row As dataset_AppointmentsTasks.AppointmentRow = tempds.Appointment.NewAppointmentRow
             With o
                 row.AllDayEvent = .AllDayEvent
                 row.Body = .Body
                 row.CreationTime = .CreationTime
                 row.DueBy = .DueBy
-                row.Duration = .Duration
                 row.EndTime = .EndTime
                 row.ID = .ID
                 row.ID_Storage = .ID_Storage
@@ -35,12 +42,15 @@ Public Class cls_Desktop_Storage
                 row.Location = .Location
                 row.Mileage = .Mileage
                 row.Progress = .Progress
-                row.ReminderDate = .ReminderDate
-                row.ReminderMinutesBeforeStart = .ReminderMinutesBeforeStart
-                row.ReminderSet = .ReminderSet
+                ' A reminder that is not set is stored as no minutes at all.
+                If .ReminderSet Then row.ReminderMinutesBeforeStart = .ReminderMinutesBeforeStart
                 row.Start = .Start
                 row.Subject = .Subject
                 row.Type = .Type
+                row.IsRecurring = .IsRecurring
+                row.IsChild = .IsChild
+                row.LastModificationTime = .LastModificationTime
+                row.TimeMarkedAs = .TimeMarkedAs
                 row.Linked_Opp_IDs = .Links_To_String()
             End With
 
@@ -54,34 +64,61 @@ Public Class cls_Desktop_Storage
                 ErrorStatus = False
             End Try
         Next
-        Dim Iso As IO.IsolatedStorage.IsolatedStorageFile = IO.IsolatedStorage.IsolatedStorageFile.GetUserStoreForDomain
-        Try
-            ' The old file must go first because CreateNew below fails if it exists. A failed
-            ' delete is ignored here, and then CreateNew throws and Save returns False.
-            If Iso.GetFileNames(Me.FileName).GetLength(0) <> 0 Then
-                Iso.DeleteFile(Me.FileName)
-            End If
-        Catch ex As Exception
-        End Try
-
         ' the rest creates the file and adds the data
-        Dim IsoStream As IO.IsolatedStorage.IsolatedStorageFileStream
         Dim iWriter As IO.StreamWriter = Nothing
         Try
-            IsoStream = New IO.IsolatedStorage.IsolatedStorageFileStream(Me.FileName, IO.FileMode.CreateNew, Iso)
-            iWriter = New System.IO.StreamWriter(IsoStream)
+            iWriter = New System.IO.StreamWriter(_OpenFile(IO.FileMode.Create))
 
             tempds.WriteXml(iWriter)
         Catch ex As Exception
             ' By this point the previous file has already been deleted.
             Me.ErrorMessage = "Unable to write appointments to file: " & ex.Message
-            Me.ErrorStatus = False
+            Me.ErrorStatus = True
             Return False
         Finally
             ' Closing the writer also closes the isolated storage stream.
             If iWriter IsNot Nothing Then iWriter.Close()
         End Try
         Return True
+    End Function
+    Private Function _OpenFile(ByVal Mode As IO.FileMode) As IO.Stream
+        If Folder.Length > 0 Then
+            IO.Directory.CreateDirectory(Folder)
+            Return New IO.FileStream(IO.Path.Combine(Folder, FileName), Mode)
+        End If
+        Return New IO.IsolatedStorage.IsolatedStorageFileStream(FileName, Mode, IO.IsolatedStorage.IsolatedStorageFile.GetUserStoreForDomain)
+    End Function
+    Private Function _FileExists() As Boolean
+        If Folder.Length > 0 Then Return IO.File.Exists(IO.Path.Combine(Folder, FileName))
+        Return IO.IsolatedStorage.IsolatedStorageFile.GetUserStoreForDomain.GetFileNames(FileName).GetLength(0) <> 0
+    End Function
+    Private Sub _Task_2_Row(ByVal o As cls_Appointment, ByVal tempds As dataset_AppointmentsTasks)
+        Dim row As dataset_AppointmentsTasks.TasksRow = tempds.Tasks.NewTasksRow
+        row.ID = o.ID
+        row.Name = o.Subject
+        row.StartBy = o.Start
+        row.DueDate = o.DueBy
+        row.Description = o.Body
+        row.Type = o.TaskType
+        row.Progress = o.Progress
+        row.PriorityLevel = Val(o.Priority_String)
+        row.Links = o.Links_To_String()
+        tempds.Tasks.AddTasksRow(row)
+    End Sub
+    Private Function _Row_2_Task(ByVal row As dataset_AppointmentsTasks.TasksRow) As cls_Appointment
+        Dim o As New cls_Appointment
+        o.Type = cls_Appointment.AppointmentType.Task
+        o.ID = row.ID
+        If Not row.IsNameNull Then o.Subject = row.Name
+        If Not row.IsStartByNull Then o.Start = row.StartBy
+        If Not row.IsDueDateNull Then o.DueBy = row.DueDate
+        If Not row.IsDescriptionNull Then o.Body = row.Description
+        If Not row.IsTypeNull Then o.TaskType = row.Type
+        If Not row.IsProgressNull Then o.Progress = row.Progress
+        If Not row.IsPriorityLevelNull Then o.Priority_String = row.PriorityLevel.ToString
+        If Not row.IsLinksNull Then o.Links_From_String(row.Links)
+        o.Storage = cls_Shared.Calendars_Supported.Desktop
+        Return o
     End Function
     ''' <summary>
     ''' Loads every stored appointment, adds this one keyed by ID, then saves all of them. An ID
@@ -95,8 +132,8 @@ Public Class cls_Desktop_Storage
             Dim tmpColl As New Collection
             Me.Appointments_Load(tmpColl)
             tmpColl.Add(theAppt, theAppt.ID)
+            If Not Appointments_Save(tmpColl) Then Return ""
             myReturn = theAppt.ID
-            Appointments_Save(tmpColl)
             Me.ErrorMessage = ""
             Me.ErrorStatus = False
         Catch ex As Exception
@@ -112,19 +149,22 @@ Public Class cls_Desktop_Storage
     End Function
 
     ''' <summary>
-    ''' Works on the shared COMMON.Current_Appointments, not on the file contents. An ID not in that
-    ''' collection throws and returns False. Otherwise the whole shared collection is saved.
+    ''' Removes the ID from the stored file and from COMMON.Current_Appointments. An ID that is not
+    ''' stored throws and returns False.
     ''' </summary>
     Public Function Appointment_Delete(ByVal TheAppointment As cls_Appointment) As Boolean Implements Calendar_Storage.Appointment_Delete
         Dim myReturn As Boolean = True
         Try
             ' DELETE THE APPOINTMENT
-            COMMON.Current_Appointments.Remove(TheAppointment.ID)
-            Me.Appointments_Save(COMMON.Current_Appointments)
+            Dim AllAppts As New Collection
+            Appointments_Load(AllAppts)
+            AllAppts.Remove(TheAppointment.ID)
+            If Not Me.Appointments_Save(AllAppts) Then Return False
+            If COMMON.Current_Appointments.Contains(TheAppointment.ID) Then COMMON.Current_Appointments.Remove(TheAppointment.ID)
             Me.ErrorStatus = False
             Me.ErrorMessage = ""
         Catch ex As Exception
-            Me.ErrorStatus = False
+            Me.ErrorStatus = True
             Me.ErrorMessage = "Unable to delete the appointment"
             myReturn = False
         End Try
@@ -152,7 +192,7 @@ Public Class cls_Desktop_Storage
             AllAppts.Add(theAppt, theAppt.ID)
         Catch ex As Exception
             Me.ErrorMessage = "Could not save the appointment: " & ex.Message
-            Me.ErrorStatus = False
+            Me.ErrorStatus = True
             Return False
         End Try
         If Appointments_Save(AllAppts) Then
@@ -168,25 +208,23 @@ Public Class cls_Desktop_Storage
     ''' ID already in that collection makes Add throw out of this method. A missing file adds
     ''' nothing and returns 0.
     ''' </summary>
-    Public Function Appointments_Load(ByVal Appointments As Collection, Optional ByVal FileName_or_FolderID As String = "") As Integer Implements Calendar_Storage.Appointments_Load
-        Dim Iso As IO.IsolatedStorage.IsolatedStorageFile = IO.IsolatedStorage.IsolatedStorageFile.GetUserStoreForDomain
-        Dim ds As New dataset_Appointments
-        If Iso.GetFileNames(FileName).GetLength(0) <> 0 Then
-            Dim isoStream As IO.IsolatedStorage.IsolatedStorageFileStream = New System.IO.IsolatedStorage.IsolatedStorageFileStream(Me.FileName, IO.FileMode.Open, Iso)
-            Dim r As IO.StreamReader
+    Public Function Appointments_Load(ByRef Appointments As Collection, Optional ByVal FileName_or_FolderID As String = "") As Integer Implements Calendar_Storage.TaskAppointments_Load
+        Dim ds As New dataset_AppointmentsTasks
+        If _FileExists() Then
+            Dim r As IO.StreamReader = Nothing
             Try
-                r = New System.IO.StreamReader(isoStream)
+                r = New System.IO.StreamReader(_OpenFile(IO.FileMode.Open))
                 ' A read error is ignored, and loading continues with whatever the dataset holds.
                 ds.ReadXml(r)
             Catch exc As Exception
             Finally
-                r.Close()
+                If r IsNot Nothing Then r.Close()
                 r = Nothing
             End Try
 
         End If
         Dim z As Integer = 0
-        For Each theRow As dataset_Appointments.AppointmentRow In ds.Appointment.Rows
+        For Each theRow As dataset_AppointmentsTasks.AppointmentRow In ds.Appointment.Rows
             Dim Appointment As New cls_Appointment
             With Appointment
 
@@ -205,10 +243,6 @@ Public Class cls_Desktop_Storage
                 If theRow.IsDueByNull = False Then
 
                     .DueBy = theRow.DueBy
-                End If
-                If theRow.IsDurationNull = False Then
-
-                    .Duration = theRow.Duration
                 End If
                 If theRow.IsEndTimeNull = False Then
 
@@ -264,19 +298,10 @@ Public Class cls_Desktop_Storage
                     .Progress = theRow.Progress
                 End If
 
-                If theRow.IsReminderDateNull = False Then
-
-                    .ReminderDate = theRow.ReminderDate
-                End If
-
                 If theRow.IsReminderMinutesBeforeStartNull = False Then
 
                     .ReminderMinutesBeforeStart = theRow.ReminderMinutesBeforeStart
-                End If
-
-                If theRow.IsReminderSetNull = False Then
-
-                    .ReminderSet = theRow.ReminderSet
+                    .ReminderSet = True
                 End If
 
                 If theRow.IsStartNull = False Then
@@ -294,6 +319,8 @@ Public Class cls_Desktop_Storage
                     .Type = theRow.Type
                 End If
 
+                If theRow.IsTimeMarkedAsNull = False Then .TimeMarkedAs = theRow.TimeMarkedAs
+
 
                 ' Every loaded item is tagged as desktop storage, whatever the file says.
                 .Storage = cls_Shared.Calendars_Supported.Desktop
@@ -301,6 +328,11 @@ Public Class cls_Desktop_Storage
 
 
             Appointments.Add(Appointment, Appointment.ID)
+            z += 1
+        Next
+        For Each theRow As dataset_AppointmentsTasks.TasksRow In ds.Tasks.Rows
+            Dim TheTask As cls_Appointment = _Row_2_Task(theRow)
+            Appointments.Add(TheTask, TheTask.ID)
             z += 1
         Next
 
@@ -317,13 +349,20 @@ Public Class cls_Desktop_Storage
     Public Function Calendar_Logon() As Boolean Implements Calendar_Storage.Calendar_Logon
     End Function
 
+    ''' <summary>
+    ''' Tasks are kept in the same file (table Tasks), so they are added, deleted and changed the
+    ''' same way as appointments.
+    ''' </summary>
     Public Function Task_Add(ByVal theTask As cls_Appointment) As String Implements Calendar_Storage.Task_Add
+        Return Appointment_Add(theTask)
     End Function
 
     Public Function Task_Delete(ByVal Task As cls_Appointment) As Boolean Implements Calendar_Storage.Task_Delete
+        Return Appointment_Delete(Task)
     End Function
 
     Public Function Task_Update(ByVal Task As cls_Appointment) As Boolean Implements Calendar_Storage.Task_Update
+        Return Appointment_Update(Task)
     End Function
 
     Public ReadOnly Property Appointment_Color() As System.Drawing.Color Implements Calendar_Storage.Appointment_Color

@@ -5,7 +5,7 @@ Imports ComponentGo.Calendars
 'oh well... next time, probably call it dbmgr_calendar_control and define this as dbmgr_Calendar.
 'the control does have some state information (watch which view is displayed).  It might be possible to merge
 'the two.
-Namespace Library
+Namespace MinoNix
 Partial Public Class control_Calendar
     Inherits System.Windows.Forms.UserControl
     Implements interface_Appointment_Control
@@ -121,7 +121,7 @@ Partial Public Class control_Calendar
             RaiseEvent AppointmentDeleted(DeletedList)
         End If
     End Sub
-    Private Sub _OpenLink_handler(ByVal Link As Library.cls_Link)
+    Private Sub _OpenLink_handler(ByVal Link As cls_Link)
         'if we end up with a link to a file, or another appointment or something - then we will throw that event to the containing 
         'form to take care of it.
 
@@ -133,7 +133,7 @@ Partial Public Class control_Calendar
         If Link Is Nothing Then Exit Sub
         RaiseEvent OpenLink(Link)
     End Sub
-    Private Sub Appointment_Edit(ByRef theAppt As library.cls_Appointment, ByRef calAppt As ComponentGo.Calendars.Appointment)
+    Private Sub Appointment_Edit(ByRef theAppt As cls_Appointment, ByRef calAppt As ComponentGo.Calendars.Appointment)
         'this calls the edit form for an appointment.
         Dim ApptForm As New form_Appointment
         AddHandler ApptForm.AppointmentEdited, AddressOf Appointment_Edit_Handler
@@ -142,7 +142,7 @@ Partial Public Class control_Calendar
         ApptForm.Appointment_Display(theAppt)
         ApptForm.Show()
     End Sub
-    Sub Appointment_Edit_Handler(ByVal TheAppointment As library.cls_Appointment)
+    Sub Appointment_Edit_Handler(ByVal TheAppointment As cls_Appointment)
         ' A failed update stops before the calendar item is touched, so the display keeps the last
         ' saved values.
         If TheAppointment.Update = False Then
@@ -203,7 +203,7 @@ Partial Public Class control_Calendar
         Message = Message + g.Summary_Line("Latest", LatestDate.ToString, False)
         ExpandablePanel_Information.Text = Message
     End Sub
-    Sub Appointment_New(ByVal ItemKeys As System.Collections.ArrayList, ByVal ThePipeline As library.cls_Pipeline)
+    Sub Appointment_New(ByVal ItemKeys As System.Collections.ArrayList, ByVal ThePipeline As cls_Pipeline)
         'if a new appointment is requested we call it through a different dialog if we requested it 
         'from the dashboard.  In that case, appointments need to automatically have the item type linked
         'for them.
@@ -214,7 +214,7 @@ Partial Public Class control_Calendar
         Dim SummaryMessage As String = "Add an appointment..."
         Dim ItemKey As String
         Dim Opportunity As cls_Opportunity
-        Dim Contact As cls_Opportunity
+        Dim Contact As cls_Contact
         Dim LinkO As cls_Link
         Dim LinkC As cls_Link
         Dim TheAppointment As New cls_Appointment
@@ -235,7 +235,7 @@ Partial Public Class control_Calendar
                 Contact = ThePipeline.Contacts.Item(ItemKey)
                 LinkC = New cls_Link
                 LinkC.Location = ItemKey
-                LinkC.Description = Contact.Name
+                LinkC.Description = Contact.Name_Sortable
                 LinkC.Type = cls_Link.LinkType.Contact
                 LinkC.State = cls_Link.StateType.Verified
                 TheAppointment.Links.Add(LinkC, ItemKey)
@@ -274,7 +274,7 @@ Partial Public Class control_Calendar
         ApptForm.Appointment_Display(TheAppointment)
         ApptForm.Show()
     End Sub
-    Private Sub _NewAppointmentCreated_Handler(ByVal TheAppointment As library.cls_Appointment)
+    Private Sub _NewAppointmentCreated_Handler(ByVal TheAppointment As cls_Appointment)
         'we are called back from the new appointment form when the appointment is created.
         'it is possible that the links are to things other than the 
         'pipeline, so we test for that.
@@ -292,7 +292,7 @@ Partial Public Class control_Calendar
                     If TheAppointment.Body.Length > 0 Then
                         JournalEntry = JournalEntry + vbCrLf + Journal
                     End If
-                    theContact.Journal_Add_Entry(JournalEntry, True, TheAppointment.Start)
+                    theContact.Journal_Add_Entry("Appt.", JournalEntry, TheAppointment.Start)
                     JournalCount += 1
                     ' Dirty marks the pipeline as changed, so its new journal entries are saved
                     ' with it.
@@ -305,7 +305,7 @@ Partial Public Class control_Calendar
                     If TheAppointment.Body.Length > 0 Then
                         JournalEntry = JournalEntry + vbCrLf + Journal
                     End If
-                    theOpportunity.Journal_Add_Entry(JournalEntry, True, TheAppointment.Start)
+                    theOpportunity.Journal_Add_Entry("Appt.", JournalEntry, TheAppointment.Start)
                     JournalCount += 1
                     Current_Pipeline.Dirty = True
                 End If
@@ -323,7 +323,7 @@ Partial Public Class control_Calendar
             ShowMessage("new Appointment", "The appointment was added, and " & JournalCount.ToString & " item Journals were updated" & TheAppointment.Summary(False))
         End If
     End Sub
-    Friend Sub Appointment_New(ByVal theAppointment As library.cls_Appointment)
+    Friend Sub Appointment_New(ByVal theAppointment As cls_Appointment)
         'from instance - called from _NewAppointmentCreated_Handler
         'so we assume links are set up, and journal entries created.
         'all we get to do is add it to the appointments and add it to the calendar.
@@ -334,7 +334,7 @@ Partial Public Class control_Calendar
             ShowMessage("New Appointment", g.Summary_Warning(theAppointment.ErrorMessage))
         End If
         'We want to save this even if there is an error - because this might be generated code
-        Current_Appointments.Add(theAppointment, theAppointment.ID)
+        If Not Current_Appointments.Contains(theAppointment.ID) Then Current_Appointments.Add(theAppointment, theAppointment.ID)
         Display_Appointment(theAppointment)
         RaiseEvent NewAppointmentCreated(theAppointment)
     End Sub
@@ -346,7 +346,7 @@ Partial Public Class control_Calendar
         ExpandablePanel_Information.TitleText = Title
         ExpandablePanel_Information.Text = Message & vbCrLf & DetailMessage
     End Sub
-    Private Sub _Appointment_2_Calendar_Appt(ByVal theAppt As library.cls_Appointment, ByRef calAppt As ComponentGo.Calendars.Appointment)
+    Private Sub _Appointment_2_Calendar_Appt(ByVal theAppt As cls_Appointment, ByRef calAppt As ComponentGo.Calendars.Appointment)
         With calAppt
             ' The calendar item's Tag holds the cls_Appointment ID. Every lookup in this class
             ' (delete, select, change, find) goes from Tag back to Current_Appointments, so Tag
@@ -729,20 +729,20 @@ Partial Public Class control_Calendar
         End Set
     End Property
 
-    Public Property Date_Maximum() As DateTimeFormat Implements interface_Appointment_Control.Date_Maximum
+    Public Property Date_Maximum() As Date
         Get
 
         End Get
-        Set(ByVal Value As DateTimeFormat)
+        Set(ByVal Value As Date)
 
         End Set
     End Property
 
-    Public Property Date_Minimum() As DateTimeFormat Implements interface_Appointment_Control.Date_Minimum
+    Public Property Date_Minimum() As Date
         Get
 
         End Get
-        Set(ByVal Value As DateTimeFormat)
+        Set(ByVal Value As Date)
 
         End Set
     End Property
@@ -785,9 +785,62 @@ Partial Public Class control_Calendar
     End Sub
 
     Public Event NewAppointmentCreated(ByVal TheAppointment As cls_Appointment) Implements interface_Appointment_Control.NewAppointmentCreated
+
+    ''' <summary>
+    ''' Puts one appointment on the calendar, or redraws it when it is there already. Tasks are
+    ''' not drawn on the calendar.
+    ''' </summary>
+    Public Sub Display_Appointment(ByVal TheAppointment As cls_Appointment) Implements interface_Appointment_Control.Display_Appointment
+        If TheAppointment Is Nothing Then Exit Sub
+        If TheAppointment.Type = cls_Appointment.AppointmentType.Task Then Exit Sub
+        Dim calAppt As ComponentGo.Calendars.Appointment = _Find_Matching_CalendarAppt(TheAppointment)
+        If calAppt IsNot Nothing Then
+            _Appointment_2_Calendar_Appt(TheAppointment, calAppt)
+            Exit Sub
+        End If
+        calAppt = New ComponentGo.Calendars.Appointment
+        _Appointment_2_Calendar_Appt(TheAppointment, calAppt)
+        If Me.InvokeRequired Then
+            Me.Invoke(New AddDelegate(AddressOf Calendar.Appointments.Add), calAppt)
+        Else
+            Calendar.Appointments.Add(calAppt)
+        End If
+    End Sub
+#End Region
+
+#Region "Contacts and deals"
+    ''' <summary>
+    ''' A contact or deal was changed elsewhere: the links of its appointments take its new name,
+    ''' and those appointments are redrawn.
+    ''' </summary>
+    Public Sub ContactChanged(ByVal TheContact As cls_Contact)
+        If TheContact Is Nothing Then Exit Sub
+        _LinkedItemChanged(TheContact.ID, TheContact.Name_Sortable)
+    End Sub
+    Public Sub DealChanged(ByVal TheDeal As cls_Opportunity)
+        If TheDeal Is Nothing Then Exit Sub
+        _LinkedItemChanged(TheDeal.ID, TheDeal.Name)
+    End Sub
+    Private Sub _LinkedItemChanged(ByVal ItemKey As String, ByVal ItemName As String)
+        Dim Count As Integer = 0
+        For Each TheAppt As cls_Appointment In Current_Appointments
+            If Not TheAppt.Links.Contains(ItemKey) Then Continue For
+            CType(TheAppt.Links.Item(ItemKey), cls_Link).Description = ItemName
+            Display_Appointment(TheAppt)
+            Count += 1
+        Next
+        If Count > 0 Then ShowMessage("Changed...", g.Summary_Line(ItemName, Count.ToString & " linked appointment(s) or task(s)", True))
+    End Sub
 #End Region
 
     Private Sub control_Calendar_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The stored appointments are read once a session, then shown.
+        If Not g.Appointments_Load_Was_Attempted Then
+            g.Appointments_Load_Was_Attempted = True
+            Current_Appointments.Clear()
+            g.Desktop.Appointments_Load(Current_Appointments)
+        End If
+        Appointments_Load(Current_Appointments)
         ' The navigator is set to today under the guard, so loading does not move or resize the
         ' main calendar.
         m_CalendarFeedback = True

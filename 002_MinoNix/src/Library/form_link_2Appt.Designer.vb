@@ -1,4 +1,4 @@
-Namespace Library
+Namespace MinoNix
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class form_link_2Appt
     Inherits DevComponents.DotNetBar.Office2007Form
@@ -23,7 +23,7 @@ Partial Class form_link_2Appt
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.Control_Appointment_List1 = New Library.control_Appointment_List()
+        Me.Control_Appointment_List1 = New MinoNix.control_Appointment_List()
         Me.SuspendLayout()
         '
         'Control_Appointment_List1
@@ -48,6 +48,6 @@ Partial Class form_link_2Appt
         Me.ResumeLayout(False)
 
     End Sub
-    Public WithEvents Control_Appointment_List1 As Library.control_Appointment_List
+    Public WithEvents Control_Appointment_List1 As MinoNix.control_Appointment_List
 End Class
 End Namespace

@@ -1,4 +1,4 @@
-Namespace Library
+Namespace MinoNix
 Public Class form_link_2Appt
 
     Private Sub Control_Appointment_List1_Cancelled() Handles Control_Appointment_List1.Cancelled
