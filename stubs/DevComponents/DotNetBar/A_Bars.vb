@@ -100,13 +100,8 @@ Namespace DevComponents.DotNetBar
         End Property
 
         Private Shared Function DockedControlOf(item As BaseItem) As Control
-            ' Dock items carry their panel in a Control property (DockContainerItem.Control).
-            Try
-                Dim o As Object = item
-                Return TryCast(o.Control, Control)
-            Catch ex As MissingMemberException
-                Return Nothing
-            End Try
+            Dim d = TryCast(item, DockContainerItem)
+            Return If(d IsNot Nothing, d.Control, Nothing)
         End Function
 
         Private Sub RebuildLayout()
@@ -131,7 +126,7 @@ Namespace DevComponents.DotNetBar
                     c.Visible = (i = _selectedDockTab) AndAlso it.Visible
                 End If
                 If it.Visible Then
-                    Dim tab As New CheckBox() With {.Appearance = Appearance.Button, .AutoCheck = False, .AutoSize = True,
+                    Dim tab As New ItemButton() With {.AutoSize = True,
                                                     .Text = BaseItem.StripHtml(it.Text), .Checked = (i = _selectedDockTab), .Margin = New Padding(1)}
                     AddHandler tab.Click, Sub(s, e) SelectedDockTab = index
                     _tabStrip.Controls.Add(tab)

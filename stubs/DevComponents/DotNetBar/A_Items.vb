@@ -39,6 +39,27 @@ Namespace DevComponents.DotNetBar
         Inherits System.Collections.ObjectModel.Collection(Of eShortcut)
     End Class
 
+    ''' <summary>The WinForms button that shows a ButtonItem; a checked button is drawn pressed.</summary>
+    <ToolboxItem(False)>
+    Friend Class ItemButton
+        Inherits Button
+
+        Private _checked As Boolean
+
+        Public Property Checked As Boolean
+            Get
+                Return _checked
+            End Get
+            Set(value As Boolean)
+                If value = _checked Then Return
+                _checked = value
+                FlatStyle = If(value, FlatStyle.Flat, FlatStyle.Standard)
+                BackColor = If(value, SystemColors.ControlLight, SystemColors.Control)
+                UseVisualStyleBackColor = Not value
+            End Set
+        End Property
+    End Class
+
     ''' <summary>A button; with sub-items it opens them as a drop-down menu.</summary>
     Public Class ButtonItem
         Inherits BaseItem
@@ -136,9 +157,7 @@ Namespace DevComponents.DotNetBar
         ' ---- WinForms hosting ----
 
         Protected Overrides Function CreateView() As Control
-            ' A check box drawn as a button shows the Checked state; it does not check itself.
-            Dim b As New CheckBox() With {.Appearance = Appearance.Button, .AutoCheck = False, .AutoSize = True,
-                                          .TextAlign = ContentAlignment.MiddleCenter, .Margin = New Padding(1)}
+            Dim b As New ItemButton() With {.AutoSize = True, .Margin = New Padding(1)}
             AddHandler b.MouseDown, Sub(s, e) _lastMouseX = e.X
             AddHandler b.Click, AddressOf View_Click
             Return b
@@ -159,7 +178,7 @@ Namespace DevComponents.DotNetBar
         Protected Overrides Sub UpdateView()
             MyBase.UpdateView()
             If Not HasView Then Return
-            Dim b = DirectCast(View(), CheckBox)
+            Dim b = DirectCast(View(), ItemButton)
             b.Checked = Checked
             If FixedSize.Width > 0 AndAlso FixedSize.Height > 0 Then b.AutoSize = False : b.Size = FixedSize
             If Image IsNot Nothing Then
@@ -572,12 +591,6 @@ Namespace DevComponents.DotNetBar
             AddHandler _combo.TextChanged, Sub(s, e) RaiseEvent TextChanged(Me, EventArgs.Empty)
         End Sub
 
-        Public ReadOnly Property ComboBoxEx As ComboBox
-            Get
-                Return _combo
-            End Get
-        End Property
-
         Public ReadOnly Property Items As ComboBox.ObjectCollection
             Get
                 Return _combo.Items
@@ -968,12 +981,6 @@ Namespace DevComponents.DotNetBar
         Public Property ProgressBarType As eCircularProgressType = eCircularProgressType.Line
         Public Property ProgressColor As Color
         Public ReadOnly Property TextPadding As New ItemPadding()
-
-        Public ReadOnly Property IsRunning As Boolean
-            Get
-                Return _bar.Visible
-            End Get
-        End Property
 
         Public Property TextColor As Color
             Get

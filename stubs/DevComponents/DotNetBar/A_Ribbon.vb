@@ -406,10 +406,6 @@ Namespace DevComponents.DotNetBar
             _moved.Clear()
             _mergedInto = Nothing
         End Sub
-
-        Public Sub UnmergeRibbonBars(ribbon As RibbonControl)
-            UnmergeRibbonBars()
-        End Sub
     End Class
 
     ''' <summary>The round application button of an Office 2007 ribbon; its sub-items are the application menu.</summary>

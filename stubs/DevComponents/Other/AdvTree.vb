@@ -145,11 +145,14 @@ Namespace DevComponents.AdvTree
                 Return NodeOf(_tree.SelectedNode)
             End Get
             Set(value As Node)
+                Dim before = SelectedNode
                 If value Is Nothing Then
                     _tree.SelectedNode = Nothing
                 ElseIf value.TreeControl() Is Me Then
                     _tree.SelectedNode = value.TreeNode
                 End If
+                ' Without a window the TreeView raises no AfterSelect; the tree reports the change itself.
+                If Not _tree.IsHandleCreated AndAlso SelectedNode IsNot before Then Tree_AfterSelect(_tree, Nothing)
             End Set
         End Property
 
