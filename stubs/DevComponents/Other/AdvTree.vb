@@ -285,6 +285,12 @@ Namespace DevComponents.AdvTree
             RaiseEvent AfterNodeDrop(Me, New TreeDragDropEventArgs())
         End Sub
 
+
+        Protected Overrides ReadOnly Property DefaultSize As Size
+            Get
+                Return New Size(150, 100)
+            End Get
+        End Property
     End Class
 
     ''' <summary>One node of the tree: its first cell holds its text and check state, further cells hold the other columns.</summary>

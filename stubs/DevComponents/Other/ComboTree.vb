@@ -131,6 +131,12 @@ Namespace DevComponents.DotNetBar.Controls
             RaiseEvent ButtonCustom2Click(Me, EventArgs.Empty)
         End Sub
 
+
+        Protected Overrides ReadOnly Property DefaultSize As Size
+            Get
+                Return New Size(120, 21)
+            End Get
+        End Property
     End Class
 
 End Namespace

@@ -111,6 +111,12 @@ Namespace DevComponents.DotNetBar.Controls
             MyBase.OnTextChanged(e)
         End Sub
 
+
+        Protected Overrides ReadOnly Property DefaultSize As Size
+            Get
+                Return New Size(150, 23)
+            End Get
+        End Property
     End Class
 
     ''' <summary>A text box with buttons and a drop-down part (DropDownControl) that opens under it.</summary>
@@ -282,6 +288,12 @@ Namespace DevComponents.DotNetBar.Controls
             RaiseEvent ButtonCustom2Click(Me, EventArgs.Empty)
         End Sub
 
+
+        Protected Overrides ReadOnly Property DefaultSize As Size
+            Get
+                Return New Size(100, 20)
+            End Get
+        End Property
     End Class
 
     ''' <summary>A bar with an image, a message (Text), an options button and a close button that hides the bar.</summary>
@@ -502,6 +514,12 @@ Namespace DevComponents.DotNetBar.Controls
             RaiseEvent ButtonCustom2Click(Me, EventArgs.Empty)
         End Sub
 
+
+        Protected Overrides ReadOnly Property DefaultSize As Size
+            Get
+                Return New Size(100, 20)
+            End Get
+        End Property
     End Class
 
 End Namespace

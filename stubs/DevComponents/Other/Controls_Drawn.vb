@@ -114,6 +114,12 @@ Namespace DevComponents.DotNetBar.Controls
             Return pts
         End Function
 
+
+        Protected Overrides ReadOnly Property DefaultSize As Size
+            Get
+                Return New Size(90, 23)
+            End Get
+        End Property
     End Class
 
     ''' <summary>A busy indicator: while IsRunning, spokes turn round.</summary>
@@ -173,6 +179,12 @@ Namespace DevComponents.DotNetBar.Controls
             MyBase.Dispose(disposing)
         End Sub
 
+
+        Protected Overrides ReadOnly Property DefaultSize As Size
+            Get
+                Return New Size(32, 32)
+            End Get
+        End Property
     End Class
 
     ''' <summary>Look of a colour area of the clock (kept, not drawn).</summary>
@@ -279,6 +291,12 @@ Namespace DevComponents.DotNetBar.Controls
             MyBase.Dispose(disposing)
         End Sub
 
+
+        Protected Overrides ReadOnly Property DefaultSize As Size
+            Get
+                Return New Size(100, 100)
+            End Get
+        End Property
     End Class
 
 End Namespace

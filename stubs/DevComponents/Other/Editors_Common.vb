@@ -109,8 +109,10 @@ Namespace DevComponents.Editors
             _panel.Visible = shown.Count > 0
             For i = 0 To shown.Count - 1
                 Dim en = shown(i)
-                Dim b As New Button With {.FlatStyle = FlatStyle.Flat, .TabStop = False, .Margin = Padding.Empty, .Padding = Padding.Empty}
-                b.FlatAppearance.BorderSize = 0
+                ' A label, not a button: clicking it does not take the focus from the editor.
+                Dim b As New Label With {.BorderStyle = BorderStyle.FixedSingle, .BackColor = SystemColors.Control,
+                                         .ForeColor = SystemColors.ControlText, .TextAlign = ContentAlignment.MiddleCenter,
+                                         .ImageAlign = ContentAlignment.MiddleCenter, .Margin = Padding.Empty, .Padding = Padding.Empty}
                 b.SetBounds(i * W, 0, W, _panel.ClientSize.Height)
                 b.Anchor = AnchorStyles.Top Or AnchorStyles.Bottom Or AnchorStyles.Left
                 If en.Settings.Image IsNot Nothing Then

@@ -161,6 +161,12 @@ Namespace DevComponents.Editors.DateTimeAdv
             Value = _picker.Value
         End Sub
 
+
+        Protected Overrides ReadOnly Property DefaultSize As Size
+            Get
+                Return New Size(150, 20)
+            End Get
+        End Property
     End Class
 
     ''' <summary>A month calendar item; picking a date sets SelectedDate and raises DateChanged and DateSelected.</summary>

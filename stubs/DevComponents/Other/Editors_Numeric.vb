@@ -310,6 +310,12 @@ Namespace DevComponents.Editors
             RaiseEvent ValueChanged(Me, EventArgs.Empty)
         End Sub
 
+
+        Protected Overrides ReadOnly Property DefaultSize As Size
+            Get
+                Return New Size(80, 20)
+            End Get
+        End Property
     End Class
 
     ''' <summary>An editor for a number with decimals.</summary>
@@ -447,6 +453,12 @@ Namespace DevComponents.Editors
             RaiseEvent ValueChanged(Me, EventArgs.Empty)
         End Sub
 
+
+        Protected Overrides ReadOnly Property DefaultSize As Size
+            Get
+                Return New Size(80, 20)
+            End Get
+        End Property
     End Class
 
 End Namespace

@@ -171,6 +171,12 @@ Namespace DevComponents.Instrumentation
             MyBase.OnLostFocus(e)
         End Sub
 
+
+        Protected Overrides ReadOnly Property DefaultSize As Size
+            Get
+                Return New Size(100, 100)
+            End Get
+        End Property
     End Class
 
 End Namespace

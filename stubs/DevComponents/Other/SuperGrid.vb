@@ -443,6 +443,12 @@ Namespace DevComponents.DotNetBar.SuperGrid
             If gc IsNot Nothing Then RaiseEvent ColumnHeaderClick(Me, New GridColumnHeaderClickEventArgs(gc))
         End Sub
 
+
+        Protected Overrides ReadOnly Property DefaultSize As Size
+            Get
+                Return New Size(200, 150)
+            End Get
+        End Property
     End Class
 
 End Namespace
