@@ -77,7 +77,12 @@ Public Class CalendarTests
         A.ReminderMinutesBeforeStart = 30
         Assert.True(A.Add(), A.ErrorMessage)
 
-        Dim Found As cls_Appointment = CType(Reloaded().Item(A.ID), cls_Appointment)
+        ' A restart: a new session reads the store when its first calendar screen loads.
+        common.Current_Appointments.Clear()
+        g.Appointments_Load_Was_Attempted = False
+        g.Appointments_Load()
+        Dim Found As cls_Appointment = CType(common.Current_Appointments.Item(A.ID), cls_Appointment)
+        Assert.NotSame(A, Found)
         Assert.Equal("Quarterly review", Found.Subject)
         Assert.Equal(A.Start, Found.Start)
         Assert.Equal(45L, Found.Duration)

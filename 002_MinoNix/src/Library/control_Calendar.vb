@@ -834,12 +834,7 @@ Partial Public Class control_Calendar
 #End Region
 
     Private Sub control_Calendar_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' The stored appointments are read once a session, then shown.
-        If Not g.Appointments_Load_Was_Attempted Then
-            g.Appointments_Load_Was_Attempted = True
-            Current_Appointments.Clear()
-            g.Desktop.Appointments_Load(Current_Appointments)
-        End If
+        g.Appointments_Load()
         Appointments_Load(Current_Appointments)
         ' The navigator is set to today under the guard, so loading does not move or resize the
         ' main calendar.

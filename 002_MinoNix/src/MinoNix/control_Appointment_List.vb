@@ -220,6 +220,7 @@ Public Class control_Appointment_List
     End Sub
 
     Private Sub control_Appointment_List_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        g.Appointments_Load()
         Display_Appointments()
     End Sub
 

@@ -98,6 +98,7 @@ Public Class control_CalendarReminders
     End Sub
 
     Private Sub control_CalendarReminders_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        g.Appointments_Load()
         Display_Reminders(Now)
     End Sub
 

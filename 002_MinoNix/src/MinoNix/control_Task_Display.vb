@@ -168,6 +168,7 @@ Public Class control_Task_Display
 
     Private Sub control_Task_Display_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Me.Cursor = Cursors.Default
+        g.Appointments_Load()
         Display_Tasks()
     End Sub
 
