@@ -1,5 +1,5 @@
 Imports Library.cls_Campaign
-Namespace Library
+Namespace MinoNix
     Public Interface interface_Campaign
         ''' <summary>
         ''' Closed passes only the campaign ID, while the other events pass the cls_Campaign.
