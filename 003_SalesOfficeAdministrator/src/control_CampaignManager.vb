@@ -150,11 +150,11 @@ Public Class control_CampaignManager
       Select Case .UpdateDeleteNothing
         ' A value other than these three leaves all three radio buttons cleared, as Results_Clear
         ' left them.
-        Case cls_Call_Result.SaveAction.SaveNot
+        Case cls_Call_Result.SaveAction.DoNothing
           rdo_SaveNot.Checked = True
-        Case cls_Call_Result.SaveAction.SaveDelete
+        Case cls_Call_Result.SaveAction.Delete
           rdo_SaveDelete.Checked = True
-        Case cls_Call_Result.SaveAction.Save
+        Case cls_Call_Result.SaveAction.Update
           rdo_Save.Checked = True
       End Select
 
@@ -197,11 +197,11 @@ Public Class control_CampaignManager
       ' get radio button
       '
       If rdo_Save.Checked Then
-        .UpdateDeleteNothing = cls_Call_Result.SaveAction.Save
+        .UpdateDeleteNothing = cls_Call_Result.SaveAction.Update
       ElseIf rdo_SaveDelete.Checked Then
-        .UpdateDeleteNothing = cls_Call_Result.SaveAction.SaveDelete
+        .UpdateDeleteNothing = cls_Call_Result.SaveAction.Delete
       ElseIf rdo_SaveNot.Checked Then
-        .UpdateDeleteNothing = cls_Call_Result.SaveAction.SaveNot
+        .UpdateDeleteNothing = cls_Call_Result.SaveAction.DoNothing
       End If
 
       .CreateLogEntry = chk_Log_Activity.Checked

@@ -9,30 +9,30 @@ Partial Public Class control_Calling
 
 #Region "Events"
     Public WithEvents Control_FieldNextDate As control_Field
-    Public Event LogAdd(ByVal TheLogEntry As cls_LogEntry)
-    Public Event CreateTask(ByVal NewTask As cls_Action)
+    Public Event LogAdd As LogAddEventHandler
+    Public Event CreateTask As CreateTaskEventHandler
 
-    Event AppointmentCreated(ByVal TheAppointment As cls_Appointment)
+    Event AppointmentCreated As AppointmentCreatedEventHandler
 
     ''' <summary>
-    ''' Raise event to ask main interface for cash
+    ''' Raise event to ask the main interface to move on to the next contact
     ''' </summary>
-    ''' <param name="Amount"></param>
+    ''' <param name="Count">How many contacts to move on by.</param>
     ''' <remarks></remarks>
-    Public Event RequestAdvance(ByVal Amount As Decimal)
+    Public Event RequestAdvance As RequestAdvanceEventHandler
     ''' <summary>
     ''' Event raised when a task is created from the contact form.
     ''' </summary>
-    ''' <param name="TheTask">New Task</param>
+    ''' <param name="TaskID">ID of the new task</param>
     ''' <remarks></remarks>
-    Event TaskCreated(ByVal TheTask As cls_Action)
+    Event TaskCreated As TaskCreatedEventHandler
 
     ''' <summary>
     ''' Request to open an external browser URL
     ''' </summary>
-    ''' <param name="TheText">URL to open.</param>
+    ''' <param name="Link">Link to open.</param>
     ''' <remarks>This was needed for the guidebook.</remarks>
-    Event OpenLink(ByVal TheText As String)
+    Event OpenLink As OpenLinkEventHandler
 #End Region
 
 #Region "CopyText from Browser"
