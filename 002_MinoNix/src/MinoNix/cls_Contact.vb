@@ -19,6 +19,76 @@ Public Class cls_Contact
         Logical
         Agreement
     End Enum
+    ''' <summary>
+    ''' Data indexes under the names the calling screen uses (cls_ItemList.cls_Field.Properties_Contact).
+    ''' </summary>
+    Public Enum Fields
+        Address_1 = cls_ItemList.cls_Field.Properties_Contact.PrimaryAddress1
+        Address_2 = cls_ItemList.cls_Field.Properties_Contact.PrimaryAddress2
+        City = cls_ItemList.cls_Field.Properties_Contact.PrimaryCity
+        Region = cls_ItemList.cls_Field.Properties_Contact.PrimaryRegion
+        PostalCode = cls_ItemList.cls_Field.Properties_Contact.PrimaryPostalCode
+        Country = cls_ItemList.cls_Field.Properties_Contact.PrimaryCountry
+        Company_Name = cls_ItemList.cls_Field.Properties_Contact.Company
+        Role_Title = cls_ItemList.cls_Field.Properties_Contact.JobTitle
+        Email_1 = cls_ItemList.cls_Field.Properties_Contact.PrimaryEmail
+        Phone_Business_1 = cls_ItemList.cls_Field.Properties_Contact.PrimaryPhone
+        Phone_Mobile_1 = cls_ItemList.cls_Field.Properties_Contact.MobilePhone
+        Phone_Home_1 = cls_ItemList.cls_Field.Properties_Contact.HomePhone
+        Common_IM_Skype_Name = cls_ItemList.cls_Field.Properties_Contact.SkypeName
+    End Enum
+    ''' <summary>
+    ''' Data indexes under the card names that the vCard import and cls_Pipeline.ToString use. Each
+    ''' name is one field of the contact template (cls_ItemList.cls_Field.Properties_Contact); the names
+    ''' that have no field of their own hold the remaining template fields, one each, so that ToString,
+    ''' which writes every name, saves each field of a contact once (rating and progress go with the item).
+    ''' </summary>
+    Public Enum ContactField
+        NameFirstLast = cls_ItemList.cls_Field.Properties_Contact.Name
+        DateCreated = cls_ItemList.cls_Field.Properties_Contact.Created
+        DateModified = cls_ItemList.cls_Field.Properties_Contact.Modified
+        SalesOwner = cls_ItemList.cls_Field.Properties_Contact.Owner
+        NameSalutation = cls_ItemList.cls_Field.Properties_Contact.Salutation
+        NameFirst = cls_ItemList.cls_Field.Properties_Contact.First
+        NameMiddle = cls_ItemList.cls_Field.Properties_Contact.Middle
+        NameLast = cls_ItemList.cls_Field.Properties_Contact.Surname
+        NameSuffix = cls_ItemList.cls_Field.Properties_Contact.Suffix
+        PhoneWork = cls_ItemList.cls_Field.Properties_Contact.PrimaryPhone
+        Email1 = cls_ItemList.cls_Field.Properties_Contact.PrimaryEmail
+        AddressStreet = cls_ItemList.cls_Field.Properties_Contact.PrimaryAddress1
+        AddressStreet2 = cls_ItemList.cls_Field.Properties_Contact.PrimaryAddress2
+        AddressCity = cls_ItemList.cls_Field.Properties_Contact.PrimaryCity
+        AddressState = cls_ItemList.cls_Field.Properties_Contact.PrimaryRegion
+        AddressZipCode = cls_ItemList.cls_Field.Properties_Contact.PrimaryPostalCode
+        AddressCountry = cls_ItemList.cls_Field.Properties_Contact.PrimaryCountry
+        PhoneCell = cls_ItemList.cls_Field.Properties_Contact.MobilePhone
+        Journal = cls_ItemList.cls_Field.Properties_Contact.Journal
+        Company = cls_ItemList.cls_Field.Properties_Contact.Company
+        Title = cls_ItemList.cls_Field.Properties_Contact.JobTitle
+        Tags = cls_ItemList.cls_Field.Properties_Contact.Role
+        PhoneHome = cls_ItemList.cls_Field.Properties_Contact.HomePhone
+        Email2 = cls_ItemList.cls_Field.Properties_Contact.Email2
+        PhoneEMail = cls_ItemList.cls_Field.Properties_Contact.InstantMessageNumber
+        PhoneWorkFax = cls_ItemList.cls_Field.Properties_Contact.FAX
+        PhonePager = cls_ItemList.cls_Field.Properties_Contact.Assistant
+        WebUrl = cls_ItemList.cls_Field.Properties_Contact.SkypeName
+        NextDateTxt = cls_ItemList.cls_Field.Properties_Contact.NextStep
+        NextDate = cls_ItemList.cls_Field.Properties_Contact.NextDate
+        JournalDate = cls_ItemList.cls_Field.Properties_Contact.BirthDay
+        JournalFirst10 = cls_ItemList.cls_Field.Properties_Contact.ID
+        PhoneOther = cls_ItemList.cls_Field.Properties_Contact.Other
+        RatingImgURL = cls_ItemList.cls_Field.Properties_Contact.Industry
+        JournalFirstHalf = cls_ItemList.cls_Field.Properties_Contact.Journal1
+        Notes = cls_ItemList.cls_Field.Properties_Contact.Journal2
+        Links = cls_ItemList.cls_Field.Properties_Contact.Links
+        Keywords = cls_ItemList.cls_Field.Properties_Contact.Keywords
+    End Enum
+    Public Const ContactAddress1 As Integer = cls_ItemList.cls_Field.Properties_Contact.PrimaryAddress1
+    Public Const ContactAddress2 As Integer = cls_ItemList.cls_Field.Properties_Contact.PrimaryAddress2
+    Public Const ContactCity As Integer = cls_ItemList.cls_Field.Properties_Contact.PrimaryCity
+    Public Const ContactState_Region As Integer = cls_ItemList.cls_Field.Properties_Contact.PrimaryRegion
+    Public Const ContactPostal_Code As Integer = cls_ItemList.cls_Field.Properties_Contact.PrimaryPostalCode
+    Public Const ContactCountry As Integer = cls_ItemList.cls_Field.Properties_Contact.PrimaryCountry
     Public Enum CopyTextFormat
         all = 1
         name
@@ -33,8 +103,7 @@ Public Class cls_Contact
     Public Const FieldCount As Integer = 300
 
     ''' <summary>
-    ''' After ReDim every slot is Nothing. Members that call .Length on a slot, such as IsEmpty,
-    ''' KeywordAdd and Contains, expect the slots to hold strings first.
+    ''' New fills every slot with "".
     ''' </summary>
     Public myFields() As String
     ''' <summary>
@@ -49,10 +118,6 @@ Public Class cls_Contact
     Private myFieldTypes() As dataFieldType
 
     Private newDate As Date
-    ''' <summary>
-    ''' New never creates this collection. It must be assigned before any link member, Summary_Html
-    ''' or Data(132) is used.
-    ''' </summary>
     Public Links As Microsoft.VisualBasic.Collection
     Public ID As String
     Private myVisible As Boolean
@@ -60,7 +125,7 @@ Public Class cls_Contact
     Public IsVisible_In_Category As Boolean
     Public IsVisibleInList As Boolean
     Private myJournalizer As cls_Journalizer
-    Public Delimiter As String
+    Public Delimiter As String = "^"
     Public Locked As Boolean
     Public Previous_Name As String
     Public IsNotFiltered As Boolean
@@ -1183,8 +1248,8 @@ Public Class cls_Contact
                 .Name = Me.Data(1)
                 .Progress = Progress()
                 .Rating = Rating()
-                ' Requires a numeric ID. CInt throws on the GUID text that New assigns.
-                .IID = CInt(ID)
+                .IID = New Guid(ID)
+                .Type = cls_ItemList.cls_Item.ItemType.Contact
             End With
             Return RetVal
         End Get
@@ -1355,7 +1420,7 @@ Public Class cls_Contact
         If IsNothing(LogEntry) Then
             Return
         End If
-        Dim MyMessage As String = LogEntry.EntryName & " - " & LogEntry.EntryComment()
+        Dim MyMessage As String = LogEntry.EntryName & " - " & LogEntry.EntryComment
         Journal_Add_Entry(LogEntry.Activity, MyMessage, LogEntry.EntryDate, Journal_0_1_2)
     End Sub
     ''' <summary>
@@ -1392,6 +1457,10 @@ Public Class cls_Contact
         ReDim myFields(FieldCount)
         ReDim myLabels(FieldCount)
         ReDim myFieldTypes(FieldCount)
+        For I As Integer = 0 To FieldCount
+            myFields(I) = ""
+        Next
+        Links = New Microsoft.VisualBasic.Collection
     End Sub
     ''' <summary>
     ''' Make a new contact based on this contact

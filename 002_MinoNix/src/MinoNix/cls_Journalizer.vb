@@ -3,6 +3,11 @@ Public Class cls_Journalizer
 #Region "Declarations"
     Private mydelimiter As String = ":"
     Public Messages As New Collection
+    ''' <summary>
+    ''' True when the journal belongs to the contact whose name it would stamp: the stamp then leaves the
+    ''' user's name out.
+    ''' </summary>
+    Public ContactNameIsJournalName As Boolean = False
 #End Region
 #Region "Inner Classes"
 #End Region
@@ -57,7 +62,7 @@ Public Class cls_Journalizer
 
         'NAME
         UserName = ""
-        If common.g.Settings.Journal_DateTimeStampName Then
+        If common.g.Settings.Journal_DateTimeStampName And Not ContactNameIsJournalName Then
             UserName = common.g.Settings.UserInfo.Name
         End If
 

@@ -1394,7 +1394,7 @@ Namespace MinoNix
             myLocalOpp = m_dick.Value ' Get next Notebook entry
 
             ' Adjustments for local pipeline
-            If keepSalesOwner = False Then myLocalOpp.SalesOwner = g.Settings.UserInfo(cls_User.UserField.Name)
+            If keepSalesOwner = False Then myLocalOpp.SalesOwner = g.Settings.UserInfo.Name
             myLocalOpp.Pipeline_ID = PipelineID ' Assign to this pipeline
 
             Dim uID As String = myLocalOpp.ID ' unique Notebook entry's ID or TaskID
@@ -1588,13 +1588,13 @@ Namespace MinoNix
             For Each na_Item In na_List.Items
 
                 ' *** Reset local variables ***
-                If na_Item.Type = cls_ItemList.ItemType.Contact Then
+                If na_Item.Type = cls_ItemList.cls_Item.ItemType.Contact Then
                     m_Contact = New cls_Contact
                     m_Contact.Item("") = na_Item
                     ' When the collections are not cleared, an item whose ID is already present
                     ' keeps the existing copy and the loaded one is dropped.
                     If ContainsContact(m_Contact.ID) = False Then ContactAdd(m_Contact)
-                ElseIf na_Item.Type = cls_ItemList.ItemType.Opportunity Then
+                ElseIf na_Item.Type = cls_ItemList.cls_Item.ItemType.Deal Then
                     myLocalOpp = New cls_Opportunity
                     myLocalOpp.Item("") = na_Item
                     If Opportunities.Contains(myLocalOpp.ID) = False Then Opportunities.Add(myLocalOpp.ID, myLocalOpp)
@@ -1646,6 +1646,58 @@ Namespace MinoNix
             Next
         End If
         Return Me.ToString(Contact_Keys, Deal_Keys)
+    End Function
+
+    ''' <summary>
+    ''' The pipeline's state: its summary (name, counts, owner, file) and whether it has changes
+    ''' that are not saved.
+    ''' </summary>
+    Public Function State(ByVal IsFirstLine As Boolean) As String
+        Dim Results As String = Summary(IsFirstLine)
+        Results &= g.Summary_Line("Changes", IIf(Dirty, "Not saved", "Saved"), False)
+        Return Results
+    End Function
+
+    Public Overloads Function ToString(ByVal IsFirstLine As Boolean) As String
+        Return State(IsFirstLine)
+    End Function
+
+    ''' <summary>
+    ''' Adds one field of an item to a field list: the item's IID, the field index and the value
+    ''' that Data(Index) gives. An empty value is left out, as the item-list file leaves it out.
+    ''' </summary>
+    Private Sub _addField(ByVal TheFields As Collection, ByVal TheContact As cls_Contact, ByVal Index As Integer)
+        _addField(TheFields, New Guid(TheContact.ID), Index, TheContact.Data(Index))
+    End Sub
+
+    Private Sub _addField(ByVal TheFields As Collection, ByVal TheDeal As cls_Opportunity, ByVal Index As Integer)
+        _addField(TheFields, New Guid(TheDeal.ID), Index, TheDeal.Data(Index))
+    End Sub
+
+    Private Sub _addField(ByVal TheFields As Collection, ByVal IID As Guid, ByVal Index As Integer, ByVal Value As String)
+        If String.IsNullOrEmpty(Value) Then Exit Sub
+        Dim NewField As New cls_ItemList.cls_Field(Index, Value)
+        NewField.IID = IID
+        TheFields.Add(NewField)
+    End Sub
+
+    ''' <summary>
+    ''' Adds the links field built from the item's Links collection, unless the list already holds
+    ''' that field for the item.
+    ''' </summary>
+    Private Sub _addFieldFromLinks(ByVal TheFields As Collection, ByVal TheContact As cls_Contact, ByVal Index As Integer)
+        If Not _hasField(TheFields, New Guid(TheContact.ID), Index) Then _addField(TheFields, New Guid(TheContact.ID), Index, TheContact.Links_To_String)
+    End Sub
+
+    Private Sub _addFieldFromLinks(ByVal TheFields As Collection, ByVal TheDeal As cls_Opportunity, ByVal Index As Integer)
+        If Not _hasField(TheFields, New Guid(TheDeal.ID), Index) Then _addField(TheFields, New Guid(TheDeal.ID), Index, TheDeal.Links_To_String)
+    End Sub
+
+    Private Function _hasField(ByVal TheFields As Collection, ByVal IID As Guid, ByVal Index As Integer) As Boolean
+        For Each TheField As cls_ItemList.cls_Field In TheFields
+            If TheField.IID = IID And TheField.I = Index Then Return True
+        Next
+        Return False
     End Function
 
     ''' <summary>

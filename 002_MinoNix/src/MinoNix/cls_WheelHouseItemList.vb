@@ -37,7 +37,7 @@ Public Class cls_WheelhouseItemList
             Dim oDataset As New dataset_ItemList
 
             ' Add Items
-            For Each oItem As cls_Item In Me.Items
+            For Each oItem As Object In Me.Items
                 Dim oRow As dataset_ItemList.ItemRow = oDataset.Item.NewItemRow
                 oRow.IID = oItem.IID
                 ' Only this string form cuts names to 256 characters; ToFile writes the full name.

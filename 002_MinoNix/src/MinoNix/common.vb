@@ -9,8 +9,8 @@ Public Module common
     ' Used as a container for all the appointments for one contact.
     Public Current_Appointments As New Collection
     ' a place to store what is needed for cloud-based functions
-    Public CloudDealList As New cls_ItemList
-    Public CloudContactList As New cls_ItemList
+    Public CloudDealList As New cls_WheelhouseItemList
+    Public CloudContactList As New cls_WheelhouseItemList
     'Current_Campaign will be set when user selects the ApplicationControl to use.
     Public Current_Campaign As New cls_Campaign
     'A local store for all email subject information. From Pulse routines

@@ -579,9 +579,10 @@ Partial Public Class control_Contact_Display : Inherits UserControl
 
         For Each LiFound In ListView_Items.SelectedItems
             m_Kontact = Current_Pipeline.ContactFind(LiFound.Tag)
-            ' Each selected contact gets its own "Note" entry stamped with the current time. Rows
-            ' are not redrawn, because no column is checked.
-            m_Kontact.Journal_Add_Entry("Note", NewEntry, Now, 0)
+            ' Each selected contact gets its own "Note" entry stamped with the current time, in the
+            ' journal chosen by TheJournalIndex (0, 1 or 2). Rows are not redrawn, because no column
+            ' is checked.
+            m_Kontact.Journal_Add_Entry("Note", NewEntry, Now, TheJournalIndex)
             m_Kontact.DateModified = Now
         Next
 

@@ -552,9 +552,11 @@ Partial Public Class control_Contact_Display
         ' The wait cursor covers only the editor setup. The modal editor is owned by the parent
         ' form.
         Me.ParentForm.Cursor = Cursors.WaitCursor
-        ' A new contact always starts empty. ItemKeys is passed only to the links display.
+        ' A new contact always starts empty. The deals among ItemKeys become its links.
         contactEdit.Contact = New cls_Contact
-        contactEdit.Control_Links_Display1.Display(ItemKeys)
+        For Each MyDealID As String In ItemKeys
+            If Current_Pipeline.Opportunities.ContainsKey(MyDealID) Then contactEdit.Control_Links_Display1.LinkAdd(Current_Pipeline.Opportunities.Item(MyDealID).Link)
+        Next
         Me.ParentForm.Cursor = Cursors.Default
         contactEdit.ShowDialog(Me.ParentForm)
     End Sub

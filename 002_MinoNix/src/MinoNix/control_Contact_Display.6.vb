@@ -48,7 +48,7 @@ Partial Public Class control_Contact_Display
     RaiseEvent PipelineClosed()
   End Sub
 
-  Public Event TemplateLoaded()
+  Public Event TemplateLoaded As TemplateLoadedEventHandler
   Private Sub control_Contact_Display_Load(ByVal sender As System.Object,
                                            ByVal e As System.EventArgs) Handles MyBase.Load
     ' Layout is suspended while colors and labels are applied, so the control lays out once at

@@ -121,9 +121,7 @@ Public Class form_Contact_Change
             Exit Sub
         End If
 
-        ' The field position is passed one-based, while the journal call below passes a zero-based
-        ' position; the label text goes along with it.
-        Contact_Display_Control.SetSelected_Field(cbo_Fields.SelectedIndex + 1, CStr(cbo_Fields.SelectedItem), txt_Field.Text)
+        Contact_Display_Control.SetSelectedFieldValue(Contact_Template.IndexFromLabel(CStr(cbo_Fields.SelectedItem)), txt_Field.Text)
         Contact_Display_Control.ListView_Items.Focus()
     End Sub
 #End Region
@@ -136,7 +134,7 @@ Public Class form_Contact_Change
             Exit Sub
         End If
 
-        Contact_Display_Control.SetSelected_JournalEntry(cbo_Journal.SelectedIndex, CStr(cbo_Journal.SelectedItem), txtJournalEntry.Text)
+        Contact_Display_Control.SetSelected_JournalEntry(cbo_Journal.SelectedIndex, txtJournalEntry.Text)
 
         Contact_Display_Control.ListView_Items.Focus()
     End Sub

@@ -226,7 +226,7 @@ Public Class form_WheelhouseTransferDialog
                     Application.DoEvents()
 
                 Next
-                ItemList.FromString(JSON)
+                ItemList.FromString(JSON, False)
                 BatchStart = BatchEnd
                 BatchEnd = BatchStart + Batchsize
                 If Salesowner.Length > 0 Then
@@ -1039,6 +1039,25 @@ Public Class form_WheelhouseTransferDialog
         Me.Cursor = Cursors.Default
         Me.Close()
         Exit Sub
+    End Sub
+
+    ''' <summary>
+    ''' Adds one field of an item to a cloud batch: the item's IID, the field index and the value that
+    ''' Data(Index) gives. An empty value is left out.
+    ''' </summary>
+    Private Sub _addField(ByVal TheFields As Collection, ByVal TheContact As cls_Contact, ByVal Index As Integer)
+        _addField(TheFields, New Guid(TheContact.ID), Index, TheContact.Data(Index))
+    End Sub
+
+    Private Sub _addField(ByVal TheFields As Collection, ByVal TheDeal As cls_Opportunity, ByVal Index As Integer)
+        _addField(TheFields, New Guid(TheDeal.ID), Index, TheDeal.Data(Index))
+    End Sub
+
+    Private Sub _addField(ByVal TheFields As Collection, ByVal IID As Guid, ByVal Index As Integer, ByVal Value As String)
+        If String.IsNullOrEmpty(Value) Then Exit Sub
+        Dim NewField As New cls_WheelhouseItemList.cls_Field(Index, Value)
+        NewField.IID = IID
+        TheFields.Add(NewField)
     End Sub
 
     ''' <summary>
