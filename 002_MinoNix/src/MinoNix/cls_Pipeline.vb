@@ -801,7 +801,7 @@ Namespace MinoNix
     End Function
 
     ''' <summary>
-    ''' Ordered by NextDate, latest first, using the same timestamp-plus-ID key as
+    ''' Ordered by DateModified, latest first, using the same timestamp-plus-ID key as
     ''' DealsRecentlyModified.
     ''' </summary>
     Public Function ContactsRecentlyModified(Optional Limit As Integer = 0) As ArrayList
@@ -811,7 +811,7 @@ Namespace MinoNix
             Dim the_list As New SortedList
             For Each m_dick In Contacts
                 m_Contact = m_dick.Value
-                the_list.Add(m_Contact.NextDate.ToString("u") & m_Contact.ID, m_Contact.ID)
+                the_list.Add(m_Contact.DateModified.ToString("u") & m_Contact.ID, m_Contact.ID)
             Next
 
             ' reverse sort, reclaiming the ids
