@@ -1594,10 +1594,12 @@ Namespace MinoNix
                     ' When the collections are not cleared, an item whose ID is already present
                     ' keeps the existing copy and the loaded one is dropped.
                     If ContainsContact(m_Contact.ID) = False Then ContactAdd(m_Contact)
+                    RaiseEvent ContactLoaded(na_Item.Name, m_Contact.ID)
                 ElseIf na_Item.Type = cls_ItemList.cls_Item.ItemType.Deal Then
                     myLocalOpp = New cls_Opportunity
                     myLocalOpp.Item("") = na_Item
                     If Opportunities.Contains(myLocalOpp.ID) = False Then Opportunities.Add(myLocalOpp.ID, myLocalOpp)
+                    RaiseEvent DealLoaded(na_Item.Name, myLocalOpp.ID)
                 End If
             Next na_Item
 

@@ -48,6 +48,28 @@ Partial Public Class control_Contact_Display
     RaiseEvent PipelineClosed()
   End Sub
 
+  ''' <summary>
+  ''' Opens the pipeline held in the @Cloud database named in the options; DownloadComplete hands
+  ''' it over as an imported pipeline (the current one is offered for saving first).
+  ''' </summary>
+  Private Sub rbtn_File_Wheelhouse_Open_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_File_Wheelhouse_Open.Click
+    Dim transfer As New form_WheelhouseTransferDialog
+    AddHandler transfer.DownloadComplete, AddressOf ImportNewPipeEvent
+    transfer.Show(Me.ParentForm)
+    transfer.LoadFromWheelhouse(g.Settings.WheelhouseName, g.Settings.WheelhousePassword, New cls_Pipeline)
+    If transfer.ErrorMessage.Length > 0 Then ShowMessage("Open pipeline from database...", g.Summary_Warning(transfer.ErrorMessage))
+  End Sub
+
+  ''' <summary>
+  ''' Uploads the current pipeline's deals and contacts to the @Cloud database named in the options.
+  ''' </summary>
+  Private Sub rbtn_File_Wheelhouse_Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_File_Wheelhouse_Save.Click
+    Dim transfer As New form_WheelhouseTransferDialog
+    transfer.Show(Me.ParentForm)
+    transfer.Save2Wheelhouse(g.Settings.WheelhouseName, g.Settings.WheelhousePassword, Current_Pipeline)
+    If transfer.ErrorMessage.Length > 0 Then ShowMessage("Save pipeline to database...", g.Summary_Warning(transfer.ErrorMessage))
+  End Sub
+
   Public Event TemplateLoaded As TemplateLoadedEventHandler
   Private Sub control_Contact_Display_Load(ByVal sender As System.Object,
                                            ByVal e As System.EventArgs) Handles MyBase.Load
@@ -69,6 +91,9 @@ Partial Public Class control_Contact_Display
 
       AddHandler contactEdit.ItemEdited, AddressOf Me.Item_Edited
       AddHandler contactEdit.OpenLink, AddressOf Me._OpenLink_handler
+      ' The @Cloud buttons work once a cloud database is named in the options.
+      rbtn_File_Wheelhouse_Open.Enabled = g.Settings.WheelhouseName.Length > 0
+      rbtn_File_Wheelhouse_Save.Enabled = g.Settings.WheelhouseName.Length > 0
     Catch ex As Exception
 
     End Try

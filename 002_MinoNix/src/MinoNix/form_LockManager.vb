@@ -67,7 +67,7 @@ Public Class form_LockManager
         End Try
 
         ' For example, folder "C:\p", key "42" and WindowName "W" give "C:\p\42.W.pipelinelock".
-        Return c_PipelineFolder & "\" & Key & "." & Current_Pipeline.WindowName & ".pipelinelock"
+        Return IO.Path.Combine(c_PipelineFolder, Key & "." & Current_Pipeline.WindowName & ".pipelinelock")
 
     End Function
 

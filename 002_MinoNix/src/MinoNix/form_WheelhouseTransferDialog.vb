@@ -358,7 +358,7 @@ Public Class form_WheelhouseTransferDialog
             ' opportunities the pipeline holds, not from the number of requests made.
             Do While JSON.Length > 0 And Not m_cancel
                 Application.DoEvents()
-                ThePipeline.Load(JSON)
+                ThePipeline.Load(JSON, False, False)
                 ProgressBarX1.Text = ThePipeline.Opportunities.Count.ToString & " of " & DealCount.ToString & " Deals"
                 ProgressBarX1.Value = ThePipeline.Opportunities.Count
                 Application.DoEvents()
@@ -406,7 +406,7 @@ Public Class form_WheelhouseTransferDialog
             Do While JSON.Length > 0 And Not m_cancel
                 TextBoxX1.Text &= vbCrLf & "Processing Contacts"
                 Application.DoEvents()
-                ThePipeline.Load(JSON)
+                ThePipeline.Load(JSON, False, False)
                 ProgressBarX1.Text = ThePipeline.ContactCount.ToString & " of " & ContactCount.ToString & " Contacts"
                 ProgressBarX1.Value = ThePipeline.ContactCount
                 Application.DoEvents()
@@ -529,7 +529,7 @@ Public Class form_WheelhouseTransferDialog
 
             Do While JSON.Length > 0 And Not m_cancel
                 Application.DoEvents()
-                ThePipeline.Load(JSON)
+                ThePipeline.Load(JSON, False, False)
                 ProgressBarX1.Text = ThePipeline.Opportunities.Count.ToString & " of " & DealCount.ToString & " Deals"
                 ProgressBarX1.Value = ThePipeline.Opportunities.Count
                 Application.DoEvents()
@@ -572,7 +572,7 @@ Public Class form_WheelhouseTransferDialog
             Do While JSON.Length > 0 And Not m_cancel
                 TextBoxX1.Text &= vbCrLf & "Processing Contacts"
                 Application.DoEvents()
-                ThePipeline.Load(JSON)
+                ThePipeline.Load(JSON, False, False)
                 ProgressBarX1.Text = ThePipeline.ContactCount.ToString & " of " & ContactCount.ToString & " Contacts"
                 ProgressBarX1.Value = ThePipeline.ContactCount
                 Application.DoEvents()
