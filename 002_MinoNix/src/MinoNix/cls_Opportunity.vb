@@ -1144,6 +1144,37 @@ Public Class cls_Opportunity
 
         End Get
     End Property
+    Public ReadOnly Property DataFormatted(ByVal Index As Integer, Optional ByVal Journals As Boolean = True) As String
+        Get
+            Return Data_Formatted(Index, Journals)
+        End Get
+    End Property
+    ''' <summary>
+    ''' The field names of the item-list format, valued from cls_ItemList.cls_Field.Properties_Deal
+    ''' so that the indexes agree. Every field a deal stores under its own number is written under
+    ''' one of these names: rating and progress travel in the item itself, and quantity, the two
+    ''' journals and the next date go under the names the format has left over.
+    ''' </summary>
+    Public Enum DealField
+        Name = cls_ItemList.cls_Field.Properties_Deal.Name
+        DateCreated = cls_ItemList.cls_Field.Properties_Deal.Created
+        DateModified = cls_ItemList.cls_Field.Properties_Deal.Modified
+        SalesOwner = cls_ItemList.cls_Field.Properties_Deal.Owner
+        ExpectedCloseDate = cls_ItemList.cls_Field.Properties_Deal.ExpectedDate
+        LikelyHood = cls_ItemList.cls_Field.Properties_Deal.Probability
+        Description = cls_ItemList.cls_Field.Properties_Deal.Product
+        Notes = cls_ItemList.cls_Field.Properties_Deal.Journal
+        Amount = cls_ItemList.cls_Field.Properties_Deal.Price
+        WebUrl = cls_ItemList.cls_Field.Properties_Deal.Quantity
+        Percent = cls_ItemList.cls_Field.Properties_Deal.Discount
+        ContactName = cls_ItemList.cls_Field.Properties_Deal.Journal1
+        Company = cls_ItemList.cls_Field.Properties_Deal.Journal2
+        Links = cls_ItemList.cls_Field.Properties_Deal.Links
+        IsClosed = cls_ItemList.cls_Field.Properties_Deal.NextDate
+        Stage = cls_ItemList.cls_Field.Properties_Deal.NextStep
+        Status = cls_ItemList.cls_Field.Properties_Deal.Conclusion
+        Keywords = cls_ItemList.cls_Field.Properties_Deal.Keywords
+    End Enum
     Public Property Data(ByVal Index As Integer) As String
         Get
 
@@ -1402,7 +1433,18 @@ Public Class cls_Opportunity
 
 #End Region
 
-    Public WriteOnly Property Item(Optional ByVal ListName As String = "") As cls_ItemList.cls_Item
+    Public Property Item(Optional ByVal ListName As String = "") As cls_ItemList.cls_Item
+        Get
+            Dim RetVal As New cls_ItemList.cls_Item
+            RetVal.ListName = ListName
+            RetVal.Name = Data(1)
+            RetVal.Type = cls_ItemList.cls_Item.ItemType.Deal
+            RetVal.Progress = CShort(Progress)
+            RetVal.Rating = CShort(Rating)
+            Dim TheIID As Guid
+            If Guid.TryParse(ID, TheIID) Then RetVal.IID = TheIID
+            Return RetVal
+        End Get
         Set(value As cls_ItemList.cls_Item)
             ' Setting an item replaces this object's ID, so the deal takes on the list item's
             ' identity.

@@ -198,6 +198,8 @@ Partial Public Class control_Pipeline_Display
       ' confirmation text.
       If Current_Pipeline.Location = "" Then
          Pipeline_SaveAs(Current_Pipeline, True)
+      ElseIf Current_Pipeline.Is_ReadOnly Then
+         ShowMessage("Save...", g.Summary_Warning("This file is read-only. It cannot be saved."))
       Else
          If Not Current_Pipeline.Save("") Then
             TaskDialog.Show("Pipeline Not Saved...", eTaskDialogIcon.StopOrError, "Your pipeline was not saved.", Current_Pipeline.ErrorMessage & "<br/><br/><br/>")
@@ -465,8 +467,19 @@ Partial Public Class control_Pipeline_Display
       opportunityForm.Show(Me.ParentForm)
    End Sub
    Private Sub _Opportunity_Edit(ByRef theOpportunity As cls_Opportunity)
+      ' In a shared pipeline a deal is locked while it is edited, and a deal locked by another
+      ' user is not opened.
+      If Current_Pipeline.Is_MultiUser Then
+         If Not Current_Pipeline.Lock(theOpportunity.ID) Then
+            Alert(Me, "Could Not Open " & theOpportunity.Name, Current_Pipeline.ErrorMessage)
+            RaiseEvent LockFailure()
+            Exit Sub
+         End If
+      End If
       Dim opportunityForm As New form_Deal()
       opportunityForm.Deal = theOpportunity
+      Dim Key As String = theOpportunity.ID
+      AddHandler opportunityForm.FormClosed, Sub() Current_Pipeline.Unlock(Key)
       ' An edited deal comes back through Item_Edited and is written with Current_Pipeline.Update.
       AddHandler opportunityForm.ItemEdited, AddressOf Item_Edited
       AddHandler opportunityForm.OpenLink, AddressOf _OpenLink_handler
@@ -495,6 +508,7 @@ Partial Public Class control_Pipeline_Display
          ReturnValue = Current_Pipeline.Load(FileName, True, True)
          If Not ReturnValue Then MessageBoxEx.Show(Current_Pipeline.ErrorMessage, "Open pipeline...", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
       End If
+      Current_Pipeline.Is_MultiUser = IsShared
 
       ' The list is redrawn and PipelineOpened is raised even when Load returned False.
       ' RecordIndex 1 points at the first row.
