@@ -1,21 +1,21 @@
-Namespace Library
+Namespace MinoNix
 Partial Class form_Edit
     Inherits DevComponents.DotNetBar.Office2007Form
 
-    Friend WithEvents MultiField6 As Library.multiField
-    Friend WithEvents MultiField7 As Library.multiField
-    Friend WithEvents MultiField8 As Library.multiField
-    Friend WithEvents MultiField9 As Library.multiField
-    Friend WithEvents MultiField10 As Library.multiField
-    Friend WithEvents MultiField11 As Library.multiField
-    Friend WithEvents MultiField12 As Library.multiField
-    Friend WithEvents MultiField13 As Library.multiField
-    Friend WithEvents MultiField14 As Library.multiField
-    Friend WithEvents MultiField15 As Library.multiField
-    Friend WithEvents MultiField16 As Library.multiField
-    Friend WithEvents MultiField17 As Library.multiField
-    Friend WithEvents MultiField18 As Library.multiField
-    Friend WithEvents MultiField19 As Library.multiField
+    Friend WithEvents MultiField6 As MinoNix.multiField
+    Friend WithEvents MultiField7 As MinoNix.multiField
+    Friend WithEvents MultiField8 As MinoNix.multiField
+    Friend WithEvents MultiField9 As MinoNix.multiField
+    Friend WithEvents MultiField10 As MinoNix.multiField
+    Friend WithEvents MultiField11 As MinoNix.multiField
+    Friend WithEvents MultiField12 As MinoNix.multiField
+    Friend WithEvents MultiField13 As MinoNix.multiField
+    Friend WithEvents MultiField14 As MinoNix.multiField
+    Friend WithEvents MultiField15 As MinoNix.multiField
+    Friend WithEvents MultiField16 As MinoNix.multiField
+    Friend WithEvents MultiField17 As MinoNix.multiField
+    Friend WithEvents MultiField18 As MinoNix.multiField
+    Friend WithEvents MultiField19 As MinoNix.multiField
     Friend WithEvents ButtonItem11 As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents CheckBoxItemWatched As DevComponents.DotNetBar.CheckBoxItem
     Friend WithEvents rbtn_Status_Unknown As DevComponents.DotNetBar.ButtonItem
@@ -28,9 +28,9 @@ Partial Class form_Edit
     Friend WithEvents rbtn_Status As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents ItemContainer_MenuButtons As DevComponents.DotNetBar.ItemContainer
     Friend WithEvents LabelItem1 As DevComponents.DotNetBar.LabelItem
-    Friend WithEvents Journal As Library.control_JournalPanel
-    Friend WithEvents Journal1 As Library.control_JournalPanel
-    Friend WithEvents Journal2 As Library.control_JournalPanel
+    Friend WithEvents Journal As MinoNix.control_JournalPanel
+    Friend WithEvents Journal1 As MinoNix.control_JournalPanel
+    Friend WithEvents Journal2 As MinoNix.control_JournalPanel
     Friend WithEvents Bar1 As DevComponents.DotNetBar.Bar
     Friend WithEvents Bar2 As DevComponents.DotNetBar.Bar
     Friend WithEvents ExpandablePanel1 As DevComponents.DotNetBar.ExpandablePanel

@@ -1,4 +1,4 @@
-Namespace Library
+Namespace MinoNix
 Partial Class form_Edit
     Inherits DevComponents.DotNetBar.Office2007Form
 
@@ -13,13 +13,13 @@ Partial Class form_Edit
         Me.DockSite4 = New DevComponents.DotNetBar.DockSite
         Me.Bar_Bottom = New DevComponents.DotNetBar.Bar
         Me.PanelDockContainer13 = New DevComponents.DotNetBar.PanelDockContainer
-        Me.Control_Appointment_List = New Library.control_Appointment_List
+        Me.Control_Appointment_List = New MinoNix.control_Appointment_List
         Me.PanelDockContainer2 = New DevComponents.DotNetBar.PanelDockContainer
-        Me.Journal = New Library.control_JournalPanel
+        Me.Journal = New MinoNix.control_JournalPanel
         Me.PanelDockContainer3 = New DevComponents.DotNetBar.PanelDockContainer
-        Me.Journal1 = New Library.control_JournalPanel
+        Me.Journal1 = New MinoNix.control_JournalPanel
         Me.PanelDockContainer5 = New DevComponents.DotNetBar.PanelDockContainer
-        Me.Journal2 = New Library.control_JournalPanel
+        Me.Journal2 = New MinoNix.control_JournalPanel
         Me.PanelDockContainer1 = New DevComponents.DotNetBar.PanelDockContainer
         Me.CheckedListBox20 = New System.Windows.Forms.CheckedListBox
         Me.PanelDockContainer8 = New DevComponents.DotNetBar.PanelDockContainer
@@ -34,13 +34,13 @@ Partial Class form_Edit
         Me.rbtn_Link_Delete = New DevComponents.DotNetBar.ButtonItem
         Me.btn_Link_GoTo = New DevComponents.DotNetBar.ButtonItem
         Me.PanelDockContainer9 = New DevComponents.DotNetBar.PanelDockContainer
-        Me.meterRating = New Library.clsMeter
+        Me.meterRating = New MinoNix.clsMeter
         Me.PanelDockContainer10 = New DevComponents.DotNetBar.PanelDockContainer
-        Me.meterOurSolution = New Library.clsMeter
-        Me.meterOurSales = New Library.clsMeter
+        Me.meterOurSolution = New MinoNix.clsMeter
+        Me.meterOurSales = New MinoNix.clsMeter
         Me.PanelDockContainer11 = New DevComponents.DotNetBar.PanelDockContainer
-        Me.meterCompetiveSolution = New Library.clsMeter
-        Me.meterCompetitiveSales = New Library.clsMeter
+        Me.meterCompetiveSolution = New MinoNix.clsMeter
+        Me.meterCompetitiveSales = New MinoNix.clsMeter
         Me.PanelDockContainer12 = New DevComponents.DotNetBar.PanelDockContainer
         Me.ExpandablePanel2 = New DevComponents.DotNetBar.ExpandablePanel
         Me.Label25 = New System.Windows.Forms.Label
@@ -77,31 +77,31 @@ Partial Class form_Edit
         Me.DockSite9 = New DevComponents.DotNetBar.DockSite
         Me.Bar_Top = New DevComponents.DotNetBar.Bar
         Me.PanelDockContainer4 = New DevComponents.DotNetBar.PanelDockContainer
-        Me.MultiField7 = New Library.multiField
-        Me.MultiField6 = New Library.multiField
-        Me.MultiField5 = New Library.multiField
-        Me.MultiField4 = New Library.multiField
-        Me.MultiField3 = New Library.multiField
-        Me.MultiField2 = New Library.multiField
-        Me.MultiField1 = New Library.multiField
+        Me.MultiField7 = New MinoNix.multiField
+        Me.MultiField6 = New MinoNix.multiField
+        Me.MultiField5 = New MinoNix.multiField
+        Me.MultiField4 = New MinoNix.multiField
+        Me.MultiField3 = New MinoNix.multiField
+        Me.MultiField2 = New MinoNix.multiField
+        Me.MultiField1 = New MinoNix.multiField
         Me.DockContainerItem_Group1 = New DevComponents.DotNetBar.DockContainerItem
         Me.Bar1 = New DevComponents.DotNetBar.Bar
         Me.PanelDockContainer7 = New DevComponents.DotNetBar.PanelDockContainer
-        Me.MultiField19 = New Library.multiField
-        Me.MultiField18 = New Library.multiField
-        Me.MultiField17 = New Library.multiField
-        Me.MultiField16 = New Library.multiField
-        Me.MultiField15 = New Library.multiField
-        Me.MultiField14 = New Library.multiField
-        Me.MultiField13 = New Library.multiField
-        Me.MultiField12 = New Library.multiField
+        Me.MultiField19 = New MinoNix.multiField
+        Me.MultiField18 = New MinoNix.multiField
+        Me.MultiField17 = New MinoNix.multiField
+        Me.MultiField16 = New MinoNix.multiField
+        Me.MultiField15 = New MinoNix.multiField
+        Me.MultiField14 = New MinoNix.multiField
+        Me.MultiField13 = New MinoNix.multiField
+        Me.MultiField12 = New MinoNix.multiField
         Me.DockContainerItem_Group3 = New DevComponents.DotNetBar.DockContainerItem
         Me.Bar2 = New DevComponents.DotNetBar.Bar
         Me.PanelDockContainer6 = New DevComponents.DotNetBar.PanelDockContainer
-        Me.MultiField11 = New Library.multiField
-        Me.MultiField10 = New Library.multiField
-        Me.MultiField9 = New Library.multiField
-        Me.MultiField8 = New Library.multiField
+        Me.MultiField11 = New MinoNix.multiField
+        Me.MultiField10 = New MinoNix.multiField
+        Me.MultiField9 = New MinoNix.multiField
+        Me.MultiField8 = New MinoNix.multiField
         Me.DockContainerItem_Group2 = New DevComponents.DotNetBar.DockContainerItem
         Me.DockSite1 = New DevComponents.DotNetBar.DockSite
         Me.DockSite2 = New DevComponents.DotNetBar.DockSite
@@ -283,7 +283,7 @@ Partial Class form_Edit
         '
         'Control_Appointment_List
         '
-        Me.Control_Appointment_List.Current_View = Library.interface_Appointment_Control.ViewState.Today
+        Me.Control_Appointment_List.Current_View = MinoNix.interface_Appointment_Control.ViewState.Today
         Me.Control_Appointment_List.Current_View_String = "Today"
         Me.Control_Appointment_List.Date_Maximum = Nothing
         Me.Control_Appointment_List.Date_Minimum = Nothing
@@ -513,7 +513,7 @@ Partial Class form_Edit
         Me.meterRating.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.meterRating.ForeColor = System.Drawing.Color.WhiteSmoke
         Me.meterRating.Location = New System.Drawing.Point(305, 8)
-        Me.meterRating.MeterType = Library.clsMeter.Meter_Type.Rating
+        Me.meterRating.MeterType = MinoNix.clsMeter.Meter_Type.Rating
         Me.meterRating.Name = "meterRating"
         Me.meterRating.Size = New System.Drawing.Size(208, 160)
         Me.meterRating.TabIndex = 37
@@ -541,7 +541,7 @@ Partial Class form_Edit
         Me.meterOurSolution.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.meterOurSolution.ForeColor = System.Drawing.SystemColors.ControlText
         Me.meterOurSolution.Location = New System.Drawing.Point(412, 8)
-        Me.meterOurSolution.MeterType = Library.clsMeter.Meter_Type.Solution
+        Me.meterOurSolution.MeterType = MinoNix.clsMeter.Meter_Type.Solution
         Me.meterOurSolution.Name = "meterOurSolution"
         Me.meterOurSolution.Size = New System.Drawing.Size(208, 160)
         Me.meterOurSolution.TabIndex = 31
@@ -553,7 +553,7 @@ Partial Class form_Edit
         Me.meterOurSales.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.meterOurSales.ForeColor = System.Drawing.SystemColors.ControlText
         Me.meterOurSales.Location = New System.Drawing.Point(199, 8)
-        Me.meterOurSales.MeterType = Library.clsMeter.Meter_Type.Sales
+        Me.meterOurSales.MeterType = MinoNix.clsMeter.Meter_Type.Sales
         Me.meterOurSales.Name = "meterOurSales"
         Me.meterOurSales.Size = New System.Drawing.Size(208, 160)
         Me.meterOurSales.TabIndex = 30
@@ -581,7 +581,7 @@ Partial Class form_Edit
         Me.meterCompetiveSolution.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.meterCompetiveSolution.ForeColor = System.Drawing.SystemColors.ControlText
         Me.meterCompetiveSolution.Location = New System.Drawing.Point(412, 8)
-        Me.meterCompetiveSolution.MeterType = Library.clsMeter.Meter_Type.Solution
+        Me.meterCompetiveSolution.MeterType = MinoNix.clsMeter.Meter_Type.Solution
         Me.meterCompetiveSolution.Name = "meterCompetiveSolution"
         Me.meterCompetiveSolution.Size = New System.Drawing.Size(208, 160)
         Me.meterCompetiveSolution.TabIndex = 31
@@ -593,7 +593,7 @@ Partial Class form_Edit
         Me.meterCompetitiveSales.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.meterCompetitiveSales.ForeColor = System.Drawing.SystemColors.ControlText
         Me.meterCompetitiveSales.Location = New System.Drawing.Point(199, 8)
-        Me.meterCompetitiveSales.MeterType = Library.clsMeter.Meter_Type.Sales
+        Me.meterCompetitiveSales.MeterType = MinoNix.clsMeter.Meter_Type.Sales
         Me.meterCompetitiveSales.Name = "meterCompetitiveSales"
         Me.meterCompetitiveSales.Size = New System.Drawing.Size(208, 160)
         Me.meterCompetitiveSales.TabIndex = 30
@@ -1023,100 +1023,93 @@ Partial Class form_Edit
         'MultiField7
         '
         Me.MultiField7.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.MultiField7.FieldStyle = Library.multiField.ControlStyle.TextControl
+        Me.MultiField7.Type = MinoNix.cls_FieldProperty.TypeOfField.Text
         Me.MultiField7.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MultiField7.IsValid = True
         Me.MultiField7.Location = New System.Drawing.Point(0, 144)
-        Me.MultiField7.mLabel = "PanelEx1"
+        Me.MultiField7.Label = "PanelEx1"
         Me.MultiField7.Name = "MultiField7"
         Me.MultiField7.Size = New System.Drawing.Size(264, 58)
         Me.MultiField7.SplitterPosition = 0.25
         Me.MultiField7.TabIndex = 6
-        Me.MultiField7.Validation = Library.multiField.ValidationType.TextType
+        Me.MultiField7.Validation = MinoNix.cls_FieldProperty.ValidationMethod.TextType
         '
         'MultiField6
         '
         Me.MultiField6.Dock = System.Windows.Forms.DockStyle.Top
-        Me.MultiField6.FieldStyle = Library.multiField.ControlStyle.TextControl
+        Me.MultiField6.Type = MinoNix.cls_FieldProperty.TypeOfField.Text
         Me.MultiField6.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MultiField6.IsValid = True
         Me.MultiField6.Location = New System.Drawing.Point(0, 120)
-        Me.MultiField6.mLabel = "PanelEx1"
+        Me.MultiField6.Label = "PanelEx1"
         Me.MultiField6.Name = "MultiField6"
         Me.MultiField6.Size = New System.Drawing.Size(264, 24)
         Me.MultiField6.SplitterPosition = 0.25
         Me.MultiField6.TabIndex = 5
-        Me.MultiField6.Validation = Library.multiField.ValidationType.TextType
+        Me.MultiField6.Validation = MinoNix.cls_FieldProperty.ValidationMethod.TextType
         '
         'MultiField5
         '
         Me.MultiField5.Dock = System.Windows.Forms.DockStyle.Top
-        Me.MultiField5.FieldStyle = Library.multiField.ControlStyle.TextControl
+        Me.MultiField5.Type = MinoNix.cls_FieldProperty.TypeOfField.Text
         Me.MultiField5.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MultiField5.IsValid = True
         Me.MultiField5.Location = New System.Drawing.Point(0, 96)
-        Me.MultiField5.mLabel = "PanelEx1"
+        Me.MultiField5.Label = "PanelEx1"
         Me.MultiField5.Name = "MultiField5"
         Me.MultiField5.Size = New System.Drawing.Size(264, 24)
         Me.MultiField5.SplitterPosition = 0.25
         Me.MultiField5.TabIndex = 4
-        Me.MultiField5.Validation = Library.multiField.ValidationType.TextType
+        Me.MultiField5.Validation = MinoNix.cls_FieldProperty.ValidationMethod.TextType
         '
         'MultiField4
         '
         Me.MultiField4.Dock = System.Windows.Forms.DockStyle.Top
-        Me.MultiField4.FieldStyle = Library.multiField.ControlStyle.TextControl
+        Me.MultiField4.Type = MinoNix.cls_FieldProperty.TypeOfField.Text
         Me.MultiField4.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MultiField4.IsValid = True
         Me.MultiField4.Location = New System.Drawing.Point(0, 72)
-        Me.MultiField4.mLabel = "PanelEx1"
+        Me.MultiField4.Label = "PanelEx1"
         Me.MultiField4.Name = "MultiField4"
         Me.MultiField4.Size = New System.Drawing.Size(264, 24)
         Me.MultiField4.SplitterPosition = 0.25
         Me.MultiField4.TabIndex = 3
-        Me.MultiField4.Validation = Library.multiField.ValidationType.TextType
+        Me.MultiField4.Validation = MinoNix.cls_FieldProperty.ValidationMethod.TextType
         '
         'MultiField3
         '
         Me.MultiField3.Dock = System.Windows.Forms.DockStyle.Top
-        Me.MultiField3.FieldStyle = Library.multiField.ControlStyle.TextControl
+        Me.MultiField3.Type = MinoNix.cls_FieldProperty.TypeOfField.Text
         Me.MultiField3.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MultiField3.IsValid = True
         Me.MultiField3.Location = New System.Drawing.Point(0, 48)
-        Me.MultiField3.mLabel = "PanelEx1"
+        Me.MultiField3.Label = "PanelEx1"
         Me.MultiField3.Name = "MultiField3"
         Me.MultiField3.Size = New System.Drawing.Size(264, 24)
         Me.MultiField3.SplitterPosition = 0.25
         Me.MultiField3.TabIndex = 2
-        Me.MultiField3.Validation = Library.multiField.ValidationType.TextType
+        Me.MultiField3.Validation = MinoNix.cls_FieldProperty.ValidationMethod.TextType
         '
         'MultiField2
         '
         Me.MultiField2.Dock = System.Windows.Forms.DockStyle.Top
-        Me.MultiField2.FieldStyle = Library.multiField.ControlStyle.TextControl
+        Me.MultiField2.Type = MinoNix.cls_FieldProperty.TypeOfField.Text
         Me.MultiField2.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MultiField2.IsValid = True
         Me.MultiField2.Location = New System.Drawing.Point(0, 24)
-        Me.MultiField2.mLabel = "PanelEx1"
+        Me.MultiField2.Label = "PanelEx1"
         Me.MultiField2.Name = "MultiField2"
         Me.MultiField2.Size = New System.Drawing.Size(264, 24)
         Me.MultiField2.SplitterPosition = 0.25
         Me.MultiField2.TabIndex = 1
-        Me.MultiField2.Validation = Library.multiField.ValidationType.TextType
+        Me.MultiField2.Validation = MinoNix.cls_FieldProperty.ValidationMethod.TextType
         '
         'MultiField1
         '
         Me.MultiField1.Dock = System.Windows.Forms.DockStyle.Top
-        Me.MultiField1.FieldStyle = Library.multiField.ControlStyle.TextControl
+        Me.MultiField1.Type = MinoNix.cls_FieldProperty.TypeOfField.Text
         Me.MultiField1.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MultiField1.IsValid = True
         Me.MultiField1.Location = New System.Drawing.Point(0, 0)
-        Me.MultiField1.mLabel = "PanelEx1"
+        Me.MultiField1.Label = "PanelEx1"
         Me.MultiField1.Name = "MultiField1"
         Me.MultiField1.Size = New System.Drawing.Size(264, 24)
         Me.MultiField1.SplitterPosition = 0.25
         Me.MultiField1.TabIndex = 0
-        Me.MultiField1.Validation = Library.multiField.ValidationType.TextType
+        Me.MultiField1.Validation = MinoNix.cls_FieldProperty.ValidationMethod.TextType
         '
         'DockContainerItem_Group1
         '
@@ -1175,114 +1168,106 @@ Partial Class form_Edit
         'MultiField19
         '
         Me.MultiField19.Dock = System.Windows.Forms.DockStyle.Top
-        Me.MultiField19.FieldStyle = Library.multiField.ControlStyle.TextControl
+        Me.MultiField19.Type = MinoNix.cls_FieldProperty.TypeOfField.Text
         Me.MultiField19.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MultiField19.IsValid = True
         Me.MultiField19.Location = New System.Drawing.Point(0, 168)
-        Me.MultiField19.mLabel = "PanelEx1"
+        Me.MultiField19.Label = "PanelEx1"
         Me.MultiField19.Name = "MultiField19"
         Me.MultiField19.Size = New System.Drawing.Size(301, 24)
         Me.MultiField19.SplitterPosition = 0.24916943521594684
         Me.MultiField19.TabIndex = 15
-        Me.MultiField19.Validation = Library.multiField.ValidationType.TextType
+        Me.MultiField19.Validation = MinoNix.cls_FieldProperty.ValidationMethod.TextType
         '
         'MultiField18
         '
         Me.MultiField18.Dock = System.Windows.Forms.DockStyle.Top
-        Me.MultiField18.FieldStyle = Library.multiField.ControlStyle.TextControl
+        Me.MultiField18.Type = MinoNix.cls_FieldProperty.TypeOfField.Text
         Me.MultiField18.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MultiField18.IsValid = True
         Me.MultiField18.Location = New System.Drawing.Point(0, 144)
-        Me.MultiField18.mLabel = "PanelEx1"
+        Me.MultiField18.Label = "PanelEx1"
         Me.MultiField18.Name = "MultiField18"
         Me.MultiField18.Size = New System.Drawing.Size(301, 24)
         Me.MultiField18.SplitterPosition = 0.24916943521594684
         Me.MultiField18.TabIndex = 14
-        Me.MultiField18.Validation = Library.multiField.ValidationType.TextType
+        Me.MultiField18.Validation = MinoNix.cls_FieldProperty.ValidationMethod.TextType
         '
         'MultiField17
         '
         Me.MultiField17.Dock = System.Windows.Forms.DockStyle.Top
-        Me.MultiField17.FieldStyle = Library.multiField.ControlStyle.TextControl
+        Me.MultiField17.Type = MinoNix.cls_FieldProperty.TypeOfField.Text
         Me.MultiField17.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MultiField17.IsValid = True
         Me.MultiField17.Location = New System.Drawing.Point(0, 120)
-        Me.MultiField17.mLabel = "PanelEx1"
+        Me.MultiField17.Label = "PanelEx1"
         Me.MultiField17.Name = "MultiField17"
         Me.MultiField17.Size = New System.Drawing.Size(301, 24)
         Me.MultiField17.SplitterPosition = 0.24916943521594684
         Me.MultiField17.TabIndex = 13
-        Me.MultiField17.Validation = Library.multiField.ValidationType.TextType
+        Me.MultiField17.Validation = MinoNix.cls_FieldProperty.ValidationMethod.TextType
         '
         'MultiField16
         '
         Me.MultiField16.Dock = System.Windows.Forms.DockStyle.Top
-        Me.MultiField16.FieldStyle = Library.multiField.ControlStyle.TextControl
+        Me.MultiField16.Type = MinoNix.cls_FieldProperty.TypeOfField.Text
         Me.MultiField16.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MultiField16.IsValid = True
         Me.MultiField16.Location = New System.Drawing.Point(0, 96)
-        Me.MultiField16.mLabel = "PanelEx1"
+        Me.MultiField16.Label = "PanelEx1"
         Me.MultiField16.Name = "MultiField16"
         Me.MultiField16.Size = New System.Drawing.Size(301, 24)
         Me.MultiField16.SplitterPosition = 0.24916943521594684
         Me.MultiField16.TabIndex = 12
-        Me.MultiField16.Validation = Library.multiField.ValidationType.TextType
+        Me.MultiField16.Validation = MinoNix.cls_FieldProperty.ValidationMethod.TextType
         '
         'MultiField15
         '
         Me.MultiField15.Dock = System.Windows.Forms.DockStyle.Top
-        Me.MultiField15.FieldStyle = Library.multiField.ControlStyle.TextControl
+        Me.MultiField15.Type = MinoNix.cls_FieldProperty.TypeOfField.Text
         Me.MultiField15.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MultiField15.IsValid = True
         Me.MultiField15.Location = New System.Drawing.Point(0, 72)
-        Me.MultiField15.mLabel = "PanelEx1"
+        Me.MultiField15.Label = "PanelEx1"
         Me.MultiField15.Name = "MultiField15"
         Me.MultiField15.Size = New System.Drawing.Size(301, 24)
         Me.MultiField15.SplitterPosition = 0.24916943521594684
         Me.MultiField15.TabIndex = 11
-        Me.MultiField15.Validation = Library.multiField.ValidationType.TextType
+        Me.MultiField15.Validation = MinoNix.cls_FieldProperty.ValidationMethod.TextType
         '
         'MultiField14
         '
         Me.MultiField14.Dock = System.Windows.Forms.DockStyle.Top
-        Me.MultiField14.FieldStyle = Library.multiField.ControlStyle.TextControl
+        Me.MultiField14.Type = MinoNix.cls_FieldProperty.TypeOfField.Text
         Me.MultiField14.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MultiField14.IsValid = True
         Me.MultiField14.Location = New System.Drawing.Point(0, 48)
-        Me.MultiField14.mLabel = "PanelEx1"
+        Me.MultiField14.Label = "PanelEx1"
         Me.MultiField14.Name = "MultiField14"
         Me.MultiField14.Size = New System.Drawing.Size(301, 24)
         Me.MultiField14.SplitterPosition = 0.24916943521594684
         Me.MultiField14.TabIndex = 10
-        Me.MultiField14.Validation = Library.multiField.ValidationType.TextType
+        Me.MultiField14.Validation = MinoNix.cls_FieldProperty.ValidationMethod.TextType
         '
         'MultiField13
         '
         Me.MultiField13.Dock = System.Windows.Forms.DockStyle.Top
-        Me.MultiField13.FieldStyle = Library.multiField.ControlStyle.TextControl
+        Me.MultiField13.Type = MinoNix.cls_FieldProperty.TypeOfField.Text
         Me.MultiField13.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MultiField13.IsValid = True
         Me.MultiField13.Location = New System.Drawing.Point(0, 24)
-        Me.MultiField13.mLabel = "PanelEx1"
+        Me.MultiField13.Label = "PanelEx1"
         Me.MultiField13.Name = "MultiField13"
         Me.MultiField13.Size = New System.Drawing.Size(301, 24)
         Me.MultiField13.SplitterPosition = 0.24916943521594684
         Me.MultiField13.TabIndex = 9
-        Me.MultiField13.Validation = Library.multiField.ValidationType.TextType
+        Me.MultiField13.Validation = MinoNix.cls_FieldProperty.ValidationMethod.TextType
         '
         'MultiField12
         '
         Me.MultiField12.Dock = System.Windows.Forms.DockStyle.Top
-        Me.MultiField12.FieldStyle = Library.multiField.ControlStyle.TextControl
+        Me.MultiField12.Type = MinoNix.cls_FieldProperty.TypeOfField.Text
         Me.MultiField12.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MultiField12.IsValid = True
         Me.MultiField12.Location = New System.Drawing.Point(0, 0)
-        Me.MultiField12.mLabel = "PanelEx1"
+        Me.MultiField12.Label = "PanelEx1"
         Me.MultiField12.Name = "MultiField12"
         Me.MultiField12.Size = New System.Drawing.Size(301, 24)
         Me.MultiField12.SplitterPosition = 0.24916943521594684
         Me.MultiField12.TabIndex = 8
-        Me.MultiField12.Validation = Library.multiField.ValidationType.TextType
+        Me.MultiField12.Validation = MinoNix.cls_FieldProperty.ValidationMethod.TextType
         '
         'DockContainerItem_Group3
         '
@@ -1337,58 +1322,54 @@ Partial Class form_Edit
         'MultiField11
         '
         Me.MultiField11.Dock = System.Windows.Forms.DockStyle.Top
-        Me.MultiField11.FieldStyle = Library.multiField.ControlStyle.TextControl
+        Me.MultiField11.Type = MinoNix.cls_FieldProperty.TypeOfField.Text
         Me.MultiField11.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MultiField11.IsValid = True
         Me.MultiField11.Location = New System.Drawing.Point(0, 72)
-        Me.MultiField11.mLabel = "PanelEx1"
+        Me.MultiField11.Label = "PanelEx1"
         Me.MultiField11.Name = "MultiField11"
         Me.MultiField11.Size = New System.Drawing.Size(235, 24)
         Me.MultiField11.SplitterPosition = 0.251063829787234
         Me.MultiField11.TabIndex = 11
-        Me.MultiField11.Validation = Library.multiField.ValidationType.TextType
+        Me.MultiField11.Validation = MinoNix.cls_FieldProperty.ValidationMethod.TextType
         '
         'MultiField10
         '
         Me.MultiField10.Dock = System.Windows.Forms.DockStyle.Top
-        Me.MultiField10.FieldStyle = Library.multiField.ControlStyle.TextControl
+        Me.MultiField10.Type = MinoNix.cls_FieldProperty.TypeOfField.Text
         Me.MultiField10.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MultiField10.IsValid = True
         Me.MultiField10.Location = New System.Drawing.Point(0, 48)
-        Me.MultiField10.mLabel = "PanelEx1"
+        Me.MultiField10.Label = "PanelEx1"
         Me.MultiField10.Name = "MultiField10"
         Me.MultiField10.Size = New System.Drawing.Size(235, 24)
         Me.MultiField10.SplitterPosition = 0.251063829787234
         Me.MultiField10.TabIndex = 10
-        Me.MultiField10.Validation = Library.multiField.ValidationType.TextType
+        Me.MultiField10.Validation = MinoNix.cls_FieldProperty.ValidationMethod.TextType
         '
         'MultiField9
         '
         Me.MultiField9.Dock = System.Windows.Forms.DockStyle.Top
-        Me.MultiField9.FieldStyle = Library.multiField.ControlStyle.TextControl
+        Me.MultiField9.Type = MinoNix.cls_FieldProperty.TypeOfField.Text
         Me.MultiField9.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MultiField9.IsValid = True
         Me.MultiField9.Location = New System.Drawing.Point(0, 24)
-        Me.MultiField9.mLabel = "PanelEx1"
+        Me.MultiField9.Label = "PanelEx1"
         Me.MultiField9.Name = "MultiField9"
         Me.MultiField9.Size = New System.Drawing.Size(235, 24)
         Me.MultiField9.SplitterPosition = 0.251063829787234
         Me.MultiField9.TabIndex = 9
-        Me.MultiField9.Validation = Library.multiField.ValidationType.TextType
+        Me.MultiField9.Validation = MinoNix.cls_FieldProperty.ValidationMethod.TextType
         '
         'MultiField8
         '
         Me.MultiField8.Dock = System.Windows.Forms.DockStyle.Top
-        Me.MultiField8.FieldStyle = Library.multiField.ControlStyle.TextControl
+        Me.MultiField8.Type = MinoNix.cls_FieldProperty.TypeOfField.Text
         Me.MultiField8.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MultiField8.IsValid = True
         Me.MultiField8.Location = New System.Drawing.Point(0, 0)
-        Me.MultiField8.mLabel = "PanelEx1"
+        Me.MultiField8.Label = "PanelEx1"
         Me.MultiField8.Name = "MultiField8"
         Me.MultiField8.Size = New System.Drawing.Size(235, 24)
         Me.MultiField8.SplitterPosition = 0.251063829787234
         Me.MultiField8.TabIndex = 8
-        Me.MultiField8.Validation = Library.multiField.ValidationType.TextType
+        Me.MultiField8.Validation = MinoNix.cls_FieldProperty.ValidationMethod.TextType
         '
         'DockContainerItem_Group2
         '

@@ -1,6 +1,6 @@
 Imports System.ComponentModel
 
-Namespace Library
+Namespace MinoNix
 Partial Public Class form_Edit
 	Inherits DevComponents.DotNetBar.Office2007Form
 
@@ -24,14 +24,14 @@ Partial Public Class form_Edit
 
 #End Region ' Events passed back to the interface.
 
-	Private Sub form_Edit_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub form_Edit_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
     ' Saves default layout.
     m_ResetLayout = _GetLayout()
 
     ' The designer layout must be captured before this assignment, or Reset would restore the
     ' saved layout instead. An empty saved layout leaves the designer layout in place.
-    If common.g.Settings.Edit_Layout.Length > 0 _
-    Then DotNetBarManager1.LayoutDefinition = common.g.Settings.Edit_Layout
+    If m_Settings.GetSetting("EditForm", "Layout", "").Length > 0 _
+    Then DotNetBarManager1.LayoutDefinition = m_Settings.GetSetting("EditForm", "Layout", "")
   End Sub
 
 	''' <summary>
@@ -61,7 +61,7 @@ Partial Public Class form_Edit
       If common.g.Settings.Journal_LogEnabled Then
         Journal.Add_Journal_Note("Status changed to " & _state)
       End If
-      myOppStatus = common.g.StateFromString(_state)
+      myOppStatus = CType([Enum].Parse(GetType(cls_Opportunity.OpportunityState), _state, True), cls_Opportunity.OpportunityState)
 		Catch _e As Exception
 
 		End Try
@@ -71,12 +71,12 @@ Partial Public Class form_Edit
 		_Update_Edit_Layout_Settings()
 	End Sub
 
-	Private Sub form_Edit_Resize(ByVal sender As Object, ByVal e As System.EventArgs)
+	Private Sub form_Edit_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Resize
     ' Resize also fires while the form is hidden, and those sizes are not saved.
     If Not MyBase.Visible Then Return
 
-    common.g.Settings.Edit_Height = MyBase.Height
-    common.g.Settings.Edit_Width = MyBase.Width
+    m_Settings.SaveSetting("EditForm", "Height", MyBase.Height)
+    m_Settings.SaveSetting("EditForm", "Width", MyBase.Width)
 	End Sub
 
 	Private Sub DotNetBarManager1_DockTabChange(ByVal sender As Object, ByVal e As DevComponents.DotNetBar.DockTabChangeEventArgs)
@@ -91,7 +91,7 @@ Partial Public Class form_Edit
     ' Criteria for Save
     ' The first field must not be empty.
     If MultiField1.Text.Length < 1 Then
-      MultiField1.IsValid = False
+      Validator.SetError(MultiField1, "A name is needed.")
     Else
       ' The form closes only after the event handlers return. An empty first field instead marks
       ' it invalid and keeps the form open.
@@ -113,8 +113,8 @@ Partial Public Class form_Edit
 		Try
 			Dim _mf As multiField = CType(sender, multiField)
 			' Only valid fields get the focus highlight, so an invalid field keeps its own look.
-			If _mf.IsValid Then
-				_mf.HighlightBackground(True)
+			If Validator.GetError(_mf).Length = 0 Then
+				_mf.BackColor = SystemColors.Info
 			End If
 		Catch
 		End Try
@@ -129,11 +129,11 @@ Partial Public Class form_Edit
 	 MultiField7.Leave, _
 	 MultiField8.Leave, MultiField9.Leave, MultiField10.Leave, MultiField11.Leave, MultiField12.Leave, MultiField13.Leave, MultiField14.Leave, MultiField15.Leave, MultiField16.Leave, MultiField17.Leave, MultiField18.Leave, MultiField19.Leave
 
-    common.g.CheckFormat(CType(sender, multiField))
 		Try
 			Dim _mf As multiField = CType(sender, multiField)
-			If _mf.IsValid Then
-				_mf.HighlightBackground(False)
+			If _mf.Index = 1 And _mf.Text.Length > 0 Then Validator.SetError(_mf, "")
+			If Validator.GetError(_mf).Length = 0 Then
+				_mf.BackColor = SystemColors.Control
 			End If
 		Catch
 		End Try
@@ -220,6 +220,130 @@ Partial Public Class form_Edit
 	Private Sub Control_Appointment_List1_AppointmentChanged(ByVal TheAppointment As cls_Appointment)
 		RaiseEvent AppointmentChanged(TheAppointment)
 	End Sub
+
+#Region " Deal "
+
+	Private m_Settings As New clsSettings
+	Private m_Opportunity As cls_Opportunity
+
+	Public Sub New()
+		InitializeComponent()
+		Set_Labels()
+		' Until a deal is given, the form creates a new one.
+		myIsNew = True
+		m_Opportunity = New cls_Opportunity
+		myOppStatus = m_Opportunity.State
+		ShowProperties(m_Opportunity)
+	End Sub
+
+	''' <summary>
+	''' Setting the deal shows it for editing. Reading it writes the form back into the deal: the
+	''' fields, the three journals, the links and the status.
+	''' </summary>
+	Public Property Opportunity() As cls_Opportunity
+		Get
+			For Each _mf As multiField In _Fields()
+				If _mf.Visible And _mf.Index > 0 Then m_Opportunity.Data(_mf.Index) = _mf.Text
+			Next
+			m_Opportunity.Journal = Journal.Text
+			m_Opportunity.Journal1 = Journal1.Text
+			m_Opportunity.Journal2 = Journal2.Text
+			m_Opportunity.Links = New Collection
+			For Each _item As ListViewItem In list_Links.Items
+				Dim _Link As cls_Link = _Link_GetFromList(_item)
+				If Not m_Opportunity.Links.Contains(_Link.ID) Then m_Opportunity.Links.Add(_Link, _Link.ID)
+			Next
+			m_Opportunity.State = myOppStatus
+			m_Opportunity.Modified = Now
+			Return m_Opportunity
+		End Get
+		Set(ByVal value As cls_Opportunity)
+			If IsNothing(value) Then Return
+			myIsNew = False
+			m_Opportunity = value
+			For Each _mf As multiField In _Fields()
+				If _mf.Index > 0 Then _mf.Text = value.Data(_mf.Index)
+			Next
+			Journal.Text = value.Journal
+			Journal1.Text = value.Journal1
+			Journal2.Text = value.Journal2
+			list_Links.Items.Clear()
+			For Each _Link As cls_Link In value.Links
+				_Link_Add2List(_Link)
+			Next
+			myOppStatus = value.State
+			_Show_StatusInStatusButton(myOppStatus.ToString)
+			ShowProperties(value)
+		End Set
+	End Property
+
+	Private Function _Fields() As multiField()
+		Return New multiField() {MultiField1, MultiField2, MultiField3, MultiField4, MultiField5, MultiField6, MultiField7, MultiField8, MultiField9, MultiField10, MultiField11, MultiField12, MultiField13, MultiField14, MultiField15, MultiField16, MultiField17, MultiField18, MultiField19}
+	End Function
+
+	''' <summary>
+	''' Gives the fields the installed deal template's labels and types in its column order. The
+	''' journals (104, 108, 109) have their own panels and links (110) their list, and revenue (100)
+	''' is computed, so those take no field; fields left over are hidden.
+	''' </summary>
+	Public Sub Set_Labels()
+		Me.Text = common.g.Deal_Template.LabelForDeals
+		DockContainerItem_Journal.Text = common.g.Deal_Template.Label(104)
+		DockContainerItem_Journal1.Text = common.g.Deal_Template.Label(108)
+		DockContainerItem_Journal2.Text = common.g.Deal_Template.Label(109)
+		Dim _Fields_ As multiField() = _Fields()
+		Dim _Next As Integer = 0
+		For Each oField As cls_FieldProperty In common.g.Deal_Template.SortedColumns()
+			Select Case oField.Index
+				Case 100, 104, 108, 109, 110
+				Case Else
+					If oField.Label.Length > 0 And _Next < _Fields_.Length Then
+						_Fields_(_Next).FieldProperties = oField
+						_Fields_(_Next).Visible = True
+						_Next += 1
+					End If
+			End Select
+		Next
+		For _i As Integer = _Next To _Fields_.Length - 1
+			_Fields_(_i).Index = 0
+			_Fields_(_i).Visible = False
+		Next
+	End Sub
+
+	''' <summary>
+	''' The figures panel and the rating meter for a deal.
+	''' </summary>
+	Private Sub ShowProperties(ByVal TheOpportunity As cls_Opportunity)
+		If IsNothing(TheOpportunity) Then Return
+		lblExpectedDate.Text = TheOpportunity.DaysUntilClosingString
+		lblSalesCycle.Text = TheOpportunity.SalesCycleDaysString
+		lblWeightedRevenue.Text = FormatCurrency(TheOpportunity.RevenueWeighted)
+		lblProbability.Text = TheOpportunity.ProbabilityString
+		lblLastModified.Text = TheOpportunity.Modified.ToString("g")
+		lblClosedDate.Text = IIf(TheOpportunity.IsClosed, TheOpportunity.Data(117), "")
+		lblBOD.Text = TheOpportunity.AgeString
+		lblFYMonth.Text = TheOpportunity.FY_BookingMonthString
+		lblFYQuarter.Text = TheOpportunity.FY_BookingQuarterString
+		lblFYDay.Text = TheOpportunity.FY_BookingDay.ToString
+		LabelItem_ItemRevenue.Text = FormatCurrency(TheOpportunity.Revenue)
+		LabelItem_Due_Days.Text = TheOpportunity.DaysUntilClosingString
+		' Ratings run 0 to 5 and the meter 0 to 100.
+		meterRating.Value = TheOpportunity.Rating * 20
+	End Sub
+
+	Private Function _GetLayout() As String
+		Return DotNetBarManager1.LayoutDefinition
+	End Function
+
+	Private Sub _Update_Edit_Layout_Settings()
+		m_Settings.SaveSetting("EditForm", "Layout", _GetLayout())
+	End Sub
+
+	Private Sub _Show_StatusInStatusButton(ByVal State As String)
+		rbtn_Status.Text = State
+	End Sub
+
+#End Region
 
 End Class
 End Namespace

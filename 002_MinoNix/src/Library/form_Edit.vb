@@ -1,4 +1,4 @@
-Namespace Library
+Namespace MinoNix
 Partial Public Class form_Edit
     Inherits DevComponents.DotNetBar.Office2007Form
 
@@ -97,5 +97,13 @@ Partial Public Class form_Edit
     Friend WithEvents MultiField3 As multiField
     Friend WithEvents MultiField4 As multiField
     Friend WithEvents MultiField5 As multiField
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents DockSite1 As DevComponents.DotNetBar.DockSite
+    Friend WithEvents DockSite2 As DevComponents.DotNetBar.DockSite
+    Friend WithEvents DockSite3 As DevComponents.DotNetBar.DockSite
+    Friend WithEvents DockSite4 As DevComponents.DotNetBar.DockSite
+    Friend WithEvents PanelDockContainer13 As DevComponents.DotNetBar.PanelDockContainer
+    Friend WithEvents DockContainerItem_Appointments As DevComponents.DotNetBar.DockContainerItem
+    Friend WithEvents Control_Appointment_List As control_Appointment_List
 End Class
 End Namespace

@@ -1,4 +1,4 @@
-Namespace Library
+Namespace MinoNix
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class form_link_2Contacts
     Inherits DevComponents.DotNetBar.Office2007Form
@@ -26,7 +26,7 @@ Partial Class form_link_2Contacts
         Me.Bar1 = New DevComponents.DotNetBar.Bar
         Me.rbtn_Cancel = New DevComponents.DotNetBar.ButtonItem
         Me.rbtn_Continue = New DevComponents.DotNetBar.ButtonItem
-        Me.Control_Contact_Display1 = New Library.control_Contact_Display
+        Me.Control_Contact_Display1 = New MinoNix.control_Contact_Display
         CType(Me.Bar1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -64,7 +64,7 @@ Partial Class form_link_2Contacts
         '
         'Control_Contact_Display1
         '
-        Me.Control_Contact_Display1.Current_View = Library.interface_Item_Control.ViewState.Today
+        Me.Control_Contact_Display1.Current_View = MinoNix.interface_Item_Control.ViewState.Today
         Me.Control_Contact_Display1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Control_Contact_Display1.Location = New System.Drawing.Point(0, 0)
         Me.Control_Contact_Display1.Name = "Control_Contact_Display1"
@@ -88,6 +88,6 @@ Partial Class form_link_2Contacts
     Friend WithEvents Bar1 As DevComponents.DotNetBar.Bar
     Friend WithEvents rbtn_Cancel As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents rbtn_Continue As DevComponents.DotNetBar.ButtonItem
-    Public WithEvents Control_Contact_Display1 As Library.control_Contact_Display
+    Public WithEvents Control_Contact_Display1 As MinoNix.control_Contact_Display
 End Class
 End Namespace

@@ -1,4 +1,4 @@
-Namespace Library
+Namespace MinoNix
 Public Class form_link_2Contacts
 
     Private Sub rbtn_Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Cancel.Click

@@ -1,4 +1,4 @@
-Namespace Library
+Namespace MinoNix
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class form_Link_2Deals
     Inherits DevComponents.DotNetBar.Office2007Form
@@ -27,7 +27,7 @@ Partial Class form_Link_2Deals
         Me.Bar1 = New DevComponents.DotNetBar.Bar
         Me.rbtn_Cancel = New DevComponents.DotNetBar.ButtonItem
         Me.rbtn_Select = New DevComponents.DotNetBar.ButtonItem
-        Me.Control_Pipeline_Display1 = New Library.control_Pipeline_Display
+        Me.Control_Pipeline_Display1 = New MinoNix.control_Pipeline_Display
         CType(Me.Bar1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -65,14 +65,14 @@ Partial Class form_Link_2Deals
         '
         'Control_Pipeline_Display1
         '
-        Me.Control_Pipeline_Display1.Current_View = Library.interface_Item_Control.ViewState.Today
+        Me.Control_Pipeline_Display1.Current_View = MinoNix.interface_Item_Control.ViewState.Today
         Me.Control_Pipeline_Display1.Current_View_String = Nothing
         Me.Control_Pipeline_Display1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Control_Pipeline_Display1.Location = New System.Drawing.Point(0, 0)
         Me.Control_Pipeline_Display1.Name = "Control_Pipeline_Display1"
         Me.Control_Pipeline_Display1.Size = New System.Drawing.Size(938, 233)
         Me.Control_Pipeline_Display1.TabIndex = 1
-        Me.Control_Pipeline_Display1.Type = Library.control_Pipeline_Display.PipelineType.All
+        Me.Control_Pipeline_Display1.Type = MinoNix.control_Pipeline_Display.PipelineType.All
         '
         'form_Link_2Deals
         '
@@ -91,6 +91,6 @@ Partial Class form_Link_2Deals
     Friend WithEvents Bar1 As DevComponents.DotNetBar.Bar
     Friend WithEvents rbtn_Cancel As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents rbtn_Select As DevComponents.DotNetBar.ButtonItem
-    Public WithEvents Control_Pipeline_Display1 As Library.control_Pipeline_Display
+    Public WithEvents Control_Pipeline_Display1 As MinoNix.control_Pipeline_Display
 End Class
 End Namespace

@@ -1,4 +1,4 @@
-Namespace Library
+Namespace MinoNix
 Public Class form_Link_2Deals
 
     Private Sub rbtn_Select_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Select.Click

@@ -1155,6 +1155,42 @@ Public Class cls_Opportunity
     ''' one of these names: rating and progress travel in the item itself, and quantity, the two
     ''' journals and the next date go under the names the format has left over.
     ''' </summary>
+    ''' <summary>
+    ''' The state of a deal as the deal editor's status menu names it. It is kept in the status field
+    ''' 117: Won and Lost close the deal (and set the probability), Postponed closes it without either,
+    ''' and the open states are written "Open/..." so that IsClosed reads them as open.
+    ''' </summary>
+    Public Enum OpportunityState
+        Won = 0
+        Lost = 1
+        Postponed = 2
+        Engaged = 3
+        Unknown = 4
+        Contract = 5
+    End Enum
+    Public Property State() As OpportunityState
+        Get
+            Dim Status As String = Data(117).ToLower
+            For Each Value As OpportunityState In [Enum].GetValues(GetType(OpportunityState))
+                If InStr(Status, Value.ToString.ToLower) > 0 Then Return Value
+            Next
+            Return OpportunityState.Unknown
+        End Get
+        Set(ByVal value As OpportunityState)
+            Select Case value
+                Case OpportunityState.Won
+                    Won = True
+                    Data(117) = "Won"
+                Case OpportunityState.Lost
+                    Lost = True
+                    Data(117) = "Lost"
+                Case OpportunityState.Postponed
+                    Data(117) = "Postponed"
+                Case Else
+                    Data(117) = "Open/" & value.ToString
+            End Select
+        End Set
+    End Property
     Public Enum DealField
         Name = cls_ItemList.cls_Field.Properties_Deal.Name
         DateCreated = cls_ItemList.cls_Field.Properties_Deal.Created

@@ -565,8 +565,16 @@ Partial Public Class control_Pipeline_Display
          ShowMessage("Merge...", g.Summary_Warning("There are no items to merge"))
       Else
          Dim kvp As DictionaryEntry
+         ' Deals merged into a list of completed (won or lost) deals take the closing date asked
+         ' for here as their close date; Cancel stops the merge before anything is merged.
+         Dim Closed_Dialog As formOpportunityClose = Nothing
+         If Me.Type = PipelineType.Completed Then
+            Closed_Dialog = New formOpportunityClose
+            If Closed_Dialog.ShowDialog(Me.ParentForm) = Windows.Forms.DialogResult.Cancel Then Exit Sub
+         End If
          For Each kvp In TempPipeline.Opportunities
             TheOpp = kvp.Value
+            If Not IsNothing(Closed_Dialog) Then TheOpp.ExpectedDate = Closed_Dialog.dateClosing.Value
          Next
          ReturnBool = Current_Pipeline.MergeOpportunities(TempPipeline, False, True)
          TheMessageString = Current_Pipeline.ToString(False) & NewLine
