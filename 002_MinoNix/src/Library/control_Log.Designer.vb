@@ -1,4 +1,4 @@
-Namespace Library
+Namespace MinoNix
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> Partial Class control_Log
     Inherits System.Windows.Forms.UserControl
 

@@ -1,7 +1,7 @@
 Imports DevComponents.DotNetBar.Controls
 Imports DevComponents.DotNetBar
 
-Namespace Library
+Namespace MinoNix
 Public Class control_Log
     Implements Interface_Log
 
@@ -42,14 +42,31 @@ Public Class control_Log
     Public Event ItemChanged As Interface_Log.ItemChangedEventHandler Implements Interface_Log.ItemChanged
     Public Event ItemDeleted As Interface_Log.ItemDeletedEventHandler Implements Interface_Log.ItemDeleted
 
-    Public Campaign As cls_Campaign
+    ''' <summary>
+    ''' The entries shown, oldest first; they are kept in the CSV file LogFileName (cls_LogRecord's
+    ''' format), which Open reads and Add, Delete and Save write.
+    ''' </summary>
+    Private m_Records As New ArrayList
+    Private m_FileName As String = ""
+    Private m_ErrorMessage As String = ""
     Public ByPass As Boolean
     Private isRunningXPOrLater As Boolean
     Private groupTables As Hashtable()
 
     Public ReadOnly Property ErrorMessage() As String Implements Interface_Log.ErrorMessage
         Get
+            Return m_ErrorMessage
+        End Get
+    End Property
 
+    ''' <summary>
+    ''' The log file; until Open names one it is cls_LogRecord's default (Activity.csv in My
+    ''' Documents).
+    ''' </summary>
+    Public ReadOnly Property LogFileName() As String
+        Get
+            If String.IsNullOrEmpty(m_FileName) Then m_FileName = New cls_LogRecord().DefaultLogFileName
+            Return m_FileName
         End Get
     End Property
 
@@ -72,22 +89,17 @@ Public Class control_Log
         Dim rollupCounter() As Integer = {0, 0, 0, 0, 0, 0, 0}
 
         '' Calculate average call duration
-        If Not IsNothing(Campaign.Dataset.Log) Then
-            ' The total is taken from every dataset row, but the average below divides by the
-            ' displayed item count.
-            For Each Item As dataset_Campaign.LogRow In Campaign.Dataset.Log.Rows
-                If Not Item.IsDurationNull Then
-                    Try
-                        Dim theDuration As New TimeSpan
-                        ' TryParse leaves a zero span when parsing fails, so an unreadable
-                        ' duration adds nothing to the total.
-                        TimeSpan.TryParse(Item.Duration, theDuration)
-                        totalSeconds += theDuration.TotalSeconds
-                    Catch ex As Exception
-                    End Try
-                End If
-            Next
-        End If
+        ' The total is taken from every entry, but the average below divides by the
+        ' displayed item count.
+        For Each Item As cls_LogRecord In m_Records
+            If Not String.IsNullOrEmpty(Item.EntryDuration) Then
+                Dim theDuration As New TimeSpan
+                ' TryParse leaves a zero span when parsing fails, so an unreadable
+                ' duration adds nothing to the total.
+                TimeSpan.TryParse(Item.EntryDuration, theDuration)
+                totalSeconds += theDuration.TotalSeconds
+            End If
+        Next
 
         Dim averageDuration As Long = 0
         Try
@@ -202,43 +214,50 @@ Public Class control_Log
     End Function
 
     Public Sub Add(ByVal TheLogEntry As cls_LogRecord) Implements Interface_Log.Add
+        Add(TheLogEntry, True)
+    End Sub
 
-        '' Add to the log dataset
-        Campaign.Dataset.Log.Rows.Add(TheLogEntry.LogDataRow(Campaign.Dataset.Log))
-        ' Accepting changes marks the new row unchanged before the dataset is saved.
-        Campaign.Dataset.Log.AcceptChanges()
+    ''' <summary>
+    ''' Adds the entry to the list; with SaveNow it is also appended to the log file at once.
+    ''' </summary>
+    Public Sub Add(ByVal TheLogEntry As cls_LogRecord, ByVal SaveNow As Boolean)
+        If TheLogEntry Is Nothing Then Return
 
-        '' Save the DB with the log record added
-        Campaign.SaveToIsolatedStorage("myCampaign.xml")
+        m_Records.Add(TheLogEntry)
+
+        '' Save the log file with the log record added
+        If SaveNow AndAlso Not TheLogEntry.WriteActivityRecord(LogFileName) Then m_ErrorMessage = TheLogEntry.ErrorMessage
 
         '' Display the entry (if display is enabled)
         Display_Item(TheLogEntry)
+        RaiseEvent ItemAdded(TheLogEntry.ID.ToString)
 
+    End Sub
+
+    ''' <summary>
+    ''' Logs a program event, such as an error: Type is the activity, Message the name and Details
+    ''' the comment.
+    ''' </summary>
+    Public Sub Add(ByVal Type As String, ByVal Message As String, ByVal Details As String)
+        Add(New cls_LogRecord(Type, "", "Program", Message, Now, "", Details), True)
     End Sub
 
     Public Sub Delete(ByVal IDList As ArrayList) Implements Interface_Log.Delete
         If IDList Is Nothing Then Return
         If IDList.Count = 0 Then Return
-        If Campaign Is Nothing Then Return
-        If Campaign.Dataset Is Nothing Then Return
-        If Campaign.Dataset.Log Is Nothing Then Return
-        If Campaign.Dataset.Log.Rows.Count = 0 Then Return
+        If m_Records.Count = 0 Then Return
 
-        Dim theID As String
-
-        '' Delete the rows
-        For Each theID In IDList
-            ' Every ID must match a row in the log.
-            Campaign.Dataset.Log.FindByID(theID).Delete()
+        '' Delete the entries
+        For i As Integer = m_Records.Count - 1 To 0 Step -1
+            If IDList.Contains(CType(m_Records(i), cls_LogRecord).ID.ToString) Then m_Records.RemoveAt(i)
         Next
-        ' Rows are only marked deleted by Delete; AcceptChanges removes them before saving.
-        Campaign.Dataset.AcceptChanges()
 
-        '' Save the database with the log files deleted
-        Campaign.SaveToIsolatedStorage("myCampaign.xml")
+        '' Save the log file with the entries deleted
+        Save()
 
         '' Update the display
         Display_Delete(IDList)
+        RaiseEvent ItemDeleted(IDList)
 
     End Sub
 
@@ -269,48 +288,12 @@ Public Class control_Log
         '' Don't do anything more if this entry type has been disabled
         If Not My.Settings.Log_Enabled Then Return
 
-        If IsNothing(Campaign.Dataset.Log) Then Return
+        If m_Records.Count = 0 Then Return
 
-        If Campaign.Dataset.Log.Rows.Count = 0 Then Return
+        ProgressBarItem1.Maximum = m_Records.Count
 
-        ProgressBarItem1.Maximum = Campaign.Dataset.Log.Rows.Count
-
-        Dim theItem As ListViewItem
-
-        For Each theLogRow As dataset_Campaign.LogRow In Campaign.Dataset.Log.Rows
-            theItem = New ListViewItem
-            ' The row ID is kept in Tag; SelectedItemIDs reads it back for deletion and export.
-            theItem.Tag = theLogRow.ID
-            ' The text plus twelve subitems fill all thirteen columns, in header order. Subject
-            ' shows under Result and Contact under Name. The date must stay at index 2 because
-            ' grouping treats column 2 as a date.
-            If Not theLogRow.IsTypeNull Then theItem.Text = theLogRow.Type Else theItem.Text = "System"
-            theItem.SubItems.Add("")
-            theItem.SubItems.Add("")
-            theItem.SubItems.Add("")
-            theItem.SubItems.Add("")
-            theItem.SubItems.Add("")
-            theItem.SubItems.Add("")
-            theItem.SubItems.Add("")
-            theItem.SubItems.Add("")
-            theItem.SubItems.Add("")
-            theItem.SubItems.Add("")
-            theItem.SubItems.Add("")
-            theItem.SubItems.Add("")
-            If Not theLogRow.IsAuthorNull Then theItem.SubItems(1).Text = theLogRow.Author
-            If Not theLogRow.IsDateCreatedNull Then theItem.SubItems(2).Text = theLogRow.DateCreated
-            If Not theLogRow.IsDurationNull Then theItem.SubItems(3).Text = theLogRow.Duration
-            If Not theLogRow.IsRatingNull Then theItem.SubItems(4).Text = theLogRow.Rating
-            If Not theLogRow.IsProgressNull Then theItem.SubItems(5).Text = theLogRow.Progress
-            If Not theLogRow.IsSubjectNull Then theItem.SubItems(6).Text = theLogRow.Subject
-            If Not theLogRow.IsNotesNull Then theItem.SubItems(7).Text = theLogRow.Notes
-            If Not theLogRow.IsContactNull Then theItem.SubItems(8).Text = theLogRow.Contact
-            If Not theLogRow.IsCompanyNull Then theItem.SubItems(9).Text = theLogRow.Company
-            If Not theLogRow.IsPhoneNull Then theItem.SubItems(10).Text = theLogRow.Phone
-            If Not theLogRow.IsEmailNull Then theItem.SubItems(11).Text = theLogRow.Email
-            If Not theLogRow.IsAddressNull Then theItem.SubItems(12).Text = theLogRow.Address
-
-            ListViewEx1.Items.Add(theItem)
+        For Each theLogRecord As cls_LogRecord In m_Records
+            Display_Item(theLogRecord)
 
             If ProgressBarItem1.Value < ProgressBarItem1.Maximum Then ProgressBarItem1.Value += 1
 
@@ -331,21 +314,25 @@ Public Class control_Log
         If Not My.Settings.Log_Enabled Then Return
 
         Dim theItem As New ListViewItem
+        ' The ID is kept in Tag as text; SelectedItemIDs reads it back for deletion and export. The
+        ' text plus twelve subitems fill all thirteen columns, in header order: the activity shows
+        ' under Type, the entry name under Name and the comment under Notes. The date must stay at
+        ' index 2 because grouping treats column 2 as a date.
         With theLogRecord
-            theItem.Tag = .ID
-            theItem.Text = .Type
-            theItem.SubItems.Add(.Author)
-            theItem.SubItems.Add(.DateCreated.ToString)
-            theItem.SubItems.Add(.Duration)
-            theItem.SubItems.Add(.Rating)
-            theItem.SubItems.Add(.Progress.ToString)
-            theItem.SubItems.Add(.Subject)
-            theItem.SubItems.Add(.Notes)
-            theItem.SubItems.Add(.Contact)
-            theItem.SubItems.Add(.Company)
-            theItem.SubItems.Add(.Phone)
-            theItem.SubItems.Add(.Email)
-            theItem.SubItems.Add(.Address)
+            theItem.Tag = .ID.ToString
+            theItem.Text = .Activity
+            theItem.SubItems.Add("")
+            theItem.SubItems.Add(.EntryDate.ToString)
+            theItem.SubItems.Add(.EntryDuration)
+            theItem.SubItems.Add("")
+            theItem.SubItems.Add("")
+            theItem.SubItems.Add("")
+            theItem.SubItems.Add(.EntryComment)
+            theItem.SubItems.Add(.EntryName)
+            theItem.SubItems.Add("")
+            theItem.SubItems.Add("")
+            theItem.SubItems.Add("")
+            theItem.SubItems.Add("")
         End With
 
         ListViewEx1.Items.Add(theItem)
@@ -356,12 +343,67 @@ Public Class control_Log
 
     End Sub
 
+    ''' <summary>
+    ''' Reads the entries of the log file (Filename, or the current LogFileName when blank) and shows
+    ''' them. A missing file is an empty log. False, with ErrorMessage set, when the file cannot be
+    ''' read; lines that are no entry (the header, broken lines) are skipped.
+    ''' </summary>
     Public Function Open(Optional ByVal Filename As String = "") As Boolean Implements Interface_Log.Open
-
+        If Not String.IsNullOrEmpty(Filename) Then m_FileName = Filename
+        m_ErrorMessage = ""
+        m_Records.Clear()
+        Open = True
+        If File.Exists(LogFileName) Then
+            Try
+                Using Reader As New Microsoft.VisualBasic.FileIO.TextFieldParser(LogFileName)
+                    Reader.SetDelimiters(",")
+                    Reader.HasFieldsEnclosedInQuotes = True
+                    Do While Not Reader.EndOfData
+                        Try
+                            Dim Fields() As String = Reader.ReadFields()
+                            Dim theID As Guid
+                            If Fields.Length >= 7 AndAlso Guid.TryParse(Fields(1), theID) Then
+                                Dim theRecord As New cls_LogRecord(Fields(0), Fields(2), "", Fields(3), Now, Fields(5), Fields(6))
+                                theRecord.ID = theID
+                                If IsDate(Fields(4)) Then theRecord.EntryDate = CDate(Fields(4))
+                                m_Records.Add(theRecord)
+                            End If
+                        Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
+                        End Try
+                    Loop
+                End Using
+            Catch ex As Exception
+                m_ErrorMessage = ex.Message
+                Open = False
+            End Try
+        End If
+        Display_Items()
     End Function
 
+    ''' <summary>
+    ''' Writes every entry to the log file, replacing it.
+    ''' </summary>
     Public Function Save() As Boolean Implements Interface_Log.Save
+        Return Export(LogFileName)
+    End Function
 
+    ''' <summary>
+    ''' Writes the entries with the given IDs (all entries when IDList is Nothing or empty) to a CSV
+    ''' file with a header row, replacing it. False, with ErrorMessage set, when it fails.
+    ''' </summary>
+    Public Function Export(ByVal FileName As String, Optional ByVal IDList As ArrayList = Nothing) As Boolean
+        m_ErrorMessage = ""
+        Dim CSV As New StringBuilder(New cls_LogRecord().ToCSV_Header & vbCrLf)
+        For Each theRecord As cls_LogRecord In m_Records
+            If IDList Is Nothing OrElse IDList.Count = 0 OrElse IDList.Contains(theRecord.ID.ToString) Then CSV.Append(theRecord.ToCSV & vbCrLf)
+        Next
+        Try
+            File.WriteAllText(FileName, CSV.ToString)
+        Catch ex As Exception
+            m_ErrorMessage = ex.Message
+            Return False
+        End Try
+        Return True
     End Function
 
     Private Sub rbtn_LogFile_Export_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_LogFile_Export.Click
@@ -378,14 +420,8 @@ Public Class control_Log
 
         ' Only the selected entries are exported when there is a selection; otherwise the whole
         ' log is.
-        If ListViewEx1.SelectedItems.Count > 0 Then
-            If Not Campaign.LogManager.LogRecordExportList(saveLogFileDialog.FileName, SelectedItemIDs(), Campaign.Dataset.Log) Then
-                Call MessageBoxEx.Show(Campaign.LogManager.ErrorMessage, "Export error...")
-            End If
-        Else
-            If Not Campaign.LogManager.LogRecordExportList(saveLogFileDialog.FileName, Campaign.Dataset.Log) Then
-                Call MessageBoxEx.Show(Campaign.LogManager.ErrorMessage, "Export error...")
-            End If
+        If Not Export(saveLogFileDialog.FileName, SelectedItemIDs()) Then
+            Call MessageBoxEx.Show(ErrorMessage, "Export error...")
         End If
 
     End Sub
