@@ -1,6 +1,6 @@
 Option Strict Off
 Option Explicit On
-Namespace Library
+Namespace MinoNix
 Partial Public Class clsJudgementPopUp
 	Inherits DevComponents.DotNetBar.Balloon
 

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 Imports DevComponents.DotNetBar
-Namespace Library
+Namespace MinoNix
 Partial Public Class clsJudgementPopUp
 	Public StartUp As Boolean
     ''' <summary>
@@ -22,7 +22,7 @@ Partial Public Class clsJudgementPopUp
         AnalysisItems(AnalysisIndex + 3) = CInt(jdg4.JudgementValue)
         AnalysisItems(AnalysisIndex + 4) = CInt(jdg5.JudgementValue)
 
-        curr_analysisvalue = common.g.Labels.AnalysisValue(AnalysisItems, AnalysisIndex, AnalysisIndex + 4)
+        curr_analysisvalue = common.g.Deal_Template.AnalysisValue(AnalysisItems, AnalysisIndex, AnalysisIndex + 4)
 
         ' The combined value is rounded the same way before lookup, e.g. 2.5 gives 2.
         Me.CaptionText = common.g.JudgementDescription(CInt(curr_analysisvalue))

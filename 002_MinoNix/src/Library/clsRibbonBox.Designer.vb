@@ -1,4 +1,4 @@
-Namespace Library
+Namespace MinoNix
   Partial Public Class clsRibbonBox
     Inherits System.Windows.Forms.UserControl
 

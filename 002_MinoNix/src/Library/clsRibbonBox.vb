@@ -4,7 +4,7 @@ Imports System.ComponentModel
 
 #End Region
 
-Namespace Library
+Namespace MinoNix
   <Designer("System.Windows.Forms.Design.ParentControlDesigner")> Partial Public Class clsRibbonBox
 
     ''' <summary>

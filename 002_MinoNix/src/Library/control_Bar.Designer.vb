@@ -1,4 +1,4 @@
-Namespace Library
+Namespace MinoNix
 Partial Public Class control_Bar
     Inherits System.Windows.Forms.UserControl
 

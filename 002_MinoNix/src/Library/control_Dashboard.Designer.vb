@@ -1,4 +1,4 @@
-Namespace Library
+Namespace MinoNix
 Partial Class control_Dashboard
     Inherits System.Windows.Forms.UserControl
 
@@ -23,22 +23,22 @@ Partial Class control_Dashboard
     Public WithEvents ProgressBarItem3 As DevComponents.DotNetBar.ProgressBarItem
     Public WithEvents ExpandablePanel As DevComponents.DotNetBar.ExpandablePanel
     Public WithEvents PanelExMainBars As DevComponents.DotNetBar.PanelEx
-    Public WithEvents Control_Bar_Won As Library.control_Bar
-    Public WithEvents Control_Bar_Lost As Library.control_Bar
-    Public WithEvents Control_Bar_Leads As Library.control_Bar
-    Public WithEvents Control_Bar_Developing As Library.control_Bar
-    Public WithEvents Control_Bar_Completed As Library.control_Bar
+    Public WithEvents Control_Bar_Won As MinoNix.control_Bar
+    Public WithEvents Control_Bar_Lost As MinoNix.control_Bar
+    Public WithEvents Control_Bar_Leads As MinoNix.control_Bar
+    Public WithEvents Control_Bar_Developing As MinoNix.control_Bar
+    Public WithEvents Control_Bar_Completed As MinoNix.control_Bar
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Me.ExpandablePanel = New DevComponents.DotNetBar.ExpandablePanel()
         Me.PanelExMainBars = New DevComponents.DotNetBar.PanelEx()
-        Me.Control_Bar_Lost = New Library.control_Bar()
-        Me.Control_Bar_Won = New Library.control_Bar()
-        Me.Control_Bar_Completed = New Library.control_Bar()
-        Me.Control_Bar_Developing = New Library.control_Bar()
-        Me.Control_Bar_Leads = New Library.control_Bar()
+        Me.Control_Bar_Lost = New MinoNix.control_Bar()
+        Me.Control_Bar_Won = New MinoNix.control_Bar()
+        Me.Control_Bar_Completed = New MinoNix.control_Bar()
+        Me.Control_Bar_Developing = New MinoNix.control_Bar()
+        Me.Control_Bar_Leads = New MinoNix.control_Bar()
         Me.LabelItem3 = New DevComponents.DotNetBar.LabelItem()
         Me.ProgressBarItem3 = New DevComponents.DotNetBar.ProgressBarItem()
         Me.LabelItem2 = New DevComponents.DotNetBar.LabelItem()
@@ -192,7 +192,7 @@ Partial Class control_Dashboard
         Me.Control_Bar_Lost.DockPadding.All = 3
         Me.Control_Bar_Lost.Label_With_Percent = "Lost"
         Me.Control_Bar_Lost.Location = New System.Drawing.Point(3, 99)
-        Me.Control_Bar_Lost.Mode = Library.control_Bar.DisplayMode.Revenue
+        Me.Control_Bar_Lost.Mode = MinoNix.control_Bar.DisplayMode.Revenue
         Me.Control_Bar_Lost.Name = "Control_Bar_Lost"
         Me.Control_Bar_Lost.Size = New System.Drawing.Size(312, 24)
         Me.Control_Bar_Lost.TabIndex = 22
@@ -208,7 +208,7 @@ Partial Class control_Dashboard
         Me.Control_Bar_Won.DockPadding.All = 3
         Me.Control_Bar_Won.Label_With_Percent = "Won"
         Me.Control_Bar_Won.Location = New System.Drawing.Point(3, 75)
-        Me.Control_Bar_Won.Mode = Library.control_Bar.DisplayMode.Count
+        Me.Control_Bar_Won.Mode = MinoNix.control_Bar.DisplayMode.Count
         Me.Control_Bar_Won.Name = "Control_Bar_Won"
         Me.Control_Bar_Won.Size = New System.Drawing.Size(312, 24)
         Me.Control_Bar_Won.TabIndex = 21
@@ -224,7 +224,7 @@ Partial Class control_Dashboard
         Me.Control_Bar_Completed.DockPadding.All = 3
         Me.Control_Bar_Completed.Label_With_Percent = "Completed"
         Me.Control_Bar_Completed.Location = New System.Drawing.Point(3, 51)
-        Me.Control_Bar_Completed.Mode = Library.control_Bar.DisplayMode.Revenue
+        Me.Control_Bar_Completed.Mode = MinoNix.control_Bar.DisplayMode.Revenue
         Me.Control_Bar_Completed.Name = "Control_Bar_Completed"
         Me.Control_Bar_Completed.Size = New System.Drawing.Size(312, 24)
         Me.Control_Bar_Completed.TabIndex = 25
@@ -240,7 +240,7 @@ Partial Class control_Dashboard
         Me.Control_Bar_Developing.DockPadding.All = 3
         Me.Control_Bar_Developing.Label_With_Percent = "Developing"
         Me.Control_Bar_Developing.Location = New System.Drawing.Point(3, 27)
-        Me.Control_Bar_Developing.Mode = Library.control_Bar.DisplayMode.Revenue
+        Me.Control_Bar_Developing.Mode = MinoNix.control_Bar.DisplayMode.Revenue
         Me.Control_Bar_Developing.Name = "Control_Bar_Developing"
         Me.Control_Bar_Developing.Size = New System.Drawing.Size(312, 24)
         Me.Control_Bar_Developing.TabIndex = 24
@@ -256,7 +256,7 @@ Partial Class control_Dashboard
         Me.Control_Bar_Leads.DockPadding.All = 3
         Me.Control_Bar_Leads.Label_With_Percent = "Leads"
         Me.Control_Bar_Leads.Location = New System.Drawing.Point(3, 3)
-        Me.Control_Bar_Leads.Mode = Library.control_Bar.DisplayMode.Revenue
+        Me.Control_Bar_Leads.Mode = MinoNix.control_Bar.DisplayMode.Revenue
         Me.Control_Bar_Leads.Name = "Control_Bar_Leads"
         Me.Control_Bar_Leads.Size = New System.Drawing.Size(312, 24)
         Me.Control_Bar_Leads.TabIndex = 23

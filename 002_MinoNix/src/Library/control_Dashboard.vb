@@ -1,9 +1,9 @@
 Option Explicit On 
 Option Strict On
 
-Imports Library.common
+Imports MinoNix.common
 
-Namespace Library
+Namespace MinoNix
 Public Class control_Dashboard
 
     Public Leads As cls_Pipeline
@@ -81,33 +81,15 @@ Public Class control_Dashboard
         End If
     End Sub
     Public Sub Update_Lead_Totals()
-        myRevenue_Leads = CType( _
-            Leads.Revenue( _
-                g.Labels.AmountIndex, _
-                g.Labels.QuantityIndex, _
-                g.Labels.DiscountIndex _
-            ), _
-        Double)
+        myRevenue_Leads = CType(Leads.Revenue, Double)
         myCount_Leads = Leads.Opportunities.Count()
     End Sub
     Public Sub Update_Developing_Totals()
-        myRevenue_Developing = CType( _
-            Developing.Revenue( _
-                g.Labels.AmountIndex, _
-                g.Labels.QuantityIndex, _
-                g.Labels.DiscountIndex _
-            ), _
-        Double)
+        myRevenue_Developing = CType(Developing.Revenue, Double)
         myCount_Developing = Developing.Opportunities.Count()
     End Sub
     Public Sub Update_Completed_Totals()
-        myRevenue_Completed = CType( _
-            Completed.Revenue( _
-                g.Labels.AmountIndex, _
-                g.Labels.QuantityIndex, _
-                g.Labels.DiscountIndex _
-            ), _
-        Double)
+        myRevenue_Completed = CType(Completed.Revenue, Double)
         myCount_Completed = Completed.Opportunities.Count()
 
         ' Reset before the loop, because the loop only adds; otherwise each refresh would pile on
@@ -118,26 +100,14 @@ Public Class control_Dashboard
         myRevenue_Lost = 0
         Dim myEnumerator As System.Collections.IDictionaryEnumerator = Completed.Opportunities.GetEnumerator()
         While myEnumerator.MoveNext()
-            myOpp = CType(myEnumerator.Current, cls_Opportunity)
+            myOpp = CType(myEnumerator.Value, cls_Opportunity)
             ' A completed opportunity in neither state adds to Completed but to neither Won nor
             ' Lost, so Won plus Lost can fall short of Completed.
-            If myOpp.State = cls_Opportunity.OpportunityState.Won Then
-                myRevenue_Won += CType( _
-                    myOpp.Revenue( _
-                        g.Labels.AmountIndex, _
-                        g.Labels.QuantityIndex, _
-                        g.Labels.DiscountIndex _
-                    ), _
-                Double)
+            If myOpp.IsClosed_And_Won Then
+                myRevenue_Won += CType(myOpp.Revenue, Double)
                 myCount_Won += 1
-            ElseIf myOpp.State = cls_Opportunity.OpportunityState.Lost Then
-                myRevenue_Lost += CType( _
-                    myOpp.Revenue( _
-                        g.Labels.AmountIndex, _
-                        g.Labels.QuantityIndex, _
-                        g.Labels.DiscountIndex _
-                    ), _
-                Double)
+            ElseIf myOpp.IsClosed_And_Lost Then
+                myRevenue_Lost += CType(myOpp.Revenue, Double)
                 myCount_Lost += 1
             End If
         End While

@@ -1,4 +1,4 @@
-Namespace Library
+Namespace MinoNix
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class control_Deal
     Inherits System.Windows.Forms.UserControl
@@ -52,27 +52,27 @@ Partial Class control_Deal
         Me.DockSite6 = New DevComponents.DotNetBar.DockSite
         Me.DockSite7 = New DevComponents.DotNetBar.DockSite
         Me.DockSite3 = New DevComponents.DotNetBar.DockSite
-        Me.MultiField1 = New Library.multiField
-        Me.MultiField2 = New Library.multiField
-        Me.MultiField3 = New Library.multiField
-        Me.MultiField4 = New Library.multiField
-        Me.MultiField5 = New Library.multiField
-        Me.MultiField6 = New Library.multiField
-        Me.MultiField7 = New Library.multiField
-        Me.MultiField8 = New Library.multiField
-        Me.MultiField9 = New Library.multiField
-        Me.MultiField10 = New Library.multiField
-        Me.MultiField11 = New Library.multiField
-        Me.MultiField12 = New Library.multiField
-        Me.MultiField13 = New Library.multiField
-        Me.MultiField14 = New Library.multiField
-        Me.MultiField15 = New Library.multiField
-        Me.MultiField16 = New Library.multiField
-        Me.MultiField17 = New Library.multiField
-        Me.MultiField18 = New Library.multiField
-        Me.Control_JournalPanel = New Library.control_JournalPanel
-        Me.Control_JournalPanel1 = New Library.control_JournalPanel
-        Me.Control_JournalPanel2 = New Library.control_JournalPanel
+        Me.MultiField1 = New MinoNix.multiField
+        Me.MultiField2 = New MinoNix.multiField
+        Me.MultiField3 = New MinoNix.multiField
+        Me.MultiField4 = New MinoNix.multiField
+        Me.MultiField5 = New MinoNix.multiField
+        Me.MultiField6 = New MinoNix.multiField
+        Me.MultiField7 = New MinoNix.multiField
+        Me.MultiField8 = New MinoNix.multiField
+        Me.MultiField9 = New MinoNix.multiField
+        Me.MultiField10 = New MinoNix.multiField
+        Me.MultiField11 = New MinoNix.multiField
+        Me.MultiField12 = New MinoNix.multiField
+        Me.MultiField13 = New MinoNix.multiField
+        Me.MultiField14 = New MinoNix.multiField
+        Me.MultiField15 = New MinoNix.multiField
+        Me.MultiField16 = New MinoNix.multiField
+        Me.MultiField17 = New MinoNix.multiField
+        Me.MultiField18 = New MinoNix.multiField
+        Me.Control_JournalPanel = New MinoNix.control_JournalPanel
+        Me.Control_JournalPanel1 = New MinoNix.control_JournalPanel
+        Me.Control_JournalPanel2 = New MinoNix.control_JournalPanel
         Me.DockSite9.SuspendLayout()
         CType(Me.Bar1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Bar1.SuspendLayout()
@@ -453,363 +453,327 @@ Partial Class control_Deal
         '
         'MultiField1
         '
-        Me.MultiField1.Contact_FirstName = ""
-        Me.MultiField1.Contact_LastName = ""
-        Me.MultiField1.Contact_Salutation = ""
+        Me.MultiField1.FirstName = ""
+        Me.MultiField1.Surname = ""
+        Me.MultiField1.Salutation = ""
         Me.MultiField1.Dock = System.Windows.Forms.DockStyle.Top
-        Me.MultiField1.FieldStyle = Library.multiField.ControlStyle.TextControl
+        Me.MultiField1.Type = cls_FieldProperty.TypeOfField.Text
         Me.MultiField1.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MultiField1.IsValid = True
         Me.MultiField1.LabelIsAtTop = False
         Me.MultiField1.Location = New System.Drawing.Point(0, 0)
         Me.MultiField1.Margin = New System.Windows.Forms.Padding(0)
-        Me.MultiField1.mLabel = "PanelEx1"
+        Me.MultiField1.Label = "PanelEx1"
         Me.MultiField1.Name = "MultiField1"
         Me.MultiField1.Size = New System.Drawing.Size(688, 21)
         Me.MultiField1.SplitterPosition = 0.25
         Me.MultiField1.TabIndex = 0
-        Me.MultiField1.TextBoxFillsControl = True
-        Me.MultiField1.Validation = Library.multiField.ValidationType.TextType
+        Me.MultiField1.Validation = cls_FieldProperty.ValidationMethod.TextType
         '
         'MultiField2
         '
-        Me.MultiField2.Contact_FirstName = ""
-        Me.MultiField2.Contact_LastName = ""
-        Me.MultiField2.Contact_Salutation = ""
+        Me.MultiField2.FirstName = ""
+        Me.MultiField2.Surname = ""
+        Me.MultiField2.Salutation = ""
         Me.MultiField2.Dock = System.Windows.Forms.DockStyle.Top
-        Me.MultiField2.FieldStyle = Library.multiField.ControlStyle.TextControl
+        Me.MultiField2.Type = cls_FieldProperty.TypeOfField.Text
         Me.MultiField2.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MultiField2.IsValid = True
         Me.MultiField2.LabelIsAtTop = False
         Me.MultiField2.Location = New System.Drawing.Point(0, 21)
         Me.MultiField2.Margin = New System.Windows.Forms.Padding(0)
-        Me.MultiField2.mLabel = "PanelEx1"
+        Me.MultiField2.Label = "PanelEx1"
         Me.MultiField2.Name = "MultiField2"
         Me.MultiField2.Size = New System.Drawing.Size(688, 21)
         Me.MultiField2.SplitterPosition = 0.25
         Me.MultiField2.TabIndex = 1
-        Me.MultiField2.TextBoxFillsControl = True
-        Me.MultiField2.Validation = Library.multiField.ValidationType.TextType
+        Me.MultiField2.Validation = cls_FieldProperty.ValidationMethod.TextType
         '
         'MultiField3
         '
-        Me.MultiField3.Contact_FirstName = ""
-        Me.MultiField3.Contact_LastName = ""
-        Me.MultiField3.Contact_Salutation = ""
+        Me.MultiField3.FirstName = ""
+        Me.MultiField3.Surname = ""
+        Me.MultiField3.Salutation = ""
         Me.MultiField3.Dock = System.Windows.Forms.DockStyle.Top
-        Me.MultiField3.FieldStyle = Library.multiField.ControlStyle.TextControl
+        Me.MultiField3.Type = cls_FieldProperty.TypeOfField.Text
         Me.MultiField3.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MultiField3.IsValid = True
         Me.MultiField3.LabelIsAtTop = False
         Me.MultiField3.Location = New System.Drawing.Point(0, 42)
         Me.MultiField3.Margin = New System.Windows.Forms.Padding(0)
-        Me.MultiField3.mLabel = "PanelEx1"
+        Me.MultiField3.Label = "PanelEx1"
         Me.MultiField3.Name = "MultiField3"
         Me.MultiField3.Size = New System.Drawing.Size(688, 21)
         Me.MultiField3.SplitterPosition = 0.25
         Me.MultiField3.TabIndex = 2
-        Me.MultiField3.TextBoxFillsControl = True
-        Me.MultiField3.Validation = Library.multiField.ValidationType.TextType
+        Me.MultiField3.Validation = cls_FieldProperty.ValidationMethod.TextType
         '
         'MultiField4
         '
-        Me.MultiField4.Contact_FirstName = ""
-        Me.MultiField4.Contact_LastName = ""
-        Me.MultiField4.Contact_Salutation = ""
+        Me.MultiField4.FirstName = ""
+        Me.MultiField4.Surname = ""
+        Me.MultiField4.Salutation = ""
         Me.MultiField4.Dock = System.Windows.Forms.DockStyle.Top
-        Me.MultiField4.FieldStyle = Library.multiField.ControlStyle.TextControl
+        Me.MultiField4.Type = cls_FieldProperty.TypeOfField.Text
         Me.MultiField4.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MultiField4.IsValid = True
         Me.MultiField4.LabelIsAtTop = False
         Me.MultiField4.Location = New System.Drawing.Point(0, 63)
         Me.MultiField4.Margin = New System.Windows.Forms.Padding(0)
-        Me.MultiField4.mLabel = "PanelEx1"
+        Me.MultiField4.Label = "PanelEx1"
         Me.MultiField4.Name = "MultiField4"
         Me.MultiField4.Size = New System.Drawing.Size(688, 21)
         Me.MultiField4.SplitterPosition = 0.25
         Me.MultiField4.TabIndex = 3
-        Me.MultiField4.TextBoxFillsControl = True
-        Me.MultiField4.Validation = Library.multiField.ValidationType.TextType
+        Me.MultiField4.Validation = cls_FieldProperty.ValidationMethod.TextType
         '
         'MultiField5
         '
-        Me.MultiField5.Contact_FirstName = ""
-        Me.MultiField5.Contact_LastName = ""
-        Me.MultiField5.Contact_Salutation = ""
+        Me.MultiField5.FirstName = ""
+        Me.MultiField5.Surname = ""
+        Me.MultiField5.Salutation = ""
         Me.MultiField5.Dock = System.Windows.Forms.DockStyle.Top
-        Me.MultiField5.FieldStyle = Library.multiField.ControlStyle.TextControl
+        Me.MultiField5.Type = cls_FieldProperty.TypeOfField.Text
         Me.MultiField5.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MultiField5.IsValid = True
         Me.MultiField5.LabelIsAtTop = False
         Me.MultiField5.Location = New System.Drawing.Point(0, 84)
         Me.MultiField5.Margin = New System.Windows.Forms.Padding(0)
-        Me.MultiField5.mLabel = "PanelEx1"
+        Me.MultiField5.Label = "PanelEx1"
         Me.MultiField5.Name = "MultiField5"
         Me.MultiField5.Size = New System.Drawing.Size(688, 21)
         Me.MultiField5.SplitterPosition = 0.25
         Me.MultiField5.TabIndex = 4
-        Me.MultiField5.TextBoxFillsControl = True
-        Me.MultiField5.Validation = Library.multiField.ValidationType.TextType
+        Me.MultiField5.Validation = cls_FieldProperty.ValidationMethod.TextType
         '
         'MultiField6
         '
-        Me.MultiField6.Contact_FirstName = ""
-        Me.MultiField6.Contact_LastName = ""
-        Me.MultiField6.Contact_Salutation = ""
+        Me.MultiField6.FirstName = ""
+        Me.MultiField6.Surname = ""
+        Me.MultiField6.Salutation = ""
         Me.MultiField6.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.MultiField6.FieldStyle = Library.multiField.ControlStyle.TextControl
+        Me.MultiField6.Type = cls_FieldProperty.TypeOfField.Text
         Me.MultiField6.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MultiField6.IsValid = True
         Me.MultiField6.LabelIsAtTop = False
         Me.MultiField6.Location = New System.Drawing.Point(0, 105)
         Me.MultiField6.Margin = New System.Windows.Forms.Padding(0)
-        Me.MultiField6.mLabel = "PanelEx1"
+        Me.MultiField6.Label = "PanelEx1"
         Me.MultiField6.Name = "MultiField6"
         Me.MultiField6.Size = New System.Drawing.Size(688, 80)
         Me.MultiField6.SplitterPosition = 0.25
         Me.MultiField6.TabIndex = 5
-        Me.MultiField6.TextBoxFillsControl = True
-        Me.MultiField6.Validation = Library.multiField.ValidationType.TextType
+        Me.MultiField6.Validation = cls_FieldProperty.ValidationMethod.TextType
         '
         'MultiField7
         '
-        Me.MultiField7.Contact_FirstName = ""
-        Me.MultiField7.Contact_LastName = ""
-        Me.MultiField7.Contact_Salutation = ""
+        Me.MultiField7.FirstName = ""
+        Me.MultiField7.Surname = ""
+        Me.MultiField7.Salutation = ""
         Me.MultiField7.Dock = System.Windows.Forms.DockStyle.Top
-        Me.MultiField7.FieldStyle = Library.multiField.ControlStyle.TextControl
+        Me.MultiField7.Type = cls_FieldProperty.TypeOfField.Text
         Me.MultiField7.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MultiField7.IsValid = True
         Me.MultiField7.LabelIsAtTop = False
         Me.MultiField7.Location = New System.Drawing.Point(0, 0)
         Me.MultiField7.Margin = New System.Windows.Forms.Padding(0)
-        Me.MultiField7.mLabel = "PanelEx1"
+        Me.MultiField7.Label = "PanelEx1"
         Me.MultiField7.Name = "MultiField7"
         Me.MultiField7.Size = New System.Drawing.Size(688, 21)
         Me.MultiField7.SplitterPosition = 0.25
         Me.MultiField7.TabIndex = 1
-        Me.MultiField7.TextBoxFillsControl = True
-        Me.MultiField7.Validation = Library.multiField.ValidationType.TextType
+        Me.MultiField7.Validation = cls_FieldProperty.ValidationMethod.TextType
         '
         'MultiField8
         '
-        Me.MultiField8.Contact_FirstName = ""
-        Me.MultiField8.Contact_LastName = ""
-        Me.MultiField8.Contact_Salutation = ""
+        Me.MultiField8.FirstName = ""
+        Me.MultiField8.Surname = ""
+        Me.MultiField8.Salutation = ""
         Me.MultiField8.Dock = System.Windows.Forms.DockStyle.Top
-        Me.MultiField8.FieldStyle = Library.multiField.ControlStyle.TextControl
+        Me.MultiField8.Type = cls_FieldProperty.TypeOfField.Text
         Me.MultiField8.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MultiField8.IsValid = True
         Me.MultiField8.LabelIsAtTop = False
         Me.MultiField8.Location = New System.Drawing.Point(0, 21)
         Me.MultiField8.Margin = New System.Windows.Forms.Padding(0)
-        Me.MultiField8.mLabel = "PanelEx1"
+        Me.MultiField8.Label = "PanelEx1"
         Me.MultiField8.Name = "MultiField8"
         Me.MultiField8.Size = New System.Drawing.Size(688, 21)
         Me.MultiField8.SplitterPosition = 0.25
         Me.MultiField8.TabIndex = 2
-        Me.MultiField8.TextBoxFillsControl = True
-        Me.MultiField8.Validation = Library.multiField.ValidationType.TextType
+        Me.MultiField8.Validation = cls_FieldProperty.ValidationMethod.TextType
         '
         'MultiField9
         '
-        Me.MultiField9.Contact_FirstName = ""
-        Me.MultiField9.Contact_LastName = ""
-        Me.MultiField9.Contact_Salutation = ""
+        Me.MultiField9.FirstName = ""
+        Me.MultiField9.Surname = ""
+        Me.MultiField9.Salutation = ""
         Me.MultiField9.Dock = System.Windows.Forms.DockStyle.Top
-        Me.MultiField9.FieldStyle = Library.multiField.ControlStyle.TextControl
+        Me.MultiField9.Type = cls_FieldProperty.TypeOfField.Text
         Me.MultiField9.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MultiField9.IsValid = True
         Me.MultiField9.LabelIsAtTop = False
         Me.MultiField9.Location = New System.Drawing.Point(0, 42)
         Me.MultiField9.Margin = New System.Windows.Forms.Padding(0)
-        Me.MultiField9.mLabel = "PanelEx1"
+        Me.MultiField9.Label = "PanelEx1"
         Me.MultiField9.Name = "MultiField9"
         Me.MultiField9.Size = New System.Drawing.Size(688, 21)
         Me.MultiField9.SplitterPosition = 0.25
         Me.MultiField9.TabIndex = 3
-        Me.MultiField9.TextBoxFillsControl = True
-        Me.MultiField9.Validation = Library.multiField.ValidationType.TextType
+        Me.MultiField9.Validation = cls_FieldProperty.ValidationMethod.TextType
         '
         'MultiField10
         '
-        Me.MultiField10.Contact_FirstName = ""
-        Me.MultiField10.Contact_LastName = ""
-        Me.MultiField10.Contact_Salutation = ""
+        Me.MultiField10.FirstName = ""
+        Me.MultiField10.Surname = ""
+        Me.MultiField10.Salutation = ""
         Me.MultiField10.Dock = System.Windows.Forms.DockStyle.Top
-        Me.MultiField10.FieldStyle = Library.multiField.ControlStyle.TextControl
+        Me.MultiField10.Type = cls_FieldProperty.TypeOfField.Text
         Me.MultiField10.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MultiField10.IsValid = True
         Me.MultiField10.LabelIsAtTop = False
         Me.MultiField10.Location = New System.Drawing.Point(0, 63)
         Me.MultiField10.Margin = New System.Windows.Forms.Padding(0)
-        Me.MultiField10.mLabel = "PanelEx1"
+        Me.MultiField10.Label = "PanelEx1"
         Me.MultiField10.Name = "MultiField10"
         Me.MultiField10.Size = New System.Drawing.Size(688, 21)
         Me.MultiField10.SplitterPosition = 0.25
         Me.MultiField10.TabIndex = 4
-        Me.MultiField10.TextBoxFillsControl = True
-        Me.MultiField10.Validation = Library.multiField.ValidationType.TextType
+        Me.MultiField10.Validation = cls_FieldProperty.ValidationMethod.TextType
         '
         'MultiField11
         '
-        Me.MultiField11.Contact_FirstName = ""
-        Me.MultiField11.Contact_LastName = ""
-        Me.MultiField11.Contact_Salutation = ""
+        Me.MultiField11.FirstName = ""
+        Me.MultiField11.Surname = ""
+        Me.MultiField11.Salutation = ""
         Me.MultiField11.Dock = System.Windows.Forms.DockStyle.Top
-        Me.MultiField11.FieldStyle = Library.multiField.ControlStyle.TextControl
+        Me.MultiField11.Type = cls_FieldProperty.TypeOfField.Text
         Me.MultiField11.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MultiField11.IsValid = True
         Me.MultiField11.LabelIsAtTop = False
         Me.MultiField11.Location = New System.Drawing.Point(0, 0)
         Me.MultiField11.Margin = New System.Windows.Forms.Padding(0)
-        Me.MultiField11.mLabel = "PanelEx1"
+        Me.MultiField11.Label = "PanelEx1"
         Me.MultiField11.Name = "MultiField11"
         Me.MultiField11.Size = New System.Drawing.Size(688, 21)
         Me.MultiField11.SplitterPosition = 0.25
         Me.MultiField11.TabIndex = 1
-        Me.MultiField11.TextBoxFillsControl = True
-        Me.MultiField11.Validation = Library.multiField.ValidationType.TextType
+        Me.MultiField11.Validation = cls_FieldProperty.ValidationMethod.TextType
         '
         'MultiField12
         '
-        Me.MultiField12.Contact_FirstName = ""
-        Me.MultiField12.Contact_LastName = ""
-        Me.MultiField12.Contact_Salutation = ""
+        Me.MultiField12.FirstName = ""
+        Me.MultiField12.Surname = ""
+        Me.MultiField12.Salutation = ""
         Me.MultiField12.Dock = System.Windows.Forms.DockStyle.Top
-        Me.MultiField12.FieldStyle = Library.multiField.ControlStyle.TextControl
+        Me.MultiField12.Type = cls_FieldProperty.TypeOfField.Text
         Me.MultiField12.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MultiField12.IsValid = True
         Me.MultiField12.LabelIsAtTop = False
         Me.MultiField12.Location = New System.Drawing.Point(0, 21)
         Me.MultiField12.Margin = New System.Windows.Forms.Padding(0)
-        Me.MultiField12.mLabel = "PanelEx1"
+        Me.MultiField12.Label = "PanelEx1"
         Me.MultiField12.Name = "MultiField12"
         Me.MultiField12.Size = New System.Drawing.Size(688, 21)
         Me.MultiField12.SplitterPosition = 0.25
         Me.MultiField12.TabIndex = 2
-        Me.MultiField12.TextBoxFillsControl = True
-        Me.MultiField12.Validation = Library.multiField.ValidationType.TextType
+        Me.MultiField12.Validation = cls_FieldProperty.ValidationMethod.TextType
         '
         'MultiField13
         '
-        Me.MultiField13.Contact_FirstName = ""
-        Me.MultiField13.Contact_LastName = ""
-        Me.MultiField13.Contact_Salutation = ""
+        Me.MultiField13.FirstName = ""
+        Me.MultiField13.Surname = ""
+        Me.MultiField13.Salutation = ""
         Me.MultiField13.Dock = System.Windows.Forms.DockStyle.Top
-        Me.MultiField13.FieldStyle = Library.multiField.ControlStyle.TextControl
+        Me.MultiField13.Type = cls_FieldProperty.TypeOfField.Text
         Me.MultiField13.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MultiField13.IsValid = True
         Me.MultiField13.LabelIsAtTop = False
         Me.MultiField13.Location = New System.Drawing.Point(0, 42)
         Me.MultiField13.Margin = New System.Windows.Forms.Padding(0)
-        Me.MultiField13.mLabel = "PanelEx1"
+        Me.MultiField13.Label = "PanelEx1"
         Me.MultiField13.Name = "MultiField13"
         Me.MultiField13.Size = New System.Drawing.Size(688, 21)
         Me.MultiField13.SplitterPosition = 0.25
         Me.MultiField13.TabIndex = 3
-        Me.MultiField13.TextBoxFillsControl = True
-        Me.MultiField13.Validation = Library.multiField.ValidationType.TextType
+        Me.MultiField13.Validation = cls_FieldProperty.ValidationMethod.TextType
         '
         'MultiField14
         '
-        Me.MultiField14.Contact_FirstName = ""
-        Me.MultiField14.Contact_LastName = ""
-        Me.MultiField14.Contact_Salutation = ""
+        Me.MultiField14.FirstName = ""
+        Me.MultiField14.Surname = ""
+        Me.MultiField14.Salutation = ""
         Me.MultiField14.Dock = System.Windows.Forms.DockStyle.Top
-        Me.MultiField14.FieldStyle = Library.multiField.ControlStyle.TextControl
+        Me.MultiField14.Type = cls_FieldProperty.TypeOfField.Text
         Me.MultiField14.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MultiField14.IsValid = True
         Me.MultiField14.LabelIsAtTop = False
         Me.MultiField14.Location = New System.Drawing.Point(0, 63)
         Me.MultiField14.Margin = New System.Windows.Forms.Padding(0)
-        Me.MultiField14.mLabel = "PanelEx1"
+        Me.MultiField14.Label = "PanelEx1"
         Me.MultiField14.Name = "MultiField14"
         Me.MultiField14.Size = New System.Drawing.Size(688, 21)
         Me.MultiField14.SplitterPosition = 0.25
         Me.MultiField14.TabIndex = 4
-        Me.MultiField14.TextBoxFillsControl = True
-        Me.MultiField14.Validation = Library.multiField.ValidationType.TextType
+        Me.MultiField14.Validation = cls_FieldProperty.ValidationMethod.TextType
         '
         'MultiField15
         '
-        Me.MultiField15.Contact_FirstName = ""
-        Me.MultiField15.Contact_LastName = ""
-        Me.MultiField15.Contact_Salutation = ""
+        Me.MultiField15.FirstName = ""
+        Me.MultiField15.Surname = ""
+        Me.MultiField15.Salutation = ""
         Me.MultiField15.Dock = System.Windows.Forms.DockStyle.Top
-        Me.MultiField15.FieldStyle = Library.multiField.ControlStyle.TextControl
+        Me.MultiField15.Type = cls_FieldProperty.TypeOfField.Text
         Me.MultiField15.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MultiField15.IsValid = True
         Me.MultiField15.LabelIsAtTop = False
         Me.MultiField15.Location = New System.Drawing.Point(0, 84)
         Me.MultiField15.Margin = New System.Windows.Forms.Padding(0)
-        Me.MultiField15.mLabel = "PanelEx1"
+        Me.MultiField15.Label = "PanelEx1"
         Me.MultiField15.Name = "MultiField15"
         Me.MultiField15.Size = New System.Drawing.Size(688, 21)
         Me.MultiField15.SplitterPosition = 0.25
         Me.MultiField15.TabIndex = 5
-        Me.MultiField15.TextBoxFillsControl = True
-        Me.MultiField15.Validation = Library.multiField.ValidationType.TextType
+        Me.MultiField15.Validation = cls_FieldProperty.ValidationMethod.TextType
         '
         'MultiField16
         '
-        Me.MultiField16.Contact_FirstName = ""
-        Me.MultiField16.Contact_LastName = ""
-        Me.MultiField16.Contact_Salutation = ""
+        Me.MultiField16.FirstName = ""
+        Me.MultiField16.Surname = ""
+        Me.MultiField16.Salutation = ""
         Me.MultiField16.Dock = System.Windows.Forms.DockStyle.Top
-        Me.MultiField16.FieldStyle = Library.multiField.ControlStyle.TextControl
+        Me.MultiField16.Type = cls_FieldProperty.TypeOfField.Text
         Me.MultiField16.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MultiField16.IsValid = True
         Me.MultiField16.LabelIsAtTop = False
         Me.MultiField16.Location = New System.Drawing.Point(0, 105)
         Me.MultiField16.Margin = New System.Windows.Forms.Padding(0)
-        Me.MultiField16.mLabel = "PanelEx1"
+        Me.MultiField16.Label = "PanelEx1"
         Me.MultiField16.Name = "MultiField16"
         Me.MultiField16.Size = New System.Drawing.Size(688, 21)
         Me.MultiField16.SplitterPosition = 0.25
         Me.MultiField16.TabIndex = 6
-        Me.MultiField16.TextBoxFillsControl = True
-        Me.MultiField16.Validation = Library.multiField.ValidationType.TextType
+        Me.MultiField16.Validation = cls_FieldProperty.ValidationMethod.TextType
         '
         'MultiField17
         '
-        Me.MultiField17.Contact_FirstName = ""
-        Me.MultiField17.Contact_LastName = ""
-        Me.MultiField17.Contact_Salutation = ""
+        Me.MultiField17.FirstName = ""
+        Me.MultiField17.Surname = ""
+        Me.MultiField17.Salutation = ""
         Me.MultiField17.Dock = System.Windows.Forms.DockStyle.Top
-        Me.MultiField17.FieldStyle = Library.multiField.ControlStyle.TextControl
+        Me.MultiField17.Type = cls_FieldProperty.TypeOfField.Text
         Me.MultiField17.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MultiField17.IsValid = True
         Me.MultiField17.LabelIsAtTop = False
         Me.MultiField17.Location = New System.Drawing.Point(0, 126)
         Me.MultiField17.Margin = New System.Windows.Forms.Padding(0)
-        Me.MultiField17.mLabel = "PanelEx1"
+        Me.MultiField17.Label = "PanelEx1"
         Me.MultiField17.Name = "MultiField17"
         Me.MultiField17.Size = New System.Drawing.Size(688, 21)
         Me.MultiField17.SplitterPosition = 0.25
         Me.MultiField17.TabIndex = 7
-        Me.MultiField17.TextBoxFillsControl = True
-        Me.MultiField17.Validation = Library.multiField.ValidationType.TextType
+        Me.MultiField17.Validation = cls_FieldProperty.ValidationMethod.TextType
         '
         'MultiField18
         '
-        Me.MultiField18.Contact_FirstName = ""
-        Me.MultiField18.Contact_LastName = ""
-        Me.MultiField18.Contact_Salutation = ""
+        Me.MultiField18.FirstName = ""
+        Me.MultiField18.Surname = ""
+        Me.MultiField18.Salutation = ""
         Me.MultiField18.Dock = System.Windows.Forms.DockStyle.Top
-        Me.MultiField18.FieldStyle = Library.multiField.ControlStyle.TextControl
+        Me.MultiField18.Type = cls_FieldProperty.TypeOfField.Text
         Me.MultiField18.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MultiField18.IsValid = True
         Me.MultiField18.LabelIsAtTop = False
         Me.MultiField18.Location = New System.Drawing.Point(0, 147)
         Me.MultiField18.Margin = New System.Windows.Forms.Padding(0)
-        Me.MultiField18.mLabel = "PanelEx1"
+        Me.MultiField18.Label = "PanelEx1"
         Me.MultiField18.Name = "MultiField18"
         Me.MultiField18.Size = New System.Drawing.Size(688, 21)
         Me.MultiField18.SplitterPosition = 0.25
         Me.MultiField18.TabIndex = 8
-        Me.MultiField18.TextBoxFillsControl = True
-        Me.MultiField18.Validation = Library.multiField.ValidationType.TextType
+        Me.MultiField18.Validation = cls_FieldProperty.ValidationMethod.TextType
         '
         'Control_JournalPanel
         '
@@ -892,27 +856,27 @@ Partial Class control_Deal
     Public WithEvents DotNetBarManager1 As DevComponents.DotNetBar.DotNetBarManager
     Public WithEvents Bar1 As DevComponents.DotNetBar.Bar
     Public WithEvents Bar2 As DevComponents.DotNetBar.Bar
-    Public WithEvents MultiField6 As Library.multiField
-    Public WithEvents MultiField5 As Library.multiField
-    Public WithEvents MultiField4 As Library.multiField
-    Public WithEvents MultiField3 As Library.multiField
-    Public WithEvents MultiField2 As Library.multiField
-    Public WithEvents MultiField1 As Library.multiField
-    Public WithEvents MultiField10 As Library.multiField
-    Public WithEvents MultiField9 As Library.multiField
-    Public WithEvents MultiField8 As Library.multiField
-    Public WithEvents MultiField7 As Library.multiField
-    Public WithEvents MultiField18 As Library.multiField
-    Public WithEvents MultiField17 As Library.multiField
-    Public WithEvents MultiField16 As Library.multiField
-    Public WithEvents MultiField15 As Library.multiField
-    Public WithEvents MultiField14 As Library.multiField
-    Public WithEvents MultiField13 As Library.multiField
-    Public WithEvents MultiField12 As Library.multiField
-    Public WithEvents MultiField11 As Library.multiField
-    Public WithEvents Control_JournalPanel As Library.control_JournalPanel
-    Public WithEvents Control_JournalPanel2 As Library.control_JournalPanel
-    Friend WithEvents Control_JournalPanel1 As Library.control_JournalPanel
+    Public WithEvents MultiField6 As MinoNix.multiField
+    Public WithEvents MultiField5 As MinoNix.multiField
+    Public WithEvents MultiField4 As MinoNix.multiField
+    Public WithEvents MultiField3 As MinoNix.multiField
+    Public WithEvents MultiField2 As MinoNix.multiField
+    Public WithEvents MultiField1 As MinoNix.multiField
+    Public WithEvents MultiField10 As MinoNix.multiField
+    Public WithEvents MultiField9 As MinoNix.multiField
+    Public WithEvents MultiField8 As MinoNix.multiField
+    Public WithEvents MultiField7 As MinoNix.multiField
+    Public WithEvents MultiField18 As MinoNix.multiField
+    Public WithEvents MultiField17 As MinoNix.multiField
+    Public WithEvents MultiField16 As MinoNix.multiField
+    Public WithEvents MultiField15 As MinoNix.multiField
+    Public WithEvents MultiField14 As MinoNix.multiField
+    Public WithEvents MultiField13 As MinoNix.multiField
+    Public WithEvents MultiField12 As MinoNix.multiField
+    Public WithEvents MultiField11 As MinoNix.multiField
+    Public WithEvents Control_JournalPanel As MinoNix.control_JournalPanel
+    Public WithEvents Control_JournalPanel2 As MinoNix.control_JournalPanel
+    Friend WithEvents Control_JournalPanel1 As MinoNix.control_JournalPanel
 
 End Class
 End Namespace

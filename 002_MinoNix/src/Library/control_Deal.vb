@@ -1,7 +1,7 @@
 Imports DevComponents.DotNetBar
-Imports Library
+Imports MinoNix
 
-Namespace Library
+Namespace MinoNix
 Public Class control_Deal
 
 #Region " Fields "

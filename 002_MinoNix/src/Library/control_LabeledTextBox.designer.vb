@@ -1,4 +1,4 @@
-Namespace Library
+Namespace MinoNix
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class control_LabeledTextBox
     Inherits System.Windows.Forms.UserControl

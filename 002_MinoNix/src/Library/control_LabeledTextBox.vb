@@ -1,4 +1,4 @@
-Namespace Library
+Namespace MinoNix
 Public Class control_LabeledTextBox
 
 
