@@ -1,4 +1,4 @@
-Namespace Library
+Namespace MinoNix
 Partial Class form_Sales
 #Region " Windows Form Designer generated code "
 

@@ -3,7 +3,7 @@ Imports DevComponents.DotNetBar
 Imports System.ComponentModel
 #End Region
 
-Namespace Library
+Namespace MinoNix
 Partial Class form_Sales
       Inherits DevComponents.DotNetBar.Office2007RibbonForm
 
@@ -82,30 +82,30 @@ Partial Class form_Sales
           Me.TabControlPanel1 = New DevComponents.DotNetBar.TabControlPanel
           Me.SplitContainer1 = New System.Windows.Forms.SplitContainer
           Me.ExpandablePanel_Forecast = New DevComponents.DotNetBar.ExpandablePanel
-          Me.Control_Forecast1 = New Library.control_Forecast
+          Me.Control_Forecast1 = New control_Forecast
           Me.ExpandableSplitter2 = New DevComponents.DotNetBar.ExpandableSplitter
           Me.ExpandablePanel_Deals = New DevComponents.DotNetBar.ExpandablePanel
-          Me.Control_Category_Radar1 = New Library.control_Deal_Radar
+          Me.Control_Category_Radar1 = New control_Deal_Radar
           Me.ExpandableSplitter1 = New DevComponents.DotNetBar.ExpandableSplitter
           Me.ExpandablePanel_Tasks = New DevComponents.DotNetBar.ExpandablePanel
-          Me.Control_Task_Display1 = New Library.control_Task_Display
+          Me.Control_Task_Display1 = New control_Task_Display
           Me.ExpandablePanel_AppointmentList = New DevComponents.DotNetBar.ExpandablePanel
-          Me.Control_Appointment_List_Dashboard = New Library.control_Appointment_List
+          Me.Control_Appointment_List_Dashboard = New control_Appointment_List
           Me.TabItem_Home = New DevComponents.DotNetBar.TabItem(Me.components)
           Me.TabControlPanel6 = New DevComponents.DotNetBar.TabControlPanel
-          Me.Control_Calling1 = New Library.control_Calling
+          Me.Control_Calling1 = New control_Calling
           Me.TabItem_Calling = New DevComponents.DotNetBar.TabItem(Me.components)
           Me.TabControlPanel3 = New DevComponents.DotNetBar.TabControlPanel
-          Me.Control_Contact_Display1 = New Library.control_Contact_Display
+          Me.Control_Contact_Display1 = New control_Contact_Display
           Me.TabItem_Contacts = New DevComponents.DotNetBar.TabItem(Me.components)
           Me.TabControlPanel5 = New DevComponents.DotNetBar.TabControlPanel
-          Me.pipeline_Deals = New Library.control_Pipeline_Display
+          Me.pipeline_Deals = New control_Pipeline_Display
           Me.TabItem_Deals = New DevComponents.DotNetBar.TabItem(Me.components)
           Me.TabControlPanel2 = New DevComponents.DotNetBar.TabControlPanel
-          Me.Control_Browser1 = New Library.control_Browser
+          Me.Control_Browser1 = New control_Browser
           Me.TabItem_Community = New DevComponents.DotNetBar.TabItem(Me.components)
           Me.TabControlPanel4 = New DevComponents.DotNetBar.TabControlPanel
-          Me.Control_Calendar1 = New Library.control_Calendar
+          Me.Control_Calendar1 = New control_Calendar
           Me.TabItem_Calendar = New DevComponents.DotNetBar.TabItem(Me.components)
           Me.SuperTooltip1 = New DevComponents.DotNetBar.SuperTooltip
           Me.ExpandablePanel_deleteme = New DevComponents.DotNetBar.ExpandablePanel
@@ -869,7 +869,7 @@ Partial Class form_Sales
           'Control_Forecast1
           '
           Me.Control_Forecast1.BackColor = System.Drawing.Color.Transparent
-          Me.Control_Forecast1.Current_View = Library.interface_Item_Control.ViewState.Today
+          Me.Control_Forecast1.Current_View = interface_Item_Control.ViewState.Today
           Me.Control_Forecast1.Current_View_String = Nothing
           Me.Control_Forecast1.Dock = System.Windows.Forms.DockStyle.Fill
           Me.Control_Forecast1.Enabled = False
@@ -949,8 +949,8 @@ Partial Class form_Sales
           '
           'Control_Category_Radar1
           '
-          Me.Control_Category_Radar1.Category = Library.control_Deal_Radar.ComboBox_Value.All
-          Me.Control_Category_Radar1.Current_View = Library.interface_Item_Control.ViewState.Today
+          Me.Control_Category_Radar1.Category = control_Deal_Radar.ComboBox_Value.All
+          Me.Control_Category_Radar1.Current_View = interface_Item_Control.ViewState.Today
           Me.Control_Category_Radar1.Current_View_String = Nothing
           Me.Control_Category_Radar1.Dock = System.Windows.Forms.DockStyle.Fill
           Me.Control_Category_Radar1.Location = New System.Drawing.Point(0, 26)
@@ -1102,7 +1102,6 @@ Partial Class form_Sales
           '
           'Control_Calling1
           '
-          Me.Control_Calling1.CallingMode = False
           Me.Control_Calling1.Dock = System.Windows.Forms.DockStyle.Fill
           Me.Control_Calling1.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
           Me.Control_Calling1.Location = New System.Drawing.Point(1, 1)
@@ -1136,7 +1135,7 @@ Partial Class form_Sales
           '
           'Control_Contact_Display1
           '
-          Me.Control_Contact_Display1.Current_View = Library.interface_Item_Control.ViewState.Today
+          Me.Control_Contact_Display1.Current_View = interface_Item_Control.ViewState.Today
           Me.Control_Contact_Display1.Dock = System.Windows.Forms.DockStyle.Fill
           Me.Control_Contact_Display1.Location = New System.Drawing.Point(1, 1)
           Me.Control_Contact_Display1.Name = "Control_Contact_Display1"
@@ -1169,14 +1168,14 @@ Partial Class form_Sales
           '
           'pipeline_Deals
           '
-          Me.pipeline_Deals.Current_View = Library.interface_Item_Control.ViewState.Today
+          Me.pipeline_Deals.Current_View = interface_Item_Control.ViewState.Today
           Me.pipeline_Deals.Current_View_String = Nothing
           Me.pipeline_Deals.Dock = System.Windows.Forms.DockStyle.Fill
           Me.pipeline_Deals.Location = New System.Drawing.Point(1, 1)
           Me.pipeline_Deals.Name = "pipeline_Deals"
           Me.pipeline_Deals.Size = New System.Drawing.Size(891, 386)
           Me.pipeline_Deals.TabIndex = 3
-          Me.pipeline_Deals.Type = Library.control_Pipeline_Display.PipelineType.All
+          Me.pipeline_Deals.Type = control_Pipeline_Display.PipelineType.All
           '
           'TabItem_Deals
           '
@@ -1236,7 +1235,7 @@ Partial Class form_Sales
           '
           'Control_Calendar1
           '
-          Me.Control_Calendar1.Current_View = Library.interface_Appointment_Control.ViewState.Today
+          Me.Control_Calendar1.Current_View = interface_Appointment_Control.ViewState.Today
           Me.Control_Calendar1.Current_View_String = Nothing
           Me.Control_Calendar1.Date_Maximum = Nothing
           Me.Control_Calendar1.Date_Minimum = Nothing

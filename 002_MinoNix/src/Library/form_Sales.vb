@@ -1,11 +1,10 @@
 Imports DevComponents.DotNetBar
 Imports System.Drawing.Drawing2D
-Imports Library.Public
 Imports System.Web.Services
 Imports System.Management
 Imports System.Security.Cryptography
 
-Namespace Library
+Namespace MinoNix
 Partial Public Class form_Sales
     Inherits DevComponents.DotNetBar.Office2007RibbonForm
 
@@ -60,34 +59,34 @@ Partial Public Class form_Sales
 
 #Region "Deals Workflow"
 
-    Friend WithEvents pipeline_Deals As Library.control_Pipeline_Display
+    Friend WithEvents pipeline_Deals As control_Pipeline_Display
 
 #End Region
 
 #Region "Deals Control Panels"
 
     Friend WithEvents SuperTooltip1 As DevComponents.DotNetBar.SuperTooltip
-    Friend WithEvents Control_Appointment_List_Dashboard As Library.control_Appointment_List
+    Friend WithEvents Control_Appointment_List_Dashboard As control_Appointment_List
     Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
     Friend WithEvents ExpandablePanel_Deals As DevComponents.DotNetBar.ExpandablePanel
     Friend WithEvents ExpandablePanel_deleteme As DevComponents.DotNetBar.ExpandablePanel
     Friend WithEvents ExpandablePanel_Tasks As DevComponents.DotNetBar.ExpandablePanel
-    Friend WithEvents Control_Forecast1 As Library.control_Forecast
-    Friend WithEvents Control_Category_Radar1 As Library.control_Deal_Radar
+    Friend WithEvents Control_Forecast1 As control_Forecast
+    Friend WithEvents Control_Category_Radar1 As control_Deal_Radar
     Friend WithEvents rbtn_Deals_Email As DevComponents.DotNetBar.ButtonItem
 
 #End Region
 
     Friend WithEvents ExpandablePanel_AppointmentList As DevComponents.DotNetBar.ExpandablePanel
     Friend WithEvents ExpandablePanel_Forecast As DevComponents.DotNetBar.ExpandablePanel
-    Friend WithEvents Control_Browser1 As Library.control_Browser
+    Friend WithEvents Control_Browser1 As control_Browser
     Friend WithEvents rbtn_Deals_Letter As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents LabelItem1 As DevComponents.DotNetBar.LabelItem
     Friend WithEvents rbtn_Help_QuickStart As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents LabelItem2 As DevComponents.DotNetBar.LabelItem
     Friend WithEvents RibbonBar_Home_Options As DevComponents.DotNetBar.RibbonBar
     Friend WithEvents rbtn_Home_Options As DevComponents.DotNetBar.ButtonItem
-    Friend WithEvents Control_Task_Display1 As Library.control_Task_Display
+    Friend WithEvents Control_Task_Display1 As control_Task_Display
     Friend WithEvents RibbonBar_Deals_Appt_Tasks As DevComponents.DotNetBar.RibbonBar
     Friend WithEvents rbtn_Deals_Task_New As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents ItemContainer2 As DevComponents.DotNetBar.ItemContainer
@@ -109,7 +108,7 @@ Partial Public Class form_Sales
     Friend WithEvents RibbonPanel4 As DevComponents.DotNetBar.RibbonPanel
     Friend WithEvents RibbonTabItem_Calling As DevComponents.DotNetBar.RibbonTabItem
     Friend WithEvents TabControlPanel6 As DevComponents.DotNetBar.TabControlPanel
-    Friend WithEvents Control_Calling1 As Library.control_Calling
+    Friend WithEvents Control_Calling1 As control_Calling
     Friend WithEvents TabItem_Calling As DevComponents.DotNetBar.TabItem
     Friend WithEvents RibbonPanel5 As DevComponents.DotNetBar.RibbonPanel
     Friend WithEvents RibbonTabItem_Prospecting As DevComponents.DotNetBar.RibbonTabItem
@@ -128,7 +127,7 @@ Partial Public Class form_Sales
     Friend WithEvents ExpandableSplitter1 As DevComponents.DotNetBar.ExpandableSplitter
     Friend WithEvents ExpandableSplitter2 As DevComponents.DotNetBar.ExpandableSplitter
     Friend WithEvents rbtn_Style_OfficeVistaGlass As DevComponents.DotNetBar.ButtonItem
-    Friend WithEvents Control_Contact_Display1 As Library.control_Contact_Display
+    Friend WithEvents Control_Contact_Display1 As control_Contact_Display
 
     ''' <summary>
     ''' This stays Nothing until an array is assigned. Indexing it before then throws
