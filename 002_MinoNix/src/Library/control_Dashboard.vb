@@ -103,10 +103,10 @@ Public Class control_Dashboard
             myOpp = CType(myEnumerator.Value, cls_Opportunity)
             ' A completed opportunity in neither state adds to Completed but to neither Won nor
             ' Lost, so Won plus Lost can fall short of Completed.
-            If myOpp.IsClosed_And_Won Then
+            If myOpp.State = cls_Opportunity.OpportunityState.Won Then
                 myRevenue_Won += CType(myOpp.Revenue, Double)
                 myCount_Won += 1
-            ElseIf myOpp.IsClosed_And_Lost Then
+            ElseIf myOpp.State = cls_Opportunity.OpportunityState.Lost Then
                 myRevenue_Lost += CType(myOpp.Revenue, Double)
                 myCount_Lost += 1
             End If

@@ -61,6 +61,11 @@ Partial Public Class form_Sales
         _Merge(Control_Calendar1.MergeContainer, RibbonTabItem_Calendar)
         _Merge(Control_Calling1.RibbonBarMergeContainer1, RibbonTabItem_Calling)
         _Merge(Control_Log1.RibbonBarMergeContainer1, RibbonTabItem_Prospecting)
+        _Merge(Control_Browser1.RibbonBarMergeContainer_Buttons, RibbonTabItem_Community)
+
+        'The Community page shows the learning pages of the program's folder, and knows the web help
+        Control_Browser1.Help(HelpURL) = False
+        Control_Browser1.ShowLearningResources(_LearningFile())
 
         'The installed templates, then the last pipeline and the log
         Dim TemplateDataset As dataset_Template_10 = Nothing
@@ -175,6 +180,26 @@ Partial Public Class form_Sales
 
 #End Region
 
+#Region "Help"
+
+    Private Const HelpURL As String = "www.minonix.com/userguides/index"
+
+    Private Function _LearningFile() As String
+        Return Path.Combine(Path.GetDirectoryName(Application.ExecutablePath), "HelpResources", "index.htm")
+    End Function
+
+    Private Sub rbtn_Help_QuickStart_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbtn_Help_QuickStart.Click
+        _ShowPage(RibbonTabItem_Community, TabItem_Community)
+        Control_Browser1.ShowLearningResources(_LearningFile())
+    End Sub
+
+    Private Sub rbtn_Help_UsersGuide_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbtn_Help_UsersGuide.Click, rbtn_Help_IndexNoKeyword.Click
+        _ShowPage(RibbonTabItem_Community, TabItem_Community)
+        Control_Browser1.Help(HelpURL) = True
+    End Sub
+
+#End Region
+
 #Region "Style"
 
     Private Sub rbtn_Style_Office2007Blue_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbtn_Style_Office2007Blue.Click
@@ -216,8 +241,8 @@ Partial Public Class form_Sales
     ''' <summary>
     ''' After a call result the calling screen asks for the next contact.
     ''' </summary>
-    Private Sub Control_Calling1_RequestAdvance(ByVal Amount As Decimal) Handles Control_Calling1.RequestAdvance
-        Control_Calling1.Display_Item(Control_Contact_Display1.Record_By_Increment(CInt(Amount)))
+    Private Sub Control_Calling1_RequestAdvance(ByVal Count As Int32) Handles Control_Calling1.RequestAdvance
+        Control_Calling1.Display_Item(Control_Contact_Display1.Record_By_Increment(Count))
     End Sub
 
 #End Region
@@ -314,6 +339,18 @@ Partial Public Class form_Sales
         Control_Log1.Add(TheLogEntry, True)
     End Sub
 
+    ''' <summary>
+    ''' Tasks asked for on the calling screen are made for its contacts by the contacts screen; a task
+    ''' made there shows in the task list.
+    ''' </summary>
+    Private Sub Control_Calling1_CreateTask(ByVal ItemKeys As ArrayList, ByVal TaskType As String) Handles Control_Calling1.CreateTask
+        Control_Contact_Display1.Task_Create_New(ItemKeys, TaskType)
+    End Sub
+
+    Private Sub Control_Calling1_TaskCreated(ByVal TaskID As String) Handles Control_Calling1.TaskCreated
+        Control_Task_Display1.Display_Task(TaskID)
+    End Sub
+
     Private Sub Control_Calling1_AppointmentCreated(ByVal TheAppointment As cls_Appointment) Handles Control_Calling1.AppointmentCreated
         Control_Calendar1.Display_Appointment(TheAppointment)
         Control_Appointment_List_Dashboard.Display_Appointment(TheAppointment)
@@ -321,13 +358,30 @@ Partial Public Class form_Sales
     End Sub
 
     ''' <summary>
-    ''' A link from a hosted screen opens on the Community page's browser.
+    ''' A link that a hosted screen does not open itself: a deal, contact or appointment opens in its
+    ''' screen's editor, a web page or file on the Community page's browser.
     ''' </summary>
-    Private Sub _OpenLink(ByVal TheText As String) Handles Control_Calling1.OpenLink, Control_Contact_Display1.OpenLink, pipeline_Deals.OpenLink
-        If String.IsNullOrEmpty(TheText) Then Return
-        Control_Browser1.Navigate(TheText)
-        TabControl1.SelectedTab = TabItem_Community
-        RibbonControl_Main.SelectedRibbonTabItem = RibbonTabItem_Community
+    Private Sub _OpenLink(ByVal Link As cls_Link) Handles Control_Calling1.OpenLink, Control_Contact_Display1.OpenLink, pipeline_Deals.OpenLink
+        If Link Is Nothing Then Return
+        Select Case Link.Type
+            Case cls_Link.LinkType.Deal
+                _ShowPage(RibbonTabItem_Deals, TabItem_Deals)
+                pipeline_Deals.Item_Edit(Link.Location)
+            Case cls_Link.LinkType.Contact
+                _ShowPage(RibbonTabItem_Contacts, TabItem_Contacts)
+                Control_Contact_Display1.Item_Edit(Link.Location)
+            Case cls_Link.LinkType.Appointment
+                _ShowPage(RibbonTabItem_Calendar, TabItem_Calendar)
+                Control_Calendar1.Appointment_Change(Link.Location)
+            Case cls_Link.LinkType.Webpage, cls_Link.LinkType.File
+                _ShowPage(RibbonTabItem_Community, TabItem_Community)
+                Control_Browser1.URL(Link.Location)
+        End Select
+    End Sub
+
+    Private Sub _ShowPage(ByVal RibbonTab As RibbonTabItem, ByVal Page As DevComponents.DotNetBar.TabItem)
+        RibbonControl_Main.SelectedRibbonTabItem = RibbonTab
+        TabControl1.SelectedTab = Page
     End Sub
 
 #End Region
