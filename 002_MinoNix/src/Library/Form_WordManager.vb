@@ -3,7 +3,7 @@ Imports DevComponents.DotNetBar
 Imports DevComponents.DotNetBar.Rendering
 
 
-Namespace Library
+Namespace MinoNix
 Partial Public Class form_WordManager
     Inherits DevComponents.DotNetBar.Office2007RibbonForm
 

@@ -1,4 +1,4 @@
-Namespace Library
+Namespace MinoNix
 Partial Class cls_Alert_SendingEmail
     Inherits DevComponents.DotNetBar.Balloon
 

@@ -1,4 +1,4 @@
-Namespace Library
+Namespace MinoNix
 ''' <summary>
 ''' Cancel only sets Cancelled and changes the text. The balloon stays up until Message reaches the
 ''' last item.

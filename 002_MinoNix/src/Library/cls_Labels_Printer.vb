@@ -1,4 +1,4 @@
-Namespace Library
+Namespace MinoNix
 ''' <summary>
 ''' Builds the catalog of label-sheet layouts. Definitions is empty until SetupLabels runs, and each
 ''' further call adds every layout again.

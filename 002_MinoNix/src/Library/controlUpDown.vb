@@ -1,4 +1,4 @@
-Namespace Library
+Namespace MinoNix
 ''' <summary>
 ''' A caption and a number box with up/down buttons, for the label sheet sizes of
 ''' form_Word_LabelManager. AmountChanged is raised when the user changes the number, not when

@@ -2,7 +2,7 @@ Option Explicit On
 
 Imports DevComponents.DotNetBar
 
-Namespace Library
+Namespace MinoNix
 Partial Public Class form_WordManager
     Inherits DevComponents.DotNetBar.Office2007RibbonForm
 

@@ -1,4 +1,4 @@
-Namespace Library
+Namespace MinoNix
 Partial Class form_WordManager
     Inherits DevComponents.DotNetBar.Office2007RibbonForm
 

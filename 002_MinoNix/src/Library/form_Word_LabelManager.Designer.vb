@@ -1,4 +1,4 @@
-Namespace Library
+Namespace MinoNix
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class form_Word_LabelManager
     Inherits DevComponents.DotNetBar.Office2007Form
@@ -25,21 +25,21 @@ Partial Class form_Word_LabelManager
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(form_Word_LabelManager))
         Me.PanelEx_All = New DevComponents.DotNetBar.PanelEx
         Me.ExpandablePanel3 = New DevComponents.DotNetBar.ExpandablePanel
-        Me.ControlUpDown_FirstLabel = New Library.controlUpDown
-        Me.ControlUpDown_Columns = New Library.controlUpDown
-        Me.ControlUpDown_Rows = New Library.controlUpDown
-        Me.ControlUpDown_Label_Vertz = New Library.controlUpDown
-        Me.ControlUpDown_Label_Horz = New Library.controlUpDown
+        Me.ControlUpDown_FirstLabel = New MinoNix.controlUpDown
+        Me.ControlUpDown_Columns = New MinoNix.controlUpDown
+        Me.ControlUpDown_Rows = New MinoNix.controlUpDown
+        Me.ControlUpDown_Label_Vertz = New MinoNix.controlUpDown
+        Me.ControlUpDown_Label_Horz = New MinoNix.controlUpDown
         Me.ExpandablePanel2 = New DevComponents.DotNetBar.ExpandablePanel
-        Me.ControlUpDown_SheetHeight = New Library.controlUpDown
-        Me.ControlUpDown_SheetWidth = New Library.controlUpDown
+        Me.ControlUpDown_SheetHeight = New MinoNix.controlUpDown
+        Me.ControlUpDown_SheetWidth = New MinoNix.controlUpDown
         Me.ExpandablePanel1 = New DevComponents.DotNetBar.ExpandablePanel
-        Me.ControlUpDown_SheetTopMargin = New Library.controlUpDown
-        Me.ControlUpDown_SheetBottomMargin = New Library.controlUpDown
-        Me.ControlUpDown_SheetLeftMargin = New Library.controlUpDown
-        Me.ControlUpDown_SheetRightMargin = New Library.controlUpDown
-        Me.ControlUpDown_LabelHeight = New Library.controlUpDown
-        Me.ControlUpDown_LabelWidth = New Library.controlUpDown
+        Me.ControlUpDown_SheetTopMargin = New MinoNix.controlUpDown
+        Me.ControlUpDown_SheetBottomMargin = New MinoNix.controlUpDown
+        Me.ControlUpDown_SheetLeftMargin = New MinoNix.controlUpDown
+        Me.ControlUpDown_SheetRightMargin = New MinoNix.controlUpDown
+        Me.ControlUpDown_LabelHeight = New MinoNix.controlUpDown
+        Me.ControlUpDown_LabelWidth = New MinoNix.controlUpDown
         Me.PictureBox1 = New System.Windows.Forms.PictureBox
         Me.Label9 = New System.Windows.Forms.Label
         Me.TextBox1 = New System.Windows.Forms.TextBox
@@ -842,19 +842,19 @@ Partial Class form_Word_LabelManager
     Friend WithEvents rbtn_Cancel As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents GalleryContainer_Other As DevComponents.DotNetBar.GalleryContainer
     Friend WithEvents B19 As DevComponents.DotNetBar.ButtonItem
-    Friend WithEvents ControlUpDown_LabelWidth As Library.controlUpDown
-    Friend WithEvents ControlUpDown_LabelHeight As Library.controlUpDown
-    Friend WithEvents ControlUpDown_Label_Horz As Library.controlUpDown
-    Friend WithEvents ControlUpDown_Label_Vertz As Library.controlUpDown
-    Friend WithEvents ControlUpDown_Rows As Library.controlUpDown
-    Friend WithEvents ControlUpDown_Columns As Library.controlUpDown
-    Friend WithEvents ControlUpDown_FirstLabel As Library.controlUpDown
-    Friend WithEvents ControlUpDown_SheetWidth As Library.controlUpDown
-    Friend WithEvents ControlUpDown_SheetHeight As Library.controlUpDown
-    Friend WithEvents ControlUpDown_SheetBottomMargin As Library.controlUpDown
-    Friend WithEvents ControlUpDown_SheetTopMargin As Library.controlUpDown
-    Friend WithEvents ControlUpDown_SheetRightMargin As Library.controlUpDown
-    Friend WithEvents ControlUpDown_SheetLeftMargin As Library.controlUpDown
+    Friend WithEvents ControlUpDown_LabelWidth As MinoNix.controlUpDown
+    Friend WithEvents ControlUpDown_LabelHeight As MinoNix.controlUpDown
+    Friend WithEvents ControlUpDown_Label_Horz As MinoNix.controlUpDown
+    Friend WithEvents ControlUpDown_Label_Vertz As MinoNix.controlUpDown
+    Friend WithEvents ControlUpDown_Rows As MinoNix.controlUpDown
+    Friend WithEvents ControlUpDown_Columns As MinoNix.controlUpDown
+    Friend WithEvents ControlUpDown_FirstLabel As MinoNix.controlUpDown
+    Friend WithEvents ControlUpDown_SheetWidth As MinoNix.controlUpDown
+    Friend WithEvents ControlUpDown_SheetHeight As MinoNix.controlUpDown
+    Friend WithEvents ControlUpDown_SheetBottomMargin As MinoNix.controlUpDown
+    Friend WithEvents ControlUpDown_SheetTopMargin As MinoNix.controlUpDown
+    Friend WithEvents ControlUpDown_SheetRightMargin As MinoNix.controlUpDown
+    Friend WithEvents ControlUpDown_SheetLeftMargin As MinoNix.controlUpDown
     Friend WithEvents LabelItem_Inches_or_Cm As DevComponents.DotNetBar.LabelItem
     Friend WithEvents ExpandablePanel1 As DevComponents.DotNetBar.ExpandablePanel
     Friend WithEvents ExpandablePanel2 As DevComponents.DotNetBar.ExpandablePanel

@@ -1,6 +1,6 @@
 Imports DevComponents.DotNetBar
 
-Namespace Library
+Namespace MinoNix
 Public Class form_Word_LabelManager
 
 
