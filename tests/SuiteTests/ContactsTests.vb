@@ -1,0 +1,460 @@
+Imports System.IO
+Imports MinoNix
+Imports Xunit
+
+''' <summary>The Contacts screen's jobs (jobs.md 5-18, 24, 25, 58-60), through the program's own classes.</summary>
+Public Class ContactsTests
+    Private ReadOnly Folder As String
+
+    Public Sub New()
+        ' The default contact template takes its country from the current region: give the test a region.
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+        Folder = Path.Combine(Path.GetTempPath(), "ContactsTests", Guid.NewGuid.ToString("N"))
+        Directory.CreateDirectory(Folder)
+    End Sub
+
+    Private Shared Function NewContact(First As String, Last As String, Email As String) As cls_Contact
+        Dim c As New cls_Contact
+        c.Name_First = First
+        c.Name_Surname = Last
+        c.Data(cls_Contact.ContactField.Email1) = Email
+        c.Company = "Acme"
+        Return c
+    End Function
+
+    <Fact>
+    Public Sub PipelineSavedAndOpenedHoldsTheSameItems()
+        Dim p As New cls_Pipeline
+        Dim a = NewContact("Ann", "Lee", "ann@example.com")
+        Dim b = NewContact("Bob", "Ray", "bob@example.com")
+        b.Journal = "first line" & vbCrLf & "second line"
+        p.ContactAdd(a)
+        p.ContactAdd(b)
+        Dim d As New cls_Opportunity
+        d.Data(1) = "Big deal"
+        p.Opportunities.Add(d.ID, d)
+        Dim file = Path.Combine(Folder, "two.pipeline")
+        Assert.True(p.Save(file), p.ErrorMessage)
+
+        Dim q As New cls_Pipeline
+        Assert.True(q.Load(file), q.ErrorMessage)
+        Assert.Equal(2, q.Contacts.Count)
+        Assert.Equal(1, q.Opportunities.Count)
+        Dim b2 As cls_Contact = q.ContactFind(b.ID)
+        Assert.Equal("Bob", b2.Name_First)
+        Assert.Equal("Ray", b2.Name_Surname)
+        Assert.Equal("bob@example.com", b2.EmailPrimary)
+        Assert.Equal("Acme", b2.Company)
+        Assert.Equal(b.Journal, b2.Journal)
+        Assert.Equal("Big deal", CType(q.Opportunities(d.ID), cls_Opportunity).Data(1))
+    End Sub
+
+    <Fact>
+    Public Sub SaveWithoutAFileNameIsRefused()
+        Dim p As New cls_Pipeline
+        p.ContactAdd(NewContact("Ann", "Lee", ""))
+        Assert.False(p.Save(""))
+        Assert.Equal("No filename.", p.ErrorMessage)
+        Assert.False(p.Load(Path.Combine(Folder, "missing.pipeline")))
+    End Sub
+
+    Private Shared Function FieldOf(f As Form, Index As Integer) As control_Field
+        Dim Found As control_Field = Nothing
+        Dim Walk As Action(Of Control) = Nothing
+        Walk = Sub(c As Control)
+                   For Each child As Control In c.Controls
+                       Dim cf = TryCast(child, control_Field)
+                       If cf IsNot Nothing AndAlso cf.Index = Index Then Found = cf
+                       Walk(child)
+                   Next
+               End Sub
+        Walk(f)
+        Return Found
+    End Function
+
+    <Fact>
+    Public Sub ContactCreatedInTheEditorGoesIntoThePipeline()
+        Current_Pipeline = New cls_Pipeline
+        Dim f As New form_Contact
+        Dim Created As cls_Contact = Nothing
+        AddHandler f.ItemNew, Sub(c) Created = c
+        f.Contact = New cls_Contact
+        f.Show()
+        FieldOf(f, cls_Contact.ContactField.NameFirst).Text = "Ann"
+        FieldOf(f, cls_Contact.ContactField.NameLast).Text = "Lee"
+        FieldOf(f, cls_Contact.ContactField.Company).Text = "Acme"
+        f.AcceptButton.PerformClick()
+        Assert.Equal(DialogResult.OK, f.DialogResult)
+        Assert.NotNull(Created)
+        Assert.True(Current_Pipeline.ContainsContact(Created.ID))
+        Assert.Equal("Ann", Created.Name_First)
+        Assert.Equal("Acme", Created.Company)
+        Assert.True(Current_Pipeline.Dirty)
+    End Sub
+
+    <Fact>
+    Public Sub ContactEditedInTheEditorChangesAndCancelDiscards()
+        Current_Pipeline = New cls_Pipeline
+        Dim a = NewContact("Ann", "Lee", "ann@example.com")
+        Current_Pipeline.ContactAdd(a)
+        Dim f As New form_Contact
+        Dim Edited As cls_Contact = Nothing
+        AddHandler f.ItemEdited, Sub(c) Edited = c
+        f.Contact = a
+        f.Show()
+        Assert.Equal("ann@example.com", FieldOf(f, cls_Contact.ContactField.Email1).Text)
+        FieldOf(f, cls_Contact.ContactField.Email1).Text = "changed@example.com"
+        f.CancelButton.PerformClick()
+        Assert.Equal("ann@example.com", a.EmailPrimary)
+        Assert.Null(Edited)
+
+        f.Contact = a
+        f.Show()
+        FieldOf(f, cls_Contact.ContactField.Email1).Text = "ann.lee@example.com"
+        f.AcceptButton.PerformClick()
+        Assert.Same(a, Edited)
+        Assert.Equal("ann.lee@example.com", CType(Current_Pipeline.ContactFind(a.ID), cls_Contact).EmailPrimary)
+    End Sub
+    ''' <summary>Runs the action and closes the message boxes it opens (a modal box would wait for a click).</summary>
+    Private Shared Sub DismissingDialogs(Act As Action)
+        Dim Before As New List(Of Form)(Application.OpenForms.Cast(Of Form))
+        Dim t As New Timer With {.Interval = 300}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+                                   If Not Before.Contains(f) AndAlso f.Modal Then f.Close()
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            Act()
+        Finally
+            t.Stop()
+        End Try
+    End Sub
+
+    ''' <summary>The activity log that the main window gives the screens, writing in the test folder.</summary>
+    Private Sub UseTestLog()
+        g.Storage.LogDisplay = New control_Log
+        g.Storage.LogDisplay.Open(Path.Combine(Folder, "log.csv"))
+    End Sub
+
+    Private Function SavedPipeline(Name As String, ParamArray People() As cls_Contact) As String
+        Dim p As New cls_Pipeline
+        For Each c In People
+            p.ContactAdd(c)
+        Next
+        Dim file = Path.Combine(Folder, Name & ".pipeline")
+        Assert.True(p.Save(file), p.ErrorMessage)
+        Return file
+    End Function
+
+    <Fact>
+    Public Sub ChangingOneFieldOnManyContactsChangesEachOfThem()
+        Dim p As New cls_Pipeline
+        Dim a = NewContact("Ann", "Lee", ""), b = NewContact("Bob", "Ray", ""), c = NewContact("Cy", "Ode", "")
+        p.ContactAdd(a) : p.ContactAdd(b) : p.ContactAdd(c)
+        p.ContactsChangeField(New ArrayList From {a.ID, b.ID}, cls_Contact.ContactField.Company, "Globex")
+        Assert.Equal("Globex", a.Company)
+        Assert.Equal("Globex", b.Company)
+        Assert.Equal("Acme", c.Company)
+        Assert.True(p.Dirty)
+    End Sub
+
+    <Fact>
+    Public Sub DeletedContactsLeaveThePipeline()
+        UseTestLog()
+        Dim p As New cls_Pipeline
+        Dim a = NewContact("Ann", "Lee", ""), b = NewContact("Bob", "Ray", "")
+        p.ContactAdd(a) : p.ContactAdd(b)
+        Assert.Equal(1, p.ContactsRemove(New ArrayList From {a.ID, "no such key"}))
+        Assert.False(p.ContainsContact(a.ID))
+        Assert.True(p.ContainsContact(b.ID))
+    End Sub
+
+    <Fact>
+    Public Sub PipelinesOpenMergeAndStartNew()
+        Dim first = SavedPipeline("first", NewContact("Ann", "Lee", ""), NewContact("Bob", "Ray", ""))
+        Dim second = SavedPipeline("second", NewContact("Cy", "Ode", ""))
+        Dim p As New cls_Pipeline
+        Assert.True(p.Load(first, True, True))
+        Assert.Equal(2, p.ContactCount)
+        Assert.Equal(first, p.Location)
+        Assert.False(p.Dirty)
+        Assert.Equal(1, p.MergeContacts(New cls_Pipeline(second), False, True))
+        Assert.Equal(3, p.ContactCount)
+        Assert.Equal(0, New cls_Pipeline().ContactCount)
+    End Sub
+
+    <Fact>
+    Public Sub CsvOfTwoRowsImportsTwoContacts()
+        Dim csv = Path.Combine(Folder, "people.csv")
+        File.WriteAllText(csv, "First,Last,Email" & vbCrLf & "Ann,Lee,ann@example.com" & vbCrLf & "Bob,Ray,bob@example.com" & vbCrLf)
+        Current_Pipeline = New cls_Pipeline
+        Dim wizard As New form_Contact_Import
+        wizard.Show()
+        Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Dim reader = CType(wizard.GetType.GetProperty("Control_Import2text1", flags).GetValue(wizard), control_Import2text)
+        reader.LoadFile(csv)
+        Assert.Equal(2, reader.Count)
+        ' The user gives each column its field through the column header.
+        reader.Columns(0).Tag = cls_Contact.ContactField.NameFirst
+        reader.Columns(1).Tag = cls_Contact.ContactField.NameLast
+        reader.Columns(2).Tag = cls_Contact.ContactField.Email1
+        Dim AddToPipeline = wizard.GetType.GetProperty("rbtn_MergeContacts", flags).GetValue(wizard)
+        Dim OnClick = GetType(Control).GetMethod("OnClick", flags)
+        DismissingDialogs(Sub() OnClick.Invoke(AddToPipeline, New Object() {EventArgs.Empty}))
+        Assert.Equal(2, Current_Pipeline.ContactCount)
+        Dim names = Current_Pipeline.Contacts.Values.Cast(Of cls_Contact).Select(Function(c) c.Name_First & " " & c.EmailPrimary).OrderBy(Function(x) x).ToList
+        Assert.Equal({"Ann ann@example.com", "Bob bob@example.com"}, names)
+    End Sub
+
+    <Fact>
+    Public Sub ContactsExportToCsvAndVCard()
+        Dim p As New cls_Pipeline
+        Dim a = NewContact("Ann", "Lee", "ann@example.com"), b = NewContact("Bob", "Ray", "bob@example.com")
+        p.ContactAdd(a) : p.ContactAdd(b)
+        Dim csv = Path.Combine(Folder, "out.csv")
+        Assert.True(p.ExportContacts(csv, ",", New ArrayList From {a.ID, b.ID}))
+        Dim lines = File.ReadAllLines(csv)
+        Assert.Equal(3, lines.Length)
+        Assert.Contains("ann@example.com", lines(1) & lines(2))
+
+        Dim vcf = Path.Combine(Folder, "ann.vcf")
+        Assert.True(a.vCardWrite(vcf))
+        Dim text = File.ReadAllText(vcf)
+        Assert.StartsWith("BEGIN:VCARD", text)
+        Assert.Contains("ann@example.com", text)
+        Assert.False(p.ExportContacts(Path.Combine(Folder, "no such folder", "x.csv"), ",", New ArrayList From {a.ID}))
+    End Sub
+
+    <Fact>
+    Public Sub CutCopyAndPasteMoveContactsBetweenPipelines()
+        Dim source As New cls_Pipeline, target As New cls_Pipeline
+        Dim a = NewContact("Ann", "Lee", ""), b = NewContact("Bob", "Ray", "")
+        source.ContactAdd(a) : source.ContactAdd(b)
+        Assert.Equal(1, source.CopyContacts(New ArrayList From {a.ID}))
+        Assert.Equal(2, source.ContactCount)
+        Assert.Equal(1, target.MergeContacts(g.Clipboard, True, True))
+        Assert.Equal(1, source.CutContacts(New ArrayList From {b.ID}))
+        Assert.Equal(1, source.ContactCount)
+        Assert.Equal(1, target.MergeContacts(g.Clipboard, True, True))
+        Assert.Equal(2, target.ContactCount)
+        Assert.Equal({"Ann", "Bob"}, target.Contacts.Values.Cast(Of cls_Contact).Select(Function(c) c.Name_First).OrderBy(Function(x) x).ToArray)
+    End Sub
+
+    <Fact>
+    Public Sub ContactTextIsCopiedForTheClipboard()
+        Dim a = NewContact("Ann", "Lee", "ann@example.com")
+        a.Data(cls_Contact.ContactField.PhoneWork) = "555-0100"
+        Assert.Contains("Ann Lee", a.Copy4ClipBoard_NameAndPhone)
+        Assert.Contains("555-0100", a.Copy4ClipBoard_NameAndPhone)
+        Assert.Contains("ann@example.com", a.Copy4ClipBoard_Email)
+    End Sub
+
+    <Fact>
+    Public Sub DroppedVCardAndPipelineFilesAddTheirContacts()
+        ' What the list's DragDrop handler does with a dropped .vcf and a dropped .pipeline file.
+        Dim vcf = Path.Combine(Folder, "bob.vcf")
+        Assert.True(NewContact("Bob", "Ray", "bob@example.com").vCardWrite(vcf))
+        Dim pipe = SavedPipeline("dropped", NewContact("Cy", "Ode", ""), NewContact("Di", "Fox", ""))
+        Dim p As New cls_Pipeline
+        Assert.True(p.vCardAddContact(vcf))
+        Assert.Equal(2, p.MergeContacts(New cls_Pipeline(pipe), False, True))
+        Assert.Equal(3, p.ContactCount)
+        Dim bob = p.Contacts.Values.Cast(Of cls_Contact).Single(Function(c) c.Name_First = "Bob")
+        Assert.Equal("Ray", bob.Name_Surname)
+        Assert.Equal("bob@example.com", bob.EmailPrimary)
+        Assert.False(p.vCardAddContact(""))
+    End Sub
+
+    <Fact>
+    Public Sub ShortcutViewsFindRecentAndDueContacts()
+        Dim p As New cls_Pipeline
+        Dim old = NewContact("Old", "One", ""), recent = NewContact("New", "One", ""), later = NewContact("Later", "One", "")
+        old.DateModified = Now.AddDays(-30)
+        recent.DateModified = Now
+        later.DateModified = Now.AddDays(-10)
+        old.NextDate = Today.AddDays(-2)
+        recent.NextDate = Today
+        later.NextDate = Today.AddDays(40)
+        p.ContactAdd(old) : p.ContactAdd(recent) : p.ContactAdd(later)
+        Assert.Equal(recent.ID, p.ContactsRecentlyModified(1)(0))
+        Assert.Equal({old.ID, recent.ID}.OrderBy(Function(x) x), p.ContactsOverdue.Cast(Of String).OrderBy(Function(x) x))
+        Assert.Equal({recent.ID}, p.ContactsBetweenNextStepDates(Today, Today.AddDays(6)).Cast(Of String))
+    End Sub
+    ''' <summary>Starts the cloud stand-in on a free loopback port with its data in the test folder and points the settings at it.</summary>
+    Private Function StartCloud() As Process
+        Dim root = AppDomain.CurrentDomain.BaseDirectory
+        Do Until File.Exists(Path.Combine(root, "Suite.sln"))
+            root = Path.GetDirectoryName(root.TrimEnd(Path.DirectorySeparatorChar))
+        Loop
+        Dim exe = Path.Combine(root, "stubs", "CloudServer", "bin", "Debug", "net48", "CloudServer.exe")
+        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        Dim port = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
+        probe.Stop()
+        Dim server = Process.Start(New ProcessStartInfo("mono", """" & exe & """ " & port & " """ & Path.Combine(Folder, "cloud") & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim settings = CType(GetType(cls_Contact).Assembly.GetType("My.MySettings").GetProperty("Default").GetValue(Nothing), Configuration.ApplicationSettingsBase)
+        settings("Library_Wheelhouse_Web_Services_wheelhouse_services") = "http://127.0.0.1:" & port & "/wheelhouse_services.asmx"
+        For i = 1 To 100
+            Try
+                Using c As New Net.Sockets.TcpClient("127.0.0.1", port)
+                End Using
+                Exit For
+            Catch ex As Net.Sockets.SocketException
+                Threading.Thread.Sleep(100)
+            End Try
+        Next
+        Return server
+    End Function
+
+    <Fact>
+    Public Sub ContactsGoUpToTheCloudAndComeBack()
+        Dim server = StartCloud()
+        Try
+            ' The cloud database itself is made by the administrator program; here through the same client.
+            Dim client As Object = Activator.CreateInstance(GetType(cls_Contact).Assembly.GetType("MinoNix.CloudClientServices.client_services"))
+            Assert.True(client.List_Create("team", "secret", "", "team@example.com"))
+            Dim p As New cls_Pipeline
+            p.ContactAdd(NewContact("Ann", "Lee", "ann@example.com"))
+            p.ContactAdd(NewContact("Bob", "Ray", "bob@example.com"))
+
+            Dim upload As New form_WheelhouseTransferDialog
+            upload.Save2Wheelhouse("", "secret", p)
+            Assert.Equal("A name was not provided.", upload.ErrorMessage)
+            upload = New form_WheelhouseTransferDialog
+            upload.Save2Wheelhouse("team", "secret", p)
+            Assert.Equal("", upload.ErrorMessage)
+
+            ' The @Cloud list's Refresh shows what the cloud database holds.
+            g.Settings.WheelhouseName = "team"
+            g.Settings.WheelhousePassword = "secret"
+            Dim host As New Form
+            Dim view As New control_Cloud_List
+            host.Controls.Add(view)
+            host.Show()
+            view.ListType = cls_WheelhouseItemList.cls_Item.ItemType.Contact
+            Click(FriendMember(Of Object)(view, "rbtn_Display_Refresh"))
+            Assert.Equal(2, CloudContactList.Items.Count)
+            Assert.Equal(2, view.Count)
+
+            Dim download As New form_WheelhouseTransferDialog
+            Dim q As New cls_Pipeline
+            download.LoadFromWheelhouse("team", "secret", q)
+            Assert.Equal(2, q.ContactCount)
+            Dim ann = q.Contacts.Values.Cast(Of cls_Contact).Single(Function(c) c.Name_First = "Ann")
+            Assert.Equal("ann@example.com", ann.EmailPrimary)
+            Assert.Equal("Acme", ann.Company)
+        Finally
+            server.Kill()
+        End Try
+    End Sub
+    <Fact>
+    Public Sub NextStepDateIsKeptAndFound()
+        Dim a = NewContact("Ann", "Lee", "")
+        a.NextDate = Today.AddDays(3)
+        a.Journal_Add_Entry("Changed Next Date for contact", "Set to " & a.NextDate.ToLongDateString, Now, 0)
+        Dim q As New cls_Pipeline
+        Assert.True(q.Load(SavedPipeline("next", a, NewContact("Bob", "Ray", ""))))
+        Dim a2 As cls_Contact = q.ContactFind(a.ID)
+        Assert.Equal(Today.AddDays(3), a2.NextDate.Date)
+        Assert.Contains("Set to " & a.NextDate.ToLongDateString, a2.Journal)
+        Assert.Equal({a.ID}, q.ContactsBetweenNextStepDates(Today, Today.AddDays(6)).Cast(Of String))
+    End Sub
+
+    <Fact>
+    Public Sub TheEditorShowsTheFieldsAsTheTemplateLabelsThem()
+        Dim f As New form_Contact
+        f.Set_Labels()
+        f.IsNew = False
+        f.Display_Item(NewContact("Ann", "Lee", "ann@example.com"))
+        Assert.Equal(g.Contact_Template.Label(cls_Contact.ContactField.Company), FieldOf(f, cls_Contact.ContactField.Company).Label)
+        Assert.Equal("Acme", FieldOf(f, cls_Contact.ContactField.Company).Text)
+        Assert.Null(FieldOf(f, cls_Contact.ContactField.Links))
+    End Sub
+    Private Function HostedContactDisplay() As control_Contact_Display
+        UseTestLog()
+        Dim host As New Form
+        Dim c As New control_Contact_Display
+        host.Controls.Add(c)
+        host.Show()
+        Return c
+    End Function
+
+    <Fact>
+    Public Sub TheContactsScreenOpensMergesAndStartsPipelines()
+        Dim first = SavedPipeline("first", NewContact("Ann", "Lee", ""), NewContact("Bob", "Ray", ""))
+        Dim second = SavedPipeline("second", NewContact("Cy", "Ode", ""))
+        Dim screen = HostedContactDisplay()
+        Current_Pipeline = New cls_Pipeline
+        screen.Pipeline_Open(first)
+        screen.Display_Items()
+        Assert.Equal(2, screen.ListView_Items.Items.Count)
+        screen.Pipeline_Merge(New String() {second})
+        Assert.Equal(3, Current_Pipeline.ContactCount)
+        Assert.Equal(3, screen.ListView_Items.Items.Count)
+        Current_Pipeline.Dirty = False
+        screen.Pipeline_New()
+        Assert.Equal(0, screen.ListView_Items.Items.Count)
+    End Sub
+
+    <Fact>
+    Public Sub FilesDroppedOnTheContactsListAddTheirContacts()
+        Dim vcf = Path.Combine(Folder, "bob.vcf")
+        Assert.True(NewContact("Bob", "Ray", "bob@example.com").vCardWrite(vcf))
+        Dim pipe = SavedPipeline("dropped", NewContact("Cy", "Ode", ""), NewContact("Di", "Fox", ""))
+        Dim screen = HostedContactDisplay()
+        Current_Pipeline = New cls_Pipeline
+        Dim drop As New DataObject(DataFormats.FileDrop, New String() {vcf, pipe, Path.Combine(Folder, "notes.txt")})
+        Dim args As New DragEventArgs(drop, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)
+        GetType(Control).GetMethod("OnDragDrop", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(screen.ListView_Items, New Object() {args})
+        Assert.Equal(3, Current_Pipeline.ContactCount)
+        Assert.Equal(3, screen.ListView_Items.Items.Count)
+    End Sub
+    Private Shared Function FriendMember(Of T)(Owner As Object, Name As String) As T
+        Return CType(Owner.GetType.GetProperty(Name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Owner), T)
+    End Function
+
+    Private Shared Sub Click(Item As Object)
+        Dim raise = Item.GetType.GetMethod("RaiseClick")
+        If raise IsNot Nothing Then
+            raise.Invoke(Item, Nothing)
+        Else
+            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Item, New Object() {EventArgs.Empty})
+        End If
+    End Sub
+
+    <Fact>
+    Public Sub NextStepDateChosenOnTheScreenGoesToTheSelectedContacts()
+        Dim a = NewContact("Ann", "Lee", ""), b = NewContact("Bob", "Ray", "")
+        Dim screen = HostedContactDisplay()
+        Current_Pipeline = New cls_Pipeline
+        screen.Pipeline_Open(SavedPipeline("nextstep", a, b))
+        screen.Display_Items()
+        screen.SelectItems(New ArrayList From {a.ID})
+        Dim Day = Today.AddDays(5)
+        Dim Calendar = FriendMember(Of Object)(screen, "MonthCalendarItem1")
+        Calendar.SelectedDate = Day
+        Assert.Equal(Day, Current_Pipeline.ContactFind(a.ID).NextDate.Date)
+        Assert.Contains("Set to " & Day.ToLongDateString, Current_Pipeline.ContactFind(a.ID).Journal)
+        Assert.False(Current_Pipeline.ContactFind(b.ID).HasNextDate)
+    End Sub
+
+    <Fact>
+    Public Sub UnlockingRecordsDeletesTheirLockFiles()
+        Dim a = NewContact("Ann", "Lee", "")
+        Current_Pipeline = New cls_Pipeline
+        Current_Pipeline.Load(SavedPipeline("locked", a))
+        Dim lockFile = Path.Combine(Folder, a.ID & "." & Current_Pipeline.WindowName & ".pipelinelock")
+        File.WriteAllText(lockFile, "someone")
+        Dim manager As New form_LockManager
+        manager.Show()
+        Dim list = FriendMember(Of ListView)(manager, "ListViewEx1")
+        Assert.Equal(1, list.Items.Count)
+        Assert.StartsWith("Lee", list.Items(0).Text)
+        list.Items(0).Checked = True
+        DismissingDialogs(Sub() Click(FriendMember(Of Object)(manager, "rbtn_UnlockSelected")))
+        Assert.False(File.Exists(lockFile))
+        Assert.Equal(0, list.Items.Count)
+    End Sub
+End Class
