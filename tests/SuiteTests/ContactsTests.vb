@@ -229,17 +229,24 @@ Public Class ContactsTests
 
     <Fact>
     Public Sub CutCopyAndPasteMoveContactsBetweenPipelines()
-        Dim source As New cls_Pipeline, target As New cls_Pipeline
         Dim a = NewContact("Ann", "Lee", ""), b = NewContact("Bob", "Ray", "")
-        source.ContactAdd(a) : source.ContactAdd(b)
-        Assert.Equal(1, source.CopyContacts(New ArrayList From {a.ID}))
-        Assert.Equal(2, source.ContactCount)
-        Assert.Equal(1, target.MergeContacts(g.Clipboard, True, True))
-        Assert.Equal(1, source.CutContacts(New ArrayList From {b.ID}))
-        Assert.Equal(1, source.ContactCount)
-        Assert.Equal(1, target.MergeContacts(g.Clipboard, True, True))
-        Assert.Equal(2, target.ContactCount)
-        Assert.Equal({"Ann", "Bob"}, target.Contacts.Values.Cast(Of cls_Contact).Select(Function(c) c.Name_First).OrderBy(Function(x) x).ToArray)
+        Dim screen = HostedContactDisplay()
+        Current_Pipeline = New cls_Pipeline
+        screen.Pipeline_Open(SavedPipeline("source", a, b))
+        screen.Display_Items()
+        screen.SelectItems(New ArrayList From {a.ID})
+        Click(FriendMember(Of Object)(screen, "rbtn_Action_Copy1"))
+        Assert.Equal(2, Current_Pipeline.ContactCount)
+        screen.SelectItems(New ArrayList From {b.ID})
+        Click(FriendMember(Of Object)(screen, "rbtn_Action_Cut1"))
+        Assert.Equal(1, Current_Pipeline.ContactCount)
+        Assert.Equal(1, screen.ListView_Items.Items.Count)
+
+        Current_Pipeline.Dirty = False
+        screen.Pipeline_New()
+        Click(FriendMember(Of Object)(screen, "rbtn_Action_Paste1"))
+        Assert.Equal({"Bob"}, Current_Pipeline.Contacts.Values.Cast(Of cls_Contact).Select(Function(c) c.Name_First).ToArray)
+        Assert.Equal(1, screen.ListView_Items.Items.Count)
     End Sub
 
     <Fact>
@@ -281,6 +288,23 @@ Public Class ContactsTests
         Assert.Equal(recent.ID, p.ContactsRecentlyModified(1)(0))
         Assert.Equal({old.ID, recent.ID}.OrderBy(Function(x) x), p.ContactsOverdue.Cast(Of String).OrderBy(Function(x) x))
         Assert.Equal({recent.ID}, p.ContactsBetweenNextStepDates(Today, Today.AddDays(6)).Cast(Of String))
+    End Sub
+
+    <Fact>
+    Public Sub TheOverdueShortcutShowsOnlyOverdueContacts()
+        Dim late = NewContact("Late", "One", ""), fine = NewContact("Fine", "One", "")
+        late.NextDate = Today.AddDays(-3)
+        fine.NextDate = Today.AddDays(30)
+        Dim screen = HostedContactDisplay()
+        Current_Pipeline = New cls_Pipeline
+        screen.Pipeline_Open(SavedPipeline("due", late, fine))
+        screen.Display_Items()
+        Assert.Equal(2, screen.ListView_Items.Items.Count)
+        Click(FriendMember(Of Object)(screen, "rbtn_Shortcut_Next_Overdue"))
+        Assert.Equal(1, screen.ListView_Items.Items.Count)
+        Assert.Equal(late.ID, CStr(screen.ListView_Items.Items(0).Tag))
+        Click(FriendMember(Of Object)(screen, "rbtn_Shortcut_Reset"))
+        Assert.Equal(2, screen.ListView_Items.Items.Count)
     End Sub
     ''' <summary>Starts the cloud stand-in on a free loopback port with its data in the test folder and points the settings at it.</summary>
     Private Function StartCloud() As Process
