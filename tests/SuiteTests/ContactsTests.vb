@@ -414,6 +414,9 @@ Public Class ContactsTests
         screen.Pipeline_Open(first)
         screen.Display_Items()
         Assert.Equal(2, screen.ListView_Items.Items.Count)
+        ' A file that cannot be opened leaves the open pipeline as it was.
+        DismissingDialogs(Sub() screen.Pipeline_Open(Path.Combine(Folder, "missing.pipeline")))
+        Assert.Equal(2, Current_Pipeline.ContactCount)
         screen.Pipeline_Merge(New String() {second})
         Assert.Equal(3, Current_Pipeline.ContactCount)
         Assert.Equal(3, screen.ListView_Items.Items.Count)

@@ -1556,11 +1556,6 @@ Namespace MinoNix
             Return False
         End If
 
-        ' *** Clear Pipeline ***
-        If ClearDeals = True Then Opportunities = New Hashtable
-
-        If ClearContacts = True Then Contacts = New Hashtable
-
         '   Log in autosave
         AutoSaveDelcined4ThisPipeline = False
 
@@ -1578,6 +1573,11 @@ Namespace MinoNix
                 Me.Location = FileNamePath_or_XMLString
             End If
         End If
+
+        ' *** Clear Pipeline *** (only once the file was read, so a failed open keeps what is open)
+        If ClearDeals = True Then Opportunities = New Hashtable
+
+        If ClearContacts = True Then Contacts = New Hashtable
 
         ' *** Read status - did it work? ***
         fLoadPipeline = True
