@@ -416,25 +416,25 @@ Partial Public Class control_Calling
             ' Save addresses to the item.
 
 
-            .set_Data(cls_Contact.Fields.Address_1, TextBox_Address_1.Text)
-            .set_Data(cls_Contact.Fields.Address_2, TextBox_Address2.Text)
-            .set_Data(cls_Contact.Fields.City, TextBox_City.Text)
-            .set_Data(cls_Contact.Fields.Region, cbo_Region.Text)
-            .set_Data(cls_Contact.Fields.PostalCode, TextBox_PostalCode.Text)
+            .Data(cls_Contact.Fields.Address_1) = TextBox_Address_1.Text
+            .Data(cls_Contact.Fields.Address_2) = TextBox_Address2.Text
+            .Data(cls_Contact.Fields.City) = TextBox_City.Text
+            .Data(cls_Contact.Fields.Region) = cbo_Region.Text
+            .Data(cls_Contact.Fields.PostalCode) = TextBox_PostalCode.Text
 
             ' SelectedItem is used rather than Text, so only a country chosen from the list is
             ' saved. With no selection, Nothing is passed.
-            .set_Data(cls_Contact.Fields.Country, cbo_Country.SelectedItem)
-            .set_Data(cls_Contact.Fields.Company_Name, TextBox_Company.Text)
-            .set_Data(cls_Contact.Fields.Role_Title, TextBox_Role_Title.Text)
+            .Data(cls_Contact.Fields.Country) = cbo_Country.SelectedItem
+            .Data(cls_Contact.Fields.Company_Name) = TextBox_Company.Text
+            .Data(cls_Contact.Fields.Role_Title) = TextBox_Role_Title.Text
 
-            .set_Data(cls_Contact.Fields.Email_1, TextBox_DropEmail.Text)
+            .Data(cls_Contact.Fields.Email_1) = TextBox_DropEmail.Text
 
-            .set_Data(cls_Contact.Fields.Phone_Business_1, TextBox_Phone.Text)
-            .set_Data(cls_Contact.Fields.Phone_Mobile_1, TextBox_Mobile.Text)
-            .set_Data(cls_Contact.Fields.Phone_Home_1, TextBox_HomePhone.Text)
+            .Data(cls_Contact.Fields.Phone_Business_1) = TextBox_Phone.Text
+            .Data(cls_Contact.Fields.Phone_Mobile_1) = TextBox_Mobile.Text
+            .Data(cls_Contact.Fields.Phone_Home_1) = TextBox_HomePhone.Text
 
-            .set_Data(cls_Contact.Fields.Common_IM_Skype_Name, TextBox_SkypeName.Text)
+            .Data(cls_Contact.Fields.Common_IM_Skype_Name) = TextBox_SkypeName.Text
 
             ' Save progress and rating.
             .Progress = sld_Progress.Value
@@ -448,18 +448,18 @@ Partial Public Class control_Calling
 
             ' Save next step and follow up due date on form.
 
-            .set_Data(Control_Field_NextStep.Index, Control_Field_NextStep.Text)
-            .set_Data(Control_FieldNextDate.Index, Control_FieldNextDate.Text)
+            .Data(Control_Field_NextStep.Index) = Control_Field_NextStep.Text
+            .Data(Control_FieldNextDate.Index) = Control_FieldNextDate.Text
 
             'Save owner of contact on form if there is one.
-            .set_Data(Control_Field_Owner1.Index, Control_Field_Owner1.Text)
+            .Data(Control_Field_Owner1.Index) = Control_Field_Owner1.Text
 
             .Journal = Control_JournalZero.Text
             .Journal1 = Control_JournalOne.Text
             .Journal2 = Control_JournalTwo.Text
 
-            ' The "^" separator must match the one used by get_KeyWords in _Display_Item.
-            .set_KeyWords("^", Control_FieldKeywords.Text)
+            ' The "^" separator must match the one used by KeyWords in _Display_Item.
+            .KeyWords("^") = Control_FieldKeywords.Text
 
             .Links = Control_Links_Display2.Links
 
@@ -609,10 +609,10 @@ Partial Public Class control_Calling
 
         Try
 
-            TextBox_Phone.Text = TheItem.get_Data(cls_Contact.Fields.Phone_Business_1)
-            TextBox_Mobile.Text = TheItem.get_Data(cls_Contact.Fields.Phone_Mobile_1)
-            TextBox_HomePhone.Text = TheItem.get_Data(cls_Contact.Fields.Phone_Home_1)
-            TextBox_SkypeName.Text = TheItem.get_Data(cls_Contact.Fields.Common_IM_Skype_Name)
+            TextBox_Phone.Text = TheItem.Data(cls_Contact.Fields.Phone_Business_1)
+            TextBox_Mobile.Text = TheItem.Data(cls_Contact.Fields.Phone_Mobile_1)
+            TextBox_HomePhone.Text = TheItem.Data(cls_Contact.Fields.Phone_Home_1)
+            TextBox_SkypeName.Text = TheItem.Data(cls_Contact.Fields.Common_IM_Skype_Name)
 
         Catch ex As Exception
 
@@ -620,20 +620,20 @@ Partial Public Class control_Calling
 
         Try
 
-            TextBox_Address_1.Text = TheItem.get_Data(cls_Contact.Fields.Address_1)
+            TextBox_Address_1.Text = TheItem.Data(cls_Contact.Fields.Address_1)
 
-            TextBox_Address2.Text = TheItem.get_Data(cls_Contact.Fields.Address_2)
+            TextBox_Address2.Text = TheItem.Data(cls_Contact.Fields.Address_2)
 
-            TextBox_City.Text = TheItem.get_Data(cls_Contact.Fields.City)
+            TextBox_City.Text = TheItem.Data(cls_Contact.Fields.City)
 
-            cbo_Region.Text = TheItem.get_Data(cls_Contact.Fields.Region)
+            cbo_Region.Text = TheItem.Data(cls_Contact.Fields.Region)
 
-            TextBox_PostalCode.Text = TheItem.get_Data(cls_Contact.Fields.PostalCode)
+            TextBox_PostalCode.Text = TheItem.Data(cls_Contact.Fields.PostalCode)
 
             Dim intIndex As Int32
             Dim strCountry As String
 
-            strCountry = TheItem.get_Data(cls_Contact.Fields.Country)
+            strCountry = TheItem.Data(cls_Contact.Fields.Country)
             cbo_Country.SelectedIndex = -1
 
 
@@ -659,9 +659,9 @@ Partial Public Class control_Calling
 
         Try
 
-            Control_Field_NextStep.Text = TheItem.get_Data(Control_Field_NextStep.Index)
-            Control_FieldNextDate.Text = TheItem.get_Data(Control_FieldNextDate.Index)
-            Control_Field_Owner1.Text = TheItem.get_Data(Control_Field_Owner1.Index)
+            Control_Field_NextStep.Text = TheItem.Data(Control_Field_NextStep.Index)
+            Control_FieldNextDate.Text = TheItem.Data(Control_FieldNextDate.Index)
+            Control_Field_Owner1.Text = TheItem.Data(Control_Field_Owner1.Index)
 
         Catch ex As Exception
 
@@ -669,9 +669,9 @@ Partial Public Class control_Calling
 
         Try
 
-            TextBox_Company.Text = TheItem.get_Data(cls_Contact.Fields.Company_Name)
-            TextBox_DropEmail.Text = TheItem.get_Data(cls_Contact.Fields.Email_1)
-            TextBox_Role_Title.Text = TheItem.get_Data(cls_Contact.Fields.Role_Title)
+            TextBox_Company.Text = TheItem.Data(cls_Contact.Fields.Company_Name)
+            TextBox_DropEmail.Text = TheItem.Data(cls_Contact.Fields.Email_1)
+            TextBox_Role_Title.Text = TheItem.Data(cls_Contact.Fields.Role_Title)
 
         Catch ex As Exception
 
@@ -688,7 +688,7 @@ Partial Public Class control_Calling
         End Try
 
         ' Keywords and links are outside any Try, so exceptions here reach the caller.
-        Control_FieldKeywords.Text = TheItem.get_KeyWords("^")
+        Control_FieldKeywords.Text = TheItem.KeyWords("^")
 
         Control_Links_Display2.Links = TheItem.Links
 
