@@ -7,7 +7,7 @@ Namespace MinoNix
 Partial Public Class form_WordManager
     Inherits DevComponents.DotNetBar.Office2007RibbonForm
 
-    Friend WithEvents Control_Browser1 As Library.control_Browser
+    Friend WithEvents Control_Browser1 As MinoNix.control_Browser
     Friend WithEvents TabItem_Browser As DevComponents.DotNetBar.TabItem
     Friend WithEvents ribbonControl1 As DevComponents.DotNetBar.RibbonControl
     Friend WithEvents buttonStyleCustom As DevComponents.DotNetBar.ColorPickerDropDown
@@ -24,7 +24,7 @@ Partial Public Class form_WordManager
     Friend WithEvents TabControl1 As DevComponents.DotNetBar.TabControl
     Friend WithEvents TabItem_Editor As DevComponents.DotNetBar.TabItem
     Friend WithEvents TabItem_DataSource As DevComponents.DotNetBar.TabItem
-    Friend WithEvents pipeline_All As Library.control_Pipeline_Display
+    Friend WithEvents pipeline_All As control_Pipeline_Display
     Friend WithEvents RibbonTabItem_Records As DevComponents.DotNetBar.RibbonTabItem
     Friend WithEvents ribbonTab_Home As DevComponents.DotNetBar.RibbonTabItem
     Friend WithEvents chk_Mailing_Options_PageBreak As DevComponents.DotNetBar.CheckBoxItem
@@ -37,7 +37,7 @@ Partial Public Class form_WordManager
     ''' <summary>
     ''' This record supplies the field text in record mode.
     ''' </summary>
-    Private m_Current_Opp As Library.cls_Opportunity
+    Private m_Current_Opp As cls_Opportunity
     ''' <summary>
     ''' This value is shown in brackets in the window caption.
     ''' </summary>
@@ -62,7 +62,7 @@ Partial Public Class form_WordManager
 
 
 #Region " Form Load / Close "
-    Private Sub form_WordManager_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub form_WordManager_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         '****************************************************************************************************************
         ' Inputs: Form closing event arguements
         ' Returns: None
@@ -76,7 +76,7 @@ Partial Public Class form_WordManager
         If Current_Pipeline.Dirty = True Then Current_Pipeline.Save()
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '****************************************************************************************************************
         ' Inputs: Form load event arguements
         ' Returns: None
@@ -98,12 +98,6 @@ Partial Public Class form_WordManager
         ' is shown at the end, already maximised.
         Visible = False
         pipeline_All.ProgressBar = ProgressBarItem1
-        ' Labels are reloaded only when a template path is set. Otherwise pipeline_All gets
-        ' g.Labels as they already are.
-        If g.Settings.TemplatePath <> "" Then  'Added 9/2/06
-            g.Labels.Load(g.Settings.TemplatePath)
-        End If 'Added 9/2/06
-        pipeline_All.Labels = g.Labels
 
         _Setup_Template_Info()
 
@@ -120,8 +114,6 @@ Partial Public Class form_WordManager
         'Merge into the Sales Pipeline item tab
         pipeline_All.Merge_Container_Items.MergeIntoRibbonTabItemName = RibbonTabItem_Records.Name
         pipeline_All.Merge_Container_Items.MergeRibbonBars(Me.ribbonControl1)
-        pipeline_All.Merge_Container_File.MergeIntoRibbonTabItemName = RibbonTabItem_Records.Name
-        pipeline_All.Merge_Container_File.MergeRibbonBars(Me.ribbonControl1)
         'Merge the Community tab into the browser ribbon item tab.
         Control_Browser1.RibbonBarMergeContainer_Buttons.MergeIntoRibbonTabItemName = RibbonTabItem_Community.Name
         Control_Browser1.RibbonBarMergeContainer_Buttons.MergeRibbonBars(Me.ribbonControl1)
@@ -149,7 +141,7 @@ Partial Public Class form_WordManager
 
 #Region " Ribbon Control Events "
 
-    Private Sub ribbonControl1_SelectedRibbonTabChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ribbonControl1_SelectedRibbonTabChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ribbonControl1.SelectedRibbonTabChanged
         '******************************************************************************************************************
         ' Inputs: A Tab item is clicked 
         ' Returns: None
@@ -165,9 +157,9 @@ Partial Public Class form_WordManager
                 ' from 0. A RecordIndex of 3 selects Items(2). The empty Catch hides an index past
                 ' the end of a shorter list.
                 If pipeline_All.RecordIndex > 0 Then
-                    pipeline_All.ActiveControl = pipeline_All.ListView_Items
-                    pipeline_All.ListView_Items.SelectedItems.Clear()
-                    pipeline_All.ListView_Items.Items(pipeline_All.RecordIndex - 1).Selected = True
+                    pipeline_All.ActiveControl = pipeline_All.ListViewEx1
+                    pipeline_All.ListViewEx1.SelectedItems.Clear()
+                    pipeline_All.ListViewEx1.Items(pipeline_All.RecordIndex - 1).Selected = True
                 End If
             Catch
             End Try
@@ -187,14 +179,14 @@ Partial Public Class form_WordManager
 
     ' ---------------------------------------------------------------------------------------------------------------------------
 #Region " Pipeline Input Control Events "
-    Private Sub pipeline_All_Item_Deleted(ByVal ItemKeys As System.Collections.ArrayList)
+    Private Sub pipeline_All_Item_Deleted(ByVal ItemKeys As System.Collections.ArrayList) Handles pipeline_All.Item_Deleted
         ' After a delete or refresh the first list position is selected, and the record count
         ' display is updated.
         pipeline_All.Record_By_Index(0)
         _Update_Mailing_Records_Info()
     End Sub
 
-    Private Sub pipeline_All_ListRefreshed()
+    Private Sub pipeline_All_ListRefreshed() Handles pipeline_All.ListRefreshed
         '****************************************************************************************************************
         ' Inputs: List of opportunites have been refreshed.
         ' Returns: None
@@ -206,7 +198,7 @@ Partial Public Class form_WordManager
         _Update_Mailing_Records_Info()
     End Sub
 
-    Private Sub pipeline_All_ItemClicked(ByVal TabName As System.Collections.ArrayList)
+    Private Sub pipeline_All_ItemClicked(ByVal TabName As System.Collections.ArrayList) Handles pipeline_All.ItemClicked
         '****************************************************************************************************************
         ' Inputs: One item in the list is clicked.
         ' Returns: None
@@ -218,7 +210,7 @@ Partial Public Class form_WordManager
         _Update_Mailing_Records_Info()
     End Sub
 
-    Private Sub pipeline_All_Opportunity_Changed(ByVal ChangedOpportunity As Library.cls_Opportunity)
+    Private Sub pipeline_All_Opportunity_Changed(ByVal ChangedOpportunity As cls_Opportunity) Handles pipeline_All.Item_Changed
         '****************************************************************************************************************
         ' Inputs: the opportunity has been changed.
         ' Returns: None
@@ -226,10 +218,10 @@ Partial Public Class form_WordManager
         ' Effects: The current opportunity is selected in the list view.
         ' Notes:
         '****************************************************************************************************************
-        pipeline_All.ListView_Items.SelectedItems.Clear()
-        ActiveControl = pipeline_All.ListView_Items
+        pipeline_All.ListViewEx1.SelectedItems.Clear()
+        ActiveControl = pipeline_All.ListViewEx1
         ' Nothing is selected when RecordIndex is 0.
-        If pipeline_All.RecordIndex > 0 Then pipeline_All.ListView_Items.Items(pipeline_All.RecordIndex - 1).Selected = True
+        If pipeline_All.RecordIndex > 0 Then pipeline_All.ListViewEx1.Items(pipeline_All.RecordIndex - 1).Selected = True
     End Sub
 #End Region
 
@@ -242,7 +234,7 @@ Partial Public Class form_WordManager
     ''' Each button's Tag holds the editor command name passed to wpaProcess. A sender that is not a
     ''' ButtonItem ends in the empty Catch, and nothing happens.
     ''' </summary>
-    Private Sub Home_Start_Event_Handler(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbtn_Home_Clipboard_Paste.Click, rbtn_Home_Clipboard_Cut.Click, rbtn_Home_Clipboard_Copy.Click
+    Private Sub Home_Start_Event_Handler(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbtn_Home_Clipboard_Paste.Click, rbtn_Home_Clipboard_Cut.Click, rbtn_Home_Clipboard_Copy.Click, rbtn_Home_File_Open.Click, rbtn_Home_File_Open1.Click, rbtn_Home_File_Save.Click, rbtn_Home_File_SaveAs.Click, rbtn_Home_File_Close.Click, rbtn_Home_File_Print.Click, rbtn_Home_File_Preview.Click, rbtn_File_New.Click, rbtn_File_Open.Click, rbtn_File_Save.Click, rbtn_File_SaveAs.Click, rbtn_File_Print.Click, rbtn_File_Close.Click, rbtn_QAT_Save.Click, rbtn_QAT_New.Click, rbtn_Home_Format_Bullet.Click, rbtn_Home_Format_Paragraph.Click, rbtn_Home_Search_Find.Click, rbtn_Home_Search_Replace.Click, rbtn_Home_Page_PrintSetup.Click, rbtn_Home_Page_Size.Click
         '******************************************************************************************************************
         ' Inputs: A ToolStripButton in the Home ribbon tab.
         ' Returns: Nothing
@@ -260,7 +252,7 @@ Partial Public Class form_WordManager
 #End Region
 
 #Region " Ribbon Home tab - Window Area "
-    Private Sub rbtn_File_Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rbtn_File_Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_File_Exit.Click
 
         Me.Close()
 
@@ -268,7 +260,7 @@ Partial Public Class form_WordManager
 #End Region
 
 #Region " Ribbon Insert tab - Tables, Illustuations, Links, Header & Footer Areas "
-    Private Sub Insert_Event_Handler(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Insert_Event_Handler(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbtn_Insert_Text_Date.Click, rbtn_Insert_Text_Time.Click, rbtn_Insert_Text_Hyperlink.Click, rbtn_Insert_Items_Table.Click, rbtn_Insert_Items_Picture.Click, rbtn_Insert_Items_Header.Click
         '******************************************************************************************************************
         ' Inputs: A ToolStripButton in the Home ribbon tab.
         ' Returns: Nothing
@@ -284,13 +276,13 @@ Partial Public Class form_WordManager
         End Try
     End Sub
 
-    Private Sub rbtn_Insert_Break_Page_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rbtn_Insert_Break_Page_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Insert_Break_Page.Click
         editor.Memo.TextCursor.InputPagebreak()
         ' The document is reformatted so the new break shows immediately.
         editor.Reformat()
     End Sub
 
-    Private Sub rbtn_Insert_Break_Section_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rbtn_Insert_Break_Section_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Insert_Break_Section.Click
         '******************************************************************************************************************
         ' Inputs: A section break
         ' Returns: Nothing
@@ -319,7 +311,7 @@ Partial Public Class form_WordManager
             pipeline_All.ShowMessage("Save Pipeline...", "There was an error: " + Current_Pipeline.ErrorMessage)
             MessageBoxEx.Show(Current_Pipeline.ErrorMessage, "Save Pipeline...", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Else
-            pipeline_All.ShowMessage("Save Pipeline...", "Saved the pipeline: " + Current_Pipeline.Location, Current_Pipeline.Summary(0))
+            pipeline_All.ShowMessage("Save Pipeline...", "Saved the pipeline: " + Current_Pipeline.Location)
         End If
     End Sub
 
@@ -366,7 +358,7 @@ Partial Public Class form_WordManager
 #End Region
 
 #Region " Ribbon Mailing Records and Options "
-    Private Sub rbtn_Mailing_DataRecords_Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rbtn_Mailing_DataRecords_Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Mailing_DataRecords_Next.Click
         ' Forces record mode before stepping, so the fields show the chosen record's data rather
         ' than labels.
         chk_Mailing_Options_Records.Checked = True
@@ -374,22 +366,22 @@ Partial Public Class form_WordManager
         _Visible_Record_Field_Update(pipeline_All.RecordIndex)
     End Sub
 
-    Private Sub rbtn_Mailing_DataRecords_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rbtn_Mailing_DataRecords_Back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Mailing_DataRecords_Back.Click
         chk_Mailing_Options_Records.Checked = True
         m_Current_Opp = pipeline_All.Record_By_Increment(-1)
         _Visible_Record_Field_Update(pipeline_All.RecordIndex)
     End Sub
 
-    Private Sub rbtn_Mailing_DataRecords_First_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rbtn_Mailing_DataRecords_First_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Mailing_DataRecords_First.Click
         chk_Mailing_Options_Records.Checked = True
         m_Current_Opp = pipeline_All.Record_By_Index(0)
         _Visible_Record_Field_Update(pipeline_All.RecordIndex)
     End Sub
 
-    Private Sub rbtn_Mailing_DataRecords_Last_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rbtn_Mailing_DataRecords_Last_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Mailing_DataRecords_Last.Click
         chk_Mailing_Options_Records.Checked = True
         ' The last record is Count - 1 because Record_By_Index is 0-based.
-        m_Current_Opp = pipeline_All.Record_By_Index(pipeline_All.ListView_Items.Items.Count - 1)
+        m_Current_Opp = pipeline_All.Record_By_Index(pipeline_All.ListViewEx1.Items.Count - 1)
         _Visible_Record_Field_Update(pipeline_All.RecordIndex)
     End Sub
 
@@ -402,13 +394,8 @@ Partial Public Class form_WordManager
         ' Notes:
         '******************************************************************************************************************
         If m_Current_Opp Is Nothing Then Exit Sub
-        ' Fields are numbered from 1 up to Count_Visible_Data_Items inclusive. With a count of 5,
-        ' MergeText runs five times, for fields 1 to 5.
-        Dim FieldNum As Integer = 1
-        Do While FieldNum <= cls_Opportunity.Count_Visible_Data_Items
-            editor.Memo.MergeText(m_Current_Opp.Data(FieldNum))
-            FieldNum += 1
-        Loop
+        ' Every field is merged; OnFieldGetText fills each from m_Current_Opp.
+        editor.Memo.MergeText("")
 
         ' Hides the special text while record mode is on, so only merged record values show.
         editor.CurrMemo.SpecialTextAttr(CType(2, WPDynamic.SpecialTextSel)).Hidden = chk_Mailing_Options_Records.Checked
@@ -417,7 +404,7 @@ Partial Public Class form_WordManager
         ' Update the display count
         Try
             ' Shows position over list size, for example "3/12".
-            lbl_Mailing_DataRecords_Count.Text = RecordIndex.ToString() & "/" & pipeline_All.ListView_Items.Items.Count
+            lbl_Mailing_DataRecords_Count.Text = RecordIndex.ToString() & "/" & pipeline_All.ListViewEx1.Items.Count
         Catch ex As Exception
             lbl_Mailing_DataRecords_Count.Text = "No records"
         End Try
@@ -426,7 +413,7 @@ Partial Public Class form_WordManager
 
     End Sub
 
-    Private Sub chk_Mailing_Options_Records_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chk_Mailing_Options_Records_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chk_Mailing_Options_Records.Click
         If chk_Mailing_Options_Records.Checked = True Then
             editor.CurrMemo.SpecialTextAttr(CType(8, WPDynamic.SpecialTextSel))
             editor.CurrMemo.SpecialTextAttr(CType(2, WPDynamic.SpecialTextSel)).Hidden = True
@@ -437,7 +424,7 @@ Partial Public Class form_WordManager
         _Visible_Record_Field_Update(pipeline_All.RecordIndex)
     End Sub
 
-    Private Sub chk_Mailing_Options_Records_CheckedChanging(ByVal sender As Object, ByVal e As DevComponents.DotNetBar.CheckBoxChangeEventArgs)
+    Private Sub chk_Mailing_Options_Records_CheckedChanging(ByVal sender As Object, ByVal e As DevComponents.DotNetBar.CheckBoxChangeEventArgs) Handles chk_Mailing_Options_Records.CheckedChanging
         ' Nothing is checked before Count, because Count on Nothing would throw. Cancelling keeps
         ' the checkbox in its previous state when there are no records.
         If Current_Pipeline.Opportunities Is Nothing Then
@@ -449,7 +436,7 @@ Partial Public Class form_WordManager
         End If
     End Sub
 
-    Private Sub Bottom_Button_Commands(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Bottom_Button_Commands(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbtn_Bottom_Zoom100.Click, rbtn_Bottom_FullPage.Click, rbtn_Bottom_PageWidth.Click, rbtn_Bottom_DoublePage.Click, rbtn_Bottom_Thumbnails.Click
         '******************************************************************************************************************
         ' Inputs: A ToolStripButton in the Home ribbon tab.
         ' Returns: Nothing
@@ -470,7 +457,7 @@ Partial Public Class form_WordManager
 
     ' ---------------------------------------------------------------------------------------------------------------------------
 
-    Private Sub rbtn_Bottom_ZoomIn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rbtn_Bottom_ZoomIn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Bottom_ZoomIn.Click
         ' Automatic zoom is turned off so that the fixed Zooming value set below is used.
         editor.CurrMemo.AutoZoom = WPDynamic.AutoZoom.AutoZoomNone
 
@@ -484,7 +471,7 @@ Partial Public Class form_WordManager
         editor.Refresh()
     End Sub
 
-    Private Sub rbtn_Bottom_ZoomOut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rbtn_Bottom_ZoomOut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Bottom_ZoomOut.Click
         editor.CurrMemo.AutoZoom = WPDynamic.AutoZoom.AutoZoomNone
 
         ' Increase the zoom percentage by 10%
@@ -509,10 +496,12 @@ Partial Public Class form_WordManager
                 If chk_Mailing_Options_Records.Checked Then
                     Contents.StringValue = m_Current_Opp.Data(Num)
                 Else
-                    Contents.StringValue = g.Labels.Label(Num)
+                    Contents.StringValue = g.Deal_Template.Label(Num)
                 End If
             Catch
             End Try
+        Else
+            Contents.StringValue = _Linked_Contact_Field(FieldName, Contents.StringValue)
         End If
     End Sub
 
@@ -544,7 +533,7 @@ Partial Public Class form_WordManager
 
 #Region " ButtonStyleItem Events "
 
-    Private Sub buttonStyleCustom_ExpandChange(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub buttonStyleCustom_ExpandChange(ByVal sender As Object, ByVal e As System.EventArgs) Handles buttonStyleCustom.ExpandChange
         ' Opening the picker stores the current base scheme and clears the selection flag. Closing
         ' it without a selection restores that scheme, which undoes any preview.
         If buttonStyleCustom.Expanded Then
@@ -556,14 +545,14 @@ Partial Public Class form_WordManager
         _Set_EditorToolBar_Color()
     End Sub
 
-    Private Sub buttonStyleCustom_ColorPreview(ByVal sender As Object, ByVal e As DevComponents.DotNetBar.ColorPreviewEventArgs)
+    Private Sub buttonStyleCustom_ColorPreview(ByVal sender As Object, ByVal e As DevComponents.DotNetBar.ColorPreviewEventArgs) Handles buttonStyleCustom.ColorPreview
         ' Each preview tints the stored base scheme, not the last preview, so previews do not
         ' build on each other.
         RibbonPredefinedColorSchemes.ChangeOffice2007ColorTable(Me, m_BaseColorScheme, e.Color)
         _Set_EditorToolBar_Color()
     End Sub
 
-    Private Sub buttonStyleCustom_SelectedColorChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub buttonStyleCustom_SelectedColorChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonStyleCustom.SelectedColorChanged
         ' The flag is set first so the collapse handler does not revert the scheme.
         m_ColorSelected = True
         Dim Style As String = "Vista", Custom As Integer = 0
@@ -577,21 +566,21 @@ Partial Public Class form_WordManager
         _Set_EditorToolBar_Color()
     End Sub
 
-    Private Sub buttonStyleOffice2007Black_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub buttonStyleOffice2007Black_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_StyleOffice2007Black.Click
         _Set_OfficeStyle("Black", 0)
         _Set_EditorToolBar_Color()
     End Sub
 
-    Private Sub buttonStyleOffice2007Blue_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub buttonStyleOffice2007Blue_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_StyleOffice2007Blue.Click
         _Set_OfficeStyle("Blue", 0)
         _Set_EditorToolBar_Color()
     End Sub
-    Private Sub buttonStyleOffice2007Silver_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub buttonStyleOffice2007Silver_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_StyleOffice2007Silver.Click
         _Set_OfficeStyle("Silver", 0)
         _Set_EditorToolBar_Color()
     End Sub
 
-    Private Sub rbtn_StyleOffice2007Vista_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rbtn_StyleOffice2007Vista_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_StyleOffice2007Vista.Click
         _Set_OfficeStyle("Vista", 0)
         _Set_EditorToolBar_Color()
     End Sub
@@ -621,7 +610,7 @@ Partial Public Class form_WordManager
 
 #Region " Filter Settings and Save/Open Pipeline "
 
-    Private Sub pipeline_All_FilterChanged(ByVal FilterDescription As String)
+    Private Sub pipeline_All_FilterChanged(ByVal FilterDescription As String) Handles pipeline_All.FilterChanged
         lbl_Bottom_Filter.Text = FilterDescription
     End Sub
 
@@ -637,7 +626,7 @@ Partial Public Class form_WordManager
     End Sub
 
     Private Sub rbtn_File_Options_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_File_Options.Click
-        Dim frm_Options As New Library.form_Options
+        Dim frm_Options As New form_Options
         frm_Options.ShowDialog()
         ' Runs after the modal dialog closes, whether or not the dialog was confirmed. The editor
         ' mode is re-applied so option changes picked up by _SetupEditorGUIValue take effect.
@@ -701,8 +690,8 @@ Partial Public Class form_WordManager
 
         ' Records are taken from the list view rather than from the pipeline, so the list's
         ' current order and filter decide which records are merged and in what order.
-        For Record = 0 To pipeline_All.ListView_Items.Items.Count - 1
-            Key = pipeline_All.ListView_Items.Items(Record).Tag
+        For Record = 0 To pipeline_All.ListViewEx1.Items.Count - 1
+            Key = pipeline_All.ListViewEx1.Items(Record).Tag
             m_Current_Opp = Current_Pipeline.Opportunities.Item(Key)
             ' A list item whose Tag key yields Nothing is skipped, so it adds no page to the
             ' merged document.

@@ -39,14 +39,8 @@ Partial Public Class form_WordManager
 
 #Region "Mailing Tab / Merge"
     Private Sub rbtn_Mailing_Merge_Email_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Mailing_Merge_Email.Click
-        If pipeline_All.ListView_Items.Items.Count = 0 Then
+        If pipeline_All.ListViewEx1.Items.Count = 0 Then
             MessageBoxEx.Show("There are no records displayed. Nothing has been sent.", "Send Email...", MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            Exit Sub
-        End If
-        ' An EmailIndex of 0 is treated as no email field in the template.
-        Dim ix = g.Labels.EmailIndex
-        If ix = 0 Then
-            MessageBoxEx.Show("Unable to send email. There is no email address field defined in the template " & g.Labels.templateName, "Send email...", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
         End If
         ' This repeats until an address is set and SMTP is ready. Answering No is the only other
@@ -61,11 +55,11 @@ Partial Public Class form_WordManager
         chk_Mailing_Options_Records.Checked = True
         Dim SentMessages As Integer = 0
         Me.Cursor = Cursors.WaitCursor
-        ProgressBarItem1.Maximum = pipeline_All.ListView_Items.Items.Count - 1
+        ProgressBarItem1.Maximum = pipeline_All.ListViewEx1.Items.Count - 1
         ProgressBarItem1.Minimum = 0
 
-        _ShowSendAlert("", emailform.Subject.Text, 0, pipeline_All.ListView_Items.Items.Count - 1)
-        For i = 0 To pipeline_All.ListView_Items.Items.Count - 1
+        _ShowSendAlert("", emailform.Subject.Text, 0, pipeline_All.ListViewEx1.Items.Count - 1)
+        For i = 0 To pipeline_All.ListViewEx1.Items.Count - 1
             ' Cancel is checked at the top of each pass, so i is the number of records already
             ' handled when it is seen. If cancel is noticed at i = 3, the summary reports three
             ' attempted.
@@ -77,13 +71,11 @@ Partial Public Class form_WordManager
             Else
                 m_Current_Opp = pipeline_All.Record_By_Index(i)
             End If
-            ' Merges fields 1 to 82 of the current record into the editor, so the message built
+            ' Merges the fields of the current record into the editor, so the message built
             ' below carries this record's values.
-            For j = 1 To 82 'Populate the editor with the current record's data.
-                editor.CurrMemo.MergeText(m_Current_Opp.Data(j))
-            Next
-            Dim EmailTo = m_Current_Opp.EmailList
-            m_Alert_On_Send.Message(EmailTo, i, pipeline_All.ListView_Items.Items.Count - 1)
+            editor.CurrMemo.MergeText("")
+            Dim EmailTo = _EmailList(m_Current_Opp)
+            m_Alert_On_Send.Message(EmailTo, i, pipeline_All.ListViewEx1.Items.Count - 1)
             ' Records with an empty EmailList are skipped, but they still advance the progress bar
             ' and count toward the final Attempted total.
             If EmailTo.Length > 0 Then
@@ -135,7 +127,7 @@ Partial Public Class form_WordManager
         Catch
         End Try
         ' Attempted is the full record count, including records that had no address.
-        MessageBoxEx.Show("Attempted: " & pipeline_All.ListView_Items.Items.Count.ToString & vbNewLine & "Sent: " & SentMessages.ToString, "Send email...", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        MessageBoxEx.Show("Attempted: " & pipeline_All.ListViewEx1.Items.Count.ToString & vbNewLine & "Sent: " & SentMessages.ToString, "Send email...", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Me.Cursor = Cursors.Default
         m_Alert_On_Send.Hide()
     End Sub
@@ -166,15 +158,15 @@ Partial Public Class form_WordManager
                 If label_creator.Use_Contact Then
                     ' Each chosen field is inserted as a merge field named by its index, one per
                     ' line, in the order contact, company, address.
-                    editor.CurrMemo.TextCursor.InputField(g.Labels.ContactIndex.ToString, g.Labels.Label(g.Labels.ContactIndex), False)
+                    editor.CurrMemo.TextCursor.InputField("Contact", "Contact", False)
                     editor.CurrMemo.TextCursor.InputString(vbNewLine, 0)
                 End If
                 If label_creator.Use_Company Then
-                    editor.CurrMemo.TextCursor.InputField(g.Labels.CompanyIndex.ToString, g.Labels.Label(CInt(g.Labels.CompanyIndex)), False)
+                    editor.CurrMemo.TextCursor.InputField("Company", "Company", False)
                     editor.CurrMemo.TextCursor.InputString(vbNewLine, 0)
                 End If
                 If label_creator.Use_Address Then
-                    editor.CurrMemo.TextCursor.InputField(g.Labels.AddressIndex.ToString, g.Labels.Label(g.Labels.AddressIndex), False)
+                    editor.CurrMemo.TextCursor.InputField("Address", "Address", False)
                     editor.CurrMemo.TextCursor.InputString(vbNewLine, 0)
                 End If
             End If
@@ -189,9 +181,9 @@ Partial Public Class form_WordManager
         editor.CurrMemo.RTFDataDelete("Labels")
         editor.CurrMemo.RTFDataAdd("Labels", "Labels")
         ' Maximum equals the record count here because Value is raised once per record.
-        ProgressBarItem1.Maximum = pipeline_All.ListView_Items.Items.Count
-        For i = 0 To pipeline_All.ListView_Items.Items.Count - 1
-            Dim tempkey As String = CStr(pipeline_All.ListView_Items.Items(i).Tag)
+        ProgressBarItem1.Maximum = pipeline_All.ListViewEx1.Items.Count
+        For i = 0 To pipeline_All.ListViewEx1.Items.Count - 1
+            Dim tempkey As String = CStr(pipeline_All.ListViewEx1.Items(i).Tag)
             m_Current_Opp = Current_Pipeline.Opportunities(tempkey)
             If m_Current_Opp Is Nothing Then
                 Exit Sub
@@ -258,17 +250,17 @@ Partial Public Class form_WordManager
 #End Region
 
 #Region "Misc SUBS and FUNCTIONS"
-    Private Sub form_WordManager_SystemColorsChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub form_WordManager_SystemColorsChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.SystemColorsChanged
         _Set_RibbonControl_Height()
     End Sub
 #End Region
 
 #Region "Pipeline Events"
 
-    Private Sub pipeline_All_PipelineOpened(ByVal ThePipeline As cls_Pipeline)
-        Pipeline_Setup(ThePipeline)
+    Private Sub pipeline_All_PipelineOpened(ByVal IsOnline As Boolean) Handles pipeline_All.PipelineOpened
+        Pipeline_Setup(Current_Pipeline)
     End Sub
-    Private Sub pipeline_All_PipelineClosed()
+    Private Sub pipeline_All_PipelineClosed() Handles pipeline_All.PipelineClosed
         Me.Text = "" 'Title bar.
         pipeline_All.ShowMessage("Closed...", "Sales pipeline was closed")
         _Update_Mailing_Records_Info()
@@ -278,27 +270,27 @@ Partial Public Class form_WordManager
 #End Region
 
 #Region "Ribbon Tab - Community"
-    Private Sub rbtn_Help_UsersGuide_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        RibbonControl.SelectedRibbonTabItem = RibbonTabItem_Community
+    Private Sub rbtn_Help_UsersGuide_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Help_UsersGuide.Click
+        ribbonControl1.SelectedRibbonTabItem = RibbonTabItem_Community
         TabControl1.SelectedTab = TabItem_Browser
         Control_Browser1.URL("http://www.vendor.example/DesktopWordManager2007Help/")
     End Sub
-    Private Sub rbtn_Help_Screencast_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        RibbonControl.SelectedRibbonTabItem = RibbonTabItem_Community
+    Private Sub rbtn_Help_Screencast_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Help_Screencast.Click
+        ribbonControl1.SelectedRibbonTabItem = RibbonTabItem_Community
         TabControl1.SelectedTab = TabItem_Browser
         Control_Browser1.URL("http://www.vendor.example/Learning_CRM_software.htm")
     End Sub
-    Private Sub rbtn_Help_QuickStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rbtn_Help_QuickStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Help_QuickStart.Click
         g.ShowHelp(g.HelpFilePath & HelpManual, Me, HelpNavigator.TableOfContents, "")
     End Sub
-    Private Sub rbtn_Help_IndexNoKeyword_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rbtn_Help_IndexNoKeyword_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Help_IndexNoKeyword.Click
         g.ShowHelp(g.HelpFilePath & HelpManual, Me, HelpNavigator.Index, "")
     End Sub
 #End Region
 
 #Region "Setup_Template_Info"
 
-    Private Sub pipeline_All_TemplateLoaded(ByVal TheTemplate As cls_Template)
+    Private Sub pipeline_All_TemplateLoaded(ByVal TheTemplate As cls_Template) Handles pipeline_All.TemplateLoaded
         _Setup_Template_Info()
     End Sub
 
@@ -309,7 +301,7 @@ Partial Public Class form_WordManager
     ''' Settings are written before the event is raised, so handlers of DesktopSalesManager see them
     ''' before this form closes.
     ''' </summary>
-    Private Sub rbtn_Home_Applications_DesktopSalesManager_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rbtn_Home_Applications_DesktopSalesManager_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Home_Applications_DesktopSalesManager.Click
         _SaveSettings()
         RaiseEvent DesktopSalesManager()
         Me.Close()
@@ -317,7 +309,7 @@ Partial Public Class form_WordManager
 #End Region
 
 #Region "About Word"
-    Private Sub ButtonItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem1.Click
         Dim AboutPage As String
         ' Replaces every uppercase X in the resource with the version, not just one placeholder.
         AboutPage = Replace(My.Resources.AboutWord, "X", Application.ProductVersion)

@@ -145,10 +145,10 @@ Partial Class form_WordManager
         Me.editor = New WPDynamic.WPDLLInt
         Me.TabItem_Editor = New DevComponents.DotNetBar.TabItem(Me.components)
         Me.TabControlPanel3 = New DevComponents.DotNetBar.TabControlPanel
-        Me.Control_Browser1 = New Library.control_Browser
+        Me.Control_Browser1 = New MinoNix.control_Browser
         Me.TabItem_Browser = New DevComponents.DotNetBar.TabItem(Me.components)
         Me.TabControlPanel2 = New DevComponents.DotNetBar.TabControlPanel
-        Me.pipeline_All = New Library.control_Pipeline_Display
+        Me.pipeline_All = New MinoNix.control_Pipeline_Display
         Me.TabItem_DataSource = New DevComponents.DotNetBar.TabItem(Me.components)
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog
         Me.SuperTooltip1 = New DevComponents.DotNetBar.SuperTooltip
@@ -1506,14 +1506,14 @@ Partial Class form_WordManager
         '
         'pipeline_All
         '
-        Me.pipeline_All.Current_View = Library.interface_Item_Control.ViewState.Today
+        Me.pipeline_All.Current_View = MinoNix.interface_Item_Control.ViewState.Today
         Me.pipeline_All.Current_View_String = Nothing
         Me.pipeline_All.Dock = System.Windows.Forms.DockStyle.Fill
         Me.pipeline_All.Location = New System.Drawing.Point(1, 1)
         Me.pipeline_All.Name = "pipeline_All"
         Me.pipeline_All.Size = New System.Drawing.Size(854, 443)
         Me.pipeline_All.TabIndex = 0
-        Me.pipeline_All.Type = Library.control_Pipeline_Display.PipelineType.All
+        Me.pipeline_All.Type = MinoNix.control_Pipeline_Display.PipelineType.All
         '
         'TabItem_DataSource
         '

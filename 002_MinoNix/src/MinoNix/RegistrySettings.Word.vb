@@ -1,0 +1,16 @@
+Namespace MinoNix
+Partial Public Class RegistrySettings
+    ''' <summary>
+    ''' Whether the word-processor screens (Word Manager, label sheets) show sizes in inches
+    ''' rather than centimetres. Kept with the other settings under Word / Inches; inches unless set.
+    ''' </summary>
+    Public Property Word_DisplayIsInches() As Boolean
+        Get
+            Return Registry.GetSetting("Word", "Inches", True)
+        End Get
+        Set(ByVal value As Boolean)
+            Registry.SaveSetting("Word", "Inches", value)
+        End Set
+    End Property
+End Class
+End Namespace
