@@ -2,9 +2,9 @@
 """Writes the .resx files that the forms' designers and My.Resources read: for every Designer file that makes a
 ComponentResourceManager, X.Designer.resx next to it with each key it reads; for My/Resources/Resources.Designer.vb,
 Resources.resx with each resource it names. Images get a blank 1x1 placeholder, icons a blank 16x16 icon, strings
-the plain value below (or an empty string), an image list stream nothing (an empty image list).
+the plain value below (or an empty string), an image list stream as many blank images as the designer names.
 Usage: python3 tools/make_resx.py   (from the root; rewrites the files)"""
-import fnmatch, os, re, sys
+import base64, fnmatch, os, re, struct, sys
 PNG = "iVBORw0KGgoAAAANSUhEUgAAAAEAAAABCAYAAAAfFcSJAAAABGdBTUEAALGPC/xhBQAAAAFzUkdCAK7OHOkAAAAgY0hSTQAAeiYAAICEAAD6AAAAgOgAAHUwAADqYAAAOpgAABdwnLpRPAAAAAtJREFUCJljYAACAAAFAAFiVTKIAAAAAElFTkSuQmCC"
 ICO = "AAABAAEAEBAAAAAAIABoBAAAFgAAACgAAAAQAAAAIAAAAAEAIAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAAA=="
 # An empty Microsoft.VisualBasic.Collection, binary-serialized.
@@ -13,6 +13,35 @@ STRINGS = {
     "Script_Recipients": "Gatekeeper\r\nDecision maker\r\nInfluencer\r\nUser\r\nVoicemail",
     "AboutWord": "<html><body><h3>Word Manager</h3><p>Version X</p></body></html>",
 }
+import struct, base64
+def _ilstream(n, cx, cy):
+    cols = 4; rows = max(1, (n + cols - 1) // cols); w = cx * cols; h = cy * rows
+    stride = ((w * 3 + 3) // 4) * 4; pix = stride * h
+    d = struct.pack("<HHHHHHHIH4h", 0x4C49, 0x101, n, n, 4, cx, cy, 0xFFFFFFFF, 0, -1, -1, -1, -1)
+    d += struct.pack("<HiiI", 0x4D42, 54, 0, 54)
+    d += struct.pack("<iiiHHiiiiii", 40, w, h, 1, 24, 0, pix, 2835, 2835, 0, 0) + b"\xff" * pix
+    out = bytearray(b"MSFt"); i = 0
+    while i < len(d):
+        r = 1
+        while i + r < len(d) and r < 255 and d[i + r] == d[i]: r += 1
+        out += bytes((r, d[i])); i += r
+    return bytes(out)
+def _str(s):
+    b = s.encode(); n = len(b); pre = bytearray()
+    while True:
+        c = n & 0x7F; n >>= 7
+        pre.append(c | (0x80 if n else 0))
+        if not n: break
+    return bytes(pre) + b
+def image_list_stream(n, cx=16, cy=16):
+    """An ImageListStreamer of n blank images, binary-serialized as the designers' resources hold it."""
+    data = _ilstream(n, cx, cy)
+    s = struct.pack("<biiii", 0, 1, -1, 1, 0)
+    s += b"\x0c" + struct.pack("<i", 2) + _str("System.Windows.Forms, Version=4.0.0.0, Culture=neutral, PublicKeyToken=b77a5c561934e089")
+    s += b"\x05" + struct.pack("<i", 1) + _str("System.Windows.Forms.ImageListStreamer") + struct.pack("<i", 1) + _str("Data")
+    s += bytes([7, 2]) + struct.pack("<i", 2)
+    s += b"\x09" + struct.pack("<i", 3) + b"\x0f" + struct.pack("<ii", 3, len(data)) + bytes([2]) + data + b"\x0b"
+    return base64.b64encode(s).decode()
 HEAD = '''<?xml version="1.0" encoding="utf-8"?>
 <root>
   <resheader name="resmimetype"><value>text/microsoft-resx</value></resheader>
@@ -22,6 +51,8 @@ HEAD = '''<?xml version="1.0" encoding="utf-8"?>
 '''
 def esc(s): return s.replace("&", "&amp;").replace("<", "&lt;").replace(">", "&gt;").replace("\r", "&#13;")
 def entry(key, kind):
+    if isinstance(kind, tuple):
+        return f'  <data name="{key}" mimetype="application/x-microsoft.net.object.binary.base64"><value>{image_list_stream(*kind)}</value></data>\n'
     if kind == "image":
         return f'  <data name="{key}" type="System.Drawing.Bitmap, System.Drawing" mimetype="application/x-microsoft.net.object.bytearray.base64"><value>{PNG}</value></data>\n'
     if kind == "icon":
@@ -58,6 +89,11 @@ for top in ("001_MinoNix/src", "002_MinoNix/src", "003_SalesOfficeAdministrator/
                 for m in re.finditer(r'CType\(resources\.GetObject\("([^"]+)"\),\s*([\w.]+)\)', s): keys[m.group(1)] = kind_of(m.group(2))
                 for m in re.finditer(r'resources\.GetObject\("([^"]+)"\)', s): keys.setdefault(m.group(1), "image")
                 for m in re.finditer(r'resources\.GetString\("([^"]+)"\)', s): keys[m.group(1)] = "string"
+                for k in [k for k, v in keys.items() if v is None and k.endswith(".ImageStream")]:
+                    name = re.escape(k[:-len(".ImageStream")])
+                    n = max([int(i) + 1 for i in re.findall(r"Me\." + name + r"\.Images\.SetKeyName\((\d+),", s)] or [0])
+                    size = re.search(r"Me\." + name + r"\.ImageSize = New System\.Drawing\.Size\((\d+), (\d+)\)", s)
+                    if n: keys[k] = (n,) + ((int(size.group(1)), int(size.group(2))) if size else (16, 16))
                 write(p[:-3] + ".resx", keys)
             elif n == "Resources.Designer.vb" and root.endswith("My/Resources"):
                 for m in re.finditer(r'Property (\w+)\(\) As ([\w.]+)\s+Get\s+Dim obj As Object = ResourceManager\.GetObject\("([^"]+)"', s): keys[m.group(3)] = kind_of(m.group(2))

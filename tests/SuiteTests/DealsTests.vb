@@ -3,10 +3,6 @@ Imports System.Reflection
 Imports MinoNix
 Imports Xunit
 
-' The program keeps its open pipeline and settings in shared state (common.Current_Pipeline, g), so
-' no two test classes may run at the same time.
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 ''' <summary>The deals screen's jobs, run through control_Pipeline_Display, form_Deal and cls_Pipeline.</summary>
 <Collection("Current_Pipeline")>
 Public Class DealsTests
