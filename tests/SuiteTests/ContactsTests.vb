@@ -485,4 +485,19 @@ Public Class ContactsTests
         Assert.False(File.Exists(lockFile))
         Assert.Equal(0, list.Items.Count)
     End Sub
+    <Fact>
+    Public Sub LinksOfAContactAreKeptInThePipelineFile()
+        Dim a = NewContact("Ann", "Lee", "")
+        a.Link_Add("Home | page", "http://www.example.com/ann")
+        a.Links.Add(New cls_Link("D1", "Big deal", cls_Link.LinkType.Deal, False, cls_Link.StateType.Verified), "D1")
+        Dim q As New cls_Pipeline
+        Assert.True(q.Load(SavedPipeline("links", a)))
+        Dim Links = CType(q.ContactFind(a.ID), cls_Contact).Links.Cast(Of cls_Link).ToList
+        Assert.Equal(2, Links.Count)
+        Dim Web = Links.Single(Function(l) l.Is_URL)
+        Assert.Equal("http://www.example.com/ann", Web.Location)
+        Dim Deal = Links.Single(Function(l) l.Type = cls_Link.LinkType.Deal)
+        Assert.Equal("D1", Deal.Location)
+        Assert.Equal(cls_Link.StateType.Verified, Deal.State)
+    End Sub
 End Class

@@ -1337,7 +1337,7 @@ Public Class cls_Contact
         For Each MyLink In Links
             Dim MyString As String = ""
             MyString = MyLink.Export2String
-            Replace(MyString, Delimiter, "")
+            MyString = Replace(MyString, Delimiter, "")
             If MyString.Length > 0 Then
                 RetVal &= MyString & Delimiter
             End If

@@ -54,7 +54,7 @@ Public Class cls_Link
 #Region "Properties"
     Public Property Is_URL() As Boolean
         Get
-            Return False
+            Return Type = LinkType.Webpage
         End Get
         Set(ByVal value As Boolean)
             If value Then Type = LinkType.Webpage
@@ -67,9 +67,9 @@ Public Class cls_Link
         Return Type.ToString & ": " & Description
     End Function
     Public Function Export2String() As String
-        Replace(Description, Delimiter, "")
-        Replace(Location, Delimiter, "")
-        Return Type.ToString & Delimiter & Description & Delimiter & Location & Delimiter & Is_URL.ToString & Delimiter & Created.ToString & Delimiter & State.ToString
+        Dim TheDescription As String = Replace(Description, Delimiter, "")
+        Dim TheLocation As String = Replace(Location, Delimiter, "")
+        Return Type.ToString & Delimiter & TheDescription & Delimiter & TheLocation & Delimiter & Is_URL.ToString & Delimiter & Created.ToString & Delimiter & State.ToString
     End Function
     Public Function DataFormatted() As String
         Dim Results As String = ""
