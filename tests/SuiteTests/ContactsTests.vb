@@ -151,14 +151,33 @@ Public Class ContactsTests
 
     <Fact>
     Public Sub ChangingOneFieldOnManyContactsChangesEachOfThem()
-        Dim p As New cls_Pipeline
         Dim a = NewContact("Ann", "Lee", ""), b = NewContact("Bob", "Ray", ""), c = NewContact("Cy", "Ode", "")
-        p.ContactAdd(a) : p.ContactAdd(b) : p.ContactAdd(c)
-        p.ContactsChangeField(New ArrayList From {a.ID, b.ID}, cls_Contact.ContactField.Company, "Globex")
-        Assert.Equal("Globex", a.Company)
-        Assert.Equal("Globex", b.Company)
-        Assert.Equal("Acme", c.Company)
-        Assert.True(p.Dirty)
+        Dim screen = HostedContactDisplay()
+        Current_Pipeline = New cls_Pipeline
+        screen.Pipeline_Open(SavedPipeline("many", a, b, c))
+        screen.Display_Items()
+        screen.SelectItems(New ArrayList From {a.ID, b.ID})
+        Dim dialog As New form_ChangeContacts
+        dialog.ContactDisplay = screen
+        dialog.Show()
+        Dim Buttons As IEnumerable = FriendMember(Of Object)(dialog, "ItemPanel1").Items
+        Dim Field = FriendMember(Of control_Field)(dialog, "Control_Field1")
+        Dim ButtonOf = Function(Index As Integer) Buttons.Cast(Of Object).Single(Function(x) x.Name = Index.ToString)
+
+        Click(ButtonOf(cls_Contact.ContactField.Company))
+        Field.Text = "Globex"
+        Click(FriendMember(Of Object)(dialog, "rbtn_ChangeOrAppend"))
+        Click(ButtonOf(cls_ItemList.cls_Field.Properties_Contact.Journal1))
+        Field.Text = "Asked for a quote"
+        Click(FriendMember(Of Object)(dialog, "rbtn_ChangeOrAppend"))
+
+        For Each x In {a, b}
+            Dim Changed As cls_Contact = Current_Pipeline.ContactFind(x.ID)
+            Assert.Equal("Globex", Changed.Company)
+            Assert.Contains("Asked for a quote", Changed.Journal1)
+        Next
+        Assert.Equal("Acme", CType(Current_Pipeline.ContactFind(c.ID), cls_Contact).Company)
+        Assert.True(Current_Pipeline.Dirty)
     End Sub
 
     <Fact>

@@ -580,9 +580,9 @@ Partial Public Class control_Contact_Display : Inherits UserControl
         For Each LiFound In ListView_Items.SelectedItems
             m_Kontact = Current_Pipeline.ContactFind(LiFound.Tag)
             ' Each selected contact gets its own "Note" entry stamped with the current time, in the
-            ' journal chosen by TheJournalIndex (0, 1 or 2). Rows are not redrawn, because no column
-            ' is checked.
-            m_Kontact.Journal_Add_Entry("Note", NewEntry, Now, TheJournalIndex)
+            ' journal whose field index is TheJournalIndex (130 and 131 are the second and third
+            ' journals, any other the first). Rows are not redrawn, because no column is checked.
+            m_Kontact.Journal_Add_Entry("Note", NewEntry, Now, IIf(TheJournalIndex = 130, 1, IIf(TheJournalIndex = 131, 2, 0)))
             m_Kontact.DateModified = Now
         Next
 

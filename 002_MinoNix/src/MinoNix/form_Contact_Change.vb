@@ -134,7 +134,7 @@ Public Class form_Contact_Change
             Exit Sub
         End If
 
-        Contact_Display_Control.SetSelected_JournalEntry(cbo_Journal.SelectedIndex, txtJournalEntry.Text)
+        Contact_Display_Control.SetSelected_JournalEntry(Choose(cbo_Journal.SelectedIndex + 1, 114, 130, 131), txtJournalEntry.Text)
 
         Contact_Display_Control.ListView_Items.Focus()
     End Sub
