@@ -270,12 +270,21 @@ Public Class ContactsTests
     End Sub
 
     <Fact>
-    Public Sub ContactTextIsCopiedForTheClipboard()
-        Dim a = NewContact("Ann", "Lee", "ann@example.com")
+    Public Sub ContactTextIsCopiedToTheClipboard()
+        Dim a = NewContact("Ann", "Lee", "ann@example.com"), b = NewContact("Bob", "Ray", "bob@example.com")
         a.Data(cls_Contact.ContactField.PhoneWork) = "555-0100"
-        Assert.Contains("Ann Lee", a.Copy4ClipBoard_NameAndPhone)
-        Assert.Contains("555-0100", a.Copy4ClipBoard_NameAndPhone)
-        Assert.Contains("ann@example.com", a.Copy4ClipBoard_Email)
+        Dim screen = HostedContactDisplay()
+        Current_Pipeline = New cls_Pipeline
+        screen.Pipeline_Open(SavedPipeline("copytext", a, b))
+        screen.Display_Items()
+        screen.SelectItems(New ArrayList From {a.ID, b.ID})
+        Click(FriendMember(Of Object)(screen, "rbtn_Action_CopyText_NamePhone"))
+        Dim Text = Clipboard.GetText
+        Assert.Contains("Ann Lee", Text)
+        Assert.Contains("555-0100", Text)
+        Assert.Contains("Bob Ray", Text)
+        Click(FriendMember(Of Object)(screen, "rbtn_Action_CopyText_Email"))
+        Assert.Contains("bob@example.com", Clipboard.GetText)
     End Sub
 
     <Fact>

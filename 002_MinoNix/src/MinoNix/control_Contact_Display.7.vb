@@ -47,6 +47,7 @@ Partial Public Class control_Contact_Display
                 ' Two or more contacts give e.g. "3 contacts" for the alert.
                 If TheList.Count > 1 Then strNumberItems = TheList.Count.ToString & " contacts"
                 For Each ItemKey As String In TheList
+                    m_Kontact = Current_Pipeline.ContactFind(ItemKey)
                     ' An unrecognised parameter adds no text, so the empty-text branch below
                     ' reports that there was no data.
                     Select Case ItemCommand.CommandParameter
