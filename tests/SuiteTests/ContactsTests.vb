@@ -320,6 +320,24 @@ Public Class ContactsTests
     End Sub
 
     <Fact>
+    Public Sub SelectingByRatingAndShowingTheSelectionFiltersTheList()
+        Dim a = NewContact("Ann", "Lee", ""), b = NewContact("Bob", "Ray", ""), c = NewContact("Cy", "Ode", "")
+        a.Rating = 4 : b.Rating = 1 : c.Rating = 5
+        Dim screen = HostedContactDisplay()
+        Current_Pipeline = New cls_Pipeline
+        screen.Pipeline_Open(SavedPipeline("rated", a, b, c))
+        screen.Display_Items()
+        FriendMember(Of Object)(screen, "Rating_Select_From").Rating = 3
+        FriendMember(Of Object)(screen, "Rating_Select_To").Rating = 5
+        Click(FriendMember(Of Object)(screen, "rbtn_Rating_Select"))
+        Assert.Equal({a.ID, c.ID}.OrderBy(Function(x) x), screen.SelectedItemKeys.Cast(Of String).OrderBy(Function(x) x))
+        Click(FriendMember(Of Object)(screen, "rbtn_filter_ShowSelected"))
+        Assert.Equal(2, screen.ListView_Items.Items.Count)
+        Click(FriendMember(Of Object)(screen, "cbtn_Listview_ShowAll"))
+        Assert.Equal(3, screen.ListView_Items.Items.Count)
+    End Sub
+
+    <Fact>
     Public Sub TheOverdueShortcutShowsOnlyOverdueContacts()
         Dim late = NewContact("Late", "One", ""), fine = NewContact("Fine", "One", "")
         late.NextDate = Today.AddDays(-3)
