@@ -386,20 +386,21 @@ Public Class ContactsTests
             ' The cloud database itself is made by the administrator program; here through the same client.
             Dim client As Object = Activator.CreateInstance(GetType(cls_Contact).Assembly.GetType("MinoNix.CloudClientServices.client_services"))
             Assert.True(client.List_Create("team", "secret", "", "team@example.com"))
-            Dim p As New cls_Pipeline
-            p.ContactAdd(NewContact("Ann", "Lee", "ann@example.com"))
-            p.ContactAdd(NewContact("Bob", "Ray", "bob@example.com"))
-
-            Dim upload As New form_WheelhouseTransferDialog
-            upload.Save2Wheelhouse("", "secret", p)
-            Assert.Equal("A name was not provided.", upload.ErrorMessage)
-            upload = New form_WheelhouseTransferDialog
-            upload.Save2Wheelhouse("team", "secret", p)
-            Assert.Equal("", upload.ErrorMessage)
-
-            ' The @Cloud list's Refresh shows what the cloud database holds.
             g.Settings.WheelhouseName = "team"
             g.Settings.WheelhousePassword = "secret"
+            Dim screen = HostedContactDisplay()
+            Current_Pipeline = New cls_Pipeline
+            Current_Pipeline.ContactAdd(NewContact("Ann", "Lee", "ann@example.com"))
+            Current_Pipeline.ContactAdd(NewContact("Bob", "Ray", "bob@example.com"))
+            Current_Pipeline.Dirty = False
+
+            ' "Save pipeline to database..."
+            Click(FriendMember(Of Object)(screen, "rbtn_File_Wheelhouse_Save"))
+            Dim upload As New form_WheelhouseTransferDialog
+            upload.Save2Wheelhouse("", "secret", Current_Pipeline)
+            Assert.Equal("A name was not provided.", upload.ErrorMessage)
+
+            ' The @Cloud list's Refresh shows what the cloud database holds.
             Dim host As New Form
             Dim view As New control_Cloud_List
             host.Controls.Add(view)
@@ -409,17 +410,18 @@ Public Class ContactsTests
             Assert.Equal(2, CloudContactList.Items.Count)
             Assert.Equal(2, view.Count)
 
-            Dim download As New form_WheelhouseTransferDialog
-            Dim q As New cls_Pipeline
-            download.LoadFromWheelhouse("team", "secret", q)
-            Assert.Equal(2, q.ContactCount)
-            Dim ann = q.Contacts.Values.Cast(Of cls_Contact).Single(Function(c) c.Name_First = "Ann")
+            ' "Open pipeline from database..."
+            Current_Pipeline = New cls_Pipeline
+            Click(FriendMember(Of Object)(screen, "rbtn_File_Wheelhouse_Open"))
+            Assert.Equal(2, Current_Pipeline.ContactCount)
+            Dim ann = Current_Pipeline.Contacts.Values.Cast(Of cls_Contact).Single(Function(c) c.Name_First = "Ann")
             Assert.Equal("ann@example.com", ann.EmailPrimary)
             Assert.Equal("Acme", ann.Company)
         Finally
             server.Kill()
         End Try
     End Sub
+
     <Fact>
     Public Sub NextStepDateIsKeptAndFound()
         Dim a = NewContact("Ann", "Lee", "")
