@@ -8,7 +8,7 @@ Public Class ContactsTests
     Private ReadOnly Folder As String
 
     Public Sub New()
-        ' The default contact template takes its country from the current region: give the test a region.
+        ' The program writes and reads dates in the current culture; the tests use one.
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
         Folder = Path.Combine(Path.GetTempPath(), "ContactsTests", Guid.NewGuid.ToString("N"))
         Directory.CreateDirectory(Folder)
@@ -149,6 +149,31 @@ Public Class ContactsTests
         Return file
     End Function
 
+    ''' <summary>The Contacts screen on a form of its own, with the activity log the main window gives it.</summary>
+    Private Function HostedContactDisplay() As control_Contact_Display
+        UseTestLog()
+        Dim host As New Form
+        Dim c As New control_Contact_Display
+        host.Controls.Add(c)
+        host.Show()
+        Return c
+    End Function
+
+    ''' <summary>A control or ribbon item that the designer declares Friend, as the screen holds it.</summary>
+    Private Shared Function FriendMember(Of T)(Owner As Object, Name As String) As T
+        Return CType(Owner.GetType.GetProperty(Name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Owner), T)
+    End Function
+
+    ''' <summary>Clicks a ribbon item or a button, as the user does.</summary>
+    Private Shared Sub Click(Item As Object)
+        Dim raise = Item.GetType.GetMethod("RaiseClick")
+        If raise IsNot Nothing Then
+            raise.Invoke(Item, Nothing)
+        Else
+            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Item, New Object() {EventArgs.Empty})
+        End If
+    End Sub
+
     <Fact>
     Public Sub ChangingOneFieldOnManyContactsChangesEachOfThem()
         Dim a = NewContact("Ann", "Lee", ""), b = NewContact("Bob", "Ray", ""), c = NewContact("Cy", "Ode", "")
@@ -189,20 +214,6 @@ Public Class ContactsTests
         Assert.Equal(1, p.ContactsRemove(New ArrayList From {a.ID, "no such key"}))
         Assert.False(p.ContainsContact(a.ID))
         Assert.True(p.ContainsContact(b.ID))
-    End Sub
-
-    <Fact>
-    Public Sub PipelinesOpenMergeAndStartNew()
-        Dim first = SavedPipeline("first", NewContact("Ann", "Lee", ""), NewContact("Bob", "Ray", ""))
-        Dim second = SavedPipeline("second", NewContact("Cy", "Ode", ""))
-        Dim p As New cls_Pipeline
-        Assert.True(p.Load(first, True, True))
-        Assert.Equal(2, p.ContactCount)
-        Assert.Equal(first, p.Location)
-        Assert.False(p.Dirty)
-        Assert.Equal(1, p.MergeContacts(New cls_Pipeline(second), False, True))
-        Assert.Equal(3, p.ContactCount)
-        Assert.Equal(0, New cls_Pipeline().ContactCount)
     End Sub
 
     <Fact>
@@ -285,22 +296,6 @@ Public Class ContactsTests
         Assert.Contains("Bob Ray", Text)
         Click(FriendMember(Of Object)(screen, "rbtn_Action_CopyText_Email"))
         Assert.Contains("bob@example.com", Clipboard.GetText)
-    End Sub
-
-    <Fact>
-    Public Sub DroppedVCardAndPipelineFilesAddTheirContacts()
-        ' What the list's DragDrop handler does with a dropped .vcf and a dropped .pipeline file.
-        Dim vcf = Path.Combine(Folder, "bob.vcf")
-        Assert.True(NewContact("Bob", "Ray", "bob@example.com").vCardWrite(vcf))
-        Dim pipe = SavedPipeline("dropped", NewContact("Cy", "Ode", ""), NewContact("Di", "Fox", ""))
-        Dim p As New cls_Pipeline
-        Assert.True(p.vCardAddContact(vcf))
-        Assert.Equal(2, p.MergeContacts(New cls_Pipeline(pipe), False, True))
-        Assert.Equal(3, p.ContactCount)
-        Dim bob = p.Contacts.Values.Cast(Of cls_Contact).Single(Function(c) c.Name_First = "Bob")
-        Assert.Equal("Ray", bob.Name_Surname)
-        Assert.Equal("bob@example.com", bob.EmailPrimary)
-        Assert.False(p.vCardAddContact(""))
     End Sub
 
     <Fact>
@@ -445,15 +440,6 @@ Public Class ContactsTests
         Assert.Equal("Acme", FieldOf(f, cls_Contact.ContactField.Company).Text)
         Assert.Null(FieldOf(f, cls_Contact.ContactField.Links))
     End Sub
-    Private Function HostedContactDisplay() As control_Contact_Display
-        UseTestLog()
-        Dim host As New Form
-        Dim c As New control_Contact_Display
-        host.Controls.Add(c)
-        host.Show()
-        Return c
-    End Function
-
     <Fact>
     Public Sub TheContactsScreenOpensMergesAndStartsPipelines()
         Dim first = SavedPipeline("first", NewContact("Ann", "Lee", ""), NewContact("Bob", "Ray", ""))
@@ -486,20 +472,11 @@ Public Class ContactsTests
         GetType(Control).GetMethod("OnDragDrop", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(screen.ListView_Items, New Object() {args})
         Assert.Equal(3, Current_Pipeline.ContactCount)
         Assert.Equal(3, screen.ListView_Items.Items.Count)
+        Dim bob = Current_Pipeline.Contacts.Values.Cast(Of cls_Contact).Single(Function(c) c.Name_First = "Bob")
+        Assert.Equal("Ray", bob.Name_Surname)
+        Assert.Equal("bob@example.com", bob.EmailPrimary)
+        Assert.False(Current_Pipeline.vCardAddContact(""))
     End Sub
-    Private Shared Function FriendMember(Of T)(Owner As Object, Name As String) As T
-        Return CType(Owner.GetType.GetProperty(Name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Owner), T)
-    End Function
-
-    Private Shared Sub Click(Item As Object)
-        Dim raise = Item.GetType.GetMethod("RaiseClick")
-        If raise IsNot Nothing Then
-            raise.Invoke(Item, Nothing)
-        Else
-            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Item, New Object() {EventArgs.Empty})
-        End If
-    End Sub
-
     <Fact>
     Public Sub NextStepDateChosenOnTheScreenGoesToTheSelectedContacts()
         Dim a = NewContact("Ann", "Lee", ""), b = NewContact("Bob", "Ray", "")
