@@ -256,6 +256,7 @@ Public Class ContactsTests
         Assert.StartsWith("BEGIN:VCARD", text)
         Assert.Contains("ann@example.com", text)
         Assert.False(p.ExportContacts(Path.Combine(Folder, "no such folder", "x.csv"), ",", New ArrayList From {a.ID}))
+        Assert.NotEmpty(p.ErrorMessage)
     End Sub
 
     <Fact>

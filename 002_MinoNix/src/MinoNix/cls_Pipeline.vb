@@ -2181,6 +2181,7 @@ Namespace MinoNix
             ExportContacts = True
 
         Catch ex As Exception
+            myErrorMessage = ex.Message
             ExportContacts = False
         End Try
 
