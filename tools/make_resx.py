@@ -2,7 +2,8 @@
 """Writes the .resx files that the forms' designers and My.Resources read: for every Designer file that makes a
 ComponentResourceManager, X.Designer.resx next to it with each key it reads; for My/Resources/Resources.Designer.vb,
 Resources.resx with each resource it names. Images get a blank 1x1 placeholder, icons a blank 16x16 icon, strings
-the plain value below (or an empty string), an image list stream as many blank images as the designer names.
+the plain value below (or an empty string; a value already set in the file by hand is kept, such as the default
+template that the administrator's designer serialized), an image list stream as many blank images as the designer names.
 Usage: python3 tools/make_resx.py   (from the root; rewrites the files)"""
 import base64, fnmatch, os, re, struct, sys
 PNG = "iVBORw0KGgoAAAANSUhEUgAAAAEAAAABCAYAAAAfFcSJAAAABGdBTUEAALGPC/xhBQAAAAFzUkdCAK7OHOkAAAAgY0hSTQAAeiYAAICEAAD6AAAAgOgAAHUwAADqYAAAOpgAABdwnLpRPAAAAAtJREFUCJljYAACAAAFAAFiVTKIAAAAAElFTkSuQmCC"
@@ -67,8 +68,17 @@ def kind_of(typename):
     if t == "Collection": return "collection"
     if t == "ImageListStreamer": return None
     return "string"
+def kept_strings(path):
+    """String values that were set in an existing file by hand (for example a designer's serialized property)."""
+    if not os.path.exists(path): return {}
+    import xml.etree.ElementTree as ET
+    return {d.get("name"): d.findtext("value") for d in ET.parse(path).getroot().findall("data")
+            if d.get("type") is None and d.get("mimetype") is None and d.findtext("value")}
 def write(path, keys):
-    body = "".join(entry(k, v) for k, v in sorted(keys.items()) if v)
+    kept = kept_strings(path)
+    body = "".join(entry(k, v) if not (v == "string" and k in kept) else
+                   f'  <data name="{k}" xml:space="preserve"><value>{esc(kept[k])}</value></data>\n'
+                   for k, v in sorted(keys.items()) if v)
     new = HEAD + body + "</root>\n"
     if not os.path.exists(path) or open(path, newline="").read() != new:
         open(path, "w", newline="").write(new)
