@@ -3,11 +3,12 @@ Imports MinoNix
 Imports Xunit
 
 ''' <summary>The Contacts screen's jobs (jobs.md 5-18, 24, 25, 58-60), through the program's own classes.</summary>
+<Collection("Current_Pipeline")>
 Public Class ContactsTests
     Private ReadOnly Folder As String
 
     Public Sub New()
-        ' The default contact template takes its country from the current region: give the test a region.
+        ' The program writes and reads dates in the current culture; the tests use one.
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
         Folder = Path.Combine(Path.GetTempPath(), "ContactsTests", Guid.NewGuid.ToString("N"))
         Directory.CreateDirectory(Folder)
@@ -148,16 +149,60 @@ Public Class ContactsTests
         Return file
     End Function
 
+    ''' <summary>The Contacts screen on a form of its own, with the activity log the main window gives it.</summary>
+    Private Function HostedContactDisplay() As control_Contact_Display
+        UseTestLog()
+        Dim host As New Form
+        Dim c As New control_Contact_Display
+        host.Controls.Add(c)
+        host.Show()
+        Return c
+    End Function
+
+    ''' <summary>A control or ribbon item that the designer declares Friend, as the screen holds it.</summary>
+    Private Shared Function FriendMember(Of T)(Owner As Object, Name As String) As T
+        Return CType(Owner.GetType.GetProperty(Name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Owner), T)
+    End Function
+
+    ''' <summary>Clicks a ribbon item or a button, as the user does.</summary>
+    Private Shared Sub Click(Item As Object)
+        Dim raise = Item.GetType.GetMethod("RaiseClick")
+        If raise IsNot Nothing Then
+            raise.Invoke(Item, Nothing)
+        Else
+            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Item, New Object() {EventArgs.Empty})
+        End If
+    End Sub
+
     <Fact>
     Public Sub ChangingOneFieldOnManyContactsChangesEachOfThem()
-        Dim p As New cls_Pipeline
         Dim a = NewContact("Ann", "Lee", ""), b = NewContact("Bob", "Ray", ""), c = NewContact("Cy", "Ode", "")
-        p.ContactAdd(a) : p.ContactAdd(b) : p.ContactAdd(c)
-        p.ContactsChangeField(New ArrayList From {a.ID, b.ID}, cls_Contact.ContactField.Company, "Globex")
-        Assert.Equal("Globex", a.Company)
-        Assert.Equal("Globex", b.Company)
-        Assert.Equal("Acme", c.Company)
-        Assert.True(p.Dirty)
+        Dim screen = HostedContactDisplay()
+        Current_Pipeline = New cls_Pipeline
+        screen.Pipeline_Open(SavedPipeline("many", a, b, c))
+        screen.Display_Items()
+        screen.SelectItems(New ArrayList From {a.ID, b.ID})
+        Dim dialog As New form_ChangeContacts
+        dialog.ContactDisplay = screen
+        dialog.Show()
+        Dim Buttons As IEnumerable = FriendMember(Of Object)(dialog, "ItemPanel1").Items
+        Dim Field = FriendMember(Of control_Field)(dialog, "Control_Field1")
+        Dim ButtonOf = Function(Index As Integer) Buttons.Cast(Of Object).Single(Function(x) x.Name = Index.ToString)
+
+        Click(ButtonOf(cls_Contact.ContactField.Company))
+        Field.Text = "Globex"
+        Click(FriendMember(Of Object)(dialog, "rbtn_ChangeOrAppend"))
+        Click(ButtonOf(cls_ItemList.cls_Field.Properties_Contact.Journal1))
+        Field.Text = "Asked for a quote"
+        Click(FriendMember(Of Object)(dialog, "rbtn_ChangeOrAppend"))
+
+        For Each x In {a, b}
+            Dim Changed As cls_Contact = Current_Pipeline.ContactFind(x.ID)
+            Assert.Equal("Globex", Changed.Company)
+            Assert.Contains("Asked for a quote", Changed.Journal1)
+        Next
+        Assert.Equal("Acme", CType(Current_Pipeline.ContactFind(c.ID), cls_Contact).Company)
+        Assert.True(Current_Pipeline.Dirty)
     End Sub
 
     <Fact>
@@ -169,20 +214,6 @@ Public Class ContactsTests
         Assert.Equal(1, p.ContactsRemove(New ArrayList From {a.ID, "no such key"}))
         Assert.False(p.ContainsContact(a.ID))
         Assert.True(p.ContainsContact(b.ID))
-    End Sub
-
-    <Fact>
-    Public Sub PipelinesOpenMergeAndStartNew()
-        Dim first = SavedPipeline("first", NewContact("Ann", "Lee", ""), NewContact("Bob", "Ray", ""))
-        Dim second = SavedPipeline("second", NewContact("Cy", "Ode", ""))
-        Dim p As New cls_Pipeline
-        Assert.True(p.Load(first, True, True))
-        Assert.Equal(2, p.ContactCount)
-        Assert.Equal(first, p.Location)
-        Assert.False(p.Dirty)
-        Assert.Equal(1, p.MergeContacts(New cls_Pipeline(second), False, True))
-        Assert.Equal(3, p.ContactCount)
-        Assert.Equal(0, New cls_Pipeline().ContactCount)
     End Sub
 
     <Fact>
@@ -229,42 +260,42 @@ Public Class ContactsTests
 
     <Fact>
     Public Sub CutCopyAndPasteMoveContactsBetweenPipelines()
-        Dim source As New cls_Pipeline, target As New cls_Pipeline
         Dim a = NewContact("Ann", "Lee", ""), b = NewContact("Bob", "Ray", "")
-        source.ContactAdd(a) : source.ContactAdd(b)
-        Assert.Equal(1, source.CopyContacts(New ArrayList From {a.ID}))
-        Assert.Equal(2, source.ContactCount)
-        Assert.Equal(1, target.MergeContacts(g.Clipboard, True, True))
-        Assert.Equal(1, source.CutContacts(New ArrayList From {b.ID}))
-        Assert.Equal(1, source.ContactCount)
-        Assert.Equal(1, target.MergeContacts(g.Clipboard, True, True))
-        Assert.Equal(2, target.ContactCount)
-        Assert.Equal({"Ann", "Bob"}, target.Contacts.Values.Cast(Of cls_Contact).Select(Function(c) c.Name_First).OrderBy(Function(x) x).ToArray)
+        Dim screen = HostedContactDisplay()
+        Current_Pipeline = New cls_Pipeline
+        screen.Pipeline_Open(SavedPipeline("source", a, b))
+        screen.Display_Items()
+        screen.SelectItems(New ArrayList From {a.ID})
+        Click(FriendMember(Of Object)(screen, "rbtn_Action_Copy1"))
+        Assert.Equal(2, Current_Pipeline.ContactCount)
+        screen.SelectItems(New ArrayList From {b.ID})
+        Click(FriendMember(Of Object)(screen, "rbtn_Action_Cut1"))
+        Assert.Equal(1, Current_Pipeline.ContactCount)
+        Assert.Equal(1, screen.ListView_Items.Items.Count)
+
+        Current_Pipeline.Dirty = False
+        screen.Pipeline_New()
+        Click(FriendMember(Of Object)(screen, "rbtn_Action_Paste1"))
+        Assert.Equal({"Bob"}, Current_Pipeline.Contacts.Values.Cast(Of cls_Contact).Select(Function(c) c.Name_First).ToArray)
+        Assert.Equal(1, screen.ListView_Items.Items.Count)
     End Sub
 
     <Fact>
-    Public Sub ContactTextIsCopiedForTheClipboard()
-        Dim a = NewContact("Ann", "Lee", "ann@example.com")
+    Public Sub ContactTextIsCopiedToTheClipboard()
+        Dim a = NewContact("Ann", "Lee", "ann@example.com"), b = NewContact("Bob", "Ray", "bob@example.com")
         a.Data(cls_Contact.ContactField.PhoneWork) = "555-0100"
-        Assert.Contains("Ann Lee", a.Copy4ClipBoard_NameAndPhone)
-        Assert.Contains("555-0100", a.Copy4ClipBoard_NameAndPhone)
-        Assert.Contains("ann@example.com", a.Copy4ClipBoard_Email)
-    End Sub
-
-    <Fact>
-    Public Sub DroppedVCardAndPipelineFilesAddTheirContacts()
-        ' What the list's DragDrop handler does with a dropped .vcf and a dropped .pipeline file.
-        Dim vcf = Path.Combine(Folder, "bob.vcf")
-        Assert.True(NewContact("Bob", "Ray", "bob@example.com").vCardWrite(vcf))
-        Dim pipe = SavedPipeline("dropped", NewContact("Cy", "Ode", ""), NewContact("Di", "Fox", ""))
-        Dim p As New cls_Pipeline
-        Assert.True(p.vCardAddContact(vcf))
-        Assert.Equal(2, p.MergeContacts(New cls_Pipeline(pipe), False, True))
-        Assert.Equal(3, p.ContactCount)
-        Dim bob = p.Contacts.Values.Cast(Of cls_Contact).Single(Function(c) c.Name_First = "Bob")
-        Assert.Equal("Ray", bob.Name_Surname)
-        Assert.Equal("bob@example.com", bob.EmailPrimary)
-        Assert.False(p.vCardAddContact(""))
+        Dim screen = HostedContactDisplay()
+        Current_Pipeline = New cls_Pipeline
+        screen.Pipeline_Open(SavedPipeline("copytext", a, b))
+        screen.Display_Items()
+        screen.SelectItems(New ArrayList From {a.ID, b.ID})
+        Click(FriendMember(Of Object)(screen, "rbtn_Action_CopyText_NamePhone"))
+        Dim Text = Clipboard.GetText
+        Assert.Contains("Ann Lee", Text)
+        Assert.Contains("555-0100", Text)
+        Assert.Contains("Bob Ray", Text)
+        Click(FriendMember(Of Object)(screen, "rbtn_Action_CopyText_Email"))
+        Assert.Contains("bob@example.com", Clipboard.GetText)
     End Sub
 
     <Fact>
@@ -281,6 +312,41 @@ Public Class ContactsTests
         Assert.Equal(recent.ID, p.ContactsRecentlyModified(1)(0))
         Assert.Equal({old.ID, recent.ID}.OrderBy(Function(x) x), p.ContactsOverdue.Cast(Of String).OrderBy(Function(x) x))
         Assert.Equal({recent.ID}, p.ContactsBetweenNextStepDates(Today, Today.AddDays(6)).Cast(Of String))
+    End Sub
+
+    <Fact>
+    Public Sub SelectingByRatingAndShowingTheSelectionFiltersTheList()
+        Dim a = NewContact("Ann", "Lee", ""), b = NewContact("Bob", "Ray", ""), c = NewContact("Cy", "Ode", "")
+        a.Rating = 4 : b.Rating = 1 : c.Rating = 5
+        Dim screen = HostedContactDisplay()
+        Current_Pipeline = New cls_Pipeline
+        screen.Pipeline_Open(SavedPipeline("rated", a, b, c))
+        screen.Display_Items()
+        FriendMember(Of Object)(screen, "Rating_Select_From").Rating = 3
+        FriendMember(Of Object)(screen, "Rating_Select_To").Rating = 5
+        Click(FriendMember(Of Object)(screen, "rbtn_Rating_Select"))
+        Assert.Equal({a.ID, c.ID}.OrderBy(Function(x) x), screen.SelectedItemKeys.Cast(Of String).OrderBy(Function(x) x))
+        Click(FriendMember(Of Object)(screen, "rbtn_filter_ShowSelected"))
+        Assert.Equal(2, screen.ListView_Items.Items.Count)
+        Click(FriendMember(Of Object)(screen, "cbtn_Listview_ShowAll"))
+        Assert.Equal(3, screen.ListView_Items.Items.Count)
+    End Sub
+
+    <Fact>
+    Public Sub TheOverdueShortcutShowsOnlyOverdueContacts()
+        Dim late = NewContact("Late", "One", ""), fine = NewContact("Fine", "One", "")
+        late.NextDate = Today.AddDays(-3)
+        fine.NextDate = Today.AddDays(30)
+        Dim screen = HostedContactDisplay()
+        Current_Pipeline = New cls_Pipeline
+        screen.Pipeline_Open(SavedPipeline("due", late, fine))
+        screen.Display_Items()
+        Assert.Equal(2, screen.ListView_Items.Items.Count)
+        Click(FriendMember(Of Object)(screen, "rbtn_Shortcut_Next_Overdue"))
+        Assert.Equal(1, screen.ListView_Items.Items.Count)
+        Assert.Equal(late.ID, CStr(screen.ListView_Items.Items(0).Tag))
+        Click(FriendMember(Of Object)(screen, "rbtn_Shortcut_Reset"))
+        Assert.Equal(2, screen.ListView_Items.Items.Count)
     End Sub
     ''' <summary>Starts the cloud stand-in on a free loopback port with its data in the test folder and points the settings at it.</summary>
     Private Function StartCloud() As Process
@@ -315,20 +381,21 @@ Public Class ContactsTests
             ' The cloud database itself is made by the administrator program; here through the same client.
             Dim client As Object = Activator.CreateInstance(GetType(cls_Contact).Assembly.GetType("MinoNix.CloudClientServices.client_services"))
             Assert.True(client.List_Create("team", "secret", "", "team@example.com"))
-            Dim p As New cls_Pipeline
-            p.ContactAdd(NewContact("Ann", "Lee", "ann@example.com"))
-            p.ContactAdd(NewContact("Bob", "Ray", "bob@example.com"))
-
-            Dim upload As New form_WheelhouseTransferDialog
-            upload.Save2Wheelhouse("", "secret", p)
-            Assert.Equal("A name was not provided.", upload.ErrorMessage)
-            upload = New form_WheelhouseTransferDialog
-            upload.Save2Wheelhouse("team", "secret", p)
-            Assert.Equal("", upload.ErrorMessage)
-
-            ' The @Cloud list's Refresh shows what the cloud database holds.
             g.Settings.WheelhouseName = "team"
             g.Settings.WheelhousePassword = "secret"
+            Dim screen = HostedContactDisplay()
+            Current_Pipeline = New cls_Pipeline
+            Current_Pipeline.ContactAdd(NewContact("Ann", "Lee", "ann@example.com"))
+            Current_Pipeline.ContactAdd(NewContact("Bob", "Ray", "bob@example.com"))
+            Current_Pipeline.Dirty = False
+
+            ' "Save pipeline to database..."
+            Click(FriendMember(Of Object)(screen, "rbtn_File_Wheelhouse_Save"))
+            Dim upload As New form_WheelhouseTransferDialog
+            upload.Save2Wheelhouse("", "secret", Current_Pipeline)
+            Assert.Equal("A name was not provided.", upload.ErrorMessage)
+
+            ' The @Cloud list's Refresh shows what the cloud database holds.
             Dim host As New Form
             Dim view As New control_Cloud_List
             host.Controls.Add(view)
@@ -338,17 +405,18 @@ Public Class ContactsTests
             Assert.Equal(2, CloudContactList.Items.Count)
             Assert.Equal(2, view.Count)
 
-            Dim download As New form_WheelhouseTransferDialog
-            Dim q As New cls_Pipeline
-            download.LoadFromWheelhouse("team", "secret", q)
-            Assert.Equal(2, q.ContactCount)
-            Dim ann = q.Contacts.Values.Cast(Of cls_Contact).Single(Function(c) c.Name_First = "Ann")
+            ' "Open pipeline from database..."
+            Current_Pipeline = New cls_Pipeline
+            Click(FriendMember(Of Object)(screen, "rbtn_File_Wheelhouse_Open"))
+            Assert.Equal(2, Current_Pipeline.ContactCount)
+            Dim ann = Current_Pipeline.Contacts.Values.Cast(Of cls_Contact).Single(Function(c) c.Name_First = "Ann")
             Assert.Equal("ann@example.com", ann.EmailPrimary)
             Assert.Equal("Acme", ann.Company)
         Finally
             server.Kill()
         End Try
     End Sub
+
     <Fact>
     Public Sub NextStepDateIsKeptAndFound()
         Dim a = NewContact("Ann", "Lee", "")
@@ -372,15 +440,6 @@ Public Class ContactsTests
         Assert.Equal("Acme", FieldOf(f, cls_Contact.ContactField.Company).Text)
         Assert.Null(FieldOf(f, cls_Contact.ContactField.Links))
     End Sub
-    Private Function HostedContactDisplay() As control_Contact_Display
-        UseTestLog()
-        Dim host As New Form
-        Dim c As New control_Contact_Display
-        host.Controls.Add(c)
-        host.Show()
-        Return c
-    End Function
-
     <Fact>
     Public Sub TheContactsScreenOpensMergesAndStartsPipelines()
         Dim first = SavedPipeline("first", NewContact("Ann", "Lee", ""), NewContact("Bob", "Ray", ""))
@@ -390,6 +449,9 @@ Public Class ContactsTests
         screen.Pipeline_Open(first)
         screen.Display_Items()
         Assert.Equal(2, screen.ListView_Items.Items.Count)
+        ' A file that cannot be opened leaves the open pipeline as it was.
+        DismissingDialogs(Sub() screen.Pipeline_Open(Path.Combine(Folder, "missing.pipeline")))
+        Assert.Equal(2, Current_Pipeline.ContactCount)
         screen.Pipeline_Merge(New String() {second})
         Assert.Equal(3, Current_Pipeline.ContactCount)
         Assert.Equal(3, screen.ListView_Items.Items.Count)
@@ -410,20 +472,11 @@ Public Class ContactsTests
         GetType(Control).GetMethod("OnDragDrop", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(screen.ListView_Items, New Object() {args})
         Assert.Equal(3, Current_Pipeline.ContactCount)
         Assert.Equal(3, screen.ListView_Items.Items.Count)
+        Dim bob = Current_Pipeline.Contacts.Values.Cast(Of cls_Contact).Single(Function(c) c.Name_First = "Bob")
+        Assert.Equal("Ray", bob.Name_Surname)
+        Assert.Equal("bob@example.com", bob.EmailPrimary)
+        Assert.False(Current_Pipeline.vCardAddContact(""))
     End Sub
-    Private Shared Function FriendMember(Of T)(Owner As Object, Name As String) As T
-        Return CType(Owner.GetType.GetProperty(Name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Owner), T)
-    End Function
-
-    Private Shared Sub Click(Item As Object)
-        Dim raise = Item.GetType.GetMethod("RaiseClick")
-        If raise IsNot Nothing Then
-            raise.Invoke(Item, Nothing)
-        Else
-            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Item, New Object() {EventArgs.Empty})
-        End If
-    End Sub
-
     <Fact>
     Public Sub NextStepDateChosenOnTheScreenGoesToTheSelectedContacts()
         Dim a = NewContact("Ann", "Lee", ""), b = NewContact("Bob", "Ray", "")
@@ -456,5 +509,20 @@ Public Class ContactsTests
         DismissingDialogs(Sub() Click(FriendMember(Of Object)(manager, "rbtn_UnlockSelected")))
         Assert.False(File.Exists(lockFile))
         Assert.Equal(0, list.Items.Count)
+    End Sub
+    <Fact>
+    Public Sub LinksOfAContactAreKeptInThePipelineFile()
+        Dim a = NewContact("Ann", "Lee", "")
+        a.Link_Add("Home | page", "http://www.example.com/ann")
+        a.Links.Add(New cls_Link("D1", "Big deal", cls_Link.LinkType.Deal, False, cls_Link.StateType.Verified), "D1")
+        Dim q As New cls_Pipeline
+        Assert.True(q.Load(SavedPipeline("links", a)))
+        Dim Links = CType(q.ContactFind(a.ID), cls_Contact).Links.Cast(Of cls_Link).ToList
+        Assert.Equal(2, Links.Count)
+        Dim Web = Links.Single(Function(l) l.Is_URL)
+        Assert.Equal("http://www.example.com/ann", Web.Location)
+        Dim Deal = Links.Single(Function(l) l.Type = cls_Link.LinkType.Deal)
+        Assert.Equal("D1", Deal.Location)
+        Assert.Equal(cls_Link.StateType.Verified, Deal.State)
     End Sub
 End Class
