@@ -432,6 +432,30 @@ Public Class ContactsTests
     End Sub
 
     <Fact>
+    Public Sub UpdatingWithoutChangesKeepsEveryField()
+        Current_Pipeline = New cls_Pipeline
+        Dim a = NewContact("Ann", "Lee", "ann@example.com")
+        a.KeywordAdd("VIP") : a.KeywordAdd("Lead")
+        a.Journal = "first note" & vbCrLf & "second note"
+        a.Data(cls_Contact.ContactField.PhoneWork) = "555-0100"
+        a.Data(cls_Contact.ContactField.AddressState) = "Ohio"
+        a.Data(cls_Contact.ContactField.AddressCountry) = "Canada"
+        a.Rating = 3 : a.Progress = 50
+        a.NextDate = Today.AddDays(2)
+        Current_Pipeline.ContactAdd(a)
+        Dim Before = Enumerable.Range(4, 297).Select(Function(i) a.Data(i)).ToArray
+        Dim f As New form_Contact
+        f.Contact = a
+        f.Show()
+        f.AcceptButton.PerformClick()
+        Dim After = Enumerable.Range(4, 297).Select(Function(i) a.Data(i)).ToArray
+        For i = 0 To Before.Length - 1
+            Dim Same = Before(i) = After(i) OrElse (IsDate(Before(i)) AndAlso IsDate(After(i)) AndAlso CDate(Before(i)) = CDate(After(i)))
+            Assert.True(Same, "field " & (i + 4) & ": " & Before(i) & " became " & After(i))
+        Next
+    End Sub
+
+    <Fact>
     Public Sub TheEditorShowsTheFieldsAsTheTemplateLabelsThem()
         Dim f As New form_Contact
         f.Set_Labels()

@@ -98,14 +98,16 @@ Public Class control_Field
                         Dim date__1 = CType(cont, control_DateAndTime).Value
                         ' The "g" format is the culture's short date plus short time. The same
                         ' date reads differently under another regional setting.
-                        Text = date__1.ToString("g")
+                        If CType(cont, control_DateAndTime).IsEmpty Then Text = "" Else Text = date__1.ToString("g")
                     ElseIf TypeOf cont Is DevComponents.Editors.DateTimeAdv.DateTimeInput Then
                         Dim date__1 = CType(cont, DevComponents.Editors.DateTimeAdv.DateTimeInput).Value
                         ' The short date follows the current culture, so the stored text depends
                         ' on the regional setting at the time of reading.
-                        Text = date__1.ToShortDateString
+                        If CType(cont, DevComponents.Editors.DateTimeAdv.DateTimeInput).IsEmpty Then Text = "" Else Text = date__1.ToShortDateString
                     ElseIf TypeOf cont Is DevComponents.DotNetBar.Controls.Slider Then
                         Text = CType(cont, DevComponents.DotNetBar.Controls.Slider).Value.ToString
+                    ElseIf TypeOf cont Is DevComponents.DotNetBar.Controls.RatingStar Then
+                        Text = CType(cont, DevComponents.DotNetBar.Controls.RatingStar).Rating.ToString
 
                     ElseIf TypeOf cont Is DevComponents.AdvTree.AdvTree Then
                         Dim tree = CType(cont, DevComponents.AdvTree.AdvTree)
@@ -195,6 +197,8 @@ Public Class control_Field
                             ' CInt rounds half to even. "12.5" gives 12 and "13.5" gives 14.
                             CType(cont, DevComponents.DotNetBar.Controls.Slider).Value = CInt(value)
                         End If
+                    ElseIf TypeOf cont Is DevComponents.DotNetBar.Controls.RatingStar Then
+                        If IsNumeric(value) Then CType(cont, DevComponents.DotNetBar.Controls.RatingStar).Rating = CInt(value)
 
                     ElseIf TypeOf cont Is DevComponents.AdvTree.AdvTree Then
                         Dim v = Split(value, "^")
