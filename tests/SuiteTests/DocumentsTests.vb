@@ -135,6 +135,17 @@ Public Class DocumentsTests
     End Sub
 
     <Fact>
+    Public Sub WordManager_RecordButtonsShowEachDealInTheLetter()
+        Dim w = ShownWordManager()
+        Editor(w).Memo.TextCursor.InputField("1", "Name", False)
+        CType(Member(w, "rbtn_Mailing_DataRecords_First"), DevComponents.DotNetBar.ButtonItem).RaiseClick()
+        Dim First As String = Editor(w).Memo.Text
+        CType(Member(w, "rbtn_Mailing_DataRecords_Next"), DevComponents.DotNetBar.ButtonItem).RaiseClick()
+        Dim Second As String = Editor(w).Memo.Text
+        Assert.Equal({"Deal of Ashford", "Deal of Brown"}, {First, Second}.OrderBy(Function(t) t).ToArray())
+    End Sub
+
+    <Fact>
     Public Sub WordManager_LabelMergeMakesALabelPerDealWithItsContact()
         Dim w = ShownWordManager()
         Answers.Add(Function(f) TypeOf f Is form_Word_Label_Creator AndAlso _Close(f, DialogResult.OK))
