@@ -35,8 +35,9 @@ Public Class DocumentsTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Timer.Stop()
+        ' Disposed, not closed: closing the Word Manager keeps its settings for the next start.
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            f.Close()
+            f.Dispose()
         Next
         If Smtp IsNot Nothing AndAlso Not Smtp.HasExited Then Smtp.Kill()
         Directory.Delete(Folder, True)
