@@ -35,8 +35,9 @@ Public Class DocumentsTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Timer.Stop()
+        ' Disposed, not closed: closing the Word Manager keeps its settings for the next start.
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            f.Close()
+            f.Dispose()
         Next
         If Smtp IsNot Nothing AndAlso Not Smtp.HasExited Then Smtp.Kill()
         Directory.Delete(Folder, True)
@@ -132,6 +133,17 @@ Public Class DocumentsTests
         Dim Text As String = Editor(w).Memo.Text
         Assert.Contains("Re: Deal of Ashford", Text)
         Assert.Contains("Re: Deal of Brown", Text)
+    End Sub
+
+    <Fact>
+    Public Sub WordManager_RecordButtonsShowEachDealInTheLetter()
+        Dim w = ShownWordManager()
+        Editor(w).Memo.TextCursor.InputField("1", "Name", False)
+        CType(Member(w, "rbtn_Mailing_DataRecords_First"), DevComponents.DotNetBar.ButtonItem).RaiseClick()
+        Dim First As String = Editor(w).Memo.Text
+        CType(Member(w, "rbtn_Mailing_DataRecords_Next"), DevComponents.DotNetBar.ButtonItem).RaiseClick()
+        Dim Second As String = Editor(w).Memo.Text
+        Assert.Equal({"Deal of Ashford", "Deal of Brown"}, {First, Second}.OrderBy(Function(t) t).ToArray())
     End Sub
 
     <Fact>
