@@ -70,8 +70,8 @@ Public Class form_NextStepEditor
         Dim Template_Contact As cls_Template = g.Contact_Template
         Dim Template_Deal As cls_Template = g.Deal_Template
 
-        Dim nextstep_Contact As cls_FieldProperty = Template_Contact.FieldProperties.Item(CInt(cls_ItemList.cls_Field.Properties_Contact.NextStep).ToString)
-        Dim nextstep_deal As cls_FieldProperty = Template_Deal.FieldProperties.Item(CInt(cls_ItemList.cls_Field.Properties_Deal.NextStep).ToString)
+        Dim nextstep_Contact As cls_FieldProperty = Template_Contact.FieldProperties.Item(CustomerFieldID.NextStep.ToString)
+        Dim nextstep_deal As cls_FieldProperty = Template_Deal.FieldProperties.Item(DealFieldID.NextStep.ToString)
 
         ' Adds deal-only next-step choices to the contact list without duplicates, so one
         ' favorites list offers both sets.
@@ -86,7 +86,7 @@ Public Class form_NextStepEditor
         Control_Field_NextStep.Properties = nextstep_Contact
 
         ' Deals also take their next date from the contact template's date field.
-        Dim nextdate As cls_FieldProperty = Template_Contact.FieldProperties.Item(CInt(cls_ItemList.cls_Field.Properties_Contact.NextDate).ToString)
+        Dim nextdate As cls_FieldProperty = Template_Contact.FieldProperties.Item(CustomerFieldID.NextDate.ToString)
         nextdate.Label = "Next date"
         Control_Field_NextDate.Properties = nextdate
 
