@@ -132,7 +132,9 @@ Partial Public Class control_Calling
 
     Private Sub EditResults(ByVal Sender As Object, ByVal e As System.EventArgs)
         Dim F = New form_ResultsWizard
-        F.ShowDialog(Me)
+        ' The result tiles are built again from the campaign the wizard changed.
+        If F.ShowDialog(Me) = DialogResult.OK Then _displayResults()
+        F.Dispose()
     End Sub
 
     Private Sub ApplyResults(ByVal Sender As Object, ByVal e As System.EventArgs)

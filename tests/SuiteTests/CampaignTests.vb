@@ -1,0 +1,324 @@
+Imports System.IO
+Imports System.Reflection
+Imports MinoNix
+Imports Xunit
+Imports PC = MinoNix.cls_ItemList.cls_Field.Properties_Contact
+
+''' <summary>
+''' Campaigns and calling: the campaign file, the installed campaign, the calling screen (scripts,
+''' call results, Skype links) and the administrator's Campaign tab (behind its licence gate, so
+''' its control is built as the main window builds it).
+''' </summary>
+<Collection("Campaign")>
+Public Class CampaignTests
+    Implements IDisposable
+
+    Private ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "CampaignTests_" & Guid.NewGuid.ToString("N"))
+    Private ReadOnly InstalledBefore As String = cls_Campaign.InstalledFileName
+
+    Public Sub New()
+        Directory.CreateDirectory(Folder)
+        cls_Campaign.InstalledFileName = Path.Combine(Folder, "installed.campaign")
+        common.Current_Campaign = New cls_Campaign
+        common.Current_Pipeline = New cls_Pipeline
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+            f.Close()
+        Next
+        cls_Campaign.InstalledFileName = InstalledBefore
+        common.Current_Campaign = New cls_Campaign
+        If Directory.Exists(Folder) Then Directory.Delete(Folder, True)
+    End Sub
+
+    ''' <summary>A control of a screen by its designer name (a WithEvents field is a property).</summary>
+    Private Shared Function Field(Of T)(ByVal Owner As Object, ByVal Name As String) As T
+        Return CType(Owner.GetType.GetProperty(Name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(Owner), T)
+    End Function
+
+    Private Shared Sub CallPrivate(ByVal Owner As Object, ByVal Name As String, ByVal ParamArray Args() As Object)
+        Owner.GetType.GetMethod(Name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Owner, Args)
+    End Sub
+
+    ''' <summary>Shows a control on a form, as its screen does, so that its Load runs.</summary>
+    Private Shared Function Hosted(Of T As Control)(ByVal TheControl As T) As T
+        Dim Host As New Form With {.Width = 1100, .Height = 800}
+        TheControl.Dock = DockStyle.Fill
+        Host.Controls.Add(TheControl)
+        Host.Show()
+        Application.DoEvents()
+        Return TheControl
+    End Function
+
+    ''' <summary>Answers each message box that the code shows while Action runs.</summary>
+    Private Shared Sub AnsweringMessageBoxes(ByVal Action As Action)
+        Dim Answer As New Timer With {.Interval = 100}
+        AddHandler Answer.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+                                        If f.GetType.Name.Contains("MessageBox") Then f.Close()
+                                    Next
+                                End Sub
+        Answer.Start()
+        Try
+            Action()
+        Finally
+            Answer.Stop()
+            Answer.Dispose()
+        End Try
+    End Sub
+
+    Private Shared Function Result(ByVal Name As String) As cls_Call_Result
+        Dim R As New cls_Call_Result
+        R.NameOfResult = Name
+        R.Description = "Asked to call back"
+        R.RatingIsUsed = True
+        R.Rating = 4
+        R.ProgressIsUsed = False
+        R.FieldIsUsed = True
+        R.Field = PC.NextStep
+        R.FieldValue = "Call back in May"
+        R.UpdateDeleteNothing = cls_Call_Result.SaveAction.Update
+        R.AdvanceAfterCall = False
+        Return R
+    End Function
+
+    Private Shared Sub AddResult(ByVal TheCampaign As cls_Campaign, ByVal TheResult As cls_Call_Result)
+        TheCampaign.Dataset.Results.Rows.Add(TheResult.RowOfResult(TheCampaign))
+    End Sub
+
+    Private Shared Function NewContact() As cls_Contact
+        Dim C As New cls_Contact
+        C.Name_First = "Ann"
+        C.Name_Surname = "Baker"
+        C.Data(PC.Company) = "Acme Supplies"
+        common.Current_Pipeline.ContactAdd(C)
+        Return C
+    End Function
+
+    ' Jobs 99-100: a campaign saved to its file and opened again keeps its scripts and results.
+    <Fact>
+    Public Sub SavedCampaignReopensWithItsScriptsAndResults()
+        Dim C As New cls_Campaign
+        C.Name = "Spring offer"
+        C.Version = "2"
+        C.Script1 = "Hello «First», this is «USERNAME»."
+        C.Script2Name = "Voicemail"
+        C.Script3TextColor = Color.Navy
+        C.Script3Backcolor = Color.FromArgb(255, 250, 240, 200)
+        AddResult(C, Result("Call back"))
+        Dim FileName As String = Path.Combine(Folder, "spring.campaign")
+        Assert.True(C.SaveToFile(FileName), C.ErrorMessage)
+
+        Dim Reopened As New cls_Campaign
+        Assert.False(Reopened.IsLoaded)
+        Assert.True(Reopened.LoadFromFile(FileName), Reopened.ErrorMessage)
+        Assert.True(Reopened.IsLoaded)
+        Assert.Equal(FileName, Reopened.PathName)
+        Assert.Equal("Spring offer", Reopened.Name)
+        Assert.Equal("2", Reopened.Version)
+        Assert.Equal("Hello «First», this is «USERNAME».", Reopened.Script1)
+        Assert.Equal("Voicemail", Reopened.Script2Name)
+        Assert.Equal("Executive assistant", Reopened.Script3Name)
+        Assert.Equal(Color.Navy.ToArgb, Reopened.Script3TextColor.ToArgb)
+        Assert.Equal(Color.FromArgb(255, 250, 240, 200).ToArgb, Reopened.Script3Backcolor.ToArgb)
+        Assert.True(Reopened.Script1TextColor.IsEmpty)
+
+        Dim Back As New cls_Call_Result
+        Back.RowLoad(Reopened.Dataset.Results.Rows(0))
+        Assert.Equal("Call back", Back.NameOfResult)
+        Assert.Equal(4, Back.Rating)
+        Assert.False(Back.ProgressIsUsed)
+        Assert.Equal(CInt(PC.NextStep), Back.Field)
+        Assert.Equal("Call back in May", Back.FieldValue)
+
+        ' The text that @Cloud stores gives the same campaign back.
+        Dim FromText As New cls_Campaign
+        Assert.True(FromText.LoadFromString(Reopened.ToString), FromText.ErrorMessage)
+        Assert.Equal("Spring offer", FromText.Name)
+        Assert.Equal(1, FromText.Dataset.Results.Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub AFileThatIsNotACampaignIsRefusedAndTheCampaignStaysAsItWas()
+        Dim C As New cls_Campaign
+        C.Name = "Kept"
+        Dim NotACampaign As String = Path.Combine(Folder, "notes.campaign")
+        File.WriteAllText(NotACampaign, "<notes><line>hello</line></notes>")
+        Assert.False(C.LoadFromFile(NotACampaign))
+        Assert.Contains("not a campaign", C.ErrorMessage)
+        Assert.False(C.LoadFromFile(Path.Combine(Folder, "missing.campaign")))
+        Assert.Contains("does not exist", C.ErrorMessage)
+        Assert.False(C.LoadFromString(""))
+        Assert.Equal("Kept", C.Name)
+        Assert.Equal("", C.PathName)
+        Assert.False(C.SaveToFile(""))
+    End Sub
+
+    ' Job 101: install the campaign on this computer; the programs load the installed one.
+    <Fact>
+    Public Sub InstalledCampaignIsTheOneLoadInstalledReads()
+        Dim Fresh As New cls_Campaign
+        Assert.False(Fresh.Load_Installed())
+        Assert.Contains("No campaign is installed", Fresh.ErrorMessage)
+
+        Dim C As New cls_Campaign
+        C.Name = "Installed one"
+        AddResult(C, Result("Not interested"))
+        Assert.True(C.Install(), C.ErrorMessage)
+
+        Dim Loaded As New cls_Campaign
+        Loaded.PathName = "elsewhere.campaign"
+        Assert.True(Loaded.Load_Installed(), Loaded.ErrorMessage)
+        Assert.Equal("Installed one", Loaded.Name)
+        Assert.Equal(1, Loaded.Dataset.Results.Rows.Count)
+        ' The installed copy is not the user's file: a later Save asks where to save.
+        Assert.Equal("", Loaded.PathName)
+    End Sub
+
+    ' Job 50: the three scripts, personalised with the contact's fields and named by the campaign.
+    <Fact>
+    Public Sub CallingScreenShowsTheScriptsPersonalisedWithTheContactsFields()
+        Dim FirstLabel As String = g.Contact_Template.Label(PC.First)
+        Dim CompanyLabel As String = g.Contact_Template.Label(PC.Company)
+        Assert.NotEqual("", FirstLabel)
+        common.Current_Campaign.Script1 = "Good morning «" & FirstLabel & "»."
+        common.Current_Campaign.Script2 = "Hi, a message for «" & FirstLabel & "» at «" & CompanyLabel & "»."
+        common.Current_Campaign.Script3 = "May I speak to «" & FirstLabel & "»?"
+        common.Current_Campaign.Script2Name = "Voicemail"
+
+        Dim Screen As control_Calling = Hosted(New control_Calling)
+        Screen.Display_Item(NewContact())
+
+        Dim Panel1 As control_Script_Panel = Field(Of control_Script_Panel)(Screen, "Control_Script_Panel4")
+        Dim Panel2 As control_Script_Panel = Field(Of control_Script_Panel)(Screen, "Control_Script_Panel5")
+        Dim Panel3 As control_Script_Panel = Field(Of control_Script_Panel)(Screen, "Control_Script_Panel6")
+        Assert.Equal("Good morning Ann.", Panel1.Controls.Find("txt_Script", True)(0).Text)
+        Assert.Equal("Hi, a message for Ann at Acme Supplies.", Panel2.Controls.Find("txt_Script", True)(0).Text)
+        Assert.Equal("May I speak to Ann?", Panel3.Controls.Find("txt_Script", True)(0).Text)
+        Assert.Equal("Voicemail", Panel2.Controls.Find("lbl_Title", True)(0).Text)
+    End Sub
+
+    ' Job 48: applying a call result sets the contact's field and rating and writes the activity log.
+    <Fact>
+    Public Sub ApplyingACallResultSetsTheContactsFieldAndWritesTheLog()
+        AddResult(common.Current_Campaign, Result("Call back"))
+        Dim LogFile As String = Path.Combine(Folder, "Activity.csv")
+        g.Storage.LogDisplay = New control_Log
+        Assert.True(g.Storage.LogDisplay.Open(LogFile))
+
+        Dim Screen As control_Calling = Hosted(New control_Calling)
+        Dim Contact As cls_Contact = NewContact()
+        Screen.Display_Item(Contact)
+        Dim Changed As cls_Contact = Nothing
+        AddHandler Screen.Item_Changed, Sub(c) Changed = c
+
+        Dim Tiles = Field(Of DevComponents.DotNetBar.ItemPanel)(Screen, "ItemPanelResults").Items
+        Dim Tile = Tiles.Cast(Of DevComponents.DotNetBar.BaseItem).First(Function(t) t.Text = "Call back")
+        Tile.RaiseClick()
+
+        Assert.Equal("Call back in May", Contact.Data(PC.NextStep))
+        Assert.Equal(4, Contact.Rating)
+        Assert.Same(Contact, Changed)
+        Assert.Contains("Contact call results", File.ReadAllText(LogFile))
+    End Sub
+
+    ' Job 52: a Skype call link is formed from the number and handed on to open.
+    <Fact>
+    Public Sub SkypeCallLinkIsFormedFromThePhoneNumber()
+        Dim Screen As control_Calling = Hosted(New control_Calling)
+        Dim Opened As New List(Of cls_Link)
+        AddHandler Screen.OpenLink, Sub(l) Opened.Add(l)
+
+        Screen.MakeSkypeCall(" +1 (202) 555-0143 ")
+        Assert.Single(Opened)
+        Assert.Equal("skype:+12025550143?call", Opened(0).Location)
+
+        ' No number: nothing to call.
+        Screen.MakeSkypeCall("  ")
+        Assert.Single(Opened)
+    End Sub
+
+    ' Job 49: the Results Wizard edits the campaign's call results and installs them on Finish.
+    <Fact>
+    Public Sub ResultsWizardSavesANewResultIntoTheCampaignAndInstallsIt()
+        Dim Wizard As New form_ResultsWizard
+        Wizard.Show()
+        Application.DoEvents()
+        Dim Editor As control_ResultsWizard = Field(Of control_ResultsWizard)(Wizard, "Control_ResultsWizard1")
+        Editor.Display_Call_Results(Result("Sent brochure"))
+        CallPrivate(Editor, "Wizard1_FinishButtonClick", Nothing, New System.ComponentModel.CancelEventArgs)
+
+        Assert.Equal(DialogResult.OK, Wizard.DialogResult)
+        Dim Row = CType(common.Current_Campaign.Dataset.Results.Rows(0), dataset_Campaign.ResultsRow)
+        Assert.Equal("Sent brochure", Row.Name)
+        Dim Installed As New cls_Campaign
+        Assert.True(Installed.Load_Installed(), Installed.ErrorMessage)
+        Assert.Equal(1, Installed.Dataset.Results.Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub LinksDisplayRefusesALinkWithoutLocationOrOneAlreadyListed()
+        Dim Links As New control_Links_Display
+        Dim Created As Integer = 0
+        AddHandler Links.Link_Created, Sub(l) Created += 1
+        Assert.True(Links.LinkAdd(New cls_Link("http://example.com", "Example", cls_Link.LinkType.Webpage, True, cls_Link.StateType.Verified)))
+        Assert.False(Links.LinkAdd(New cls_Link("HTTP://EXAMPLE.COM", "Again", cls_Link.LinkType.Webpage, True, cls_Link.StateType.Verified)))
+        Assert.False(Links.LinkAdd(New cls_Link(" ", "Blank", cls_Link.LinkType.Webpage, True, cls_Link.StateType.Verified)))
+        Assert.Equal(1, Links.Links.Count)
+        Assert.Equal(1, Created)
+    End Sub
+
+    <Fact>
+    Public Sub BrowserShowsTheWebHelpAndKeepsItWhenTheLearningPagesAreMissing()
+        Dim Browser As control_Browser = Hosted(New control_Browser)
+        Browser.Help("www.minonix.com/userguides/index") = True
+        Assert.True(Browser.Help("http://www.minonix.com/userguides/index"))
+        Browser.ShowLearningResources(Path.Combine(Folder, "HelpResources", "index.htm"))
+        Assert.True(Browser.Help("www.minonix.com/userguides/index"))
+    End Sub
+
+    ' Jobs 98-100, 103: the administrator's Campaign tab: new campaign, scripts, save as, open.
+    <Fact>
+    Public Sub AdministratorSavesANewCampaignAsAFileAndOpensItAgain()
+        Dim Manager As SalesOfficeAdministrator.control_CampaignManager = Hosted(New SalesOfficeAdministrator.control_CampaignManager)
+        Manager.CampaignNew()
+        Field(Of DevComponents.DotNetBar.TextBoxItem)(Manager, "txt_CampaignName").Text = "Autumn calls"
+        Dim Editor1 = Field(Of SalesOfficeAdministrator.control_ScriptEditor)(Manager, "Control_ScriptEditor1")
+        ' Typing in the editor hands the script to the campaign.
+        Field(Of Control)(Editor1, "txt_Script").Text = "Hello «First»"
+        Field(Of Control)(Editor1, "ComboBoxRecipient").Text = "Decision maker"
+        Dim FileName As String = Path.Combine(Folder, "autumn.campaign")
+        AnsweringMessageBoxes(Sub() Manager.SaveAs(FileName))
+        Assert.True(File.Exists(FileName))
+        Assert.Equal(FileName, g.Campaign.PathName)
+        Assert.False(Manager.IsDirty)
+
+        Manager.CampaignNew()
+        Assert.Equal("", Editor1.ScriptText)
+        Manager.LoadCampaign(FileName)
+        Assert.Equal("Autumn calls", Field(Of DevComponents.DotNetBar.TextBoxItem)(Manager, "txt_CampaignName").Text)
+        Assert.Equal("Hello «First»", Editor1.ScriptText)
+        Assert.Equal("Decision maker", Editor1.ScriptName)
+        Assert.Same(common.Current_Campaign, g.Campaign)
+    End Sub
+
+    ' Job 104: define a call result in the administrator; it goes into the campaign's results.
+    <Fact>
+    Public Sub AdministratorDefinesACallResultThatTheCampaignKeeps()
+        Dim Manager As SalesOfficeAdministrator.control_CampaignManager = Hosted(New SalesOfficeAdministrator.control_CampaignManager)
+        Manager.CampaignNew()
+        CallPrivate(Manager, "rbtn_Results_New_Click", Nothing, EventArgs.Empty)
+        Dim WrongNumber As cls_Call_Result = Result("Wrong number")
+        WrongNumber.UpdateDeleteNothing = cls_Call_Result.SaveAction.Delete
+        Manager.Display_Call_Results(WrongNumber)
+        CallPrivate(Manager, "rbtn_Results_Save_Click", Nothing, EventArgs.Empty)
+
+        Assert.Equal(1, g.Campaign.Dataset.Results.Rows.Count)
+        Dim Back As New cls_Call_Result
+        Back.RowLoad(g.Campaign.Dataset.Results.Rows(0))
+        Assert.Equal("Wrong number", Back.NameOfResult)
+        Assert.Equal(cls_Call_Result.SaveAction.Delete, Back.UpdateDeleteNothing)
+        Assert.True(Manager.IsDirty)
+    End Sub
+End Class
