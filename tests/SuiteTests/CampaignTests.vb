@@ -321,4 +321,100 @@ Public Class CampaignTests
         Assert.Equal(cls_Call_Result.SaveAction.Delete, Back.UpdateDeleteNothing)
         Assert.True(Manager.IsDirty)
     End Sub
+    Private Shared Function CallPrivateFunction(ByVal Owner As Object, ByVal Name As String, ByVal ParamArray Args() As Object) As Object
+        Return Owner.GetType.GetMethod(Name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Owner, Args)
+    End Function
+
+    ' Job 45: time a call and write its length into the contact's journal.
+    <Fact>
+    Public Sub CallTimerWritesTheCallLengthIntoTheJournal()
+        Dim Screen As control_Calling = Hosted(New control_Calling)
+        Screen.Display_Item(NewContact())
+        CallPrivate(Screen, "rbtn_Time_Start_Click", Nothing, EventArgs.Empty)
+        CallPrivate(Screen, "rbtn_TimeDocument_Click", Nothing, EventArgs.Empty)
+        Dim Journal As String = Field(Of Control)(Screen, "Control_JournalZero").Text
+        Assert.Contains("Length: 00:00:0", Journal)
+    End Sub
+
+    ' Job 46: a colleague of the shown contact: same company, no name, added to the pipeline.
+    <Fact>
+    Public Sub ColleagueOfTheContactKeepsTheCompanyAndIsAdded()
+        Dim Screen As control_Calling = Hosted(New control_Calling)
+        Dim Contact As cls_Contact = NewContact()
+        Screen.Display_Item(Contact)
+        Dim Created As cls_Contact = Nothing
+        AddHandler Screen.Item_Created, Sub(c) Created = c
+        CallPrivate(Screen, "rbtn_New_Clone_Click", Nothing, EventArgs.Empty)
+
+        Assert.NotNull(Created)
+        Assert.NotEqual(Contact.ID, Created.ID)
+        Assert.True(common.Current_Pipeline.ContainsContact(Created.ID))
+        Assert.Equal("Acme Supplies", Created.Data(PC.Company))
+        Assert.Equal("", Field(Of Control)(Screen, "TextBox_First").Text)
+    End Sub
+
+    ' Job 47: save the edited contact from the calling screen, then delete it.
+    <Fact>
+    Public Sub SavedEditReachesThePipelineAndDeleteRemovesTheContact()
+        Dim LogFile As String = Path.Combine(Folder, "Activity.csv")
+        g.Storage.LogDisplay = New control_Log
+        Assert.True(g.Storage.LogDisplay.Open(LogFile))
+        Dim Screen As control_Calling = Hosted(New control_Calling)
+        Dim Contact As cls_Contact = NewContact()
+        Screen.Display_Item(Contact)
+        Field(Of Control)(Screen, "TextBox_Company").Text = "Baker & Sons"
+        CallPrivate(Screen, "rbtn_Save_Item_Click", Nothing, EventArgs.Empty)
+        Assert.Equal("Baker & Sons", common.Current_Pipeline.ContactFind(Contact.ID).Data(PC.Company))
+        Assert.Contains("Edit Contact", File.ReadAllText(LogFile))
+
+        CallPrivate(Screen, "rbtn_Save_ItemDelete_Click", Nothing, EventArgs.Empty)
+        Assert.False(common.Current_Pipeline.ContainsContact(Contact.ID))
+        Assert.Contains("Deleted Contact", File.ReadAllText(LogFile))
+    End Sub
+
+    ' Job 55: the e-mail search for a contact is built from the names and the site's domain.
+    <Fact>
+    Public Sub EmailSearchIsBuiltFromTheNamesAndTheDomain()
+        Dim Screen As New control_Calling
+        Assert.Equal("ann+baker+@acme.com", CallPrivateFunction(Screen, "_GoogleEmailAddressSearchString", "Ann", "Baker", "http://www.acme.com/contact"))
+        Assert.Equal("@acme.com", CallPrivateFunction(Screen, "_GoogleEmailAddressSearchString", "", "", "www.acme.com"))
+    End Sub
+
+    ' Job 57: a task and an appointment from the calling screen are linked to the contact.
+    <Fact>
+    Public Sub TaskAndAppointmentFromTheCallingScreenOpenWithTheContact()
+        Dim Screen As control_Calling = Hosted(New control_Calling)
+        Dim Contact As cls_Contact = NewContact()
+        Screen.Display_Item(Contact)
+        CallPrivate(Screen, "rbtn_Deals_Task_Call_Click", New DevComponents.DotNetBar.ButtonItem With {.Tag = "Call"}, EventArgs.Empty)
+        Assert.NotEmpty(Application.OpenForms.OfType(Of form_Task))
+        CallPrivate(Screen, "rbtn_Deals_Appointment_Item_New_Click", Nothing, EventArgs.Empty)
+        Assert.NotEmpty(Application.OpenForms.OfType(Of form_Appointment))
+    End Sub
+
+    ' Job 89: the administrator's call preview shows a made-up contact on the calling screen.
+    <Fact>
+    Public Sub CallPreviewShowsAMadeUpContactWithTheCampaignsScripts()
+        common.Current_Campaign.Script1 = "Hello «" & g.Contact_Template.Label(PC.Company) & "»"
+        Dim Preview As New form_Call
+        Preview.Show()
+        Application.DoEvents()
+        Dim Screen As control_Calling = Field(Of control_Calling)(Preview, "Control_Calling1")
+        Dim Company As String = Field(Of Control)(Screen, "TextBox_Company").Text
+        Assert.NotEqual("", Company)
+        Dim Panel1 As control_Script_Panel = Field(Of control_Script_Panel)(Screen, "Control_Script_Panel4")
+        Assert.Equal("Hello " & Company, Panel1.Controls.Find("txt_Script", True)(0).Text)
+    End Sub
+
+    ' Job 101: the administrator installs the campaign on this computer.
+    <Fact>
+    Public Sub AdministratorInstallsTheCampaign()
+        Dim Manager As SalesOfficeAdministrator.control_CampaignManager = Hosted(New SalesOfficeAdministrator.control_CampaignManager)
+        Manager.CampaignNew()
+        g.Campaign.Name = "To install"
+        AnsweringMessageBoxes(Sub() Manager.Install())
+        Dim Installed As New cls_Campaign
+        Assert.True(Installed.Load_Installed(), Installed.ErrorMessage)
+        Assert.Equal("To install", Installed.Name)
+    End Sub
 End Class
