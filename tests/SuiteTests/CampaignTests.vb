@@ -15,12 +15,16 @@ Public Class CampaignTests
 
     Private ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "CampaignTests_" & Guid.NewGuid.ToString("N"))
     Private ReadOnly InstalledBefore As String = cls_Campaign.InstalledFileName
+    ''' <summary>The activity log of these tests.</summary>
+    Private ReadOnly LogFile As String = Path.Combine(Folder, "Activity.csv")
 
     Public Sub New()
         Directory.CreateDirectory(Folder)
         cls_Campaign.InstalledFileName = Path.Combine(Folder, "installed.campaign")
         common.Current_Campaign = New cls_Campaign
         common.Current_Pipeline = New cls_Pipeline
+        g.Storage.LogDisplay = New control_Log
+        g.Storage.LogDisplay.Open(LogFile)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -203,9 +207,6 @@ Public Class CampaignTests
     <Fact>
     Public Sub ApplyingACallResultSetsTheContactsFieldAndWritesTheLog()
         AddResult(common.Current_Campaign, Result("Call back"))
-        Dim LogFile As String = Path.Combine(Folder, "Activity.csv")
-        g.Storage.LogDisplay = New control_Log
-        Assert.True(g.Storage.LogDisplay.Open(LogFile))
 
         Dim Screen As control_Calling = Hosted(New control_Calling)
         Dim Contact As cls_Contact = NewContact()
@@ -356,9 +357,6 @@ Public Class CampaignTests
     ' Job 47: save the edited contact from the calling screen, then delete it.
     <Fact>
     Public Sub SavedEditReachesThePipelineAndDeleteRemovesTheContact()
-        Dim LogFile As String = Path.Combine(Folder, "Activity.csv")
-        g.Storage.LogDisplay = New control_Log
-        Assert.True(g.Storage.LogDisplay.Open(LogFile))
         Dim Screen As control_Calling = Hosted(New control_Calling)
         Dim Contact As cls_Contact = NewContact()
         Screen.Display_Item(Contact)
@@ -416,5 +414,22 @@ Public Class CampaignTests
         Dim Installed As New cls_Campaign
         Assert.True(Installed.Load_Installed(), Installed.ErrorMessage)
         Assert.Equal("To install", Installed.Name)
+    End Sub
+    ' Jobs 53-54: web research turns to the in-panel browser, and the page's address becomes a link
+    ' of the contact. (Mono's WebBrowser has no engine: it shows no page and no page title.)
+    <Fact>
+    Public Sub WebResearchOpensTheBrowserTabAndThePageBecomesALinkOfTheContact()
+        Dim Screen As control_Calling = Hosted(New control_Calling)
+        Dim Contact As cls_Contact = NewContact()
+        Screen.Display_Item(Contact)
+        Screen.Search_Google("Acme Supplies", False, Field(Of WebBrowser)(Screen, "WebBrowser_Search"))
+        Dim Tabs = Field(Of DevComponents.DotNetBar.SuperTabControl)(Screen, "SuperTabControl1")
+        Assert.Same(Field(Of Object)(Screen, "SuperTabItem_Internet"), Tabs.SelectedTab)
+
+        Field(Of Control)(Screen, "txt_URL").Text = "http://www.acme.example/team"
+        CallPrivate(Screen, "rbtn_Browser_AddLink_Click", Nothing, EventArgs.Empty)
+        CallPrivate(Screen, "rbtn_Save_Item_Click", Nothing, EventArgs.Empty)
+        Dim Saved As cls_Contact = common.Current_Pipeline.ContactFind(Contact.ID)
+        Assert.Contains(Saved.Links.Cast(Of cls_Link), Function(l) l.Location = "http://www.acme.example/team")
     End Sub
 End Class
