@@ -466,7 +466,7 @@ Public Class ContactsTests
         Assert.Null(FieldOf(f, cls_Contact.ContactField.Links))
     End Sub
     <Fact>
-    Public Sub TheContactsScreenOpensMergesAndStartsPipelines()
+    Public Sub TheContactsScreenOpensMergesSavesAndStartsPipelines()
         Dim first = SavedPipeline("first", NewContact("Ann", "Lee", ""), NewContact("Bob", "Ray", ""))
         Dim second = SavedPipeline("second", NewContact("Cy", "Ode", ""))
         Dim screen = HostedContactDisplay()
@@ -480,7 +480,9 @@ Public Class ContactsTests
         screen.Pipeline_Merge(New String() {second})
         Assert.Equal(3, Current_Pipeline.ContactCount)
         Assert.Equal(3, screen.ListView_Items.Items.Count)
-        Current_Pipeline.Dirty = False
+        screen.Pipeline_Save()
+        Assert.False(Current_Pipeline.Dirty)
+        Assert.Equal(3, New cls_Pipeline(first).ContactCount)
         screen.Pipeline_New()
         Assert.Equal(0, screen.ListView_Items.Items.Count)
     End Sub
