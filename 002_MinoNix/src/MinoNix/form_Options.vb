@@ -255,10 +255,10 @@ Partial Public Class form_Options
 
     Private Sub rbtn_Continue_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Continue.Click
 
-        common.g.Settings.SaveSettings()
-
         _Email_SaveSettings()
         _Wheelhouse_SaveSettings()
+
+        common.g.Settings.SaveSettings()
 
         My.Settings.Save()
 
