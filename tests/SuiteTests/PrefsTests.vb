@@ -243,6 +243,13 @@ Public Class PrefsTests
         Assert.Equal(90, Loaded.Calendar_DaysBefore)
         Assert.Equal(Licenser.LicenseStatus.Evaluation, Loaded.License.State)
         Assert.Equal(0, Loaded.License.Trial_Uses_Count)
+
+        ' A readable file with a damaged value: the other values still load.
+        File.WriteAllText(SettingsFile, "<dataSetRegistry xmlns=""http://tempuri.org/dataSetRegistry.xsd""><Settings><Key>Status^2</Key><Value>not encrypted!</Value></Settings>" &
+                          "<Settings><Key>Calendar^DaysBefore</Key><Value>30</Value></Settings></dataSetRegistry>")
+        Loaded = New RegistrySettings
+        Assert.Equal(30, Loaded.Calendar_DaysBefore)
+        Assert.Equal(Licenser.LicenseStatus.Evaluation, Loaded.License.State)
     End Sub
 
     <Fact>

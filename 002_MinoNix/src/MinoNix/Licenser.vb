@@ -359,7 +359,12 @@ Public Class Licenser
         Dim outputBytes() As Byte
 
         'convert from base64 string to byte array
-        inputBytes = Convert.FromBase64String(text)
+        Try
+            inputBytes = Convert.FromBase64String(text)
+        Catch ex As FormatException
+            ' A damaged stored value reads as an empty one instead of stopping the settings load.
+            Return ""
+        End Try
 
         'decrypt byte array
         outputBytes = Transform(inputBytes, _
