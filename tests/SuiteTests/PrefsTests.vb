@@ -144,6 +144,10 @@ Public Class PrefsTests
         Dim f As New form_Options
         f.Show()
         Application.DoEvents()
+        CallPrivate(f, "rbtn_Set_Google_Click", Nothing, EventArgs.Empty)
+        Assert.Equal("smtp.gmail.com", CType(Member(f, "txt_SMTP_Server"), Control).Text)
+        Assert.Equal("465", CType(Member(f, "txt_SMTPPort"), Control).Text)
+        Assert.True(CType(Member(f, "chk_SSL_Encryption"), CheckBox).Checked)
         CType(Member(f, "txt_Email_Address"), Control).Text = "me@example.test"
         CType(Member(f, "txt_SMTP_Server"), Control).Text = "127.0.0.1"
         CType(Member(f, "txt_SMTPPort"), Control).Text = Port.ToString
@@ -253,7 +257,7 @@ Public Class PrefsTests
     End Sub
 
     <Fact>
-    Public Sub Website_ThatCannotBeOpened_IsReportedWithItsAddress()
+    Public Sub Website_ThatCannotBeOpenedIsReported_AndAlertsShow()
         ' The URL dialog offers the contact's web links only, and a chosen link fills the address.
         Dim Links As New Collection
         Links.Add(New cls_Link("http://www.vendor.example/", "Vendor", cls_Link.LinkType.Webpage, True, cls_Link.StateType.Unkown))
@@ -270,5 +274,16 @@ Public Class PrefsTests
         Dim Missing As String = Path.Combine(Folder, "missing.html")
         g.Website(Missing)
         Assert.Contains(Shown, Function(s) s.Contains("URL: " & Missing))
+
+        ' The program's alerts: a balloon with caption and message that closes itself.
+        Using Host As New Form
+            common.Alert(Host, "Saved", "The pipeline was saved.")
+            Dim Balloon As AlertCustom = Assert.IsType(Of AlertCustom)(common.AlertBallon)
+            Assert.True(Balloon.Visible)
+            Assert.Equal("Saved", Balloon.CaptionText)
+            Assert.Contains(Balloon.Controls.Cast(Of Control), Function(c) c.Text = "The pipeline was saved.")
+            Assert.True(Balloon.AutoClose)
+            Balloon.Close()
+        End Using
     End Sub
 End Class
