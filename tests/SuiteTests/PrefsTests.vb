@@ -116,6 +116,7 @@ Public Class PrefsTests
         Dim f As New form_Options
         f.Show()
         Application.DoEvents()
+        Assert.Empty(Shown)
         ' The property grid edits the live settings; the e-mail tab its boxes.
         Dim Edited As Object = CType(Member(f, "AdvPropertyGrid1"), DevComponents.DotNetBar.AdvPropertyGrid).SelectedObject
         Dim Properties As PropertyDescriptorCollection = TypeDescriptor.GetProperties(Edited)
