@@ -25,6 +25,7 @@ Namespace DevComponents.DotNetBar
         Public Event AutoHideChanged As EventHandler
 
         Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
             _items = New SubItemsCollection(Nothing) With {.ContainerControl = Me}
             AddHandler _items.Changed, Sub(s, e) RebuildLayout()
             Controls.Add(_itemsPanel)
@@ -201,6 +202,7 @@ Namespace DevComponents.DotNetBar
         Private _multiLine As Boolean
 
         Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
             _items = New SubItemsCollection(Nothing) With {.ContainerControl = Me}
             Controls.Add(_panel)
             _panel.Bind(_items)
@@ -304,6 +306,7 @@ Namespace DevComponents.DotNetBar
         Public Event SelectedItemChanged As EventHandler
 
         Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
             _items = New SubItemsCollection(Nothing) With {.ContainerControl = Me}
             AddHandler _items.Changed, Sub(s, e) ShowPath()
             Controls.Add(_path)

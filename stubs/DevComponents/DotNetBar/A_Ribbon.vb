@@ -24,6 +24,7 @@ Namespace DevComponents.DotNetBar
         Public Event SelectedRibbonTabChanged As EventHandler
 
         Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
             _items = New SubItemsCollection(Nothing) With {.ContainerControl = Me}
             _quickItems = New SubItemsCollection(Nothing) With {.ContainerControl = Me}
             AddHandler _items.Changed, Sub(s, e) ShowSelectedPanel()
@@ -249,6 +250,7 @@ Namespace DevComponents.DotNetBar
         Public Event ItemClick As EventHandler
 
         Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
             _items = New SubItemsCollection(Nothing) With {.ContainerControl = Me}
             _launcher.FlatAppearance.BorderSize = 0
             AddHandler _launcher.Click, Sub(s, e) RaiseEvent LaunchDialog(Me, EventArgs.Empty)

@@ -354,6 +354,7 @@ Namespace DevComponents.DotNetBar
 
         Public Sub New()
             MyBase.New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
             m_Grid.Dock = DockStyle.Fill
             m_Grid.HelpVisible = False
             m_HelpLabel.Dock = DockStyle.Fill

@@ -14,6 +14,7 @@ Namespace DevComponents.DotNetBar
 
         Public Sub New()
             MyBase.New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
         End Sub
 
         <DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>

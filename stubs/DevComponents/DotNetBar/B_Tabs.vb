@@ -125,6 +125,7 @@ Namespace DevComponents.DotNetBar
 
         Public Sub New()
             MyBase.New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
             m_Tabs = New TabsCollection(Me)
             SetStyle(ControlStyles.UserPaint Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw, True)
         End Sub
@@ -445,6 +446,7 @@ Namespace DevComponents.DotNetBar
 
         Public Sub New()
             MyBase.New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
             m_Tabs = New SubItemsCollection(Nothing)
             m_Tabs.ContainerControl = Me
             AddHandler m_Tabs.Changed, AddressOf OnTabsChanged

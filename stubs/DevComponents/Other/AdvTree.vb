@@ -66,6 +66,7 @@ Namespace DevComponents.AdvTree
         Public Event SelectedIndexChanged As EventHandler
 
         Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
             SetStyle(ControlStyles.Selectable, False)
             _nodes = New NodeCollection(Nothing, Me, _tree.Nodes)
             Controls.Add(_tree)

@@ -32,6 +32,7 @@ Namespace DevComponents.DotNetBar.Controls
         Public Event SelectedIndexChanged As EventHandler
 
         Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
             SetStyle(ControlStyles.Selectable, False)
             _nodes = New NodeCollection(Nothing, Me, Nothing)
             Controls.Add(_combo)

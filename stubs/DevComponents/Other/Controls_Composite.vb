@@ -20,6 +20,7 @@ Namespace DevComponents.DotNetBar.Controls
         Public Event ValueChanged As EventHandler
 
         Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
             SetStyle(ControlStyles.Selectable, False)
             Controls.Add(_bar)
             Controls.Add(_label)
@@ -132,6 +133,7 @@ Namespace DevComponents.DotNetBar.Controls
         Public Event ButtonCustom2Click As EventHandler
 
         Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
             SetStyle(ControlStyles.Selectable, False)
             Controls.Add(_box)
             Height = _box.PreferredHeight
@@ -390,6 +392,7 @@ Namespace DevComponents.DotNetBar.Controls
         Public Event ButtonCustom2Click As EventHandler
 
         Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
             SetStyle(ControlStyles.Selectable, False)
             Controls.Add(_box)
             Height = _box.PreferredHeight

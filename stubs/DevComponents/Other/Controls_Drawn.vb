@@ -38,6 +38,7 @@ Namespace DevComponents.DotNetBar.Controls
         Public Event RatingChanged As EventHandler
 
         Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
             SetStyle(ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw Or ControlStyles.UserPaint, True)
         End Sub
 
@@ -130,6 +131,7 @@ Namespace DevComponents.DotNetBar.Controls
         Private _phase As Integer
 
         Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
             SetStyle(ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw Or ControlStyles.UserPaint, True)
             AddHandler _timer.Tick, Sub(s, e)
                                         _phase = (_phase + 1) Mod 12
@@ -229,6 +231,7 @@ Namespace DevComponents.DotNetBar.Controls
         Private _value As Date = Date.Now
 
         Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
             SetStyle(ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw Or ControlStyles.UserPaint, True)
             AddHandler _timer.Tick, Sub(s, e) Value = Date.Now
         End Sub

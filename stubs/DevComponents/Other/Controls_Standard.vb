@@ -18,6 +18,7 @@ Namespace DevComponents.DotNetBar.Controls
         Public Event ButtonCustom2Click As EventHandler
 
         Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
             _buttons = New ButtonStrip(Me)
             ButtonCustom = _buttons.Add("...", AddressOf RaiseButtonCustomClick)
             ButtonCustom2 = _buttons.Add("...", AddressOf RaiseButtonCustom2Click)
@@ -50,6 +51,10 @@ Namespace DevComponents.DotNetBar.Controls
     Public Class ComboBoxEx
         Inherits System.Windows.Forms.ComboBox
 
+        Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
+        End Sub
+
         Public Property Style As eDotNetBarStyle
 
         Public Property WatermarkText As String = ""
@@ -69,6 +74,10 @@ Namespace DevComponents.DotNetBar.Controls
     ''' <summary>A list view with a border style.</summary>
     Public Class ListViewEx
         Inherits System.Windows.Forms.ListView
+
+        Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
+        End Sub
 
         <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public ReadOnly Property Border As New ElementStyle()
@@ -187,6 +196,10 @@ Namespace DevComponents.DotNetBar.Controls
     ''' <summary>A progress bar whose value is kept within Minimum..Maximum.</summary>
     Public Class ProgressBarX
         Inherits System.Windows.Forms.ProgressBar
+
+        Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
+        End Sub
 
         <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public ReadOnly Property BackgroundStyle As New ElementStyle()

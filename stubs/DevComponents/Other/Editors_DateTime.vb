@@ -36,6 +36,7 @@ Namespace DevComponents.Editors.DateTimeAdv
         Public Event ValueChanged As EventHandler
 
         Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
             SetStyle(ControlStyles.Selectable, False)
             Controls.Add(_picker)
             Height = _picker.PreferredHeight

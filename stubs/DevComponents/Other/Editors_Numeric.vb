@@ -188,6 +188,7 @@ Namespace DevComponents.Editors
         Public Event ValueChanged As EventHandler
 
         Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
             SetStyle(ControlStyles.Selectable, False)
             _editor = New NumericEditor(Me, True)
             _editor.Changed = AddressOf RaiseValueChanged
@@ -329,6 +330,7 @@ Namespace DevComponents.Editors
         Public Event ValueChanged As EventHandler
 
         Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
             SetStyle(ControlStyles.Selectable, False)
             _editor = New NumericEditor(Me, False)
             _editor.Changed = AddressOf RaiseValueChanged

@@ -41,6 +41,7 @@ Namespace DevComponents.Instrumentation
         Public Event ValueChanged As EventHandler
 
         Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
             SetStyle(ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw Or
                      ControlStyles.UserPaint Or ControlStyles.Selectable, True)
             TabStop = True
@@ -186,6 +187,10 @@ Namespace DevComponents.DotNetBar.Schedule
     ''' <summary>The schedule control (no member of it is used).</summary>
     Public Class CalendarView
         Inherits Control
+
+        Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
+        End Sub
     End Class
 
 End Namespace

@@ -387,6 +387,7 @@ Namespace DevComponents.DotNetBar.SuperGrid
         Public Event DataBindingComplete As EventHandler(Of GridDataBindingCompleteEventArgs)
 
         Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
             PrimaryGrid = New GridPanel(Me)
             Controls.Add(View)
             Controls.Add(PrimaryGrid.Header.Label)
