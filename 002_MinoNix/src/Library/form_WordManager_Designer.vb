@@ -1,4 +1,4 @@
-Namespace Library
+Namespace MinoNix
 Partial Class form_WordManager
     Inherits DevComponents.DotNetBar.Office2007RibbonForm
 
@@ -31,5 +31,99 @@ Partial Class form_WordManager
     Friend WithEvents ReturnLabels As DevComponents.DotNetBar.GalleryGroup
     Friend WithEvents rbtn_Mailing_Merge_Merged As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents rbtn_Mailing_Merge_Email As DevComponents.DotNetBar.ButtonItem
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents RibbonPanel_Fields As DevComponents.DotNetBar.RibbonPanel
+    Friend WithEvents ItemContainer_Mailing_DataRecords As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents ItemContainer_Mailing_DataRecords1 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents rbtn_Mailing_DataRecords_First As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents rbtn_Mailing_DataRecords_Back As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents rbtn_Mailing_DataRecords_Next As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents rbtn_Mailing_DataRecords_Last As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents RibbonPanel_Records As DevComponents.DotNetBar.RibbonPanel
+    Friend WithEvents RibbonPanel_Insert As DevComponents.DotNetBar.RibbonPanel
+    Friend WithEvents RibbonBar_Insert_Break As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents rbtn_Insert_Break_Page As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents rbtn_Insert_Break_Section As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents RibbonBar_Insert_Fields As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents rbtn_Insert_Fields_PropertiesList As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents RibbonBar_Insert_Text As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents ItemContainer_Insert_Text As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents ItemContainer_Insert_Text1 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents rbtn_Insert_Text_Date As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents rbtn_Insert_Text_Time As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ItemContainer_Insert_Text2 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents rbtn_Insert_Text_Hyperlink As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents RibbonBar_Insert_Items As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents rbtn_Insert_Items_Table As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents rbtn_Insert_Items_Picture As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents rbtn_Insert_Items_Header As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ribbonPanel_Home As DevComponents.DotNetBar.RibbonPanel
+    Friend WithEvents RibbonBar_Home_Applications As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents rbtn_Home_Applications_DesktopSalesManager As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents RibbonBar_Home_Formatting As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents rbtn_Home_Format_Bullet As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents rbtn_Home_Format_Paragraph As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents RibbonBar_Home_Search As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents rbtn_Home_Search_Find As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents rbtn_Home_Search_Replace As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ribbonBar_Home_Setup As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents rbtn_Home_Page_PrintSetup As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents rbtn_Home_Page_Size As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents RibbonBar_Home_File As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents rbtn_Home_File_Open As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents rbtn_Home_File_Open1 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents rbtn_Home_File_Save As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents rbtn_Home_File_SaveAs As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents rbtn_Home_File_Close As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents rbtn_Home_File_Print As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents rbtn_Home_File_Preview As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents RibbonPanel_Community As DevComponents.DotNetBar.RibbonPanel
+    Friend WithEvents RibbonTabItemGroup1 As DevComponents.DotNetBar.RibbonTabItemGroup
+    Friend WithEvents RibbonTabItem_Insert As DevComponents.DotNetBar.RibbonTabItem
+    Friend WithEvents rbtn_Help As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents LabelItem1 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents rbtn_Help_QuickStart As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents rbtn_Help_IndexNoKeyword As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents LabelItem2 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents rbtn_Help_Screencast As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents rbtn_Help_UsersGuide As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents LabelItem3 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents ButtonItem1 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem2 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents buttonChangeStyle As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents rbtn_StyleOffice2007Blue As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents rbtn_StyleOffice2007Black As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents rbtn_StyleOffice2007Silver As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonFile As DevComponents.DotNetBar.Office2007StartButton
+    Friend WithEvents menuFileContainer As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents menuFileTwoColumnContainer As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents menuFileItems As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents rbtn_File_New As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents rbtn_File_Open As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents rbtn_File_Save As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents rbtn_File_SaveAs As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents rbtn_File_Print As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents rbtn_File_Close As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents menuFileBottomContainer As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents rbtn_File_Exit As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents rbtn_QAT_Save As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents rbtn_QAT_New As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem18 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem19 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem21 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ItemContainer9 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents rbtn_Bottom_ZoomIn As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents rbtn_Bottom_ZoomOut As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents rbtn_Bottom_Zoom As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents rbtn_Bottom_Zoom100 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents rbtn_Bottom_FullPage As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents rbtn_Bottom_PageWidth As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents rbtn_Bottom_DoublePage As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents rbtn_Bottom_Thumbnails As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents TabControlPanel1 As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents TabControlPanel3 As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents TabControlPanel2 As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents SuperTooltip1 As DevComponents.DotNetBar.SuperTooltip
+    Friend WithEvents rbtn_StyleOffice2007Vista As DevComponents.DotNetBar.ButtonItem
 End Class
 End Namespace

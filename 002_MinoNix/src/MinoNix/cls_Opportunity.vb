@@ -1144,6 +1144,73 @@ Public Class cls_Opportunity
 
         End Get
     End Property
+    Public ReadOnly Property DataFormatted(ByVal Index As Integer, Optional ByVal Journals As Boolean = True) As String
+        Get
+            Return Data_Formatted(Index, Journals)
+        End Get
+    End Property
+    ''' <summary>
+    ''' The field names of the item-list format, valued from cls_ItemList.cls_Field.Properties_Deal
+    ''' so that the indexes agree. Every field a deal stores under its own number is written under
+    ''' one of these names: rating and progress travel in the item itself, and quantity, the two
+    ''' journals and the next date go under the names the format has left over.
+    ''' </summary>
+    ''' <summary>
+    ''' The state of a deal as the deal editor's status menu names it. It is kept in the status field
+    ''' 117: Won and Lost close the deal (and set the probability), Postponed closes it without either,
+    ''' and the open states are written "Open/..." so that IsClosed reads them as open.
+    ''' </summary>
+    Public Enum OpportunityState
+        Won = 0
+        Lost = 1
+        Postponed = 2
+        Engaged = 3
+        Unknown = 4
+        Contract = 5
+    End Enum
+    Public Property State() As OpportunityState
+        Get
+            Dim Status As String = Data(117).ToLower
+            For Each Value As OpportunityState In [Enum].GetValues(GetType(OpportunityState))
+                If InStr(Status, Value.ToString.ToLower) > 0 Then Return Value
+            Next
+            Return OpportunityState.Unknown
+        End Get
+        Set(ByVal value As OpportunityState)
+            Select Case value
+                Case OpportunityState.Won
+                    Won = True
+                    Data(117) = "Won"
+                Case OpportunityState.Lost
+                    Lost = True
+                    Data(117) = "Lost"
+                Case OpportunityState.Postponed
+                    Data(117) = "Postponed"
+                Case Else
+                    Data(117) = "Open/" & value.ToString
+            End Select
+        End Set
+    End Property
+    Public Enum DealField
+        Name = cls_ItemList.cls_Field.Properties_Deal.Name
+        DateCreated = cls_ItemList.cls_Field.Properties_Deal.Created
+        DateModified = cls_ItemList.cls_Field.Properties_Deal.Modified
+        SalesOwner = cls_ItemList.cls_Field.Properties_Deal.Owner
+        ExpectedCloseDate = cls_ItemList.cls_Field.Properties_Deal.ExpectedDate
+        LikelyHood = cls_ItemList.cls_Field.Properties_Deal.Probability
+        Description = cls_ItemList.cls_Field.Properties_Deal.Product
+        Notes = cls_ItemList.cls_Field.Properties_Deal.Journal
+        Amount = cls_ItemList.cls_Field.Properties_Deal.Price
+        WebUrl = cls_ItemList.cls_Field.Properties_Deal.Quantity
+        Percent = cls_ItemList.cls_Field.Properties_Deal.Discount
+        ContactName = cls_ItemList.cls_Field.Properties_Deal.Journal1
+        Company = cls_ItemList.cls_Field.Properties_Deal.Journal2
+        Links = cls_ItemList.cls_Field.Properties_Deal.Links
+        IsClosed = cls_ItemList.cls_Field.Properties_Deal.NextDate
+        Stage = cls_ItemList.cls_Field.Properties_Deal.NextStep
+        Status = cls_ItemList.cls_Field.Properties_Deal.Conclusion
+        Keywords = cls_ItemList.cls_Field.Properties_Deal.Keywords
+    End Enum
     Public Property Data(ByVal Index As Integer) As String
         Get
 
@@ -1402,7 +1469,18 @@ Public Class cls_Opportunity
 
 #End Region
 
-    Public WriteOnly Property Item(Optional ByVal ListName As String = "") As cls_ItemList.cls_Item
+    Public Property Item(Optional ByVal ListName As String = "") As cls_ItemList.cls_Item
+        Get
+            Dim RetVal As New cls_ItemList.cls_Item
+            RetVal.ListName = ListName
+            RetVal.Name = Data(1)
+            RetVal.Type = cls_ItemList.cls_Item.ItemType.Deal
+            RetVal.Progress = CShort(Progress)
+            RetVal.Rating = CShort(Rating)
+            Dim TheIID As Guid
+            If Guid.TryParse(ID, TheIID) Then RetVal.IID = TheIID
+            Return RetVal
+        End Get
         Set(value As cls_ItemList.cls_Item)
             ' Setting an item replaces this object's ID, so the deal takes on the list item's
             ' identity.

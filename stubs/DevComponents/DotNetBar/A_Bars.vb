@@ -25,6 +25,7 @@ Namespace DevComponents.DotNetBar
         Public Event AutoHideChanged As EventHandler
 
         Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
             _items = New SubItemsCollection(Nothing) With {.ContainerControl = Me}
             AddHandler _items.Changed, Sub(s, e) RebuildLayout()
             Controls.Add(_itemsPanel)
@@ -100,13 +101,8 @@ Namespace DevComponents.DotNetBar
         End Property
 
         Private Shared Function DockedControlOf(item As BaseItem) As Control
-            ' Dock items carry their panel in a Control property (DockContainerItem.Control).
-            Try
-                Dim o As Object = item
-                Return TryCast(o.Control, Control)
-            Catch ex As MissingMemberException
-                Return Nothing
-            End Try
+            Dim d = TryCast(item, DockContainerItem)
+            Return If(d IsNot Nothing, d.Control, Nothing)
         End Function
 
         Private Sub RebuildLayout()
@@ -131,7 +127,7 @@ Namespace DevComponents.DotNetBar
                     c.Visible = (i = _selectedDockTab) AndAlso it.Visible
                 End If
                 If it.Visible Then
-                    Dim tab As New CheckBox() With {.Appearance = Appearance.Button, .AutoCheck = False, .AutoSize = True,
+                    Dim tab As New ItemButton() With {.AutoSize = True,
                                                     .Text = BaseItem.StripHtml(it.Text), .Checked = (i = _selectedDockTab), .Margin = New Padding(1)}
                     AddHandler tab.Click, Sub(s, e) SelectedDockTab = index
                     _tabStrip.Controls.Add(tab)
@@ -206,6 +202,7 @@ Namespace DevComponents.DotNetBar
         Private _multiLine As Boolean
 
         Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
             _items = New SubItemsCollection(Nothing) With {.ContainerControl = Me}
             Controls.Add(_panel)
             _panel.Bind(_items)
@@ -309,6 +306,7 @@ Namespace DevComponents.DotNetBar
         Public Event SelectedItemChanged As EventHandler
 
         Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
             _items = New SubItemsCollection(Nothing) With {.ContainerControl = Me}
             AddHandler _items.Changed, Sub(s, e) ShowPath()
             Controls.Add(_path)

@@ -32,6 +32,7 @@ Namespace DevComponents.DotNetBar.Controls
         Public Event SelectedIndexChanged As EventHandler
 
         Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
             SetStyle(ControlStyles.Selectable, False)
             _nodes = New NodeCollection(Nothing, Me, Nothing)
             Controls.Add(_combo)
@@ -131,6 +132,12 @@ Namespace DevComponents.DotNetBar.Controls
             RaiseEvent ButtonCustom2Click(Me, EventArgs.Empty)
         End Sub
 
+
+        Protected Overrides ReadOnly Property DefaultSize As Size
+            Get
+                Return New Size(120, 21)
+            End Get
+        End Property
     End Class
 
 End Namespace

@@ -20,6 +20,7 @@ Namespace DevComponents.DotNetBar.Controls
         Public Event ValueChanged As EventHandler
 
         Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
             SetStyle(ControlStyles.Selectable, False)
             Controls.Add(_bar)
             Controls.Add(_label)
@@ -111,6 +112,12 @@ Namespace DevComponents.DotNetBar.Controls
             MyBase.OnTextChanged(e)
         End Sub
 
+
+        Protected Overrides ReadOnly Property DefaultSize As Size
+            Get
+                Return New Size(150, 23)
+            End Get
+        End Property
     End Class
 
     ''' <summary>A text box with buttons and a drop-down part (DropDownControl) that opens under it.</summary>
@@ -126,6 +133,7 @@ Namespace DevComponents.DotNetBar.Controls
         Public Event ButtonCustom2Click As EventHandler
 
         Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
             SetStyle(ControlStyles.Selectable, False)
             Controls.Add(_box)
             Height = _box.PreferredHeight
@@ -282,6 +290,12 @@ Namespace DevComponents.DotNetBar.Controls
             RaiseEvent ButtonCustom2Click(Me, EventArgs.Empty)
         End Sub
 
+
+        Protected Overrides ReadOnly Property DefaultSize As Size
+            Get
+                Return New Size(100, 20)
+            End Get
+        End Property
     End Class
 
     ''' <summary>A bar with an image, a message (Text), an options button and a close button that hides the bar.</summary>
@@ -378,6 +392,7 @@ Namespace DevComponents.DotNetBar.Controls
         Public Event ButtonCustom2Click As EventHandler
 
         Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
             SetStyle(ControlStyles.Selectable, False)
             Controls.Add(_box)
             Height = _box.PreferredHeight
@@ -502,6 +517,12 @@ Namespace DevComponents.DotNetBar.Controls
             RaiseEvent ButtonCustom2Click(Me, EventArgs.Empty)
         End Sub
 
+
+        Protected Overrides ReadOnly Property DefaultSize As Size
+            Get
+                Return New Size(100, 20)
+            End Get
+        End Property
     End Class
 
 End Namespace

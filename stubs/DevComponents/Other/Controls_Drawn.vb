@@ -38,6 +38,7 @@ Namespace DevComponents.DotNetBar.Controls
         Public Event RatingChanged As EventHandler
 
         Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
             SetStyle(ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw Or ControlStyles.UserPaint, True)
         End Sub
 
@@ -114,6 +115,12 @@ Namespace DevComponents.DotNetBar.Controls
             Return pts
         End Function
 
+
+        Protected Overrides ReadOnly Property DefaultSize As Size
+            Get
+                Return New Size(90, 23)
+            End Get
+        End Property
     End Class
 
     ''' <summary>A busy indicator: while IsRunning, spokes turn round.</summary>
@@ -124,6 +131,7 @@ Namespace DevComponents.DotNetBar.Controls
         Private _phase As Integer
 
         Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
             SetStyle(ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw Or ControlStyles.UserPaint, True)
             AddHandler _timer.Tick, Sub(s, e)
                                         _phase = (_phase + 1) Mod 12
@@ -173,6 +181,12 @@ Namespace DevComponents.DotNetBar.Controls
             MyBase.Dispose(disposing)
         End Sub
 
+
+        Protected Overrides ReadOnly Property DefaultSize As Size
+            Get
+                Return New Size(32, 32)
+            End Get
+        End Property
     End Class
 
     ''' <summary>Look of a colour area of the clock (kept, not drawn).</summary>
@@ -217,6 +231,7 @@ Namespace DevComponents.DotNetBar.Controls
         Private _value As Date = Date.Now
 
         Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
             SetStyle(ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw Or ControlStyles.UserPaint, True)
             AddHandler _timer.Tick, Sub(s, e) Value = Date.Now
         End Sub
@@ -279,6 +294,12 @@ Namespace DevComponents.DotNetBar.Controls
             MyBase.Dispose(disposing)
         End Sub
 
+
+        Protected Overrides ReadOnly Property DefaultSize As Size
+            Get
+                Return New Size(100, 100)
+            End Get
+        End Property
     End Class
 
 End Namespace

@@ -36,6 +36,7 @@ Namespace DevComponents.Editors.DateTimeAdv
         Public Event ValueChanged As EventHandler
 
         Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
             SetStyle(ControlStyles.Selectable, False)
             Controls.Add(_picker)
             Height = _picker.PreferredHeight
@@ -161,6 +162,12 @@ Namespace DevComponents.Editors.DateTimeAdv
             Value = _picker.Value
         End Sub
 
+
+        Protected Overrides ReadOnly Property DefaultSize As Size
+            Get
+                Return New Size(150, 20)
+            End Get
+        End Property
     End Class
 
     ''' <summary>A month calendar item; picking a date sets SelectedDate and raises DateChanged and DateSelected.</summary>

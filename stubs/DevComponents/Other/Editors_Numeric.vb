@@ -188,6 +188,7 @@ Namespace DevComponents.Editors
         Public Event ValueChanged As EventHandler
 
         Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
             SetStyle(ControlStyles.Selectable, False)
             _editor = New NumericEditor(Me, True)
             _editor.Changed = AddressOf RaiseValueChanged
@@ -310,6 +311,12 @@ Namespace DevComponents.Editors
             RaiseEvent ValueChanged(Me, EventArgs.Empty)
         End Sub
 
+
+        Protected Overrides ReadOnly Property DefaultSize As Size
+            Get
+                Return New Size(80, 20)
+            End Get
+        End Property
     End Class
 
     ''' <summary>An editor for a number with decimals.</summary>
@@ -323,6 +330,7 @@ Namespace DevComponents.Editors
         Public Event ValueChanged As EventHandler
 
         Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
             SetStyle(ControlStyles.Selectable, False)
             _editor = New NumericEditor(Me, False)
             _editor.Changed = AddressOf RaiseValueChanged
@@ -447,6 +455,12 @@ Namespace DevComponents.Editors
             RaiseEvent ValueChanged(Me, EventArgs.Empty)
         End Sub
 
+
+        Protected Overrides ReadOnly Property DefaultSize As Size
+            Get
+                Return New Size(80, 20)
+            End Get
+        End Property
     End Class
 
 End Namespace

@@ -41,6 +41,7 @@ Namespace DevComponents.Instrumentation
         Public Event ValueChanged As EventHandler
 
         Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
             SetStyle(ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw Or
                      ControlStyles.UserPaint Or ControlStyles.Selectable, True)
             TabStop = True
@@ -171,6 +172,12 @@ Namespace DevComponents.Instrumentation
             MyBase.OnLostFocus(e)
         End Sub
 
+
+        Protected Overrides ReadOnly Property DefaultSize As Size
+            Get
+                Return New Size(100, 100)
+            End Get
+        End Property
     End Class
 
 End Namespace
@@ -180,6 +187,10 @@ Namespace DevComponents.DotNetBar.Schedule
     ''' <summary>The schedule control (no member of it is used).</summary>
     Public Class CalendarView
         Inherits Control
+
+        Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
+        End Sub
     End Class
 
 End Namespace

@@ -387,6 +387,7 @@ Namespace DevComponents.DotNetBar.SuperGrid
         Public Event DataBindingComplete As EventHandler(Of GridDataBindingCompleteEventArgs)
 
         Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
             PrimaryGrid = New GridPanel(Me)
             Controls.Add(View)
             Controls.Add(PrimaryGrid.Header.Label)
@@ -443,6 +444,12 @@ Namespace DevComponents.DotNetBar.SuperGrid
             If gc IsNot Nothing Then RaiseEvent ColumnHeaderClick(Me, New GridColumnHeaderClickEventArgs(gc))
         End Sub
 
+
+        Protected Overrides ReadOnly Property DefaultSize As Size
+            Get
+                Return New Size(200, 150)
+            End Get
+        End Property
     End Class
 
 End Namespace
