@@ -366,7 +366,7 @@ Partial Public Class control_TemplateManager
             End Select
         End If
 
-        Dim SelectDefinition As New MinoNix.form_DefinitionSelector
+        Dim SelectDefinition As New form_DefinitionSelector
         SelectDefinition.Style(True, False, "@C l o u d  D o w n l o a d  T e m p l a t e...")
         If SelectDefinition.ShowDialog = DialogResult.Cancel Then
             SelectDefinition.Dispose()

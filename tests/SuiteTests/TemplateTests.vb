@@ -1,0 +1,168 @@
+Imports System.IO
+Imports MinoNix
+Imports SalesOfficeAdministrator
+Imports Xunit
+
+''' <summary>
+''' The field templates: the administrator's Template tab (control_TemplateManager with its field
+''' editor, as the main window joins them) and the desktop program's template editors.
+''' </summary>
+<Collection("Administrator")>
+Public Class TemplateTests
+    Implements IDisposable
+
+    Private ReadOnly Host As New Form
+    Private ReadOnly Tm As New control_TemplateManager
+    Private ReadOnly Folder As String
+
+    Public Sub New()
+        Folder = Path.Combine(TempRoot(), "templates_" & Guid.NewGuid.ToString("N"))
+        Directory.CreateDirectory(Folder)
+        Host.Controls.Add(Tm)
+        WithDialogs(Sub() Host.Show(), Function(f) DialogResult.OK)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Host.Dispose()
+    End Sub
+
+    ''' <summary>Changes one contact field through the field editor, as the main window joins it.</summary>
+    Private Function EditField(ByVal Index As Integer, ByVal Label As String, ByVal Type As String, ByVal Choices As String) As cls_FieldProperty
+        Dim Editor As New control_TemplateFieldEditor
+        Dim Changed As cls_FieldProperty = Nothing
+        AddHandler Editor.Changed, Sub(p) Changed = p
+        AddHandler Editor.Changed, AddressOf Tm.FieldPropertyChanged
+        Editor.Edit(g.Contact_Template.FieldProperties(Index.ToString))
+        Part(Of Object)(Editor, "txt_Name").Text = Label
+        Part(Of ComboBox)(Editor, "cbo_Type").SelectedItem = Type
+        If Choices IsNot Nothing Then
+            WithDialogs(Sub() Click(Editor, "txt_List_ButtonCustomClick"),
+                        Function(f)
+                            CType(f, form_ListEditor).DelimitedList = Choices
+                            Return DialogResult.OK
+                        End Function)
+        End If
+        Click(Editor, "rbtn_Change_Click")
+        Editor.Dispose()
+        Return Changed
+    End Function
+
+    ''' <summary>New: both templates go back to their built-in fields.</summary>
+    <Fact>
+    Public Sub NewTemplateHasTheDefaultFields()
+        EditField(201, "Changed", "Text", Nothing)
+        Tm.IsDirty = False
+        WithDialogs(Sub() Click(Tm, "rbtn_File_New_Click"), Function(f) DialogResult.OK)
+        Dim Defaults As New cls_Template
+        Defaults.SetContactFieldProperties()
+        Assert.Equal(Defaults.Label(201), g.Contact_Template.Label(201))
+        Assert.Equal(Defaults.FieldProperties.Count, g.Contact_Template.FieldProperties.Count)
+        Assert.False(Tm.IsDirty)
+    End Sub
+
+    ''' <summary>A list field added in the field editor is saved (Save As) and opened again with the same fields.</summary>
+    <Fact>
+    Public Sub AddedListFieldSurvivesSaveAsAndOpen()
+        Dim NewField As cls_FieldProperty = EditField(201, "Colour", "List Of Choices", "Red^Green^Blue")
+        Assert.Equal(cls_FieldProperty.TypeOfField.ListOfChoices, NewField.Type)
+        Tm.TemplateName = "Colours"
+        Dim Saved As String() = g.Contact_Template.SortedFieldPropertiesByIndex().Cast(Of cls_FieldProperty).Select(Function(p) p.ToString).ToArray
+        Dim File1 As String = Path.Combine(Folder, "colours.template")
+        WithDialogs(Sub() Click(Tm, "rbtn_SaveAs_Click"), Function(f) If(TypeOf f Is form_ListEditor, Nothing, If(f.Text = "Save As", FileDialog(f, File1), DialogResult.OK)))
+        Assert.True(File.Exists(File1))
+
+        WithDialogs(Sub() Click(Tm, "rbtn_File_New_Click"), Function(f) DialogResult.No)
+        Assert.NotEqual("Colour", g.Contact_Template.Label(201))
+        WithDialogs(Sub() Click(Tm, "rbtn_File_Open_Click"), Function(f) If(f.Text = "Open", FileDialog(f, File1), DialogResult.OK))
+
+        Assert.Equal(Saved, g.Contact_Template.SortedFieldPropertiesByIndex().Cast(Of cls_FieldProperty).Select(Function(p) p.ToString).ToArray)
+        Assert.Equal("Colour", g.Contact_Template.Label(201))
+        Assert.Equal(cls_FieldProperty.TypeOfField.ListOfChoices, g.Contact_Template.Type(201))
+        Assert.Equal("Red^Green^Blue", g.Contact_Template.DelimitedList(201))
+        Assert.Equal("Colours", Tm.TemplateName)
+    End Sub
+
+    ''' <summary>Save writes the open file again; Install puts the template where Open Installed and the desktop program read it.</summary>
+    <Fact>
+    Public Sub SaveInstallAndOpenInstalled()
+        Dim File1 As String = Path.Combine(Folder, "saved.template")
+        File.WriteAllText(File1, "")
+        SetPart(Tm, "m_CurrentTemplatePath", File1)
+        EditField(202, "Region", "Text", Nothing)
+        WithDialogs(Sub() Click(Tm, "rbtn_File_Save_Click"), Function(f) DialogResult.OK)
+        Assert.Contains("Region", File.ReadAllText(File1))
+        Assert.False(Tm.IsDirty)
+
+        WithDialogs(Sub() Click(Tm, "rbtn_File_Save_Install_Click"), Function(f) If(f.Text.StartsWith("I n s t a l l"), DialogResult.Yes, DialogResult.OK))
+        Assert.True(File.Exists(g.Contact_Template.InstalledTemplateFilename()))
+        EditField(202, "Something else", "Text", Nothing)
+        WithDialogs(Sub() Click(Tm, "rbtn_Computer_OpenInstalled_Click"), Function(f) DialogResult.No)
+        Assert.Equal("Region", g.Contact_Template.Label(202))
+
+        Dim Desktop As New dataset_Template_10
+        Assert.True(New cls_Template().LoadInstalledTemplate(Desktop))
+        Assert.True(Desktop.F.Rows.Count > 0)
+    End Sub
+
+    ''' <summary>A field with e-mail validation refuses a value that is no e-mail address.</summary>
+    <Fact>
+    Public Sub EmailFieldRefusesAValueThatIsNoAddress()
+        Dim Field As New multiField
+        Field.FieldProperties = New cls_FieldProperty(301, False, False, 1, "E-mail", cls_FieldProperty.TypeOfField.Text, cls_FieldProperty.ValidationMethod.EMailType, "", "")
+        Dim Validator = Part(Of DevComponents.DotNetBar.Validator.SuperValidator)(Field, "SuperValidator1")
+        Field.Text = "john.doe at example"
+        Assert.False(Validator.Validate())
+        Field.Text = "john.doe@example.com"
+        Assert.True(Validator.Validate())
+        Field.Dispose()
+    End Sub
+
+    ''' <summary>The contact template exported to CSV: one quoted field definition a line.</summary>
+    <Fact>
+    Public Sub ContactTemplateExportsToCsv()
+        Dim Csv As String = Path.Combine(Folder, "contact.csv")
+        Assert.True(g.Contact_Template.ExportToCSVFile(Csv))
+        Dim Lines As String() = File.ReadAllLines(Csv)
+        Assert.Equal(g.Contact_Template.FieldProperties.Count, Lines.Length)
+        Dim First As New cls_FieldProperty
+        First.FromString(Lines(0).Trim(""""c))
+        Assert.Equal(g.Contact_Template.Label(First.Index), First.Label)
+    End Sub
+
+    ''' <summary>The desktop program's template editor installs a changed template name.</summary>
+    <Fact>
+    Public Sub DesktopTemplateEditorInstallsTheTemplate()
+        Dim Editor As New form_TemplateEditor
+        WithDialogs(Sub() Editor.Show(), Function(f) DialogResult.OK)
+        Part(Of Control)(Editor, "txt_TemplateName").Text = "Desktop edit"
+        WithDialogs(Sub() Click(Editor, "rbtn_TemplateDone_Click"), Function(f) DialogResult.OK)
+        Assert.Equal("Desktop edit", g.Contact_Template(cls_Template.TemplateIndexes.TemplateName))
+        Dim Installed As New dataset_Template_10
+        Call New cls_Template().LoadInstalledTemplate(Installed)
+        Dim Check As New cls_Template
+        Check.FromDataSet(Installed, False, True)
+        Assert.Equal("Desktop edit", Check(cls_Template.TemplateIndexes.TemplateName))
+        Editor.Dispose()
+    End Sub
+
+    ''' <summary>A data form's field: its property editor renames the field and installs the template.</summary>
+    <Fact>
+    Public Sub DataFormFieldEditorRenamesTheFieldAndInstalls()
+        Dim Field As New control_Field
+        Field.Properties = g.Contact_Template.FieldProperties("203")
+        WithDialogs(Sub() Field.EditFieldProperty(),
+                    Function(f)
+                        Dim Editor = Part(Of control_FieldEditor)(f, "Control_TemplateFieldEditor1")
+                        Part(Of Control)(Editor, "txt_Name").Text = "Pastime"
+                        Click(Editor, "rbtn_Change_Click")
+                        Return Nothing
+                    End Function)
+        Assert.Equal("Pastime", g.Contact_Template.Label(203))
+        Dim Installed As New dataset_Template_10
+        Call New cls_Template().LoadInstalledTemplate(Installed)
+        Dim Check As New cls_Template
+        Check.FromDataSet(Installed, False, True)
+        Assert.Equal("Pastime", Check.Label(203))
+        Field.Dispose()
+    End Sub
+End Class
