@@ -22,12 +22,6 @@ Friend Module AdminKit
             m_Root = Path.Combine(Path.GetTempPath(), "suite_admin_" & Process.GetCurrentProcess().Id)
             Directory.CreateDirectory(Path.Combine(m_Root, "Templates"))
             Environment.SetEnvironmentVariable("XDG_TEMPLATES_DIR", Path.Combine(m_Root, "Templates"))
-            ' Mono's System.Web.Services, on its first client, puts the web configuration system in place,
-            ' which reads the test host's config instead of this assembly's (with the cloud endpoint): put it back.
-            Dim ConfigSystem As FieldInfo = GetType(System.Configuration.ConfigurationManager).GetField("configSystem", BindingFlags.NonPublic Or BindingFlags.Static)
-            Dim Kept As Object = ConfigSystem?.GetValue(Nothing)
-            DesktopCloudClient()
-            ConfigSystem?.SetValue(Nothing, Kept)
         End If
         Return m_Root
     End Function
@@ -126,6 +120,11 @@ Friend Class CloudStandIn
                 Threading.Thread.Sleep(100)
             End Try
         Next
+        ' Mono's System.Web.Services, on its first client, puts the web configuration system in place, which
+        ' reads the test host's config instead of this assembly's (with the cloud endpoint): put a client one back.
+        DesktopCloudClient()
+        Dim ConfigSystem As FieldInfo = GetType(System.Configuration.ConfigurationManager).GetField("configSystem", BindingFlags.NonPublic Or BindingFlags.Static)
+        ConfigSystem?.SetValue(Nothing, Activator.CreateInstance(GetType(System.Configuration.ConfigurationManager).Assembly.GetType("System.Configuration.ClientConfigurationSystem"), True))
         ' The desktop program's client (CloudClientServices / Wheelhouse_Web_Services) reads its URL from App's My.Settings.
         Dim Settings As Object = GetType(cls_Template).Assembly.GetType("My.MySettings").GetProperty("Default").GetValue(Nothing)
         Settings.GetType().GetProperty("Item", New Type() {GetType(String)}).SetValue(Settings, Url, New Object() {"Library_Wheelhouse_Web_Services_wheelhouse_services"})
@@ -258,6 +257,74 @@ Public Class AdminTests
             Fetched.FromDataSet(Ds, False, True)
             Assert.Equal(g.Contact_Template.FieldProperties.Count, Fetched.FieldProperties.Count)
             Host.Dispose()
+        End Using
+    End Sub
+
+    ''' <summary>A template put in the cloud, with one field renamed, as the cloud's XML text of both templates.</summary>
+    Private Function CloudTemplate(ByVal Desktop As Object, ByVal Name As String, ByVal FieldLabel As String) As String
+        g.Contact_Template.Label(205) = FieldLabel
+        Dim Ds As New dataset_Template_10
+        g.Deal_Template.Add2TemplateDataSet(Ds, True)
+        g.Contact_Template.Add2TemplateDataSet(Ds, True)
+        Dim Xml As New StringWriter
+        Ds.WriteXml(Xml)
+        g.Contact_Template.SetContactFieldProperties()
+        Assert.Equal("OK", Desktop.Definition_Create(True, "template", Name, "2", "cloud test", Xml.ToString, "", ""))
+        Return Name
+    End Function
+
+    ''' <summary>The @Cloud tab lists the public templates when ticked and downloads the selected one into the editor.</summary>
+    <Fact>
+    Public Sub CloudTabListsTemplatesAndDownloadsOneIntoTheEditor()
+        Using Cloud As New CloudStandIn
+            Dim Name As String = CloudTemplate(DesktopCloudClient(), "Listed " & Guid.NewGuid.ToString("N"), "Cloud field")
+            Dim Host As New Form
+            Dim Manager As New SalesOfficeAdministrator.control_DefinitionCloudManager
+            Host.Controls.Add(Manager)
+            Host.Show()
+            Dim Loaded As Boolean
+            AddHandler Manager.TemplateLoaded, Sub() Loaded = True
+            Dim PublicTemplates = Part(Of DevComponents.AdvTree.Node)(Manager, "Node_Public_Template")
+            PublicTemplates.Checked = True
+            Dim Item = PublicTemplates.Nodes.Cast(Of DevComponents.AdvTree.Node).First(Function(n) n.Text = Name)
+            Part(Of DevComponents.AdvTree.AdvTree)(Manager, "AdvTree1").SelectedNode = Item
+            WithDialogs(Sub() Manager.OpenDefinition(), Function(f) DialogResult.OK)
+            Assert.True(Loaded)
+            Assert.Equal("Cloud field", g.Contact_Template.Label(205))
+            Assert.Equal("2", Manager.Definition_Version)
+            Host.Dispose()
+        End Using
+    End Sub
+
+    ''' <summary>The desktop program's options install a template from @Cloud through the definition selector.</summary>
+    <Fact>
+    Public Sub DesktopOptionsInstallATemplateFromTheCloud()
+        Using Cloud As New CloudStandIn
+            Dim Name As String = CloudTemplate(DesktopCloudClient(), "Desktop " & Guid.NewGuid.ToString("N"), "From the cloud")
+            Dim Options As New form_Options
+            WithDialogs(Sub() Click(Options, "rbtn_Template_Download_Click"),
+                        Function(f)
+                            If TypeOf f Is MinoNix.form_DefinitionSelector Then
+                                ' Picked after this tick, so that the timer answers the messages the download shows.
+                                f.BeginInvoke(New MethodInvoker(
+                                    Sub()
+                                        Dim Manager = Part(Of MinoNix.control_DefinitionCloudManager)(f, "Control_DefinitionCloudManager1")
+                                        Dim PublicTemplates = Part(Of DevComponents.AdvTree.Node)(Manager, "Node_Public_Template")
+                                        PublicTemplates.Checked = True
+                                        Part(Of DevComponents.AdvTree.AdvTree)(Manager, "AdvTree1").SelectedNode = PublicTemplates.Nodes.Cast(Of DevComponents.AdvTree.Node).First(Function(n) n.Text = Name)
+                                        Click(f, "rbtn_Select_Click")
+                                    End Sub))
+                                Return Nothing
+                            End If
+                            Return If(f.Text.StartsWith("I n s t a l l"), DialogResult.Yes, DialogResult.OK)
+                        End Function)
+            Assert.Equal("From the cloud", g.Contact_Template.Label(205))
+            Dim Installed As New dataset_Template_10
+            Call New cls_Template().LoadInstalledTemplate(Installed)
+            Dim Check As New cls_Template
+            Check.FromDataSet(Installed, False, True)
+            Assert.Equal("From the cloud", Check.Label(205))
+            Options.Dispose()
         End Using
     End Sub
 

@@ -129,6 +129,29 @@ Public Class TemplateTests
         Assert.Equal(g.Contact_Template.Label(First.Index), First.Label)
     End Sub
 
+    ''' <summary>The desktop program's options install a template file, and reset the template to the built-in one.</summary>
+    <Fact>
+    Public Sub DesktopOptionsInstallATemplateFileAndReset()
+        g.Contact_Template.Label(204) = "From a file"
+        Dim Ds As New dataset_Template_10
+        g.Deal_Template.Add2TemplateDataSet(Ds, True)
+        g.Contact_Template.Add2TemplateDataSet(Ds, True)
+        Dim File1 As String = Path.Combine(Folder, "file.template")
+        Ds.WriteXml(File1)
+        g.Contact_Template.SetContactFieldProperties()
+
+        Dim Options As New form_Options
+        WithDialogs(Sub() Click(Options, "rbtn_Template_Choose_Click"), Function(f) If(f.Text = "Open", FileDialog(f, File1), DialogResult.OK))
+        Assert.Equal("From a file", g.Contact_Template.Label(204))
+        Assert.Contains("From a file", File.ReadAllText(g.Contact_Template.InstalledTemplateFilename()))
+
+        WithDialogs(Sub() Click(Options, "rbtn_Template_Reset_Click"), Function(f) DialogResult.OK)
+        Dim Defaults As New cls_Template
+        Defaults.SetContactFieldProperties()
+        Assert.Equal(Defaults.Label(204), g.Contact_Template.Label(204))
+        Options.Dispose()
+    End Sub
+
     ''' <summary>The desktop program's template editor installs a changed template name.</summary>
     <Fact>
     Public Sub DesktopTemplateEditorInstallsTheTemplate()
