@@ -90,16 +90,12 @@ Partial Public Class form_Sales
     End Sub
 
     ''' <summary>
-    ''' Asks to save a changed pipeline; Cancel keeps the window open.
+    ''' Saves a changed pipeline (to its file, else through the autosave prompt) and keeps its path in
+    ''' the settings, so that the next start opens it again.
     ''' </summary>
     Private Sub form_Sales_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If Not Current_Pipeline.Dirty Then Return
-        Select Case MessageBoxEx.Show("The pipeline has unsaved changes. Would you like to save them?", "S a v e  P i p e l i n e...", MessageBoxButtons.YesNoCancel)
-            Case Windows.Forms.DialogResult.Cancel
-                e.Cancel = True
-            Case Windows.Forms.DialogResult.Yes
-                pipeline_Deals.Pipeline_Save(Current_Pipeline)
-        End Select
+        Current_Pipeline.Save_Exit(Me)
+        g.Settings.SaveSettings()
     End Sub
 
     ''' <summary>
