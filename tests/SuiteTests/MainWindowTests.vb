@@ -4,6 +4,7 @@ Imports DevComponents.DotNetBar
 Imports Xunit
 
 ''' <summary>The desktop program's main window, its activity log and its dashboard.</summary>
+<Collection("Current_Pipeline")>
 Public Class MainWindowTests
 
     Private Shared Function TempFolder() As String
@@ -53,6 +54,8 @@ Public Class MainWindowTests
         Main.WindowState = FormWindowState.Normal
         Main.Show()
         Application.DoEvents()
+        ' The window's log keeps what the tests log in a temp folder.
+        common.g.Storage.LogDisplay.Open(Path.Combine(TempFolder(), "Activity.csv"))
         Return Main
     End Function
 
