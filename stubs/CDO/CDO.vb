@@ -9,7 +9,6 @@ Namespace CDO
 
     Public Enum CdoReferenceType
         cdoRefTypeId = 0
-        cdoRefTypeLocation = 1
     End Enum
 
     ''' <summary>

@@ -303,7 +303,6 @@ Namespace DevComponents.DotNetBar
         Private _selected As CrumbBarItem
 
         Public Event SelectedItemChanging As CrumbBarSelectionEventHandler
-        Public Event SelectedItemChanged As EventHandler
 
         Public Sub New()
             SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
@@ -339,7 +338,6 @@ Namespace DevComponents.DotNetBar
                 If e.Cancel Then Return
                 _selected = value
                 ShowPath()
-                RaiseEvent SelectedItemChanged(Me, EventArgs.Empty)
             End Set
         End Property
 

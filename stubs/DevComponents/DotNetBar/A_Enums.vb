@@ -6,21 +6,14 @@ Namespace DevComponents.DotNetBar
     Public Enum eAlertAnimation
         None
         BottomToTop
-        TopToBottom
-        LeftToRight
-        RightToLeft
     End Enum
 
     Public Enum eBackgroundImagePosition
         Stretch
         Center
-        Tile
         TopLeft
-        TopRight
         BottomLeft
-        BottomRight
         CenterLeft
-        CenterRight
         Left
         Right
         Far
@@ -35,9 +28,7 @@ Namespace DevComponents.DotNetBar
 
     Public Enum eBarType
         Toolbar
-        Menu
         StatusBar
-        DockWindow
     End Enum
 
     <Flags>
@@ -56,10 +47,6 @@ Namespace DevComponents.DotNetBar
         DoubleLine
         Etched
         RaisedInner
-        RaisedOuter
-        Raised
-        Sunken
-        Bump
         RoundRectangle
     End Enum
 
@@ -68,8 +55,6 @@ Namespace DevComponents.DotNetBar
         Blue
         BlueWithBackground
         Magenta
-        MagentaWithBackground
-        Orange
         OrangeWithBackground
         Office2007WithBackground
         Office2010WithBackground
@@ -77,14 +62,10 @@ Namespace DevComponents.DotNetBar
 
     Public Enum eButtonImageListSelection
         NotSet
-        [Default]
-        Medium
-        Large
     End Enum
 
     Public Enum eButtonStyle
         [Default]
-        TextOnlyAlways
         ImageAndText
     End Enum
 
@@ -108,8 +89,6 @@ Namespace DevComponents.DotNetBar
 
     Public Enum eCircularProgressType
         Line
-        Dot
-        Pie
         Spoke
         Donut
     End Enum
@@ -125,52 +104,34 @@ Namespace DevComponents.DotNetBar
         None
         BarBackground
         BarBackground2
-        BarCaptionBackground
-        BarCaptionBackground2
-        BarCaptionText
         BarDockedBorder
         BarDockedText
-        BarFloatingBorder
-        ItemBackground
-        ItemBackground2
         ItemBorder
         ItemText
-        ItemHotBackground
-        ItemHotBackground2
-        ItemHotBorder
-        ItemHotText
         ItemPressedBackground
         ItemPressedBackground2
         ItemPressedBorder
-        ItemPressedText
         PanelBackground
         PanelBackground2
         PanelBorder
         PanelText
-        Custom
     End Enum
 
     Public Enum eCornerType
         Inherit
         Square
         Rounded
-        Diagonal
     End Enum
 
     Public Enum eDockSide
         None
-        Left
-        Right
         Top
-        Bottom
         Document
     End Enum
 
     Public Enum eDotNetBarStyle
         OfficeXP
-        Office2000
         Office2003
-        VS2005
         Office2007
         Windows7
         Office2010
@@ -191,12 +152,10 @@ Namespace DevComponents.DotNetBar
         Near
         Center
         Right
-        Far
     End Enum
 
     Public Enum eHotTrackingStyle
         [Default]
-        None
         Color
         Image
     End Enum
@@ -217,7 +176,6 @@ Namespace DevComponents.DotNetBar
     Public Enum eLayoutType
         Toolbar
         DockContainer
-        TaskList
     End Enum
 
     Public Enum eMenuVisibility
@@ -233,7 +191,6 @@ Namespace DevComponents.DotNetBar
     Public Enum ePropertyGridHelpType
         None
         Panel
-        SuperTooltip
     End Enum
 
     Public Enum ePropertySort
@@ -245,11 +202,8 @@ Namespace DevComponents.DotNetBar
 
     Public Enum eRibbonTabGroupColor
         [Default]
-        Orange
         Magenta
-        Green
         Red
-        Blue
     End Enum
 
     Public Enum eShortcut
@@ -280,68 +234,42 @@ Namespace DevComponents.DotNetBar
         [Default]
         Office2003
         Office2007
-        Mozilla
     End Enum
 
     Public Enum eStyle
         Office2007Blue
-        Office2007Silver
-        Office2007Black
-        Office2010Blue
-        Office2010Silver
-        Office2010Black
         Windows7Blue
-        VisualStudio2012Light
-        Metro
     End Enum
 
     Public Enum eStyleBackgroundImage
         Stretch
-        Center
-        Tile
-        TopLeft
         TopRight
-        BottomLeft
-        BottomRight
     End Enum
 
     Public Enum eStyleBorderType
         None
         Solid
-        Dash
-        Dot
-        DashDot
-        DashDotDot
-        [Double]
         Etched
     End Enum
 
     Public Enum eStyleTextAlignment
         Near
         Center
-        Far
     End Enum
 
     Public Enum eSuperTabLayoutType
         SingleLine
-        SingleLineFit
-        MultiLine
-        MultiLineFit
     End Enum
 
     Public Enum eSuperTabStyle
         Office2007
         Office2010BackstageBlue
         Office2010Dockside
-        VisualStudio2008Document
-        WinMediaPlayer12
     End Enum
 
     Public Enum eTabLayoutType
         FitContainer
         FixedWithNavigationBox
-        MultilineWithNavigationBox
-        MultilineNoNavigationBox
     End Enum
 
     Public Enum eTabStripAlignment
@@ -353,11 +281,7 @@ Namespace DevComponents.DotNetBar
 
     Public Enum eTabStripStyle
         Flat
-        Office2003
-        OneNote
-        VS2005
         Office2007Document
-        Office2007Dock
         Metro
     End Enum
 
@@ -368,10 +292,7 @@ Namespace DevComponents.DotNetBar
         Yes = 2
         No = 4
         Cancel = 8
-        Close = 16
         YesNo = Yes Or No
-        YesNoCancel = Yes Or No Or Cancel
-        OkCancel = Ok Or Cancel
     End Enum
 
     Public Enum eTaskDialogIcon
@@ -389,13 +310,11 @@ Namespace DevComponents.DotNetBar
         Yes
         No
         Cancel
-        Close
     End Enum
 
     Public Enum eTitleImagePosition
         Left
         Center
-        Right
     End Enum
 
     Public Enum eToastPosition
@@ -416,15 +335,11 @@ Namespace DevComponents.DotNetBar
         Gray
         Yellow
         Lemon
-        Blue
-        Green
-        Red
     End Enum
 
     Public Enum eVerticalItemsAlignment
         Top
         Middle
-        Bottom
     End Enum
 
     Public Enum eWatermarkBehavior
@@ -440,8 +355,6 @@ Namespace DevComponents.DotNetBar
 
     Public Enum eWizardFormAcceptButton
         FinishAndNext
-        Finish
-        [Next]
         None
     End Enum
 

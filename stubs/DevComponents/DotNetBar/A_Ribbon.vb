@@ -321,11 +321,6 @@ Namespace DevComponents.DotNetBar
             End Set
         End Property
 
-        ''' <summary>Raises LaunchDialog, as the title's button does.</summary>
-        Public Sub PerformLaunchDialog()
-            RaiseEvent LaunchDialog(Me, EventArgs.Empty)
-        End Sub
-
         ''' <summary>The height that shows all items and the title.</summary>
         Public Function GetAutoSizeHeight() As Integer
             Dim itemsHeight = 0
@@ -359,13 +354,12 @@ Namespace DevComponents.DotNetBar
     Public Class RibbonBarMergeContainer
         Inherits RibbonPanel
 
-        Private ReadOnly _moved As New List(Of Tuple(Of Control, Integer))
         Private _mergedInto As RibbonPanel
 
         ''' <summary>Name of the RibbonTabItem whose panel receives the bars.</summary>
         Public Property MergeIntoRibbonTabItemName As String = ""
 
-        ''' <summary>True after MergeRibbonBars and before UnmergeRibbonBars.</summary>
+        ''' <summary>True after MergeRibbonBars.</summary>
         Public ReadOnly Property IsMerged As Boolean
             Get
                 Return _mergedInto IsNot Nothing
@@ -388,25 +382,11 @@ Namespace DevComponents.DotNetBar
             ' Last first, each to the front: keeps their order and puts them after (to the right of) the bars already there.
             For i = bars.Count - 1 To 0 Step -1
                 Dim bar = bars(i)
-                _moved.Insert(0, Tuple.Create(bar, i))
                 target.Controls.Add(bar)
                 bar.BringToFront()
             Next
             target.ResumeLayout(True)
             _mergedInto = target
-        End Sub
-
-        ''' <summary>Moves the merged bars back into this container.</summary>
-        Public Sub UnmergeRibbonBars()
-            If Not IsMerged Then Return
-            SuspendLayout()
-            For Each m In _moved
-                Controls.Add(m.Item1)
-                Controls.SetChildIndex(m.Item1, Math.Min(m.Item2, Controls.Count - 1))
-            Next
-            ResumeLayout(True)
-            _moved.Clear()
-            _mergedInto = Nothing
         End Sub
     End Class
 

@@ -5,11 +5,7 @@ Namespace DevComponents.DotNetBar.Metro
 
     Public Enum eMetroTileColor
         [Default]
-        Blue
-        Green
         Orange
-        Red
-        Gray
     End Enum
 
     ''' <summary>A tile in an item panel; TileColor is kept, not drawn.</summary>

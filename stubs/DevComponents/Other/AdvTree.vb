@@ -12,14 +12,11 @@ Namespace DevComponents.AdvTree
 
     Public Enum eExpandButtonType
         Rectangle
-        Ellipse
         Triangle
     End Enum
 
     Public Enum eSelectionStyle
         FullRowSelect
-        HighlightCells
-        NodeMarker
         None
     End Enum
 

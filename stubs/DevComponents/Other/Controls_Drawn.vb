@@ -11,20 +11,16 @@ Namespace DevComponents.DotNetBar.Controls
     Public Enum eBrushTypes
         Solid
         Linear
-        Centered
-        Radial
     End Enum
 
     Public Enum eClockStyles
         Style1
-        Style2
         Custom
     End Enum
 
     Public Enum eHandStyles
         Style1
         Style2
-        Style3
     End Enum
 
     ''' <summary>Five stars; a click on a star sets Rating and raises RatingChanged. Text is drawn after the stars.</summary>

@@ -10,9 +10,7 @@ Namespace DevComponents.Instrumentation
 
     Public Enum eKnobStyle
         Style1
-        Style2
         Style3
-        Style4
     End Enum
 
     ''' <summary>Two colours of a gradient fill.</summary>

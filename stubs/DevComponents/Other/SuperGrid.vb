@@ -27,14 +27,11 @@ Namespace DevComponents.DotNetBar.SuperGrid
 
     Public Enum ColumnHeaderClickBehavior
         None
-        [Select]
         SortAndReorder
     End Enum
 
     Public Enum GridBackgroundImageLayout
         Center
-        Stretch
-        Tile
     End Enum
 
     Public Enum TopLeftHeaderSelectBehavior

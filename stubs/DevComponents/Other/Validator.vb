@@ -12,8 +12,6 @@ Namespace DevComponents.DotNetBar.Validator
         None
         Red
         Blue
-        Green
-        Orange
     End Enum
 
     Public Enum eValidationType
