@@ -289,7 +289,6 @@ Namespace DevComponents.DotNetBar
             Me.NewSelectedItem = newSelectedItem
         End Sub
 
-        Public Property Cancel As Boolean
         Public ReadOnly Property NewSelectedItem As CrumbBarItem
     End Class
 
@@ -335,7 +334,6 @@ Namespace DevComponents.DotNetBar
                 If value Is _selected Then Return
                 Dim e As New CrumbBarSelectionEventArgs(value)
                 RaiseEvent SelectedItemChanging(Me, e)
-                If e.Cancel Then Return
                 _selected = value
                 ShowPath()
             End Set

@@ -462,14 +462,12 @@ Namespace DevComponents.DotNetBar
         Public Event KeyPress As KeyPressEventHandler
         Public Event KeyUp As KeyEventHandler
         Public Event MouseDown As MouseEventHandler
-        Public Event TextChanged As EventHandler
 
         Public Sub New()
             AddHandler _textBox.KeyDown, Sub(s, e) RaiseEvent KeyDown(Me, e)
             AddHandler _textBox.KeyPress, Sub(s, e) RaiseEvent KeyPress(Me, e)
             AddHandler _textBox.KeyUp, Sub(s, e) RaiseEvent KeyUp(Me, e)
             AddHandler _textBox.MouseDown, Sub(s, e) RaiseEvent MouseDown(Me, e)
-            AddHandler _textBox.TextChanged, Sub(s, e) RaiseEvent TextChanged(Me, EventArgs.Empty)
         End Sub
 
         ''' <summary>The text box that the item shows.</summary>
@@ -582,14 +580,6 @@ Namespace DevComponents.DotNetBar
         Private ReadOnly _combo As New ComboBox() With {.Width = 64, .DropDownStyle = ComboBoxStyle.DropDownList}
         Private ReadOnly _caption As New Label() With {.AutoSize = True, .Margin = New Padding(3, 6, 0, 0), .Visible = False}
         Private _captionText As String = ""
-
-        Public Event SelectedIndexChanged As EventHandler
-        Public Event TextChanged As EventHandler
-
-        Public Sub New()
-            AddHandler _combo.SelectedIndexChanged, Sub(s, e) RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
-            AddHandler _combo.TextChanged, Sub(s, e) RaiseEvent TextChanged(Me, EventArgs.Empty)
-        End Sub
 
         Public ReadOnly Property Items As ComboBox.ObjectCollection
             Get
@@ -966,8 +956,6 @@ Namespace DevComponents.DotNetBar
     Public Class ItemPadding
         Public Property Left As Integer
         Public Property Right As Integer
-        Public Property Top As Integer
-        Public Property Bottom As Integer
     End Class
 
     ''' <summary>A busy indicator with a text; Start and Stop switch it.</summary>

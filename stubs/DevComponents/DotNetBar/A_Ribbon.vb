@@ -231,7 +231,6 @@ Namespace DevComponents.DotNetBar
     ''' <summary>A group of items on a ribbon panel, with its title below.</summary>
     Public Class RibbonBar
         Inherits Control
-        Implements IItemClickSink
 
         Private ReadOnly _items As SubItemsCollection
         Private ReadOnly _panel As New ItemLayoutPanel() With {.AutoSize = False, .Dock = DockStyle.Fill, .WrapContents = True}
@@ -246,8 +245,6 @@ Namespace DevComponents.DotNetBar
 
         ''' <summary>Raised by the small button at the right of the title.</summary>
         Public Event LaunchDialog As EventHandler
-        ''' <summary>Raised after any item of the bar is clicked; sender is the item.</summary>
-        Public Event ItemClick As EventHandler
 
         Public Sub New()
             SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
@@ -343,10 +340,6 @@ Namespace DevComponents.DotNetBar
         Protected Overrides Sub OnTextChanged(e As EventArgs)
             MyBase.OnTextChanged(e)
             _title.Text = BaseItem.StripHtml(Text)
-        End Sub
-
-        Private Sub OnItemClick(item As BaseItem) Implements IItemClickSink.OnItemClick
-            RaiseEvent ItemClick(item, EventArgs.Empty)
         End Sub
     End Class
 

@@ -1,7 +1,7 @@
 ' Stand-in for DevComponents DotNetBar: the tab controls (TabControl, TabItem, TabControlPanel, TabsCollection,
 ' SuperTabControl, SuperTabItem, SuperTabControlPanel, SuperTabControlBox, SuperTabControlBoxItem and the event arguments).
 ' Own code written from the program's callers. Each control draws a plain tab strip on the side that TabAlignment
-' names, shows only the selected tab's panel and raises SelectedTabChanged; tab styles and colours are kept, not drawn.
+' names, shows only the selected tab's panel and raises SelectedTabChanged (SuperTabControl); tab styles and colours are kept, not drawn.
 
 Imports System.Collections.ObjectModel
 Imports System.ComponentModel
@@ -116,12 +116,10 @@ Namespace DevComponents.DotNetBar
         Private m_Selected As TabItem
         Private m_PendingIndex As Integer = -1
         Private m_AutoSelected As Boolean
-        Private m_Initializing As Boolean
         Private m_TabAlignment As eTabStripAlignment = eTabStripAlignment.Top
         Private m_TabsVisible As Boolean = True
         Private m_SelectedTabFont As Font
 
-        Public Event SelectedTabChanged As EventHandler
 
         Public Sub New()
             MyBase.New()
@@ -177,7 +175,7 @@ Namespace DevComponents.DotNetBar
                 Return m_Selected
             End Get
             Set(value As TabItem)
-                SelectTab(value, True)
+                SelectTab(value)
             End Set
         End Property
 
@@ -188,25 +186,20 @@ Namespace DevComponents.DotNetBar
             End Get
             Set(value As Integer)
                 If value >= 0 AndAlso value < m_Tabs.Count Then
-                    SelectTab(m_Tabs(value), Not m_Initializing)
+                    SelectTab(m_Tabs(value))
                 Else
                     m_PendingIndex = value
                 End If
             End Set
         End Property
 
-        Private Sub SelectTab(tab As TabItem, raise As Boolean)
+        Private Sub SelectTab(tab As TabItem)
             m_AutoSelected = False
             m_PendingIndex = -1
             If tab Is m_Selected Then ApplySelection() : Return
             m_Selected = tab
             ApplySelection()
             Invalidate()
-            If raise Then OnSelectedTabChanged(EventArgs.Empty)
-        End Sub
-
-        Protected Overridable Sub OnSelectedTabChanged(e As EventArgs)
-            RaiseEvent SelectedTabChanged(Me, e)
         End Sub
 
         ''' <summary>Shows the selected tab's panel and hides the others.</summary>
@@ -278,16 +271,14 @@ Namespace DevComponents.DotNetBar
             Dim shown = ShownTabs()
             Dim i = BTabStrip.HitTest(TabRects(shown), e.Location)
             If i < 0 Then Return
-            SelectTab(shown(i), True)
+            SelectTab(shown(i))
             shown(i).PerformClick()
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-            m_Initializing = True
         End Sub
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
-            m_Initializing = False
             ApplySelection()
             PerformLayout()
         End Sub

@@ -208,54 +208,6 @@ Namespace DevComponents.Editors
             End Set
         End Property
 
-        ''' <summary>The value, or Nothing when the editor is empty.</summary>
-        <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
-        Public Property ValueObject As Object
-            Get
-                If _editor.Value.HasValue Then Return CInt(_editor.Value.Value)
-                Return Nothing
-            End Get
-            Set(value As Object)
-                If value Is Nothing OrElse IsDBNull(value) Then _editor.SetValue(Nothing) Else _editor.SetValue(Convert.ToDouble(value))
-            End Set
-        End Property
-
-        Public Property MinValue As Integer
-            Get
-                Return CInt(_editor.MinValue)
-            End Get
-            Set(value As Integer)
-                _editor.MinValue = value
-            End Set
-        End Property
-
-        Public Property MaxValue As Integer
-            Get
-                Return CInt(_editor.MaxValue)
-            End Get
-            Set(value As Integer)
-                _editor.MaxValue = value
-            End Set
-        End Property
-
-        Public Property Increment As Integer
-            Get
-                Return CInt(_editor.Increment)
-            End Get
-            Set(value As Integer)
-                _editor.Increment = value
-            End Set
-        End Property
-
-        Public Property DisplayFormat As String
-            Get
-                Return _editor.DisplayFormat
-            End Get
-            Set(value As String)
-                _editor.DisplayFormat = If(value, "")
-            End Set
-        End Property
-
         Public Property ShowUpDown As Boolean
             Get
                 Return _editor.ShowUpDown
