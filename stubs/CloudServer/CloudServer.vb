@@ -108,15 +108,6 @@ Module Program
             Case "List_GetDateCreated"
                 list = LoadList(P("ListName"))
                 Return If(list Is Nothing, "", list.@Created)
-            Case "List_Get_lid"
-                list = LoadList(P("ListName"))
-                Return If(list Is Nothing, 0L, Num(list.@Id))
-            Case "List_SetTimeUpdated"
-                ' The parameter is a list's number (List_Get_lid), although it is named ListName.
-                For Each list In AllLists()
-                    If Num(list.@Id) = Num(P("ListName")) Then SaveList(list)
-                Next
-                Return Nothing
             Case "List_IsLicensed"
                 Return False
             Case "List_FromKey"
@@ -225,11 +216,6 @@ Module Program
                     If RemoveItems(list, New String() {P("ItemID")}) > 0 Then SaveList(list)
                 Next
                 Return Nothing
-            Case "Items_Delete"
-                list = NeedList(P("ListName"))
-                Dim count As Long = RemoveItems(list, P("GuidList").Split(","c))
-                SaveList(list)
-                Return count
             Case "ItemsDelete_ByOwner"
                 list = NeedList(P("ListName"))
                 Dim owners As String = P("SalesOwners") & P("Owner")
@@ -294,10 +280,6 @@ Module Program
             Case "SendEmail"
                 Mail(P("SendToAddress"), P("Subject"), P("MessageText"))
                 Return Nothing
-            Case "GetNewRecordIndex"
-                Return CInt(NextNumber("table:" & P("TableName")))
-            Case "PostNewRegistration"
-                Throw New Exception("Product registration is not available.")
         End Select
         Throw New Exception("Unknown operation " & op & ".")
     End Function
