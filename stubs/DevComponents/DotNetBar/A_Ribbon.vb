@@ -231,7 +231,6 @@ Namespace DevComponents.DotNetBar
     ''' <summary>A group of items on a ribbon panel, with its title below.</summary>
     Public Class RibbonBar
         Inherits Control
-        Implements IItemClickSink
 
         Private ReadOnly _items As SubItemsCollection
         Private ReadOnly _panel As New ItemLayoutPanel() With {.AutoSize = False, .Dock = DockStyle.Fill, .WrapContents = True}
@@ -246,8 +245,6 @@ Namespace DevComponents.DotNetBar
 
         ''' <summary>Raised by the small button at the right of the title.</summary>
         Public Event LaunchDialog As EventHandler
-        ''' <summary>Raised after any item of the bar is clicked; sender is the item.</summary>
-        Public Event ItemClick As EventHandler
 
         Public Sub New()
             SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
@@ -321,11 +318,6 @@ Namespace DevComponents.DotNetBar
             End Set
         End Property
 
-        ''' <summary>Raises LaunchDialog, as the title's button does.</summary>
-        Public Sub PerformLaunchDialog()
-            RaiseEvent LaunchDialog(Me, EventArgs.Empty)
-        End Sub
-
         ''' <summary>The height that shows all items and the title.</summary>
         Public Function GetAutoSizeHeight() As Integer
             Dim itemsHeight = 0
@@ -349,23 +341,18 @@ Namespace DevComponents.DotNetBar
             MyBase.OnTextChanged(e)
             _title.Text = BaseItem.StripHtml(Text)
         End Sub
-
-        Private Sub OnItemClick(item As BaseItem) Implements IItemClickSink.OnItemClick
-            RaiseEvent ItemClick(item, EventArgs.Empty)
-        End Sub
     End Class
 
     ''' <summary>Holds RibbonBars on a user control until MergeRibbonBars moves them onto a tab of a ribbon.</summary>
     Public Class RibbonBarMergeContainer
         Inherits RibbonPanel
 
-        Private ReadOnly _moved As New List(Of Tuple(Of Control, Integer))
         Private _mergedInto As RibbonPanel
 
         ''' <summary>Name of the RibbonTabItem whose panel receives the bars.</summary>
         Public Property MergeIntoRibbonTabItemName As String = ""
 
-        ''' <summary>True after MergeRibbonBars and before UnmergeRibbonBars.</summary>
+        ''' <summary>True after MergeRibbonBars.</summary>
         Public ReadOnly Property IsMerged As Boolean
             Get
                 Return _mergedInto IsNot Nothing
@@ -388,25 +375,11 @@ Namespace DevComponents.DotNetBar
             ' Last first, each to the front: keeps their order and puts them after (to the right of) the bars already there.
             For i = bars.Count - 1 To 0 Step -1
                 Dim bar = bars(i)
-                _moved.Insert(0, Tuple.Create(bar, i))
                 target.Controls.Add(bar)
                 bar.BringToFront()
             Next
             target.ResumeLayout(True)
             _mergedInto = target
-        End Sub
-
-        ''' <summary>Moves the merged bars back into this container.</summary>
-        Public Sub UnmergeRibbonBars()
-            If Not IsMerged Then Return
-            SuspendLayout()
-            For Each m In _moved
-                Controls.Add(m.Item1)
-                Controls.SetChildIndex(m.Item1, Math.Min(m.Item2, Controls.Count - 1))
-            Next
-            ResumeLayout(True)
-            _moved.Clear()
-            _mergedInto = Nothing
         End Sub
     End Class
 
