@@ -5,4 +5,10 @@
 Public Class form_SalesOffice
     Inherits form_Sales
 
+    ''' <summary>Opens the Word Manager; its Desktop Sales Manager button brings this window back.</summary>
+    Private Sub form_SalesOffice_WordManager() Handles Me.WordManager
+        Dim WordManager As New form_WordManager
+        AddHandler WordManager.DesktopSalesManager, AddressOf Me.Activate
+        WordManager.Show()
+    End Sub
 End Class

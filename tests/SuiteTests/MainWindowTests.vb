@@ -132,6 +132,35 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub CallingTabShowsTheCallingScreen()
+        Dim Main As form_SalesOffice = ShowMainWindow()
+        Try
+            Dim Ribbon As RibbonControl = Find(Of RibbonControl)(Main, "RibbonControl_Main")
+            For Each Item As BaseItem In Ribbon.Items
+                If Item.Text = "Calling" Then Item.RaiseClick()
+            Next
+            Application.DoEvents()
+            Assert.True(Find(Of control_Calling)(Main, "Control_Calling1").Visible)
+            Assert.Empty(ScreenErrors)
+        Finally
+            Main.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DealsLetterButtonOpensTheWordManager()
+        Dim Main As form_SalesOffice = ShowMainWindow()
+        Try
+            Dim Letter As ButtonItem = CType(GetType(form_Sales).GetField("_rbtn_Deals_Letter", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Main), ButtonItem)
+            Letter.RaiseClick()
+            Dim WordManager As Form = Application.OpenForms.OfType(Of form_WordManager).Single()
+            WordManager.Dispose()
+        Finally
+            Main.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub DashboardShowsTheRevenueTotalsOfAPipelineWithTwoDeals()
         Dim Leads As New cls_Pipeline
         For Each Deal As cls_Opportunity In {NewDeal(1000, Today), NewDeal(500, Today)}

@@ -434,5 +434,17 @@ Partial Public Class form_Sales
 
 #End Region
 
+#Region "Word Manager"
+
+    ''' <summary>
+    ''' The Deals tab's Letter and E-mail buttons ask for the Word Manager, which merges letters and e-mails over the
+    ''' pipeline's deals; the program's window opens it (WordManager).
+    ''' </summary>
+    Private Sub rbtn_Deals_Letter_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbtn_Deals_Letter.Click, rbtn_Deals_Email.Click
+        RaiseEvent WordManager()
+    End Sub
+
+#End Region
+
 End Class
 End Namespace

@@ -846,6 +846,7 @@ Partial Public Class control_Calling
         Dim black_back As New ElementStyle(Color.Black)
 
         ' tree_EmailDropdown
+        tree_EmailDropdown = New DevComponents.AdvTree.AdvTree
         tree_EmailDropdown.AccessibleRole = System.Windows.Forms.AccessibleRole.Outline
         tree_EmailDropdown.AllowDrop = True
         tree_EmailDropdown.BackColor = System.Drawing.SystemColors.Window
