@@ -289,7 +289,6 @@ Namespace DevComponents.DotNetBar
             Me.NewSelectedItem = newSelectedItem
         End Sub
 
-        Public Property Cancel As Boolean
         Public ReadOnly Property NewSelectedItem As CrumbBarItem
     End Class
 
@@ -303,7 +302,6 @@ Namespace DevComponents.DotNetBar
         Private _selected As CrumbBarItem
 
         Public Event SelectedItemChanging As CrumbBarSelectionEventHandler
-        Public Event SelectedItemChanged As EventHandler
 
         Public Sub New()
             SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
@@ -336,10 +334,8 @@ Namespace DevComponents.DotNetBar
                 If value Is _selected Then Return
                 Dim e As New CrumbBarSelectionEventArgs(value)
                 RaiseEvent SelectedItemChanging(Me, e)
-                If e.Cancel Then Return
                 _selected = value
                 ShowPath()
-                RaiseEvent SelectedItemChanged(Me, EventArgs.Empty)
             End Set
         End Property
 
