@@ -384,7 +384,8 @@ Partial Public Class control_DefinitionCloudManager
 
     Public Sub View_Definitions(ByVal PrivateListName As String)
 
-        'CLEAR...
+        'CLEAR... (it unticks the lists, so their ticks are read first)
+        Dim Ticked() As Boolean = {Node_Public_Template.Checked, Node_Private_Template.Checked, Node_Public_Campaign.Checked, Node_Private_Campaign.Checked}
         Clear(True, True) 'PUBLIC AND PRIVATE
 
         'WAIT...
@@ -401,13 +402,13 @@ Partial Public Class control_DefinitionCloudManager
         ' and no message appears.
         Try
 
-            If Node_Public_Template.Checked Then
+            If Ticked(0) Then
                 'GET AND SHOW...
                 public_templates = CLOUD.Definitions_View(True, "", "template", "", "")
                 _DisplayDefinitions(Node_Public_Template, public_templates)
             End If
 
-            If Node_Private_Template.Checked Then
+            If Ticked(1) Then
                 'GET AND SHOW...
                 private_templates = CLOUD.Definitions_View(False, PrivateListName, "template", "", "")
                 _DisplayDefinitions(Node_Private_Template, private_templates)
@@ -416,13 +417,13 @@ Partial Public Class control_DefinitionCloudManager
                 Node_Private_Template.Text = "<b>" & g.Settings.WheelhouseName & "</b>"
             End If
 
-            If Node_Public_Campaign.Checked Then
+            If Ticked(2) Then
                 'GET AND SHOW...
                 public_campaigns = CLOUD.Definitions_View(True, "", "campaign", "", "")
                 _DisplayDefinitions(Node_Public_Campaign, public_campaigns)
             End If
 
-            If Node_Private_Campaign.Checked Then
+            If Ticked(3) Then
                 'GET AND SHOW...
                 private_campaigns = CLOUD.Definitions_View(False, PrivateListName, "campaign", "", "")
                 _DisplayDefinitions(Node_Private_Campaign, private_campaigns)

@@ -351,11 +351,20 @@ Public Class AdminTests
                             If TypeOf f Is form_SaveDefinition Then CType(f, form_SaveDefinition).Public_Definition = False
                             Return DialogResult.OK
                         End Function)
-            Host.Dispose()
-            Dim Id As Integer = CInt(Desktop.Definitions_View(False, ListName, "template", "", "").Split("^"c)(0))
+            Assert.Equal("OK", Desktop.Definition_Create(False, "template", "Kept", "1", "another", "<x/>", ListName, ""))
+            Assert.Contains("^Mine^", Desktop.Definitions_View(False, ListName, "template", "", ""))
+
+            ' The @Cloud tab: tick the private templates, select one and delete it; the list is shown again without it.
             Dim Manager As New SalesOfficeAdministrator.control_DefinitionCloudManager
-            Assert.NotEqual(0, Manager.Delete_Definition(Id))
+            Host.Controls.Clear()
+            Host.Controls.Add(Manager)
+            Dim Mine = Part(Of DevComponents.AdvTree.Node)(Manager, "Node_Private_Template")
+            WithDialogs(Sub() Mine.Checked = True, Function(f) DialogResult.OK)
+            Part(Of DevComponents.AdvTree.AdvTree)(Manager, "AdvTree1").SelectedNode = Mine.Nodes.Cast(Of DevComponents.AdvTree.Node).First(Function(n) n.Text = "Mine")
+            WithDialogs(Sub() Click(Manager, "rbtn_Delete_Click"), Function(f) DialogResult.Yes)
+            Assert.Equal({"Kept"}, Mine.Nodes.Cast(Of DevComponents.AdvTree.Node).Select(Function(n) n.Text).ToArray)
             Assert.DoesNotContain("^Mine^", Desktop.Definitions_View(False, ListName, "template", "", ""))
+            Host.Dispose()
             g.Settings.WheelhouseName = ""
             g.Settings.WheelhousePassword = ""
         End Using

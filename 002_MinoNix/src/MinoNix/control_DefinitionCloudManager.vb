@@ -269,26 +269,27 @@ Public Class control_DefinitionCloudManager
         Return res
     End Function
     Public Sub View_Definitions(ByVal PrivateListName As String)
-        ' Clear also unchecks all four group nodes and restores the default private labels before
-        ' the checks below are read.
+        ' Clear also unchecks all four group nodes and restores the default private labels, so the
+        ' ticks are read before it.
+        Dim Ticked() As Boolean = {Me.Node_Public_Template.Checked, Me.Node_Private_Template.Checked, Me.Node_Public_Campaign.Checked, Me.Node_Private_Campaign.Checked}
         Me.Clear(True, True)
         Me.ParentForm.Cursor = Cursors.WaitCursor
         Dim CC As New CloudClientServices.client_services
         Try
-            If Me.Node_Public_Template.Checked Then
+            If Ticked(0) Then
                 Dim s As String = CC.Definitions_View(True, "", "template", "", "")
                 Me._DisplayDefinitions(Me.Node_Public_Template, s)
             End If
-            If Me.Node_Private_Template.Checked Then
+            If Ticked(1) Then
                 Dim s As String = CC.Definitions_View(False, PrivateListName, "template", "", "")
                 Me._DisplayDefinitions(Me.Node_Private_Template, s)
                 Me.Node_Private_Template.Text = "<b>" & g.Settings.WheelhouseName & "</b>"
             End If
-            If Me.Node_Public_Campaign.Checked Then
+            If Ticked(2) Then
                 Dim p As String = CC.Definitions_View(True, "", "campaign", "", "")
                 Me._DisplayDefinitions(Me.Node_Public_Campaign, p)
             End If
-            If Me.Node_Private_Campaign.Checked Then
+            If Ticked(3) Then
                 Dim p As String = CC.Definitions_View(False, PrivateListName, "campaign", "", "")
                 Me._DisplayDefinitions(Me.Node_Private_Campaign, p)
                 Me.Node_Private_Campaign.Text = "<b>" & g.Settings.WheelhouseName & "</b>"
