@@ -296,34 +296,64 @@ Public Class AdminTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Answers the desktop program's definition selector: ticks the list, selects the item and presses Select
+    ''' (after the tick, so that the timer answers the messages the download shows); Yes to an install question.
+    ''' </summary>
+    Private Function SelectorPicks(ByVal ListNode As String, ByVal ItemText As String) As Func(Of Form, DialogResult?)
+        Return Function(f)
+                   If TypeOf f Is MinoNix.form_DefinitionSelector Then
+                       f.BeginInvoke(New MethodInvoker(
+                           Sub()
+                               Dim Manager = Part(Of MinoNix.control_DefinitionCloudManager)(f, "Control_DefinitionCloudManager1")
+                               Dim List = Part(Of DevComponents.AdvTree.Node)(Manager, ListNode)
+                               List.Checked = True
+                               Part(Of DevComponents.AdvTree.AdvTree)(Manager, "AdvTree1").SelectedNode = List.Nodes.Cast(Of DevComponents.AdvTree.Node).First(Function(n) n.Text = ItemText)
+                               Click(f, "rbtn_Select_Click")
+                           End Sub))
+                       Return Nothing
+                   End If
+                   Return If(f.Text.StartsWith("I n s t a l l"), DialogResult.Yes, DialogResult.OK)
+               End Function
+    End Function
+
     ''' <summary>The desktop program's options install a template from @Cloud through the definition selector.</summary>
     <Fact>
     Public Sub DesktopOptionsInstallATemplateFromTheCloud()
         Using Cloud As New CloudStandIn
             Dim Name As String = CloudTemplate(DesktopCloudClient(), "Desktop " & Guid.NewGuid.ToString("N"), "From the cloud")
             Dim Options As New form_Options
-            WithDialogs(Sub() Click(Options, "rbtn_Template_Download_Click"),
-                        Function(f)
-                            If TypeOf f Is MinoNix.form_DefinitionSelector Then
-                                ' Picked after this tick, so that the timer answers the messages the download shows.
-                                f.BeginInvoke(New MethodInvoker(
-                                    Sub()
-                                        Dim Manager = Part(Of MinoNix.control_DefinitionCloudManager)(f, "Control_DefinitionCloudManager1")
-                                        Dim PublicTemplates = Part(Of DevComponents.AdvTree.Node)(Manager, "Node_Public_Template")
-                                        PublicTemplates.Checked = True
-                                        Part(Of DevComponents.AdvTree.AdvTree)(Manager, "AdvTree1").SelectedNode = PublicTemplates.Nodes.Cast(Of DevComponents.AdvTree.Node).First(Function(n) n.Text = Name)
-                                        Click(f, "rbtn_Select_Click")
-                                    End Sub))
-                                Return Nothing
-                            End If
-                            Return If(f.Text.StartsWith("I n s t a l l"), DialogResult.Yes, DialogResult.OK)
-                        End Function)
+            WithDialogs(Sub() Click(Options, "rbtn_Template_Download_Click"), SelectorPicks("Node_Public_Template", Name))
             Assert.Equal("From the cloud", g.Contact_Template.Label(205))
             Dim Installed As New dataset_Template_10
             Call New cls_Template().LoadInstalledTemplate(Installed)
             Dim Check As New cls_Template
             Check.FromDataSet(Installed, False, True)
             Assert.Equal("From the cloud", Check.Label(205))
+            Options.Dispose()
+        End Using
+    End Sub
+
+    ''' <summary>The desktop program's options install a campaign from @Cloud, and one from a file.</summary>
+    <Fact>
+    Public Sub DesktopOptionsInstallACampaignFromTheCloudAndFromAFile()
+        Using Cloud As New CloudStandIn
+            Dim Campaign As New cls_Campaign
+            Campaign.Name = "Cloud campaign " & Guid.NewGuid.ToString("N")
+            Campaign.Script1 = "Hello from the cloud"
+            Assert.Equal("OK", DesktopCloudClient().Definition_Create(True, "campaign", Campaign.Name, "1", "cloud test", Campaign.ToString, "", ""))
+            Dim Options As New form_Options
+            WithDialogs(Sub() Click(Options, "rbtn_Campaign_Download_Click"), SelectorPicks("Node_Public_Campaign", Campaign.Name))
+            Assert.Equal("Hello from the cloud", g.Campaign.Script1)
+            Dim Installed As New cls_Campaign
+            Assert.True(Installed.Load_Installed())
+            Assert.Equal("Hello from the cloud", Installed.Script1)
+
+            Campaign.Script1 = "Hello from a file"
+            Dim File1 As String = Path.Combine(TempRoot(), "file_" & Guid.NewGuid.ToString("N") & ".campaign")
+            Assert.True(Campaign.SaveToFile(File1))
+            WithDialogs(Sub() Click(Options, "rbtn_Campaign_Choose_Click"), Function(f) If(f.GetType().Name = "DialogForm", FileDialog(f, File1), DialogResult.OK))
+            Assert.Equal("Hello from a file", g.Campaign.Script1)
             Options.Dispose()
         End Using
     End Sub
