@@ -563,7 +563,7 @@ Partial Public Class control_DefinitionCloudManager
 
             'SAVE...
             If IO.File.Exists(DLG.FileName) Then IO.File.Delete(DLG.FileName)
-            Dim CAMPAIGN = New dataset_Campaign
+            Dim CAMPAIGN As DataSet = If(TheTemplate, CType(New dataset_Template_10, DataSet), New dataset_Campaign)
             Dim r As New System.IO.StringReader(xml)
             CAMPAIGN.ReadXml(r)
             ' The file holds the dataset's own XML output of the parsed reply, not the raw reply

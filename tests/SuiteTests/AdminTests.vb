@@ -52,13 +52,11 @@ Friend Module AdminKit
     End Function
 
     ''' <summary>
-    ''' Fills a file dialog (Mono's: its plain ComboBox is the file name) with FileName and presses
+    ''' Fills a file dialog (Mono's: its last plain ComboBox is the file name) with FileName and presses
     ''' Save or Open. Returns Nothing, for WithDialogs, as the dialog closes itself.
     ''' </summary>
     Public Function FileDialog(ByVal f As Form, ByVal FileName As String) As DialogResult?
-        For Each c As Control In f.Controls
-            If c.GetType() Is GetType(ComboBox) Then c.Text = FileName
-        Next
+        f.Controls.Cast(Of Control).Last(Function(c) c.GetType() Is GetType(ComboBox)).Text = FileName
         For Each c As Control In f.Controls
             If TypeOf c Is Button AndAlso (c.Text = "Save" OrElse c.Text = "Open") Then CType(c, Button).PerformClick()
         Next
@@ -92,10 +90,11 @@ End Module
 
 ''' <summary>
 ''' The cloud stand-in (stubs/CloudServer) on the loopback port that the tests' app.config names for
-''' the administrator's WCF client, with a temp data folder; the desktop program's client is pointed
-''' at the same address. Stopped on Dispose.
+''' the administrator's WCF client, with a temp data folder, started once for the administrator's tests
+''' (a server started again on the port would meet the connections kept open to the one before); the
+''' desktop program's client is pointed at the same address. Stopped on Dispose.
 ''' </summary>
-Friend Class CloudStandIn
+Public Class CloudStandIn
     Implements IDisposable
     Private m_Server As Process
     Public ReadOnly Url As String
@@ -111,6 +110,9 @@ Friend Class CloudStandIn
         Dim Data As String = Path.Combine(TempRoot(), "cloud_" & Guid.NewGuid.ToString("N"))
         Directory.CreateDirectory(Data)
         m_Server = Process.Start(New ProcessStartInfo("mono", """" & Exe & """ " & Address.Port & " """ & Data & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        ' Its log of requests is read (and dropped) so that the server never waits on a full pipe.
+        AddHandler m_Server.OutputDataReceived, Sub(o, e) IO.File.AppendAllText("/tmp/admin/srv_test.log", Now.ToString("HH:mm:ss.fff ") & e.Data & vbLf)
+        m_Server.BeginOutputReadLine()
         For i As Integer = 1 To 100
             Try
                 Using c As New TcpClient("127.0.0.1", Address.Port)
@@ -120,6 +122,10 @@ Friend Class CloudStandIn
                 Threading.Thread.Sleep(100)
             End Try
         Next
+        PointClients()
+    End Sub
+
+    Public Sub PointClients()
         ' Mono's System.Web.Services, on its first client, puts the web configuration system in place, which
         ' reads the test host's config instead of this assembly's (with the cloud endpoint): put a client one back.
         DesktopCloudClient()
@@ -138,9 +144,11 @@ End Class
 
 <Collection("Administrator")>
 Public Class AdminTests
+    Implements IClassFixture(Of CloudStandIn)
 
-    Public Sub New()
+    Public Sub New(ByVal Cloud As CloudStandIn)
         TempRoot()
+        Cloud.PointClients()
     End Sub
 
     ''' <summary>The start: the main window merges its managers' bars, then the licence gate stops it; Cancel closes it.</summary>
@@ -225,39 +233,37 @@ Public Class AdminTests
     ''' <summary>A template uploaded by the administrator is listed and fetched by the desktop program's client.</summary>
     <Fact>
     Public Sub UploadedTemplateIsListedAndFetchedByTheDesktopClient()
-        Using Cloud As New CloudStandIn
-            Dim Host As New Form
-            Dim Tm As New control_TemplateManager
-            Host.Controls.Add(Tm)
-            WithDialogs(Sub() Host.Show(), Function(f) DialogResult.OK)
-            Tm.TemplateName = "Uploaded " & Guid.NewGuid.ToString("N")
-            Tm.TemplateVersion = "3"
-            WithDialogs(Sub() Click(Tm, "rbtn_Cloud_Save_Click"),
-                        Function(f)
-                            If TypeOf f Is form_SaveDefinition Then CType(f, form_SaveDefinition).Description = "from the test"
-                            Return If(TypeOf f Is form_Options, DialogResult.Cancel, DialogResult.OK)
-                        End Function)
+        Dim Host As New Form
+        Dim Tm As New control_TemplateManager
+        Host.Controls.Add(Tm)
+        WithDialogs(Sub() Host.Show(), Function(f) DialogResult.OK)
+        Tm.TemplateName = "Uploaded " & Guid.NewGuid.ToString("N")
+        Tm.TemplateVersion = "3"
+        WithDialogs(Sub() Click(Tm, "rbtn_Cloud_Save_Click"),
+                    Function(f)
+                        If TypeOf f Is form_SaveDefinition Then CType(f, form_SaveDefinition).Description = "from the test"
+                        Return If(TypeOf f Is form_Options, DialogResult.Cancel, DialogResult.OK)
+                    End Function)
 
-            Dim Desktop As Object = DesktopCloudClient()
-            Dim Listed As String = Desktop.Definitions_View(True, "", "template", "", "")
-            Dim Record As String() = Listed.Split("|"c).Select(Function(r) r.Split("^"c)).First(Function(r) r.Length > 3 AndAlso r(1) = Tm.TemplateName)
-            Assert.Equal("from the test", Record(2))
-            ' The definition comes in pages numbered from 1; an empty page ends it.
-            Dim Xml As String = ""
-            Dim Page As Integer = 1
-            Dim Part As String = Desktop.Definition_Get(True, CInt(Record(0)), Page)
-            Do While Part.Length > 0
-                Xml &= Part
-                Page += 1
-                Part = Desktop.Definition_Get(True, CInt(Record(0)), Page)
-            Loop
-            Dim Ds As New dataset_Template_10
-            Ds.ReadXml(New StringReader(Xml))
-            Dim Fetched As New cls_Template
-            Fetched.FromDataSet(Ds, False, True)
-            Assert.Equal(g.Contact_Template.FieldProperties.Count, Fetched.FieldProperties.Count)
-            Host.Dispose()
-        End Using
+        Dim Desktop As Object = DesktopCloudClient()
+        Dim Listed As String = Desktop.Definitions_View(True, "", "template", "", "")
+        Dim Record As String() = Listed.Split("|"c).Select(Function(r) r.Split("^"c)).First(Function(r) r.Length > 3 AndAlso r(1) = Tm.TemplateName)
+        Assert.Equal("from the test", Record(2))
+        ' The definition comes in pages numbered from 1; an empty page ends it.
+        Dim Xml As String = ""
+        Dim Page As Integer = 1
+        Dim Part As String = Desktop.Definition_Get(True, CInt(Record(0)), Page)
+        Do While Part.Length > 0
+            Xml &= Part
+            Page += 1
+            Part = Desktop.Definition_Get(True, CInt(Record(0)), Page)
+        Loop
+        Dim Ds As New dataset_Template_10
+        Ds.ReadXml(New StringReader(Xml))
+        Dim Fetched As New cls_Template
+        Fetched.FromDataSet(Ds, False, True)
+        Assert.Equal(g.Contact_Template.FieldProperties.Count, Fetched.FieldProperties.Count)
+        Host.Dispose()
     End Sub
 
     ''' <summary>A template put in the cloud, with one field renamed, as the cloud's XML text of both templates.</summary>
@@ -276,24 +282,52 @@ Public Class AdminTests
     ''' <summary>The @Cloud tab lists the public templates when ticked and downloads the selected one into the editor.</summary>
     <Fact>
     Public Sub CloudTabListsTemplatesAndDownloadsOneIntoTheEditor()
-        Using Cloud As New CloudStandIn
-            Dim Name As String = CloudTemplate(DesktopCloudClient(), "Listed " & Guid.NewGuid.ToString("N"), "Cloud field")
-            Dim Host As New Form
-            Dim Manager As New SalesOfficeAdministrator.control_DefinitionCloudManager
-            Host.Controls.Add(Manager)
-            Host.Show()
-            Dim Loaded As Boolean
-            AddHandler Manager.TemplateLoaded, Sub() Loaded = True
-            Dim PublicTemplates = Part(Of DevComponents.AdvTree.Node)(Manager, "Node_Public_Template")
-            PublicTemplates.Checked = True
-            Dim Item = PublicTemplates.Nodes.Cast(Of DevComponents.AdvTree.Node).First(Function(n) n.Text = Name)
-            Part(Of DevComponents.AdvTree.AdvTree)(Manager, "AdvTree1").SelectedNode = Item
-            WithDialogs(Sub() Manager.OpenDefinition(), Function(f) DialogResult.OK)
-            Assert.True(Loaded)
-            Assert.Equal("Cloud field", g.Contact_Template.Label(205))
-            Assert.Equal("2", Manager.Definition_Version)
-            Host.Dispose()
-        End Using
+        Dim Name As String = CloudTemplate(DesktopCloudClient(), "Listed " & Guid.NewGuid.ToString("N"), "Cloud field")
+        Dim Host As New Form
+        Dim Manager As New SalesOfficeAdministrator.control_DefinitionCloudManager
+        Host.Controls.Add(Manager)
+        Host.Show()
+        Dim Loaded As Boolean
+        AddHandler Manager.TemplateLoaded, Sub() Loaded = True
+        Dim PublicTemplates = Part(Of DevComponents.AdvTree.Node)(Manager, "Node_Public_Template")
+        PublicTemplates.Checked = True
+        Dim Item = PublicTemplates.Nodes.Cast(Of DevComponents.AdvTree.Node).First(Function(n) n.Text = Name)
+        Part(Of DevComponents.AdvTree.AdvTree)(Manager, "AdvTree1").SelectedNode = Item
+        WithDialogs(Sub() Manager.OpenDefinition(), Function(f) DialogResult.OK)
+        Assert.True(Loaded)
+        Assert.Equal("Cloud field", g.Contact_Template.Label(205))
+        Assert.Equal("2", Manager.Definition_Version)
+        Host.Dispose()
+    End Sub
+
+    ''' <summary>The @Cloud tab saves the selected template to a .template file and installs it on this computer.</summary>
+    <Fact>
+    Public Sub CloudTabSavesATemplateToAFileAndInstallsIt()
+        Dim Name As String = CloudTemplate(DesktopCloudClient(), "Saved " & Guid.NewGuid.ToString("N"), "Saved field")
+        Dim Host As New Form
+        Dim Manager As New SalesOfficeAdministrator.control_DefinitionCloudManager
+        Host.Controls.Add(Manager)
+        Host.Show()
+        Dim PublicTemplates = Part(Of DevComponents.AdvTree.Node)(Manager, "Node_Public_Template")
+        PublicTemplates.Checked = True
+        Part(Of DevComponents.AdvTree.AdvTree)(Manager, "AdvTree1").SelectedNode = PublicTemplates.Nodes.Cast(Of DevComponents.AdvTree.Node).First(Function(n) n.Text = Name)
+        Dim File1 As String = Path.Combine(TempRoot(), "cloud_" & Guid.NewGuid.ToString("N") & ".template")
+        WithDialogs(Sub() Click(Manager, "rbtn_SaveDefinition_Click"), Function(f) If(f.GetType().Name = "DialogForm", FileDialog(f, File1), DialogResult.OK))
+        Dim Saved As New dataset_Template_10
+        Saved.ReadXml(File1)
+        Dim Check As New cls_Template
+        Check.ClearProperties()
+        Check.FromDataSet(Saved, False, True)
+        Assert.Equal("Saved field", Check.Label(205))
+
+        WithDialogs(Sub() Click(Manager, "rbtn_Install_Definition1_Click"), Function(f) DialogResult.OK)
+        Dim Installed As New dataset_Template_10
+        Call New cls_Template().LoadInstalledTemplate(Installed)
+        Check = New cls_Template
+        Check.ClearProperties()
+        Check.FromDataSet(Installed, False, True)
+        Assert.Equal("Saved field", Check.Label(205))
+        Host.Dispose()
     End Sub
 
     ''' <summary>
@@ -320,83 +354,81 @@ Public Class AdminTests
     ''' <summary>The desktop program's options install a template from @Cloud through the definition selector.</summary>
     <Fact>
     Public Sub DesktopOptionsInstallATemplateFromTheCloud()
-        Using Cloud As New CloudStandIn
-            Dim Name As String = CloudTemplate(DesktopCloudClient(), "Desktop " & Guid.NewGuid.ToString("N"), "From the cloud")
-            Dim Options As New form_Options
-            WithDialogs(Sub() Click(Options, "rbtn_Template_Download_Click"), SelectorPicks("Node_Public_Template", Name))
-            Assert.Equal("From the cloud", g.Contact_Template.Label(205))
-            Dim Installed As New dataset_Template_10
-            Call New cls_Template().LoadInstalledTemplate(Installed)
-            Dim Check As New cls_Template
-            Check.FromDataSet(Installed, False, True)
-            Assert.Equal("From the cloud", Check.Label(205))
-            Options.Dispose()
-        End Using
+        Dim Name As String = CloudTemplate(DesktopCloudClient(), "Desktop " & Guid.NewGuid.ToString("N"), "From the cloud")
+        Dim Options As New form_Options
+        WithDialogs(Sub() Click(Options, "rbtn_Template_Download_Click"), SelectorPicks("Node_Public_Template", Name))
+        Assert.Equal("From the cloud", g.Contact_Template.Label(205))
+        Dim Installed As New dataset_Template_10
+        Call New cls_Template().LoadInstalledTemplate(Installed)
+        Dim Check As New cls_Template
+        Check.ClearProperties()
+        Check.FromDataSet(Installed, False, True)
+        Assert.Equal("From the cloud", Check.Label(205))
+        Options.Dispose()
     End Sub
 
     ''' <summary>The desktop program's options install a campaign from @Cloud, and one from a file.</summary>
     <Fact>
     Public Sub DesktopOptionsInstallACampaignFromTheCloudAndFromAFile()
-        Using Cloud As New CloudStandIn
-            Dim Campaign As New cls_Campaign
-            Campaign.Name = "Cloud campaign " & Guid.NewGuid.ToString("N")
-            Campaign.Script1 = "Hello from the cloud"
-            Assert.Equal("OK", DesktopCloudClient().Definition_Create(True, "campaign", Campaign.Name, "1", "cloud test", Campaign.ToString, "", ""))
-            Dim Options As New form_Options
-            WithDialogs(Sub() Click(Options, "rbtn_Campaign_Download_Click"), SelectorPicks("Node_Public_Campaign", Campaign.Name))
-            Assert.Equal("Hello from the cloud", g.Campaign.Script1)
-            Dim Installed As New cls_Campaign
-            Assert.True(Installed.Load_Installed())
-            Assert.Equal("Hello from the cloud", Installed.Script1)
+        Dim InstalledBefore As String = cls_Campaign.InstalledFileName
+        cls_Campaign.InstalledFileName = Path.Combine(TempRoot(), "installed_" & Guid.NewGuid.ToString("N") & ".campaign")
+        Dim Campaign As New cls_Campaign
+        Campaign.Name = "Cloud campaign " & Guid.NewGuid.ToString("N")
+        Campaign.Script1 = "Hello from the cloud"
+        Assert.Equal("OK", DesktopCloudClient().Definition_Create(True, "campaign", Campaign.Name, "1", "cloud test", Campaign.ToString, "", ""))
+        Dim Options As New form_Options
+        WithDialogs(Sub() Click(Options, "rbtn_Campaign_Download_Click"), SelectorPicks("Node_Public_Campaign", Campaign.Name))
+        Assert.Equal("Hello from the cloud", g.Campaign.Script1)
+        Dim Installed As New cls_Campaign
+        Assert.True(Installed.Load_Installed())
+        Assert.Equal("Hello from the cloud", Installed.Script1)
 
-            Campaign.Script1 = "Hello from a file"
-            Dim File1 As String = Path.Combine(TempRoot(), "file_" & Guid.NewGuid.ToString("N") & ".campaign")
-            Assert.True(Campaign.SaveToFile(File1))
-            WithDialogs(Sub() Click(Options, "rbtn_Campaign_Choose_Click"), Function(f) If(f.GetType().Name = "DialogForm", FileDialog(f, File1), DialogResult.OK))
-            Assert.Equal("Hello from a file", g.Campaign.Script1)
-            Options.Dispose()
-        End Using
+        Campaign.Script1 = "Hello from a file"
+        Dim File1 As String = Path.Combine(TempRoot(), "file_" & Guid.NewGuid.ToString("N") & ".campaign")
+        Assert.True(Campaign.SaveToFile(File1))
+        WithDialogs(Sub() Click(Options, "rbtn_Campaign_Choose_Click"), Function(f) If(f.GetType().Name = "DialogForm", FileDialog(f, File1), DialogResult.OK))
+        Assert.Equal("Hello from a file", g.Campaign.Script1)
+        Options.Dispose()
+        cls_Campaign.InstalledFileName = InstalledBefore
     End Sub
 
     ''' <summary>A private definition deleted by the administrator is gone from the list; a wrong password is refused by List_Login.</summary>
     <Fact>
     Public Sub DeletedDefinitionIsGoneAndAWrongPasswordIsRefused()
-        Using Cloud As New CloudStandIn
-            Dim Desktop As Object = DesktopCloudClient()
-            Dim ListName As String = "list" & Guid.NewGuid.ToString("N").Substring(0, 8)
-            Assert.True(Desktop.List_Create(ListName, "secret", "", "me@example.com"))
-            g.Settings.WheelhouseName = ListName
-            g.Settings.WheelhousePassword = "wrong"
-            Assert.False(g.Storage.PersonalStorage_Login(False))
-            g.Settings.WheelhousePassword = "secret"
-            Assert.True(g.Storage.PersonalStorage_Login(False))
+        Dim Desktop As Object = DesktopCloudClient()
+        Dim ListName As String = "list" & Guid.NewGuid.ToString("N").Substring(0, 8)
+        Assert.True(Desktop.List_Create(ListName, "secret", "", "me@example.com"))
+        g.Settings.WheelhouseName = ListName
+        g.Settings.WheelhousePassword = "wrong"
+        Assert.False(g.Storage.PersonalStorage_Login(False))
+        g.Settings.WheelhousePassword = "secret"
+        Assert.True(g.Storage.PersonalStorage_Login(False))
 
-            Dim Host As New Form
-            Dim Tm As New control_TemplateManager
-            Host.Controls.Add(Tm)
-            WithDialogs(Sub() Host.Show(), Function(f) DialogResult.OK)
-            Tm.TemplateName = "Mine"
-            WithDialogs(Sub() Click(Tm, "rbtn_Cloud_Save_Click"),
-                        Function(f)
-                            If TypeOf f Is form_SaveDefinition Then CType(f, form_SaveDefinition).Public_Definition = False
-                            Return DialogResult.OK
-                        End Function)
-            Assert.Equal("OK", Desktop.Definition_Create(False, "template", "Kept", "1", "another", "<x/>", ListName, ""))
-            Assert.Contains("^Mine^", Desktop.Definitions_View(False, ListName, "template", "", ""))
+        Dim Host As New Form
+        Dim Tm As New control_TemplateManager
+        Host.Controls.Add(Tm)
+        WithDialogs(Sub() Host.Show(), Function(f) DialogResult.OK)
+        Tm.TemplateName = "Mine"
+        WithDialogs(Sub() Click(Tm, "rbtn_Cloud_Save_Click"),
+                    Function(f)
+                        If TypeOf f Is form_SaveDefinition Then CType(f, form_SaveDefinition).Public_Definition = False
+                        Return DialogResult.OK
+                    End Function)
+        Assert.Equal("OK", Desktop.Definition_Create(False, "template", "Kept", "1", "another", "<x/>", ListName, ""))
+        Assert.Contains("^Mine^", Desktop.Definitions_View(False, ListName, "template", "", ""))
 
-            ' The @Cloud tab: tick the private templates, select one and delete it; the list is shown again without it.
-            Dim Manager As New SalesOfficeAdministrator.control_DefinitionCloudManager
-            Host.Controls.Clear()
-            Host.Controls.Add(Manager)
-            Dim Mine = Part(Of DevComponents.AdvTree.Node)(Manager, "Node_Private_Template")
-            WithDialogs(Sub() Mine.Checked = True, Function(f) DialogResult.OK)
-            Part(Of DevComponents.AdvTree.AdvTree)(Manager, "AdvTree1").SelectedNode = Mine.Nodes.Cast(Of DevComponents.AdvTree.Node).First(Function(n) n.Text = "Mine")
-            WithDialogs(Sub() Click(Manager, "rbtn_Delete_Click"), Function(f) DialogResult.Yes)
-            Assert.Equal({"Kept"}, Mine.Nodes.Cast(Of DevComponents.AdvTree.Node).Select(Function(n) n.Text).ToArray)
-            Assert.DoesNotContain("^Mine^", Desktop.Definitions_View(False, ListName, "template", "", ""))
-            Host.Dispose()
-            g.Settings.WheelhouseName = ""
-            g.Settings.WheelhousePassword = ""
-        End Using
+        ' The @Cloud tab: tick the private templates, select one and delete it; the list is shown again without it.
+        Dim Manager As New SalesOfficeAdministrator.control_DefinitionCloudManager
+        Host.Controls.Clear()
+        Host.Controls.Add(Manager)
+        Dim Mine = Part(Of DevComponents.AdvTree.Node)(Manager, "Node_Private_Template")
+        WithDialogs(Sub() Mine.Checked = True, Function(f) DialogResult.OK)
+        Part(Of DevComponents.AdvTree.AdvTree)(Manager, "AdvTree1").SelectedNode = Mine.Nodes.Cast(Of DevComponents.AdvTree.Node).First(Function(n) n.Text = "Mine")
+        WithDialogs(Sub() Click(Manager, "rbtn_Delete_Click"), Function(f) DialogResult.Yes)
+        Assert.Equal({"Kept"}, Mine.Nodes.Cast(Of DevComponents.AdvTree.Node).Select(Function(n) n.Text).ToArray)
+        Assert.DoesNotContain("^Mine^", Desktop.Definitions_View(False, ListName, "template", "", ""))
+        Host.Dispose()
+        g.Settings.WheelhouseName = ""
+        g.Settings.WheelhousePassword = ""
     End Sub
 End Class

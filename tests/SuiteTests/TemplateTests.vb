@@ -163,6 +163,7 @@ Public Class TemplateTests
         Dim Installed As New dataset_Template_10
         Call New cls_Template().LoadInstalledTemplate(Installed)
         Dim Check As New cls_Template
+        Check.ClearProperties()
         Check.FromDataSet(Installed, False, True)
         Assert.Equal("Desktop edit", Check(cls_Template.TemplateIndexes.TemplateName))
         Editor.Dispose()
@@ -184,6 +185,7 @@ Public Class TemplateTests
         Dim Installed As New dataset_Template_10
         Call New cls_Template().LoadInstalledTemplate(Installed)
         Dim Check As New cls_Template
+        Check.ClearProperties()
         Check.FromDataSet(Installed, False, True)
         Assert.Equal("Pastime", Check.Label(203))
         Field.Dispose()
