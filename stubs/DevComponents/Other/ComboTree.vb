@@ -54,9 +54,6 @@ Namespace DevComponents.DotNetBar.Controls
         End Property
 
         <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
-        Public ReadOnly Property Styles As New ElementStyleCollection()
-
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public ReadOnly Property BackgroundStyle As New ElementStyle()
 
         <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
@@ -98,11 +95,6 @@ Namespace DevComponents.DotNetBar.Controls
                 _combo.SelectedIndex = -1
             End Set
         End Property
-
-        ''' <summary>The first node (at any depth) whose Name is name, or Nothing.</summary>
-        Public Function FindNodeByName(name As String) As Node
-            Return NodeCollection.FindByName(_nodes, name)
-        End Function
 
         ''' <summary>Lists the nodes again after a change of Nodes, keeping the selection.</summary>
         Friend Sub NodesChanged()
