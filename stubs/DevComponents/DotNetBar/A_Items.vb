@@ -19,9 +19,6 @@ Namespace DevComponents.DotNetBar
 
         Public Event Executed As EventHandler
 
-        Public Sub New()
-        End Sub
-
         Public Sub New(container As IContainer)
             If container IsNot Nothing Then container.Add(Me)
         End Sub

@@ -371,12 +371,7 @@ Namespace DevComponents.DotNetBar
     Public Class StyleManager
         Inherits Component
 
-        Public Sub New()
-            MyBase.New()
-        End Sub
-
         Public Sub New(container As IContainer)
-            Me.New()
             If container IsNot Nothing Then container.Add(Me)
         End Sub
 

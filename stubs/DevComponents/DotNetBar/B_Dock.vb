@@ -171,12 +171,7 @@ Namespace DevComponents.DotNetBar
 
         Private ReadOnly m_Shortcuts As New List(Of eShortcut)
 
-        Public Sub New()
-            MyBase.New()
-        End Sub
-
         Public Sub New(container As IContainer)
-            Me.New()
             If container IsNot Nothing Then container.Add(Me)
         End Sub
 

@@ -328,12 +328,7 @@ Namespace DevComponents.DotNetBar
 
         Public Event Click As EventHandler
 
-        Public Sub New()
-            MyBase.New()
-        End Sub
-
         Public Sub New(container As IContainer)
-            Me.New()
             If container IsNot Nothing Then container.Add(Me)
         End Sub
 
