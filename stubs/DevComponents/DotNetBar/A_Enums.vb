@@ -72,14 +72,11 @@ Namespace DevComponents.DotNetBar
     Public Enum eButtonTextAlignment
         Center
         Left
-        Right
     End Enum
 
     Public Enum eCheckBoxPosition
         Left
         Right
-        Top
-        Bottom
     End Enum
 
     Public Enum eCheckBoxStyle
@@ -195,9 +192,7 @@ Namespace DevComponents.DotNetBar
 
     Public Enum ePropertySort
         NoSort
-        Alphabetical
         Categorized
-        CategorizedAlphabetical
     End Enum
 
     Public Enum eRibbonTabGroupColor
@@ -226,7 +221,6 @@ Namespace DevComponents.DotNetBar
         Left
         Right
         Top
-        Bottom
         Far
     End Enum
 
@@ -299,7 +293,6 @@ Namespace DevComponents.DotNetBar
         None
         Information
         Help
-        Exclamation
         StopOrError
         Delete
     End Enum
@@ -319,14 +312,8 @@ Namespace DevComponents.DotNetBar
 
     Public Enum eToastPosition
         TopLeft
-        TopCenter
-        TopRight
-        MiddleLeft
         MiddleCenter
-        MiddleRight
-        BottomLeft
         BottomCenter
-        BottomRight
     End Enum
 
     Public Enum eTooltipColor

@@ -83,7 +83,6 @@ Namespace DevComponents.DotNetBar
                 m_TextAlignment = value
                 Select Case value
                     Case eButtonTextAlignment.Left : TextAlign = ContentAlignment.MiddleLeft
-                    Case eButtonTextAlignment.Right : TextAlign = ContentAlignment.MiddleRight
                     Case Else : TextAlign = ContentAlignment.MiddleCenter
                 End Select
             End Set
@@ -409,9 +408,7 @@ Namespace DevComponents.DotNetBar
             Set(value As ePropertySort)
                 m_PropertySort = value
                 Select Case value
-                    Case ePropertySort.Alphabetical : m_Grid.PropertySort = System.Windows.Forms.PropertySort.Alphabetical
                     Case ePropertySort.Categorized : m_Grid.PropertySort = System.Windows.Forms.PropertySort.Categorized
-                    Case ePropertySort.CategorizedAlphabetical : m_Grid.PropertySort = System.Windows.Forms.PropertySort.CategorizedAlphabetical
                     Case Else : m_Grid.PropertySort = System.Windows.Forms.PropertySort.NoSort
                 End Select
             End Set

@@ -269,7 +269,7 @@ Namespace DevComponents.DotNetBar
             Select Case i
                 Case eTaskDialogIcon.Information : Return MessageBoxIcon.Information
                 Case eTaskDialogIcon.Help : Return MessageBoxIcon.Question
-                Case eTaskDialogIcon.Exclamation, eTaskDialogIcon.Delete : Return MessageBoxIcon.Warning
+                Case eTaskDialogIcon.Delete : Return MessageBoxIcon.Warning
                 Case eTaskDialogIcon.StopOrError : Return MessageBoxIcon.Error
                 Case Else : Return MessageBoxIcon.None
             End Select
@@ -287,10 +287,6 @@ Namespace DevComponents.DotNetBar
             Show(parent, message, DefaultTimeout, eToastPosition.BottomCenter)
         End Sub
 
-        Public Shared Sub Show(parent As Control, message As String, timeoutInterval As Integer)
-            Show(parent, message, timeoutInterval, eToastPosition.BottomCenter)
-        End Sub
-
         Public Shared Sub Show(parent As Control, message As String, toastPosition As eToastPosition)
             Show(parent, message, DefaultTimeout, toastPosition)
         End Sub
@@ -306,13 +302,12 @@ Namespace DevComponents.DotNetBar
             Dim s = toast.Size
             Dim x As Integer, y As Integer
             Select Case toastPosition
-                Case eToastPosition.TopLeft, eToastPosition.MiddleLeft, eToastPosition.BottomLeft : x = area.Left + 10
-                Case eToastPosition.TopRight, eToastPosition.MiddleRight, eToastPosition.BottomRight : x = area.Right - s.Width - 10
+                Case eToastPosition.TopLeft : x = area.Left + 10
                 Case Else : x = area.Left + (area.Width - s.Width) \ 2
             End Select
             Select Case toastPosition
-                Case eToastPosition.TopLeft, eToastPosition.TopCenter, eToastPosition.TopRight : y = area.Top + 10
-                Case eToastPosition.MiddleLeft, eToastPosition.MiddleCenter, eToastPosition.MiddleRight : y = area.Top + (area.Height - s.Height) \ 2
+                Case eToastPosition.TopLeft : y = area.Top + 10
+                Case eToastPosition.MiddleCenter : y = area.Top + (area.Height - s.Height) \ 2
                 Case Else : y = area.Bottom - s.Height - 10
             End Select
             toast.Location = New Point(x, y)

@@ -101,7 +101,6 @@ Namespace DevComponents.DotNetBar.Controls
                 Select Case value
                     Case eSliderLabelPosition.Right, eSliderLabelPosition.Far : _label.Dock = DockStyle.Right
                     Case eSliderLabelPosition.Top : _label.Dock = DockStyle.Top
-                    Case eSliderLabelPosition.Bottom : _label.Dock = DockStyle.Bottom
                     Case Else : _label.Dock = DockStyle.Left
                 End Select
             End Set

@@ -105,8 +105,6 @@ Namespace DevComponents.DotNetBar.Controls
                 _position = value
                 Select Case value
                     Case eCheckBoxPosition.Right : CheckAlign = ContentAlignment.MiddleRight
-                    Case eCheckBoxPosition.Top : CheckAlign = ContentAlignment.TopCenter
-                    Case eCheckBoxPosition.Bottom : CheckAlign = ContentAlignment.BottomCenter
                     Case Else : CheckAlign = ContentAlignment.MiddleLeft
                 End Select
             End Set

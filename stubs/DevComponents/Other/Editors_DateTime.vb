@@ -11,7 +11,6 @@ Namespace DevComponents.Editors
     Public Enum eDateTimePickerFormat
         [Long]
         [Short]
-        Time
         Custom
     End Enum
 
@@ -146,7 +145,6 @@ Namespace DevComponents.Editors.DateTimeAdv
                     _picker.Value = _value
                     Select Case _format
                         Case eDateTimePickerFormat.Long : _picker.Format = DateTimePickerFormat.Long
-                        Case eDateTimePickerFormat.Time : _picker.Format = DateTimePickerFormat.Time
                         Case eDateTimePickerFormat.Custom : _picker.Format = DateTimePickerFormat.Custom
                         Case Else : _picker.Format = DateTimePickerFormat.Short
                     End Select

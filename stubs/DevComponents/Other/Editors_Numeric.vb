@@ -12,8 +12,6 @@ Namespace DevComponents.Editors
 
     Public Enum eHorizontalAlignment
         Near
-        Center
-        Far
     End Enum
 
     ''' <summary>An entry of a combo box's Items; shows its Text.</summary>
@@ -131,18 +129,10 @@ Namespace DevComponents.Editors
 
         Public Property Alignment As eHorizontalAlignment
             Get
-                Select Case Box.TextAlign
-                    Case HorizontalAlignment.Right : Return eHorizontalAlignment.Far
-                    Case HorizontalAlignment.Center : Return eHorizontalAlignment.Center
-                    Case Else : Return eHorizontalAlignment.Near
-                End Select
+                Return eHorizontalAlignment.Near
             End Get
             Set(value As eHorizontalAlignment)
-                Select Case value
-                    Case eHorizontalAlignment.Far : Box.TextAlign = HorizontalAlignment.Right
-                    Case eHorizontalAlignment.Center : Box.TextAlign = HorizontalAlignment.Center
-                    Case Else : Box.TextAlign = HorizontalAlignment.Left
-                End Select
+                Box.TextAlign = HorizontalAlignment.Left
             End Set
         End Property
 
