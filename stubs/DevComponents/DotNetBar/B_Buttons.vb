@@ -8,14 +8,11 @@ Namespace DevComponents.DotNetBar
 
     ''' <summary>The corner shape of a ButtonX (kept, not drawn).</summary>
     Public Class RoundRectangleShapeDescriptor
-        Private ReadOnly m_CornerSize As Integer
-
         Public Sub New()
             Me.New(2)
         End Sub
 
         Public Sub New(cornerSize As Integer)
-            m_CornerSize = cornerSize
         End Sub
     End Class
 

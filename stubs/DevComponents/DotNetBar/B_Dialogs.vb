@@ -12,11 +12,8 @@ Namespace DevComponents.DotNetBar
         Private m_BodyText As String = ""
         Private m_FooterText As String = ""
         Private m_BodyImage As Image
-        Private m_FooterImage As Image
         Private m_FooterVisible As Boolean
         Private m_HeaderVisible As Boolean = True
-        Private m_Color As eTooltipColor
-        Private m_CustomSize As Size
 
         Friend Event Changed As EventHandler
 
@@ -28,8 +25,6 @@ Namespace DevComponents.DotNetBar
             m_FooterText = If(footerText, "")
             m_BodyText = If(bodyText, "")
             m_BodyImage = bodyImage
-            m_FooterImage = footerImage
-            m_Color = color
             m_FooterVisible = m_FooterText.Length > 0
         End Sub
 
@@ -38,7 +33,6 @@ Namespace DevComponents.DotNetBar
             Me.New(headerText, footerText, bodyText, bodyImage, footerImage, color)
             m_HeaderVisible = headerVisible
             m_FooterVisible = footerVisible
-            m_CustomSize = customSize
         End Sub
 
         Public Property HeaderText As String

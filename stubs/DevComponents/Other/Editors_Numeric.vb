@@ -29,7 +29,6 @@ Namespace DevComponents.Editors
 
         Public ReadOnly Box As New System.Windows.Forms.TextBox With {.Dock = DockStyle.Fill}
         Public ReadOnly Buttons As ButtonStrip
-        Private ReadOnly _host As Control
         Private ReadOnly _wholeNumbers As Boolean
         Private ReadOnly _spin As New VScrollBar With {.Dock = DockStyle.Right, .Width = 16, .Minimum = 0, .Maximum = 2, .LargeChange = 1, .SmallChange = 1, .Value = 1, .Visible = False, .TabStop = False}
         Private _value As Double?
@@ -42,7 +41,6 @@ Namespace DevComponents.Editors
         Public Changed As Action
 
         Public Sub New(host As Control, wholeNumbers As Boolean)
-            _host = host
             _wholeNumbers = wholeNumbers
             MinValue = If(wholeNumbers, Integer.MinValue, Double.MinValue)
             MaxValue = If(wholeNumbers, Integer.MaxValue, Double.MaxValue)
