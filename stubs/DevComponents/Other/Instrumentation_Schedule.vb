@@ -1,4 +1,4 @@
-' Stand-in for DevComponents DotNetBar (DevComponents.Instrumentation.KnobControl, DevComponents.DotNetBar.Schedule,
+' Stand-in for DevComponents DotNetBar (DevComponents.Instrumentation.KnobControl,
 ' DevComponents.Schedule.Model.Appointment). Own code written from the callers. The knob draws a dial with
 ' a pointer; dragging, the wheel or the arrow keys change its Value within MinValue..MaxValue and raise
 ' ValueChanged. Colours are kept; the face colours are used.
@@ -176,19 +176,6 @@ Namespace DevComponents.Instrumentation
                 Return New Size(100, 100)
             End Get
         End Property
-    End Class
-
-End Namespace
-
-Namespace DevComponents.DotNetBar.Schedule
-
-    ''' <summary>The schedule control (no member of it is used).</summary>
-    Public Class CalendarView
-        Inherits Control
-
-        Public Sub New()
-            SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
-        End Sub
     End Class
 
 End Namespace
