@@ -177,22 +177,6 @@ Namespace DevComponents.DotNetBar
             Return MessageBox.Show(BaseItem.StripHtml(text), caption, buttons, icon)
         End Function
 
-        Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon, defaultButton As MessageBoxDefaultButton) As DialogResult
-            Return MessageBox.Show(BaseItem.StripHtml(text), caption, buttons, icon, defaultButton)
-        End Function
-
-        Public Shared Function Show(owner As IWin32Window, text As String) As DialogResult
-            Return MessageBox.Show(owner, BaseItem.StripHtml(text))
-        End Function
-
-        Public Shared Function Show(owner As IWin32Window, text As String, caption As String) As DialogResult
-            Return MessageBox.Show(owner, BaseItem.StripHtml(text), caption)
-        End Function
-
-        Public Shared Function Show(owner As IWin32Window, text As String, caption As String, buttons As MessageBoxButtons) As DialogResult
-            Return MessageBox.Show(owner, BaseItem.StripHtml(text), caption, buttons)
-        End Function
-
         Public Shared Function Show(owner As IWin32Window, text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon) As DialogResult
             Return MessageBox.Show(owner, BaseItem.StripHtml(text), caption, buttons, icon)
         End Function
