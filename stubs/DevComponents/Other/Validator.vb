@@ -58,7 +58,7 @@ Namespace DevComponents.DotNetBar.Validator
         Public Property Highlighter As Highlighter
         Public Property LicenseKey As String = ""
 
-        ''' <summary>Manual: only Validate() checks; ValidatingEventPerControl: a control is also checked when it loses focus.</summary>
+        ''' <summary>Manual: no check; ValidatingEventPerControl: a control is checked when it loses focus.</summary>
         Public Property ValidationType As eValidationType
             Get
                 Return _validationType
@@ -79,15 +79,6 @@ Namespace DevComponents.DotNetBar.Validator
             If Not _validators.ContainsKey(control) Then AddHandler control.Validating, AddressOf Control_Validating
             _validators(control) = validator
         End Sub
-
-        ''' <summary>Checks every control that has a validator; True when all pass (or the validator is disabled).</summary>
-        Public Function Validate() As Boolean
-            Dim ok = True
-            For Each c In _validators.Keys.ToList()
-                If Not Validate(c) Then ok = False
-            Next
-            Return ok
-        End Function
 
         ''' <summary>Checks one control; True when it passes.</summary>
         Public Function Validate(control As Control) As Boolean
