@@ -8,7 +8,6 @@ Namespace DevComponents.DotNetBar
 
     ''' <summary>An item that carries a command (ButtonItem); the command's Executed handler gets the item as sender.</summary>
     Public Interface ICommandSource
-        Property Command As Command
         Property CommandParameter As Object
     End Interface
 
@@ -83,7 +82,7 @@ Namespace DevComponents.DotNetBar
         Public Property Category As String = ""
         Public Property ColorTable As eButtonColor = eButtonColor.Flat
         Public Property CommandParameter As Object Implements ICommandSource.CommandParameter
-        Public Property Command As Command Implements ICommandSource.Command
+        Public Property Command As Command
         Public Property DisabledImage As Image
         Public Property FixedSize As Size = Size.Empty
         Public Property FontBold As Boolean
