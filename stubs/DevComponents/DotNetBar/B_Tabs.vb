@@ -120,7 +120,6 @@ Namespace DevComponents.DotNetBar
         Private m_TabsVisible As Boolean = True
         Private m_SelectedTabFont As Font
 
-
         Public Sub New()
             MyBase.New()
             SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
