@@ -176,7 +176,6 @@ Namespace DevComponents.DotNetBar
     End Enum
 
     Public Enum eMenuVisibility
-        VisibleIfRecentlyUsed
         VisibleAlways
     End Enum
 
@@ -186,12 +185,10 @@ Namespace DevComponents.DotNetBar
     End Enum
 
     Public Enum ePropertyGridHelpType
-        None
         Panel
     End Enum
 
     Public Enum ePropertySort
-        NoSort
         Categorized
     End Enum
 
@@ -281,7 +278,6 @@ Namespace DevComponents.DotNetBar
 
     <Flags>
     Public Enum eTaskDialogButton
-        None = 0
         Ok = 1
         Yes = 2
         No = 4
@@ -290,7 +286,6 @@ Namespace DevComponents.DotNetBar
     End Enum
 
     Public Enum eTaskDialogIcon
-        None
         Information
         Help
         StopOrError

@@ -42,7 +42,6 @@ Namespace DevComponents.DotNetBar.SuperGrid
     Public Enum SortDirection
         None
         Ascending
-        Descending
     End Enum
 
     Public Class GridColumnHeaderClickEventArgs
@@ -293,7 +292,6 @@ Namespace DevComponents.DotNetBar.SuperGrid
             Dim name = "[" & column.Name.Replace("]", "\]") & "]"
             Select Case direction
                 Case SortDirection.Ascending : _table.DefaultView.Sort = name & " ASC"
-                Case SortDirection.Descending : _table.DefaultView.Sort = name & " DESC"
                 Case Else : _table.DefaultView.Sort = ""
             End Select
         End Sub
