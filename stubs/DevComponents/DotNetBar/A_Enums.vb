@@ -306,7 +306,6 @@ Namespace DevComponents.DotNetBar
     End Enum
 
     Public Enum eToastPosition
-        TopLeft
         MiddleCenter
         BottomCenter
     End Enum

@@ -279,12 +279,8 @@ Namespace DevComponents.DotNetBar
             End If
             Dim s = toast.Size
             Dim x As Integer, y As Integer
+            x = area.Left + (area.Width - s.Width) \ 2
             Select Case toastPosition
-                Case eToastPosition.TopLeft : x = area.Left + 10
-                Case Else : x = area.Left + (area.Width - s.Width) \ 2
-            End Select
-            Select Case toastPosition
-                Case eToastPosition.TopLeft : y = area.Top + 10
                 Case eToastPosition.MiddleCenter : y = area.Top + (area.Height - s.Height) \ 2
                 Case Else : y = area.Bottom - s.Height - 10
             End Select

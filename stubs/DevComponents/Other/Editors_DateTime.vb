@@ -9,7 +9,6 @@ Imports DevComponents.DotNetBar
 Namespace DevComponents.Editors
 
     Public Enum eDateTimePickerFormat
-        [Long]
         [Short]
         Custom
     End Enum
@@ -144,7 +143,6 @@ Namespace DevComponents.Editors.DateTimeAdv
                 Else
                     _picker.Value = _value
                     Select Case _format
-                        Case eDateTimePickerFormat.Long : _picker.Format = DateTimePickerFormat.Long
                         Case eDateTimePickerFormat.Custom : _picker.Format = DateTimePickerFormat.Custom
                         Case Else : _picker.Format = DateTimePickerFormat.Short
                     End Select
