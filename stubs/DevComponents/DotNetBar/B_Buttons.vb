@@ -8,14 +8,11 @@ Namespace DevComponents.DotNetBar
 
     ''' <summary>The corner shape of a ButtonX (kept, not drawn).</summary>
     Public Class RoundRectangleShapeDescriptor
-        Private ReadOnly m_CornerSize As Integer
-
         Public Sub New()
             Me.New(2)
         End Sub
 
         Public Sub New(cornerSize As Integer)
-            m_CornerSize = cornerSize
         End Sub
     End Class
 
@@ -83,7 +80,6 @@ Namespace DevComponents.DotNetBar
                 m_TextAlignment = value
                 Select Case value
                     Case eButtonTextAlignment.Left : TextAlign = ContentAlignment.MiddleLeft
-                    Case eButtonTextAlignment.Right : TextAlign = ContentAlignment.MiddleRight
                     Case Else : TextAlign = ContentAlignment.MiddleCenter
                 End Select
             End Set
@@ -409,9 +405,7 @@ Namespace DevComponents.DotNetBar
             Set(value As ePropertySort)
                 m_PropertySort = value
                 Select Case value
-                    Case ePropertySort.Alphabetical : m_Grid.PropertySort = System.Windows.Forms.PropertySort.Alphabetical
                     Case ePropertySort.Categorized : m_Grid.PropertySort = System.Windows.Forms.PropertySort.Categorized
-                    Case ePropertySort.CategorizedAlphabetical : m_Grid.PropertySort = System.Windows.Forms.PropertySort.CategorizedAlphabetical
                     Case Else : m_Grid.PropertySort = System.Windows.Forms.PropertySort.NoSort
                 End Select
             End Set
