@@ -22,12 +22,6 @@ Friend Module AdminKit
             m_Root = Path.Combine(Path.GetTempPath(), "suite_admin_" & Process.GetCurrentProcess().Id)
             Directory.CreateDirectory(Path.Combine(m_Root, "Templates"))
             Environment.SetEnvironmentVariable("XDG_TEMPLATES_DIR", Path.Combine(m_Root, "Templates"))
-            ' Mono's System.Web.Services, on its first client, puts the web configuration system in place,
-            ' which reads the test host's config instead of this assembly's (with the cloud endpoint): put it back.
-            Dim ConfigSystem As FieldInfo = GetType(System.Configuration.ConfigurationManager).GetField("configSystem", BindingFlags.NonPublic Or BindingFlags.Static)
-            Dim Kept As Object = ConfigSystem?.GetValue(Nothing)
-            DesktopCloudClient()
-            ConfigSystem?.SetValue(Nothing, Kept)
         End If
         Return m_Root
     End Function
@@ -126,6 +120,11 @@ Friend Class CloudStandIn
                 Threading.Thread.Sleep(100)
             End Try
         Next
+        ' Mono's System.Web.Services, on its first client, puts the web configuration system in place, which
+        ' reads the test host's config instead of this assembly's (with the cloud endpoint): put a client one back.
+        DesktopCloudClient()
+        Dim ConfigSystem As FieldInfo = GetType(System.Configuration.ConfigurationManager).GetField("configSystem", BindingFlags.NonPublic Or BindingFlags.Static)
+        ConfigSystem?.SetValue(Nothing, Activator.CreateInstance(GetType(System.Configuration.ConfigurationManager).Assembly.GetType("System.Configuration.ClientConfigurationSystem"), True))
         ' The desktop program's client (CloudClientServices / Wheelhouse_Web_Services) reads its URL from App's My.Settings.
         Dim Settings As Object = GetType(cls_Template).Assembly.GetType("My.MySettings").GetProperty("Default").GetValue(Nothing)
         Settings.GetType().GetProperty("Item", New Type() {GetType(String)}).SetValue(Settings, Url, New Object() {"Library_Wheelhouse_Web_Services_wheelhouse_services"})
@@ -261,6 +260,104 @@ Public Class AdminTests
         End Using
     End Sub
 
+    ''' <summary>A template put in the cloud, with one field renamed, as the cloud's XML text of both templates.</summary>
+    Private Function CloudTemplate(ByVal Desktop As Object, ByVal Name As String, ByVal FieldLabel As String) As String
+        g.Contact_Template.Label(205) = FieldLabel
+        Dim Ds As New dataset_Template_10
+        g.Deal_Template.Add2TemplateDataSet(Ds, True)
+        g.Contact_Template.Add2TemplateDataSet(Ds, True)
+        Dim Xml As New StringWriter
+        Ds.WriteXml(Xml)
+        g.Contact_Template.SetContactFieldProperties()
+        Assert.Equal("OK", Desktop.Definition_Create(True, "template", Name, "2", "cloud test", Xml.ToString, "", ""))
+        Return Name
+    End Function
+
+    ''' <summary>The @Cloud tab lists the public templates when ticked and downloads the selected one into the editor.</summary>
+    <Fact>
+    Public Sub CloudTabListsTemplatesAndDownloadsOneIntoTheEditor()
+        Using Cloud As New CloudStandIn
+            Dim Name As String = CloudTemplate(DesktopCloudClient(), "Listed " & Guid.NewGuid.ToString("N"), "Cloud field")
+            Dim Host As New Form
+            Dim Manager As New SalesOfficeAdministrator.control_DefinitionCloudManager
+            Host.Controls.Add(Manager)
+            Host.Show()
+            Dim Loaded As Boolean
+            AddHandler Manager.TemplateLoaded, Sub() Loaded = True
+            Dim PublicTemplates = Part(Of DevComponents.AdvTree.Node)(Manager, "Node_Public_Template")
+            PublicTemplates.Checked = True
+            Dim Item = PublicTemplates.Nodes.Cast(Of DevComponents.AdvTree.Node).First(Function(n) n.Text = Name)
+            Part(Of DevComponents.AdvTree.AdvTree)(Manager, "AdvTree1").SelectedNode = Item
+            WithDialogs(Sub() Manager.OpenDefinition(), Function(f) DialogResult.OK)
+            Assert.True(Loaded)
+            Assert.Equal("Cloud field", g.Contact_Template.Label(205))
+            Assert.Equal("2", Manager.Definition_Version)
+            Host.Dispose()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Answers the desktop program's definition selector: ticks the list, selects the item and presses Select
+    ''' (after the tick, so that the timer answers the messages the download shows); Yes to an install question.
+    ''' </summary>
+    Private Function SelectorPicks(ByVal ListNode As String, ByVal ItemText As String) As Func(Of Form, DialogResult?)
+        Return Function(f)
+                   If TypeOf f Is MinoNix.form_DefinitionSelector Then
+                       f.BeginInvoke(New MethodInvoker(
+                           Sub()
+                               Dim Manager = Part(Of MinoNix.control_DefinitionCloudManager)(f, "Control_DefinitionCloudManager1")
+                               Dim List = Part(Of DevComponents.AdvTree.Node)(Manager, ListNode)
+                               List.Checked = True
+                               Part(Of DevComponents.AdvTree.AdvTree)(Manager, "AdvTree1").SelectedNode = List.Nodes.Cast(Of DevComponents.AdvTree.Node).First(Function(n) n.Text = ItemText)
+                               Click(f, "rbtn_Select_Click")
+                           End Sub))
+                       Return Nothing
+                   End If
+                   Return If(f.Text.StartsWith("I n s t a l l"), DialogResult.Yes, DialogResult.OK)
+               End Function
+    End Function
+
+    ''' <summary>The desktop program's options install a template from @Cloud through the definition selector.</summary>
+    <Fact>
+    Public Sub DesktopOptionsInstallATemplateFromTheCloud()
+        Using Cloud As New CloudStandIn
+            Dim Name As String = CloudTemplate(DesktopCloudClient(), "Desktop " & Guid.NewGuid.ToString("N"), "From the cloud")
+            Dim Options As New form_Options
+            WithDialogs(Sub() Click(Options, "rbtn_Template_Download_Click"), SelectorPicks("Node_Public_Template", Name))
+            Assert.Equal("From the cloud", g.Contact_Template.Label(205))
+            Dim Installed As New dataset_Template_10
+            Call New cls_Template().LoadInstalledTemplate(Installed)
+            Dim Check As New cls_Template
+            Check.FromDataSet(Installed, False, True)
+            Assert.Equal("From the cloud", Check.Label(205))
+            Options.Dispose()
+        End Using
+    End Sub
+
+    ''' <summary>The desktop program's options install a campaign from @Cloud, and one from a file.</summary>
+    <Fact>
+    Public Sub DesktopOptionsInstallACampaignFromTheCloudAndFromAFile()
+        Using Cloud As New CloudStandIn
+            Dim Campaign As New cls_Campaign
+            Campaign.Name = "Cloud campaign " & Guid.NewGuid.ToString("N")
+            Campaign.Script1 = "Hello from the cloud"
+            Assert.Equal("OK", DesktopCloudClient().Definition_Create(True, "campaign", Campaign.Name, "1", "cloud test", Campaign.ToString, "", ""))
+            Dim Options As New form_Options
+            WithDialogs(Sub() Click(Options, "rbtn_Campaign_Download_Click"), SelectorPicks("Node_Public_Campaign", Campaign.Name))
+            Assert.Equal("Hello from the cloud", g.Campaign.Script1)
+            Dim Installed As New cls_Campaign
+            Assert.True(Installed.Load_Installed())
+            Assert.Equal("Hello from the cloud", Installed.Script1)
+
+            Campaign.Script1 = "Hello from a file"
+            Dim File1 As String = Path.Combine(TempRoot(), "file_" & Guid.NewGuid.ToString("N") & ".campaign")
+            Assert.True(Campaign.SaveToFile(File1))
+            WithDialogs(Sub() Click(Options, "rbtn_Campaign_Choose_Click"), Function(f) If(f.GetType().Name = "DialogForm", FileDialog(f, File1), DialogResult.OK))
+            Assert.Equal("Hello from a file", g.Campaign.Script1)
+            Options.Dispose()
+        End Using
+    End Sub
+
     ''' <summary>A private definition deleted by the administrator is gone from the list; a wrong password is refused by List_Login.</summary>
     <Fact>
     Public Sub DeletedDefinitionIsGoneAndAWrongPasswordIsRefused()
@@ -284,11 +381,20 @@ Public Class AdminTests
                             If TypeOf f Is form_SaveDefinition Then CType(f, form_SaveDefinition).Public_Definition = False
                             Return DialogResult.OK
                         End Function)
-            Host.Dispose()
-            Dim Id As Integer = CInt(Desktop.Definitions_View(False, ListName, "template", "", "").Split("^"c)(0))
+            Assert.Equal("OK", Desktop.Definition_Create(False, "template", "Kept", "1", "another", "<x/>", ListName, ""))
+            Assert.Contains("^Mine^", Desktop.Definitions_View(False, ListName, "template", "", ""))
+
+            ' The @Cloud tab: tick the private templates, select one and delete it; the list is shown again without it.
             Dim Manager As New SalesOfficeAdministrator.control_DefinitionCloudManager
-            Assert.NotEqual(0, Manager.Delete_Definition(Id))
+            Host.Controls.Clear()
+            Host.Controls.Add(Manager)
+            Dim Mine = Part(Of DevComponents.AdvTree.Node)(Manager, "Node_Private_Template")
+            WithDialogs(Sub() Mine.Checked = True, Function(f) DialogResult.OK)
+            Part(Of DevComponents.AdvTree.AdvTree)(Manager, "AdvTree1").SelectedNode = Mine.Nodes.Cast(Of DevComponents.AdvTree.Node).First(Function(n) n.Text = "Mine")
+            WithDialogs(Sub() Click(Manager, "rbtn_Delete_Click"), Function(f) DialogResult.Yes)
+            Assert.Equal({"Kept"}, Mine.Nodes.Cast(Of DevComponents.AdvTree.Node).Select(Function(n) n.Text).ToArray)
             Assert.DoesNotContain("^Mine^", Desktop.Definitions_View(False, ListName, "template", "", ""))
+            Host.Dispose()
             g.Settings.WheelhouseName = ""
             g.Settings.WheelhousePassword = ""
         End Using
