@@ -161,6 +161,29 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub DueAppointmentIsRemindedWhenTheWindowOpens()
+        common.g.Desktop.Folder = TempFolder()
+        common.g.Appointments_Load_Was_Attempted = True
+        common.Current_Appointments.Clear()
+        Dim Due As New cls_Appointment
+        Due.Subject = "Call back Smith"
+        Due.Start = Now.AddMinutes(10)
+        Due.Duration = 30
+        Due.ReminderSet = True
+        Due.ReminderMinutesBeforeStart = 15
+        Assert.True(Due.Add(), Due.ErrorMessage)
+        Dim Main As form_SalesOffice = ShowMainWindow()
+        Try
+            Dim Reminders As form_Reminder = Application.OpenForms.OfType(Of form_Reminder).Single()
+            Assert.Equal("Appointment Reminders [1]...", Reminders.Text)
+            Reminders.Dispose()
+        Finally
+            Main.Dispose()
+            Due.Delete()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub DashboardShowsTheRevenueTotalsOfAPipelineWithTwoDeals()
         Dim Leads As New cls_Pipeline
         For Each Deal As cls_Opportunity In {NewDeal(1000, Today), NewDeal(500, Today)}

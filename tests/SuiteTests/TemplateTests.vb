@@ -110,10 +110,11 @@ Public Class TemplateTests
         Dim Field As New multiField
         Field.FieldProperties = New cls_FieldProperty(301, False, False, 1, "E-mail", cls_FieldProperty.TypeOfField.Text, cls_FieldProperty.ValidationMethod.EMailType, "", "")
         Dim Validator = Part(Of DevComponents.DotNetBar.Validator.SuperValidator)(Field, "SuperValidator1")
+        Dim Box As Control = Part(Of Control)(Field, "myTextBox")
         Field.Text = "john.doe at example"
-        Assert.False(Validator.Validate())
+        Assert.False(Validator.Validate(Box))
         Field.Text = "john.doe@example.com"
-        Assert.True(Validator.Validate())
+        Assert.True(Validator.Validate(Box))
         Field.Dispose()
     End Sub
 

@@ -87,6 +87,19 @@ Partial Public Class form_Sales
         Me.ResumeLayout()
         Me.Cursor = Cursors.Default
         Loading = False
+        _ShowReminders()
+    End Sub
+
+    ''' <summary>
+    ''' Shows the appointments and tasks that are due (form_Reminder) when the window opens; a picked
+    ''' appointment opens in the calendar.
+    ''' </summary>
+    Private Sub _ShowReminders()
+        g.Appointments_Load()
+        Dim Reminders As New form_Reminder
+        Reminders.Control_CalendarReminders1.CalendarControl = Control_Calendar1
+        Reminders.Control_CalendarReminders1.Display_Reminders(Now)
+        If Reminders.Control_CalendarReminders1.ListView_Reminders.Items.Count > 0 Then Reminders.Show(Me) Else Reminders.Dispose()
     End Sub
 
     ''' <summary>
