@@ -72,14 +72,11 @@ Namespace DevComponents.DotNetBar
     Public Enum eButtonTextAlignment
         Center
         Left
-        Right
     End Enum
 
     Public Enum eCheckBoxPosition
         Left
         Right
-        Top
-        Bottom
     End Enum
 
     Public Enum eCheckBoxStyle
@@ -179,7 +176,6 @@ Namespace DevComponents.DotNetBar
     End Enum
 
     Public Enum eMenuVisibility
-        VisibleIfRecentlyUsed
         VisibleAlways
     End Enum
 
@@ -189,15 +185,11 @@ Namespace DevComponents.DotNetBar
     End Enum
 
     Public Enum ePropertyGridHelpType
-        None
         Panel
     End Enum
 
     Public Enum ePropertySort
-        NoSort
-        Alphabetical
         Categorized
-        CategorizedAlphabetical
     End Enum
 
     Public Enum eRibbonTabGroupColor
@@ -226,7 +218,6 @@ Namespace DevComponents.DotNetBar
         Left
         Right
         Top
-        Bottom
         Far
     End Enum
 
@@ -287,7 +278,6 @@ Namespace DevComponents.DotNetBar
 
     <Flags>
     Public Enum eTaskDialogButton
-        None = 0
         Ok = 1
         Yes = 2
         No = 4
@@ -296,10 +286,8 @@ Namespace DevComponents.DotNetBar
     End Enum
 
     Public Enum eTaskDialogIcon
-        None
         Information
         Help
-        Exclamation
         StopOrError
         Delete
     End Enum
@@ -318,15 +306,8 @@ Namespace DevComponents.DotNetBar
     End Enum
 
     Public Enum eToastPosition
-        TopLeft
-        TopCenter
-        TopRight
-        MiddleLeft
         MiddleCenter
-        MiddleRight
-        BottomLeft
         BottomCenter
-        BottomRight
     End Enum
 
     Public Enum eTooltipColor

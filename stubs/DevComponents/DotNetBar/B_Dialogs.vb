@@ -12,11 +12,8 @@ Namespace DevComponents.DotNetBar
         Private m_BodyText As String = ""
         Private m_FooterText As String = ""
         Private m_BodyImage As Image
-        Private m_FooterImage As Image
         Private m_FooterVisible As Boolean
         Private m_HeaderVisible As Boolean = True
-        Private m_Color As eTooltipColor
-        Private m_CustomSize As Size
 
         Friend Event Changed As EventHandler
 
@@ -28,8 +25,6 @@ Namespace DevComponents.DotNetBar
             m_FooterText = If(footerText, "")
             m_BodyText = If(bodyText, "")
             m_BodyImage = bodyImage
-            m_FooterImage = footerImage
-            m_Color = color
             m_FooterVisible = m_FooterText.Length > 0
         End Sub
 
@@ -38,7 +33,6 @@ Namespace DevComponents.DotNetBar
             Me.New(headerText, footerText, bodyText, bodyImage, footerImage, color)
             m_HeaderVisible = headerVisible
             m_FooterVisible = footerVisible
-            m_CustomSize = customSize
         End Sub
 
         Public Property HeaderText As String
@@ -183,22 +177,6 @@ Namespace DevComponents.DotNetBar
             Return MessageBox.Show(BaseItem.StripHtml(text), caption, buttons, icon)
         End Function
 
-        Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon, defaultButton As MessageBoxDefaultButton) As DialogResult
-            Return MessageBox.Show(BaseItem.StripHtml(text), caption, buttons, icon, defaultButton)
-        End Function
-
-        Public Shared Function Show(owner As IWin32Window, text As String) As DialogResult
-            Return MessageBox.Show(owner, BaseItem.StripHtml(text))
-        End Function
-
-        Public Shared Function Show(owner As IWin32Window, text As String, caption As String) As DialogResult
-            Return MessageBox.Show(owner, BaseItem.StripHtml(text), caption)
-        End Function
-
-        Public Shared Function Show(owner As IWin32Window, text As String, caption As String, buttons As MessageBoxButtons) As DialogResult
-            Return MessageBox.Show(owner, BaseItem.StripHtml(text), caption, buttons)
-        End Function
-
         Public Shared Function Show(owner As IWin32Window, text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon) As DialogResult
             Return MessageBox.Show(owner, BaseItem.StripHtml(text), caption, buttons, icon)
         End Function
@@ -269,7 +247,7 @@ Namespace DevComponents.DotNetBar
             Select Case i
                 Case eTaskDialogIcon.Information : Return MessageBoxIcon.Information
                 Case eTaskDialogIcon.Help : Return MessageBoxIcon.Question
-                Case eTaskDialogIcon.Exclamation, eTaskDialogIcon.Delete : Return MessageBoxIcon.Warning
+                Case eTaskDialogIcon.Delete : Return MessageBoxIcon.Warning
                 Case eTaskDialogIcon.StopOrError : Return MessageBoxIcon.Error
                 Case Else : Return MessageBoxIcon.None
             End Select
@@ -287,10 +265,6 @@ Namespace DevComponents.DotNetBar
             Show(parent, message, DefaultTimeout, eToastPosition.BottomCenter)
         End Sub
 
-        Public Shared Sub Show(parent As Control, message As String, timeoutInterval As Integer)
-            Show(parent, message, timeoutInterval, eToastPosition.BottomCenter)
-        End Sub
-
         Public Shared Sub Show(parent As Control, message As String, toastPosition As eToastPosition)
             Show(parent, message, DefaultTimeout, toastPosition)
         End Sub
@@ -305,14 +279,9 @@ Namespace DevComponents.DotNetBar
             End If
             Dim s = toast.Size
             Dim x As Integer, y As Integer
+            x = area.Left + (area.Width - s.Width) \ 2
             Select Case toastPosition
-                Case eToastPosition.TopLeft, eToastPosition.MiddleLeft, eToastPosition.BottomLeft : x = area.Left + 10
-                Case eToastPosition.TopRight, eToastPosition.MiddleRight, eToastPosition.BottomRight : x = area.Right - s.Width - 10
-                Case Else : x = area.Left + (area.Width - s.Width) \ 2
-            End Select
-            Select Case toastPosition
-                Case eToastPosition.TopLeft, eToastPosition.TopCenter, eToastPosition.TopRight : y = area.Top + 10
-                Case eToastPosition.MiddleLeft, eToastPosition.MiddleCenter, eToastPosition.MiddleRight : y = area.Top + (area.Height - s.Height) \ 2
+                Case eToastPosition.MiddleCenter : y = area.Top + (area.Height - s.Height) \ 2
                 Case Else : y = area.Bottom - s.Height - 10
             End Select
             toast.Location = New Point(x, y)
@@ -371,12 +340,7 @@ Namespace DevComponents.DotNetBar
     Public Class StyleManager
         Inherits Component
 
-        Public Sub New()
-            MyBase.New()
-        End Sub
-
         Public Sub New(container As IContainer)
-            Me.New()
             If container IsNot Nothing Then container.Add(Me)
         End Sub
 

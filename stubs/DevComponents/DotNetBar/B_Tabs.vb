@@ -120,7 +120,6 @@ Namespace DevComponents.DotNetBar
         Private m_TabsVisible As Boolean = True
         Private m_SelectedTabFont As Font
 
-
         Public Sub New()
             MyBase.New()
             SetStyle(ControlStyles.SupportsTransparentBackColor, True) ' the designers give it a transparent back colour
@@ -328,12 +327,7 @@ Namespace DevComponents.DotNetBar
 
         Public Event Click As EventHandler
 
-        Public Sub New()
-            MyBase.New()
-        End Sub
-
         Public Sub New(container As IContainer)
-            Me.New()
             If container IsNot Nothing Then container.Add(Me)
         End Sub
 

@@ -9,9 +9,7 @@ Imports DevComponents.DotNetBar
 Namespace DevComponents.Editors
 
     Public Enum eDateTimePickerFormat
-        [Long]
         [Short]
-        Time
         Custom
     End Enum
 
@@ -145,8 +143,6 @@ Namespace DevComponents.Editors.DateTimeAdv
                 Else
                     _picker.Value = _value
                     Select Case _format
-                        Case eDateTimePickerFormat.Long : _picker.Format = DateTimePickerFormat.Long
-                        Case eDateTimePickerFormat.Time : _picker.Format = DateTimePickerFormat.Time
                         Case eDateTimePickerFormat.Custom : _picker.Format = DateTimePickerFormat.Custom
                         Case Else : _picker.Format = DateTimePickerFormat.Short
                     End Select

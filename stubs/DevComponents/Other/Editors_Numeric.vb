@@ -12,8 +12,6 @@ Namespace DevComponents.Editors
 
     Public Enum eHorizontalAlignment
         Near
-        Center
-        Far
     End Enum
 
     ''' <summary>An entry of a combo box's Items; shows its Text.</summary>
@@ -31,7 +29,6 @@ Namespace DevComponents.Editors
 
         Public ReadOnly Box As New System.Windows.Forms.TextBox With {.Dock = DockStyle.Fill}
         Public ReadOnly Buttons As ButtonStrip
-        Private ReadOnly _host As Control
         Private ReadOnly _wholeNumbers As Boolean
         Private ReadOnly _spin As New VScrollBar With {.Dock = DockStyle.Right, .Width = 16, .Minimum = 0, .Maximum = 2, .LargeChange = 1, .SmallChange = 1, .Value = 1, .Visible = False, .TabStop = False}
         Private _value As Double?
@@ -44,7 +41,6 @@ Namespace DevComponents.Editors
         Public Changed As Action
 
         Public Sub New(host As Control, wholeNumbers As Boolean)
-            _host = host
             _wholeNumbers = wholeNumbers
             MinValue = If(wholeNumbers, Integer.MinValue, Double.MinValue)
             MaxValue = If(wholeNumbers, Integer.MaxValue, Double.MaxValue)
@@ -131,18 +127,10 @@ Namespace DevComponents.Editors
 
         Public Property Alignment As eHorizontalAlignment
             Get
-                Select Case Box.TextAlign
-                    Case HorizontalAlignment.Right : Return eHorizontalAlignment.Far
-                    Case HorizontalAlignment.Center : Return eHorizontalAlignment.Center
-                    Case Else : Return eHorizontalAlignment.Near
-                End Select
+                Return eHorizontalAlignment.Near
             End Get
             Set(value As eHorizontalAlignment)
-                Select Case value
-                    Case eHorizontalAlignment.Far : Box.TextAlign = HorizontalAlignment.Right
-                    Case eHorizontalAlignment.Center : Box.TextAlign = HorizontalAlignment.Center
-                    Case Else : Box.TextAlign = HorizontalAlignment.Left
-                End Select
+                Box.TextAlign = HorizontalAlignment.Left
             End Set
         End Property
 
