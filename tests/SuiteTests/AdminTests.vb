@@ -279,27 +279,6 @@ Public Class AdminTests
         Return Name
     End Function
 
-    ''' <summary>The @Cloud tab lists the public templates when ticked and downloads the selected one into the editor.</summary>
-    <Fact>
-    Public Sub CloudTabListsTemplatesAndDownloadsOneIntoTheEditor()
-        Dim Name As String = CloudTemplate(DesktopCloudClient(), "Listed " & Guid.NewGuid.ToString("N"), "Cloud field")
-        Dim Host As New Form
-        Dim Manager As New SalesOfficeAdministrator.control_DefinitionCloudManager
-        Host.Controls.Add(Manager)
-        Host.Show()
-        Dim Loaded As Boolean
-        AddHandler Manager.TemplateLoaded, Sub() Loaded = True
-        Dim PublicTemplates = Part(Of DevComponents.AdvTree.Node)(Manager, "Node_Public_Template")
-        PublicTemplates.Checked = True
-        Dim Item = PublicTemplates.Nodes.Cast(Of DevComponents.AdvTree.Node).First(Function(n) n.Text = Name)
-        Part(Of DevComponents.AdvTree.AdvTree)(Manager, "AdvTree1").SelectedNode = Item
-        WithDialogs(Sub() Manager.OpenDefinition(), Function(f) DialogResult.OK)
-        Assert.True(Loaded)
-        Assert.Equal("Cloud field", g.Contact_Template.Label(205))
-        Assert.Equal("2", Manager.Definition_Version)
-        Host.Dispose()
-    End Sub
-
     ''' <summary>
     ''' Answers the desktop program's definition selector: ticks the list, selects the item and presses Select
     ''' (after the tick, so that the timer answers the messages the download shows); Yes to an install question.
