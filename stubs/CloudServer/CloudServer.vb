@@ -68,6 +68,7 @@ Module Program
         ctx.Response.StatusCode = status
         ctx.Response.ContentType = "text/xml; charset=utf-8"
         ctx.Response.ContentLength64 = bytes.Length
+        ctx.Response.KeepAlive = False ' each answer closes its connection, so a client left open holds none
         ctx.Response.OutputStream.Write(bytes, 0, bytes.Length)
         ctx.Response.Close()
     End Sub
