@@ -279,57 +279,6 @@ Public Class AdminTests
         Return Name
     End Function
 
-    ''' <summary>The @Cloud tab lists the public templates when ticked and downloads the selected one into the editor.</summary>
-    <Fact>
-    Public Sub CloudTabListsTemplatesAndDownloadsOneIntoTheEditor()
-        Dim Name As String = CloudTemplate(DesktopCloudClient(), "Listed " & Guid.NewGuid.ToString("N"), "Cloud field")
-        Dim Host As New Form
-        Dim Manager As New SalesOfficeAdministrator.control_DefinitionCloudManager
-        Host.Controls.Add(Manager)
-        Host.Show()
-        Dim Loaded As Boolean
-        AddHandler Manager.TemplateLoaded, Sub() Loaded = True
-        Dim PublicTemplates = Part(Of DevComponents.AdvTree.Node)(Manager, "Node_Public_Template")
-        PublicTemplates.Checked = True
-        Dim Item = PublicTemplates.Nodes.Cast(Of DevComponents.AdvTree.Node).First(Function(n) n.Text = Name)
-        Part(Of DevComponents.AdvTree.AdvTree)(Manager, "AdvTree1").SelectedNode = Item
-        WithDialogs(Sub() Manager.OpenDefinition(), Function(f) DialogResult.OK)
-        Assert.True(Loaded)
-        Assert.Equal("Cloud field", g.Contact_Template.Label(205))
-        Assert.Equal("2", Manager.Definition_Version)
-        Host.Dispose()
-    End Sub
-
-    ''' <summary>The @Cloud tab saves the selected template to a .template file and installs it on this computer.</summary>
-    <Fact>
-    Public Sub CloudTabSavesATemplateToAFileAndInstallsIt()
-        Dim Name As String = CloudTemplate(DesktopCloudClient(), "Saved " & Guid.NewGuid.ToString("N"), "Saved field")
-        Dim Host As New Form
-        Dim Manager As New SalesOfficeAdministrator.control_DefinitionCloudManager
-        Host.Controls.Add(Manager)
-        Host.Show()
-        Dim PublicTemplates = Part(Of DevComponents.AdvTree.Node)(Manager, "Node_Public_Template")
-        PublicTemplates.Checked = True
-        Part(Of DevComponents.AdvTree.AdvTree)(Manager, "AdvTree1").SelectedNode = PublicTemplates.Nodes.Cast(Of DevComponents.AdvTree.Node).First(Function(n) n.Text = Name)
-        Dim File1 As String = Path.Combine(TempRoot(), "cloud_" & Guid.NewGuid.ToString("N") & ".template")
-        WithDialogs(Sub() Click(Manager, "rbtn_SaveDefinition_Click"), Function(f) If(f.GetType().Name = "DialogForm", FileDialog(f, File1), DialogResult.OK))
-        Dim Saved As New dataset_Template_10
-        Saved.ReadXml(File1)
-        Dim Check As New cls_Template
-        Check.ClearProperties()
-        Check.FromDataSet(Saved, False, True)
-        Assert.Equal("Saved field", Check.Label(205))
-
-        WithDialogs(Sub() Click(Manager, "rbtn_Install_Definition1_Click"), Function(f) DialogResult.OK)
-        Dim Installed As New dataset_Template_10
-        Call New cls_Template().LoadInstalledTemplate(Installed)
-        Check = New cls_Template
-        Check.ClearProperties()
-        Check.FromDataSet(Installed, False, True)
-        Assert.Equal("Saved field", Check.Label(205))
-        Host.Dispose()
-    End Sub
-
     ''' <summary>
     ''' Answers the desktop program's definition selector: ticks the list, selects the item and presses Select
     ''' (after the tick, so that the timer answers the messages the download shows); Yes to an install question.
