@@ -2,15 +2,16 @@ Imports MinoNix
 
 ''' <summary>
 ''' The licence dialog that the main window shows while License_SalesOfficeAdmin is not Licensed.
-''' The key is checked with the Licenser's own rules only; it is kept, and the dialog returns OK,
-''' only when it passes them. Cancel returns Cancel, which closes the program.
+''' The key is checked with the Licenser's own rules, then with the registration service; it is
+''' kept, and the dialog returns OK, only when the service confirms it. Cancel returns Cancel,
+''' which closes the program.
 ''' </summary>
 Public Class form_SOA_License_Registration
 
     ''' <summary>
-    ''' Checks TheKey (spaces and dashes between its groups are ignored). A key that passes is
-    ''' saved as Licensed through the settings and True is returned; otherwise the reason is shown
-    ''' and nothing is saved.
+    ''' Checks TheKey (spaces and dashes between its groups are ignored). A key that passes and that
+    ''' the registration service's VerifyLicenseKey confirms is saved as Licensed through the
+    ''' settings and True is returned; otherwise the reason is shown and nothing is saved.
     ''' </summary>
     Public Function Register(ByVal TheKey As String) As Boolean
         Dim License As Licenser = common.g.Settings.License_SalesOfficeAdmin
@@ -29,6 +30,15 @@ Public Class form_SOA_License_Registration
             lbl_Message.Text = "This key is not a Sales Office Administrator key."
             Return False
         End If
+        Try
+            If Not New Product_Registration.RegisterProduct().VerifyLicenseKey(TheKey) Then
+                lbl_Message.Text = "Unable to validate the key online. Your system must be connected to the Internet to validate the license key"
+                Return False
+            End If
+        Catch ex As Exception
+            lbl_Message.Text = "Unable to validate the key: " & ex.Message
+            Return False
+        End Try
 
         License.Set_License_Info(Now, Licenser.LicenseStatus.Licensed, TheKey, License.Generate_Unique_ID())
         common.g.Settings.SaveSettings()

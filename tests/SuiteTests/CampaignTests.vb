@@ -432,4 +432,15 @@ Public Class CampaignTests
         Dim Saved As cls_Contact = common.Current_Pipeline.ContactFind(Contact.ID)
         Assert.Contains(Saved.Links.Cast(Of cls_Link), Function(l) l.Location = "http://www.acme.example/team")
     End Sub
+
+    ' Job 53: an address typed into the research browser and Enter navigates (the page's e-mail list
+    ' is cleared first). Mono's WebBrowser has no engine: it shows no page.
+    <Fact>
+    Public Sub AddressEnteredInTheBrowserNavigates()
+        Dim Screen As control_Calling = Hosted(New control_Calling)
+        Dim Url As Control = Field(Of Control)(Screen, "txt_URL")
+        Url.Text = "www.acme.example/team"
+        CallPrivate(Screen, "txt_URL_KeyUp", Url, New KeyEventArgs(Keys.Enter))
+        Assert.True(Field(Of DevComponents.DotNetBar.Controls.CircularProgress)(Screen, "CircularProgress1").IsRunning)
+    End Sub
 End Class

@@ -47,7 +47,7 @@ Partial Public Class control_Calling
     ''' ArrayList stores items as Object, so values read back need a cast. It must be created before
     ''' Add is called, or a NullReferenceException follows.
     ''' </summary>
-    Public EmailCacheThisPage As ArrayList
+    Public EmailCacheThisPage As New ArrayList
     Private m_SizeScripts As Boolean
     ''' <summary>
     ''' The Integer fields default to 0 and the Boolean fields to False until they are assigned.
