@@ -20,7 +20,7 @@ namespace WPDynamic
   {
     const string FirstData = "@@FIRST@@";
     static readonly Regex FieldPattern = new Regex("«([^«»\r\n]*)»");
-    static readonly string[] Actions = { "Copy", "Cut", "Paste", "New", "Close", "Open", "Save", "DiaSAVEAS", "InsertDATE", "InsertTIME", "zoom100" };
+    static readonly string[] Actions = { "Copy", "Cut", "Paste", "New", "Close", "Open", "Save", "DiaSAVEAS", "InsertDATE", "InsertTIME", "InsertTextFieldPAGE", "zoom100" };
 
     public readonly RichTextBox Box = new RichTextBox();
     public readonly int Number;
@@ -385,6 +385,7 @@ namespace WPDynamic
         case "diasaveas": return SaveAs(InitialDir, "");
         case "insertdate": Box.SelectedText = DateTime.Now.ToShortDateString(); return true;
         case "inserttime": Box.SelectedText = DateTime.Now.ToShortTimeString(); return true;
+        case "inserttextfieldpage": cursor.InputField("PAGE", "", false); return true;
         case "zoom100": Zooming = 100; return true;
         default: return false;
       }

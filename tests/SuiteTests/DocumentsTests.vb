@@ -112,6 +112,13 @@ Public Class DocumentsTests
     End Sub
 
     <Fact>
+    Public Sub WordManager_InsertPageNumberButtonAddsAPageField()
+        Dim w = ShownWordManager()
+        CType(Member(w, "rbtn_Insert_Text_PageNumber"), DevComponents.DotNetBar.ButtonItem).RaiseClick()
+        Assert.Contains("«PAGE»", Editor(w).Memo.Text)
+    End Sub
+
+    <Fact>
     Public Sub WordManager_SaveButtonWritesTheDocumentThatOpensAgain()
         Dim w = ShownWordManager()
         Dim FileName As String = Path.Combine(Folder, "letter.rtf")

@@ -123,6 +123,7 @@ Public Class PrefsTests
         Properties("Territory").SetValue(Edited, "North Shore")
         Properties("StartOfYear").SetValue(Edited, New Date(2026, 10, 1))
         Properties("Timestamp_Date_Style").SetValue(Edited, RegistrySettings.JournalTimeFormat.LongFormat)
+        Properties("Word_DisplayIsInches").SetValue(Edited, False)
         CType(Member(f, "txt_SMTP_Server"), Control).Text = "mail.example.test"
         CallPrivate(f, "rbtn_Continue_Click", Nothing, EventArgs.Empty)
         Assert.Equal(DialogResult.OK, f.DialogResult)
@@ -131,6 +132,7 @@ Public Class PrefsTests
         Assert.Equal("North Shore", Restarted.Territory)
         Assert.Equal(10, Restarted.FY_Start_Month)
         Assert.Equal(RegistrySettings.JournalTimeFormat.LongFormat, Restarted.Journal_DateStampFormat)
+        Assert.False(Restarted.Word_DisplayIsInches)
         Assert.Equal("mail.example.test", Restarted.UserInfo.SMTP_Mail_Server)
         ' OK also saved My.Settings: the untouched preferences read back as their defaults, not empty.
         Dim RestartedMySettings = CType(Activator.CreateInstance(SettingsType, True), ApplicationSettingsBase)

@@ -5,12 +5,5 @@ Partial Public Class RegistrySettings
     ''' rather than centimetres. Kept with the other settings under Word / Inches; inches unless set.
     ''' </summary>
     Public Property Word_DisplayIsInches() As Boolean
-        Get
-            Return Registry.GetSetting("Word", "Inches", True)
-        End Get
-        Set(ByVal value As Boolean)
-            Registry.SaveSetting("Word", "Inches", value)
-        End Set
-    End Property
 End Class
 End Namespace

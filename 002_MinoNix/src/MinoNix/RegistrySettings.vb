@@ -241,6 +241,7 @@ Public Class RegistrySettings
         Registry.SaveSetting("Calendar", "DaysBefore", Calendar_DaysBefore)
         Registry.SaveSetting("Calendar", "DaysAfter", Calendar_DaysAfter)
         Registry.SaveSetting("Calendar", "Uses_Desktop", Calendar_Uses_Desktop)
+        Registry.SaveSetting("Word", "Inches", Word_DisplayIsInches)
 
         ' The file write comes after every SaveSetting call above, so all of those values are
         ' included.
@@ -338,6 +339,7 @@ Public Class RegistrySettings
         Calendar_DaysBefore = Registry.GetSetting("Calendar", "DaysBefore", 90)
         Calendar_DaysAfter = Registry.GetSetting("Calendar", "DaysAfter", 90)
         Calendar_Uses_Desktop = Registry.GetSetting("Calendar", "Uses_Desktop", True)
+        Word_DisplayIsInches = Registry.GetSetting("Word", "Inches", True)
     End Sub
 
     '''<summary>
