@@ -38,7 +38,7 @@ Public Class MainWindowTests
         Assert.Contains("Could not open", Text)
     End Sub
 
-    Private Shared Function Find(Of T As Class)(ByVal Main As Form, ByVal Name As String) As T
+    Private Shared Function Find(Of T As Class)(ByVal Main As Control, ByVal Name As String) As T
         Return TryCast(Main.Controls.Find(Name, True)(0), T)
     End Function
 
@@ -180,6 +180,169 @@ Public Class MainWindowTests
         Finally
             Main.Dispose()
             Due.Delete()
+        End Try
+    End Sub
+
+    ''' <summary>A button of the main window's ribbon, by its designer name (a WithEvents field).</summary>
+    Private Shared Function Button(ByVal Owner As form_Sales, ByVal Name As String) As ButtonItem
+        Return CType(GetType(form_Sales).GetField("_" & Name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Owner), ButtonItem)
+    End Function
+
+    ''' <summary>Picks a ribbon tab as a click on it does.</summary>
+    Private Shared Sub ShowTab(ByVal Main As Form, ByVal Name As String)
+        For Each Item As BaseItem In Find(Of RibbonControl)(Main, "RibbonControl_Main").Items
+            If Item.Text = Name Then Item.RaiseClick()
+        Next
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Enters a subject in a task or appointment form and presses its OK.</summary>
+    Private Shared Sub SaveWithSubject(ByVal Editor As Form, ByVal Subject As String)
+        Editor.Controls.Find("txt_Subject", True)(0).Text = Subject
+        CType(Editor.Controls.Find("btn_OK", True)(0), System.Windows.Forms.Button).PerformClick()
+    End Sub
+
+    ''' <summary>The first column's texts of a screen's list.</summary>
+    Private Shared Function ListTexts(ByVal Screen As Control) As List(Of String)
+        Return Find(Of ListView)(Screen, "ListView_Items").Items.Cast(Of ListViewItem).Select(Function(Item) Item.Text).ToList
+    End Function
+
+    <Fact>
+    Public Sub InstalledCampaignIsLoadedWhenTheWindowOpens()
+        Dim InstalledBefore As String = cls_Campaign.InstalledFileName
+        cls_Campaign.InstalledFileName = Path.Combine(TempFolder(), "installed.campaign")
+        common.Current_Campaign = New cls_Campaign
+        common.Current_Campaign.Name = "Spring calls"
+        common.Current_Campaign.Script1Name = "Gatekeeper"
+        Assert.True(common.Current_Campaign.Install())
+        ' As after a restart.
+        common.Current_Campaign = New cls_Campaign
+        Dim Main As form_SalesOffice = ShowMainWindow()
+        Try
+            Assert.Equal("Spring calls", common.Current_Campaign.Name)
+            ShowTab(Main, "Calling")
+            Assert.Equal("Gatekeeper", Find(Of control_Script_Panel)(Main, "Control_Script_Panel4").TitleText)
+        Finally
+            Main.Dispose()
+            cls_Campaign.InstalledFileName = InstalledBefore
+            common.Current_Campaign = New cls_Campaign
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub InstalledFieldDefinitionIsAppliedWhenTheWindowOpens()
+        g.Contact_Template.Label(201) = "Cloud field X"
+        Directory.CreateDirectory(Path.GetDirectoryName(g.Contact_Template.InstalledTemplateFilename()))
+        Assert.True(g.Contact_Template.Install(g.Deal_Template))
+        ' As after a restart.
+        g.Contact_Template.SetContactFieldProperties()
+        Dim Main As form_SalesOffice = ShowMainWindow()
+        Try
+            Assert.Equal("Cloud field X", g.Contact_Template.Label(201))
+        Finally
+            Main.Dispose()
+            File.Delete(g.Contact_Template.InstalledTemplateFilename())
+            g.Contact_Template.SetContactFieldProperties()
+            g.Deal_Template.SetDealFieldProperties()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub OptionsTemplateAndCampaignResetsReachTheScreens()
+        Dim InstalledBefore As String = cls_Campaign.InstalledFileName
+        cls_Campaign.InstalledFileName = Path.Combine(TempFolder(), "installed.campaign")
+        common.Current_Campaign.Script1Name = "Gatekeeper"
+        CType(g.Contact_Template.SortedColumns()(0), cls_FieldProperty).Label = "Renamed"
+        CType(g.Deal_Template.SortedColumns()(0), cls_FieldProperty).Label = "Renamed"
+        Dim Main As form_SalesOffice = ShowMainWindow()
+        Dim Deals As control_Pipeline_Display = Find(Of control_Pipeline_Display)(Main, "pipeline_Deals")
+        Dim TemplateLoaded As Integer = 0
+        AddHandler Deals.TemplateLoaded, Sub(TheTemplate) TemplateLoaded += 1
+        ' In the Options dialog: Reset campaign, Reset template, answering their messages, then close it.
+        Dim Answer As New Timer With {.Interval = 100}
+        AddHandler Answer.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+                                        If f.GetType.Name.Contains("MessageBox") Then f.Close()
+                                    Next
+                                    Dim Options As form_Options = Application.OpenForms.OfType(Of form_Options).FirstOrDefault
+                                    If Options Is Nothing OrElse Options.Tag IsNot Nothing Then Return
+                                    Options.Tag = "reset"
+                                    ' Outside this tick, so that the tick can answer the messages meanwhile.
+                                    Options.BeginInvoke(Sub()
+                                                            For Each Handler As String In {"rbtn_Campaign_Reset_Click", "rbtn_Template_Reset_Click"}
+                                                                GetType(form_Options).GetMethod(Handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Options, {Nothing, EventArgs.Empty})
+                                                            Next
+                                                            Options.Close()
+                                                        End Sub)
+                                End Sub
+        Try
+            ShowTab(Main, "Calling")
+            Answer.Start()
+            Button(Main, "rbtn_Home_Options").RaiseClick()
+            Answer.Stop()
+            Assert.Equal("Contact", Find(Of control_Script_Panel)(Main, "Control_Script_Panel4").TitleText)
+            Assert.NotEqual("Renamed", Find(Of ListView)(Find(Of Control)(Main, "Control_Contact_Display1"), "ListView_Items").Columns(0).Text)
+            Assert.NotEqual("Renamed", Find(Of ListView)(Deals, "ListViewEx1").Columns(0).Text)
+            Assert.True(TemplateLoaded > 0)
+        Finally
+            Answer.Dispose()
+            Main.Dispose()
+            cls_Campaign.InstalledFileName = InstalledBefore
+            common.Current_Campaign = New cls_Campaign
+            g.Contact_Template.SetContactFieldProperties()
+            g.Deal_Template.SetDealFieldProperties()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TaskAndAppointmentMadeOnTheContactsScreenShowOnHome()
+        common.g.Desktop.Folder = TempFolder()
+        common.g.Appointments_Load_Was_Attempted = True
+        common.Current_Appointments.Clear()
+        Dim Main As form_SalesOffice = ShowMainWindow()
+        Try
+            Button(Main, "rbtn_Deals_Task_New").RaiseClick()
+            SaveWithSubject(Application.OpenForms.OfType(Of form_Task).Single(), "Call Smith")
+            Find(Of control_Contact_Display)(Main, "Control_Contact_Display1").Appointment_Create_New()
+            SaveWithSubject(Application.OpenForms.OfType(Of form_Appointment).Single(), "Meet Smith")
+            Assert.Contains("Call Smith", ListTexts(Find(Of Control)(Main, "Control_Task_Display1")))
+            Assert.Contains("Meet Smith", ListTexts(Find(Of Control)(Main, "Control_Appointment_List_Dashboard")))
+        Finally
+            Main.Dispose()
+            common.Current_Appointments.Clear()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DealsNewAppointmentOpensForTheSelectedDeal()
+        common.Current_Pipeline = New cls_Pipeline
+        Dim Main As form_SalesOffice = ShowMainWindow()
+        Try
+            Dim Deals As control_Pipeline_Display = Find(Of control_Pipeline_Display)(Main, "pipeline_Deals")
+            Dim Deal As cls_Opportunity = NewDeal(100, Today)
+            common.Current_Pipeline.Opportunities.Add(Deal.ID, Deal)
+            Deals.Display_Items()
+            Deals.SelectItems(New ArrayList From {Deal.ID})
+            Button(Main, "rbtn_Deals_Appointment_Item_New").RaiseClick()
+            Dim Appointment As form_Appointment = Application.OpenForms.OfType(Of form_Appointment).Single()
+            Assert.Equal(Deal.ID, CType(CType(Appointment.Controls.Find("lst_Links", True)(0), ListBox).Items(0), cls_Link).Location)
+            Appointment.Dispose()
+        Finally
+            Main.Dispose()
+            common.Current_Pipeline = New cls_Pipeline
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ForecastShowsTheMonthsThatFitWhenTheDealsPanelNarrows()
+        Dim Main As form_SalesOffice = ShowMainWindow()
+        Try
+            Find(Of Control)(Main, "ExpandablePanel_Deals").Width -= 150
+            Dim Forecast As control_Forecast = Find(Of control_Forecast)(Main, "Control_Forecast1")
+            Dim Fit As Integer = Math.Max(3, Math.Min(25, Find(Of Control)(Main, "ExpandablePanel_Forecast").Width \ 30))
+            Assert.Equal(Fit, Forecast.EndMonth - Forecast.StartMonth + 1)
+        Finally
+            Main.Dispose()
         End Try
     End Sub
 

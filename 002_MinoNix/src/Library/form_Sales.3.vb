@@ -67,12 +67,16 @@ Partial Public Class form_Sales
         Control_Browser1.Help(HelpURL) = False
         Control_Browser1.ShowLearningResources(_LearningFile())
 
-        'The installed templates, then the last pipeline and the log
+        'The installed templates (the deals screen takes them now) and campaign, then the last pipeline and the log
         Dim TemplateDataset As dataset_Template_10 = Nothing
-        If g.Deal_Template.LoadInstalledTemplate(TemplateDataset) Then
+        If g.Deal_Template.LoadInstalledTemplate(TemplateDataset) AndAlso TemplateDataset.F.Rows.Count > 0 Then
+            g.Deal_Template.ClearProperties()
             g.Deal_Template.FromDataSet(TemplateDataset, True, False)
+            g.Contact_Template.ClearProperties()
             g.Contact_Template.FromDataSet(TemplateDataset, False, True)
         End If
+        pipeline_Deals.Setup_ListColumns()
+        If g.Campaign.IsLoaded = False Then g.Campaign.Load_Installed()
         Control_Log1.Open()
         If Not String.IsNullOrEmpty(g.Settings.PipelinePath) AndAlso File.Exists(g.Settings.PipelinePath) Then
             pipeline_Deals.Pipeline_Open(g.Settings.PipelinePath)
@@ -179,8 +183,20 @@ Partial Public Class form_Sales
 
     Private Sub rbtn_Options_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbtn_Start_Options.Click, rbtn_Home_Options.Click
         Dim Options As New form_Options
+        AddHandler Options.TemplateChanged, AddressOf _TemplateChanged
+        AddHandler Options.CampaignChanged, AddressOf Control_Calling1.Display_Campaign
         Options.ShowDialog()
         Options.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' A template installed or reset in the Options reaches the contacts and deals screens; the deals
+    ''' screen's TemplateLoaded hands it on to the calling screen and the dashboard.
+    ''' </summary>
+    Private Sub _TemplateChanged()
+        Control_Contact_Display1.TemplateChangedReset()
+        pipeline_Deals.Setup_ListColumns()
+        pipeline_Deals.Display_Items()
     End Sub
 
     Private Sub rbtn_Start_Exit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbtn_Start_Exit.Click
@@ -259,7 +275,7 @@ Partial Public Class form_Sales
 #Region "Deals: appointments and tasks"
 
     Private Sub rbtn_Deals_Appointment_Item_New_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbtn_Deals_Appointment_Item_New.Click
-        Control_Calendar1.Appointment_New()
+        Control_Calendar1.Appointment_New(pipeline_Deals.SelectedItemKeys, Current_Pipeline)
     End Sub
 
     Private Sub rbtn_Deals_Task_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbtn_Deals_Task_New.Click, rbtn_Deals_Task_Call.Click, rbtn_Deals_Task_Email.Click, rbtn_Deals_Task_Document.Click
@@ -356,11 +372,11 @@ Partial Public Class form_Sales
         Control_Contact_Display1.Task_Create_New(ItemKeys, TaskType)
     End Sub
 
-    Private Sub Control_Calling1_TaskCreated(ByVal TaskID As String) Handles Control_Calling1.TaskCreated
+    Private Sub Control_Calling1_TaskCreated(ByVal TaskID As String) Handles Control_Calling1.TaskCreated, Control_Contact_Display1.Task_New
         Control_Task_Display1.Display_Task(TaskID)
     End Sub
 
-    Private Sub Control_Calling1_AppointmentCreated(ByVal TheAppointment As cls_Appointment) Handles Control_Calling1.AppointmentCreated
+    Private Sub Control_Calling1_AppointmentCreated(ByVal TheAppointment As cls_Appointment) Handles Control_Calling1.AppointmentCreated, Control_Contact_Display1.Appointment_New
         Control_Calendar1.Display_Appointment(TheAppointment)
         Control_Appointment_List_Dashboard.Display_Appointment(TheAppointment)
         RaiseEvent Appointment_Added(TheAppointment)
@@ -431,7 +447,7 @@ Partial Public Class form_Sales
         _FitForecast()
     End Sub
 
-    Private Sub ExpandablePanel_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExpandablePanel_Deals.SizeChanged, ExpandablePanel_Tasks.SizeChanged
+    Private Sub ExpandablePanel_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExpandablePanel_Forecast.SizeChanged
         _FitForecast()
     End Sub
 

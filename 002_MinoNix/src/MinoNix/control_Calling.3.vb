@@ -789,12 +789,10 @@ Partial Public Class control_Calling
 #End Region
 
 #Region "Control_Calling_Load"
-    Private Sub control_Calling_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-
-        SetFieldLabels()
-
-        Local_Contact = New cls_Contact
-
+    ''' <summary>
+    ''' Shows the current campaign's result tiles, script titles and colours.
+    ''' </summary>
+    Public Sub Display_Campaign()
         _displayResults()
 
         Try
@@ -820,6 +818,15 @@ Partial Public Class control_Calling
             ScriptColor(2, Current_Campaign.Script2TextColor, Current_Campaign.Script2Backcolor)
             ScriptColor(3, Current_Campaign.Script3TextColor, Current_Campaign.Script3Backcolor)
         End If
+    End Sub
+
+    Private Sub control_Calling_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+        SetFieldLabels()
+
+        Local_Contact = New cls_Contact
+
+        Display_Campaign()
 
         SetColors()
 

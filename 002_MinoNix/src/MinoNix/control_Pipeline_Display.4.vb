@@ -624,6 +624,7 @@ Partial Public Class control_Pipeline_Display
       Next
 
       ListViewEx1.AllowColumnReorder = True
+      RaiseEvent TemplateLoaded(g.Deal_Template)
 
    End Sub
 #End Region
