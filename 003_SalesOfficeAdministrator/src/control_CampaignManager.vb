@@ -469,12 +469,12 @@ Public Class control_CampaignManager
   ''' </summary>
   ''' <remarks></remarks>
   Public Sub SaveAs(Optional ByVal PathName As String = "")
-    ' SaveAs copies only the name and version. The scripts and results it writes are those already
-    ' pushed by the script-changed and result-edit handlers.
+    ' The results SaveAs writes are those already pushed by the result-edit handlers.
     If IsNothing(common.g.Campaign) Then
       DevComponents.DotNetBar.MessageBoxEx.Show("No campaign to save.", "S a v e  C a m p a i g n ...", MessageBoxButtons.OK, MessageBoxIcon.Error)
       Exit Sub
     End If
+    ScriptUpdate()
     '
     ' Update the campaign name and version
     '

@@ -604,7 +604,7 @@ Partial Public Class control_DefinitionCloudManager
                 Exit Sub
             End If
             'PRIVATE...
-            If e.Cell.Checked And g.Storage.PersonalStorage_Login(True) Then
+            If e.Cell.Checked AndAlso g.Storage.PersonalStorage_Login(True) Then
                 _GetAndDisplay_Definitions(e.Cell.Parent, "campaign", g.Settings.WheelhouseName)
             Else : Clear_Campaigns(False, True)
             End If
@@ -622,7 +622,7 @@ Partial Public Class control_DefinitionCloudManager
             Exit Sub
         End If
         'PRIVATE...
-        If e.Cell.Checked And g.Storage.PersonalStorage_Login(True) Then
+        If e.Cell.Checked AndAlso g.Storage.PersonalStorage_Login(True) Then
             _GetAndDisplay_Definitions(e.Cell.Parent, "template", g.Settings.WheelhouseName)
         Else : Clear_Templates(False, True)
         End If

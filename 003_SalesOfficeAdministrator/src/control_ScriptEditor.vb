@@ -204,8 +204,8 @@ Public Class control_ScriptEditor
         If IsNothing(MinoNix.common.g) Then Exit Sub
         'set all script buttonItems
         Dim bi As DevComponents.DotNetBar.ButtonItem
-        ' Same loop as Load_Template_FieldNames, but the existing field items are not cleared
-        ' first.
+        ' Same loop as Load_Template_FieldNames, clearing the existing field items first.
+        rbtn_insertFields.SubItems.Clear()
         For x As Integer = 1 To 300
             If MinoNix.common.g.Contact_Template.Label(x).Length > 0 Then
                 'insert script button place holder
@@ -310,5 +310,6 @@ Public Class control_ScriptEditor
     Private Sub rbtn_reset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_reset.Click
         Bypass = False
         Reset()
+        RaiseEvent ScriptChanged(m_ScriptNumber, ComboBoxRecipient.Text, txt_Script.Text, txt_Script.ForeColor, txt_Script.BackColor)
     End Sub
 End Class

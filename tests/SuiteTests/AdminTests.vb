@@ -380,4 +380,17 @@ Public Class AdminTests
         g.Settings.WheelhouseName = ""
         g.Settings.WheelhousePassword = ""
     End Sub
+
+    ''' <summary>The @Cloud tree of both programs: ticking a private list with a refused login asks for the login once.</summary>
+    <Fact>
+    Public Sub PrivateListWithARefusedLoginAsksForTheLoginOnce()
+        g.Settings.WheelhousePassword = "wrong"
+        For Each Manager As Control In {New SalesOfficeAdministrator.control_DefinitionCloudManager, New MinoNix.control_DefinitionCloudManager}
+            Dim Mine = Part(Of DevComponents.AdvTree.Node)(Manager, "Node_Private_Template")
+            Dim Seen = WithDialogs(Sub() Mine.Checked = True, Function(f) DialogResult.Cancel)
+            Assert.Single(Seen, Function(f) TypeOf f Is form_Options)
+            Manager.Dispose()
+        Next
+        g.Settings.WheelhousePassword = ""
+    End Sub
 End Class

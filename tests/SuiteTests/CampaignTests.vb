@@ -304,6 +304,33 @@ Public Class CampaignTests
         Assert.Same(common.Current_Campaign, g.Campaign)
     End Sub
 
+    ' The script editor's Reset empties the script in the campaign, and Save As writes it so.
+    <Fact>
+    Public Sub AdministratorsScriptResetReachesTheCampaignThatSaveAsWrites()
+        Dim Manager As SalesOfficeAdministrator.control_CampaignManager = Hosted(New SalesOfficeAdministrator.control_CampaignManager)
+        Manager.CampaignNew()
+        Dim Editor1 = Field(Of SalesOfficeAdministrator.control_ScriptEditor)(Manager, "Control_ScriptEditor1")
+        Field(Of Control)(Editor1, "txt_Script").Text = "Hello «First»"
+        CallPrivate(Editor1, "rbtn_reset_Click", Nothing, EventArgs.Empty)
+        Assert.Equal("", g.Campaign.Script1)
+        Dim FileName As String = Path.Combine(Folder, "reset.campaign")
+        AnsweringMessageBoxes(Sub() Manager.SaveAs(FileName))
+        Dim Saved As New cls_Campaign
+        Assert.True(Saved.LoadFromFile(FileName))
+        Assert.Equal("", Saved.Script1)
+    End Sub
+
+    ' Each new campaign leaves the script editor's insert-field menu with the template's fields once.
+    <Fact>
+    Public Sub AdministratorsInsertFieldMenuHoldsEachFieldOnceAfterNewCampaigns()
+        Dim Manager As SalesOfficeAdministrator.control_CampaignManager = Hosted(New SalesOfficeAdministrator.control_CampaignManager)
+        Manager.CampaignNew()
+        Manager.CampaignNew()
+        Dim Editor1 = Field(Of SalesOfficeAdministrator.control_ScriptEditor)(Manager, "Control_ScriptEditor1")
+        Dim Fields = Field(Of DevComponents.DotNetBar.ButtonX)(Editor1, "rbtn_insertFields").SubItems
+        Assert.Equal(Enumerable.Range(1, 300).Count(Function(i) g.Contact_Template.Label(i).Length > 0), Fields.Count)
+    End Sub
+
     ' Job 104: define a call result in the administrator; it goes into the campaign's results.
     <Fact>
     Public Sub AdministratorDefinesACallResultThatTheCampaignKeeps()

@@ -425,9 +425,8 @@ Public Class control_DefinitionCloudManager
                     Clear_Campaigns(True, False)
                 End If
             Else
-                ' And evaluates both sides, so PersonalStorage_Login also runs when the box is
-                ' cleared. A failed login clears the private list as an uncheck would.
-                If e.Cell.Checked And g.Storage.PersonalStorage_Login(True) Then
+                ' A failed login clears the private list as an uncheck would.
+                If e.Cell.Checked AndAlso g.Storage.PersonalStorage_Login(True) Then
                     _GetAndDisplay_Definitions(e.Cell.Parent, "campaign", g.Settings.WheelhouseName)
                 Else
                     Clear_Campaigns(False, True)
@@ -441,7 +440,7 @@ Public Class control_DefinitionCloudManager
                     Clear_Templates(True, False)
                 End If
             Else
-                If e.Cell.Checked And g.Storage.PersonalStorage_Login(True) Then
+                If e.Cell.Checked AndAlso g.Storage.PersonalStorage_Login(True) Then
                     Me._GetAndDisplay_Definitions(e.Cell.Parent, "template", g.Settings.WheelhouseName)
                 Else
                     Clear_Templates(False, True)
