@@ -296,7 +296,28 @@ Public Class ContactsTests
         Assert.Contains("555-0100", Text)
         Assert.Contains("Bob Ray", Text)
         Click(FriendMember(Of Object)(screen, "rbtn_Action_CopyText_Email"))
-        Assert.Contains("bob@example.com", Clipboard.GetText)
+        Assert.Equal({"ann@example.com", "bob@example.com"}, Clipboard.GetText.Split({vbCrLf}, StringSplitOptions.None).OrderBy(Function(x) x).ToArray)
+    End Sub
+
+    <Fact>
+    Public Sub ANewContactInTheReusedEditorStartsFromItsOwnRatingAndProgress()
+        Current_Pipeline = New cls_Pipeline
+        Dim a = NewContact("Ann", "Lee", "")
+        a.Rating = 4 : a.Progress = 50
+        Dim f As New form_Contact
+        f.Contact = a
+        f.Contact = New cls_Contact
+        Assert.Equal("0", FieldOf(f, cls_ItemList.cls_Field.Properties_Contact.Rating).Text)
+        Assert.Equal("0", FieldOf(f, cls_ItemList.cls_Field.Properties_Contact.Progress).Text)
+    End Sub
+
+    <Fact>
+    Public Sub AlertsShowTheirMarkupAsLinesWithoutTags()
+        Dim host As New Form
+        common.Alert(host, "Copied", "Ann Lee<br/><b>Bob Ray</b>")
+        Dim Shown = common.AlertBallon.Controls(0)
+        Assert.Equal(TextRenderer.MeasureText("Ann Lee" & vbCrLf & "Bob Ray", Shown.Font), Shown.GetPreferredSize(Size.Empty))
+        common.AlertBallon.Close()
     End Sub
 
     <Fact>

@@ -118,6 +118,16 @@ Public Class DealsTests
     End Sub
 
     <Fact>
+    Public Sub ConclusionPickedInTheEditor_IsTheDealsState()
+        Dim d = NewDeal("A", Today)
+        Dim s = Screen(d)
+        s.Item_Edit(d.ID)
+        OpenEditor().FieldText(217) = "Won - Price"
+        Assert.True(OpenEditor().Save())
+        Assert.Equal(cls_Opportunity.OpportunityState.Won, d.State)
+    End Sub
+
+    <Fact>
     Public Sub DeleteDeals_RemovesThemFromPipelineAndList_AndAnEmptyListDeletesNothing()
         Dim a = NewDeal("A", Today), b = NewDeal("B", Today)
         Dim s = Screen(a, b)

@@ -6,7 +6,7 @@ Namespace MinoNix
 Public Class AlertCustom
     Inherits DevComponents.DotNetBar.Balloon
 
-    Private Label_Message As New System.Windows.Forms.Label
+    Private Label_Message As New DevComponents.DotNetBar.LabelX
 
     Public Sub New(ByVal Caption As String, ByVal Message As String)
         MyBase.New()
@@ -19,6 +19,7 @@ Public Class AlertCustom
             .Dock = System.Windows.Forms.DockStyle.Fill
             .BackColor = System.Drawing.Color.Transparent
             .Text = Message
+            .WordWrap = True
         End With
         Me.Controls.Add(Label_Message)
     End Sub

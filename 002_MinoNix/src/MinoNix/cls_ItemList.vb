@@ -135,13 +135,13 @@ Public Class cls_ItemList
             Journal2
             Links
             ''' <summary>
-            ''' Keywords shares 133 with Properties_Contact. NextDate, NextStep and Conclusion are
-            ''' 115 to 117, set apart from the run that ends at Links = 110.
+            ''' Keywords shares 133 with Properties_Contact. NextDate and NextStep are 115 and 116,
+            ''' set apart from the run that ends at Links = 110; Conclusion is the template's 217.
             ''' </summary>
             Keywords = 133
             NextStep = 116
             NextDate = 115
-            Conclusion = 117
+            Conclusion = 217
         End Enum
         ''' <summary>
         ''' Indices 1 to 6 mean the same thing in all three enums. Type-specific fields start at

@@ -593,7 +593,7 @@ Public Class cls_Opportunity
             Dim myResult As Boolean = True
             Dim myProbability As Double = 0, myString As String
 
-            ' Lost and Won are read from the probability field 102, not from the status field 117.
+            ' Lost and Won are read from the probability field 102, not from the status field 217.
             ' A value of 0 or unreadable text means Lost. Only 100 or more means Won. Values from
             ' 1 to 99 are neither lost nor won.
             myString = cls_Shared.Digits(myFields(102))
@@ -630,8 +630,8 @@ Public Class cls_Opportunity
     Public ReadOnly Property IsClosed_And_Won As Boolean
         Get
             If IsClosed Then
-                Dim myString As String = Data(117)
-                ' The match is a case-insensitive substring search on status field 117. It is
+                Dim myString As String = Data(217)
+                ' The match is a case-insensitive substring search on status field 217. It is
                 ' independent of the Won property.
                 If InStr(myString.ToLower, "won") > 0 Then
                     Return True
@@ -646,7 +646,7 @@ Public Class cls_Opportunity
     Public ReadOnly Property IsClosed_And_Lost As Boolean
         Get
             If IsClosed Then
-                Dim myString As String = Data(117)
+                Dim myString As String = Data(217)
                 If InStr(myString.ToLower, "lost") > 0 Then
                     Return True
                 Else
@@ -659,7 +659,7 @@ Public Class cls_Opportunity
     End Property
     Public ReadOnly Property IsClosed As Boolean
         Get
-            Dim myString As String = Data(117)
+            Dim myString As String = Data(217)
             If myString.Length > 0 Then
                 ' Any non-empty status that lacks "open" counts as closed. "Reopened" is open,
                 ' while "Pending" is closed. An empty status is open.
@@ -1157,7 +1157,7 @@ Public Class cls_Opportunity
     ''' </summary>
     ''' <summary>
     ''' The state of a deal as the deal editor's status menu names it. It is kept in the status field
-    ''' 117: Won and Lost close the deal (and set the probability), Postponed closes it without either,
+    ''' 217: Won and Lost close the deal (and set the probability), Postponed closes it without either,
     ''' and the open states are written "Open/..." so that IsClosed reads them as open.
     ''' </summary>
     Public Enum OpportunityState
@@ -1170,7 +1170,7 @@ Public Class cls_Opportunity
     End Enum
     Public Property State() As OpportunityState
         Get
-            Dim Status As String = Data(117).ToLower
+            Dim Status As String = Data(217).ToLower
             For Each Value As OpportunityState In [Enum].GetValues(GetType(OpportunityState))
                 If InStr(Status, Value.ToString.ToLower) > 0 Then Return Value
             Next
@@ -1180,14 +1180,14 @@ Public Class cls_Opportunity
             Select Case value
                 Case OpportunityState.Won
                     Won = True
-                    Data(117) = "Won"
+                    Data(217) = "Won"
                 Case OpportunityState.Lost
                     Lost = True
-                    Data(117) = "Lost"
+                    Data(217) = "Lost"
                 Case OpportunityState.Postponed
-                    Data(117) = "Postponed"
+                    Data(217) = "Postponed"
                 Case Else
-                    Data(117) = "Open/" & value.ToString
+                    Data(217) = "Open/" & value.ToString
             End Select
         End Set
     End Property

@@ -48,6 +48,7 @@ Partial Public Class control_Contact_Display
                 If TheList.Count > 1 Then strNumberItems = TheList.Count.ToString & " contacts"
                 For Each ItemKey As String In TheList
                     m_Kontact = Current_Pipeline.ContactFind(ItemKey)
+                    If strCopy4Clipboard.Length > 0 And Not strCopy4Clipboard.EndsWith(vbCrLf) Then strCopy4Clipboard &= vbCrLf
                     ' An unrecognised parameter adds no text, so the empty-text branch below
                     ' reports that there was no data.
                     Select Case ItemCommand.CommandParameter

@@ -67,7 +67,7 @@ Public Class control_Deal_Radar
                 Dim Value As String
                 Select Case m_Category
                     Case ComboBox_Value.Status
-                        Value = Deal.Data(117)
+                        Value = Deal.Data(217)
                     Case ComboBox_Value.Product
                         Value = Deal.Product
                     Case ComboBox_Value.Rating

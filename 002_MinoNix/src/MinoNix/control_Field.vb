@@ -193,12 +193,10 @@ Public Class control_Field
                         End If
 
                     ElseIf TypeOf cont Is DevComponents.DotNetBar.Controls.Slider Then
-                        If IsNumeric(value) Then
-                            ' CInt rounds half to even. "12.5" gives 12 and "13.5" gives 14.
-                            CType(cont, DevComponents.DotNetBar.Controls.Slider).Value = CInt(value)
-                        End If
+                        ' CInt rounds half to even. "12.5" gives 12 and "13.5" gives 14.
+                        CType(cont, DevComponents.DotNetBar.Controls.Slider).Value = If(IsNumeric(value), CInt(value), 0)
                     ElseIf TypeOf cont Is DevComponents.DotNetBar.Controls.RatingStar Then
-                        If IsNumeric(value) Then CType(cont, DevComponents.DotNetBar.Controls.RatingStar).Rating = CInt(value)
+                        CType(cont, DevComponents.DotNetBar.Controls.RatingStar).Rating = If(IsNumeric(value), CInt(value), 0)
 
                     ElseIf TypeOf cont Is DevComponents.AdvTree.AdvTree Then
                         Dim v = Split(value, "^")
