@@ -52,7 +52,14 @@ namespace WPDynamic
       Box.HideSelection = false;
       Box.TextChanged += (s, e) => { if (!showing) { source = null; merged = null; } Events.OnChangeText(Number); };
       Box.Enter += (s, e) => Events.OnEnterEditor(Number);
-      Box.SelectionChanged += (s, e) => Events.OnUpdateGUI(Number, 0, 2, 1, 1, Box.GetLineFromCharIndex(Box.SelectionStart) + 1);
+      Box.SelectionChanged += (s, e) => UpdateGUI();
+      Box.VisibleChanged += (s, e) => { if (Box.Visible) UpdateGUI(); };
+    }
+
+    /// <summary>Tells the host the caret's line, on a selection change, when a text is loaded and when the editor is shown.</summary>
+    void UpdateGUI()
+    {
+      Events.OnUpdateGUI(Number, 0, 2, 1, 1, Box.GetLineFromCharIndex(Box.SelectionStart) + 1);
     }
 
     static NotSupportedException NotCarried([CallerMemberName] string member = "")
@@ -262,6 +269,7 @@ namespace WPDynamic
       Import(File.ReadAllText(filename, Encoding.Default), Insert, FormatOfFile(filename, FormatStr));
       if (!Insert) LastFileName = filename;
       Events.OnLoadText(Number, filename);
+      UpdateGUI();
       return true;
     }
 

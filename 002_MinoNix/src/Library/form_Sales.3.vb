@@ -283,7 +283,7 @@ Partial Public Class form_Sales
         If sender Is rbtn_Deals_Task_Call Then CallType = "Call"
         If sender Is rbtn_Deals_Task_Email Then CallType = "Email"
         If sender Is rbtn_Deals_Task_Document Then CallType = "Document"
-        Control_Contact_Display1.Task_Create_New(CallType)
+        Control_Contact_Display1.Task_Create_New(pipeline_Deals.SelectedItemKeys, CallType)
     End Sub
 
 #End Region
@@ -299,6 +299,7 @@ Partial Public Class form_Sales
     End Sub
 
     Private Sub pipeline_Deals_TemplateLoaded(ByVal TheTemplate As cls_Template) Handles pipeline_Deals.TemplateLoaded
+        Control_Calling1.SetFieldLabels()
         Control_Calling1.PipelineLoad()
         _Dashboard_Refresh()
     End Sub

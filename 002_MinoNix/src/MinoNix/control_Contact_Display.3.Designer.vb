@@ -1392,7 +1392,7 @@ Partial Class control_Contact_Display
         'rbtn_Action_CopyText_Mail1
         '
         Me.rbtn_Action_CopyText_Mail1.Command = Me.CommandCopy2Clipboard
-        Me.rbtn_Action_CopyText_Mail1.CommandParameter = "mail"
+        Me.rbtn_Action_CopyText_Mail1.CommandParameter = "address"
         Me.rbtn_Action_CopyText_Mail1.Image = CType(resources.GetObject("rbtn_Action_CopyText_Mail1.Image"), System.Drawing.Image)
         Me.rbtn_Action_CopyText_Mail1.Name = "rbtn_Action_CopyText_Mail1"
         Me.SuperTooltip1.SetSuperTooltip(Me.rbtn_Action_CopyText_Mail1, New DevComponents.DotNetBar.SuperTooltipInfo("Copy Mail Address(es) To The System Text Clipboard", "Text can be pasted to other applications", "Copy the mailing address(es) of the selected contacts to the system clipboard. For e" & _
