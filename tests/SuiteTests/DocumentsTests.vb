@@ -119,6 +119,18 @@ Public Class DocumentsTests
     End Sub
 
     <Fact>
+    Public Sub WordManager_OpensShowingTheStoredUnit()
+        Dim Inches As Boolean = g.Settings.Word_DisplayIsInches
+        g.Settings.Word_DisplayIsInches = False
+        Try
+            Dim w = ShownWordManager()
+            Assert.Equal("(cm)", CType(Member(w, "lbl_Bottom_Units"), DevComponents.DotNetBar.LabelItem).Text)
+        Finally
+            g.Settings.Word_DisplayIsInches = Inches
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub WordManager_SaveButtonWritesTheDocumentThatOpensAgain()
         Dim w = ShownWordManager()
         Dim FileName As String = Path.Combine(Folder, "letter.rtf")
