@@ -310,10 +310,12 @@ Partial Public Class control_Calling
 
                 ' Region, country and salutation choices are stored as one "^"-delimited string.
                 ' Blank or whitespace-only entries are skipped, and the rest are added trimmed.
+                ' The lists are cleared first, so that a changed template's choices replace the old ones.
+                cbo_Region.Items.Clear()
+                cbo_Country.Items.Clear()
+                cbo_Salutation.Items.Clear()
                 lists = Split(.DelimitedList(cls_ItemList.cls_Field.Properties_Contact.PrimaryRegion), "^")
                 If lists.Count > 0 Then
-                    ' Items are appended without clearing the list first, so each call adds the
-                    ' entries again.
                     For Each item As String In lists
                         If Trim(item).Length > 0 Then
                             Me.cbo_Region.Items.Add(Trim(item))
