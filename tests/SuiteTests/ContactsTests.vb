@@ -573,4 +573,20 @@ Public Class ContactsTests
         Assert.Equal("D1", Deal.Location)
         Assert.Equal(cls_Link.StateType.Verified, Deal.State)
     End Sub
+
+    <Fact>
+    Public Sub ContextMenuMailAddressCopiesTheMailAddress()
+        Dim a = NewContact("Ann", "Lee", ""), b = NewContact("Bob", "Ray", "")
+        a.Data(cls_Contact.ContactField.AddressStreet) = "12 Elm Road"
+        Dim screen = HostedContactDisplay()
+        Current_Pipeline = New cls_Pipeline
+        screen.Pipeline_Open(SavedPipeline("mailaddress", a, b))
+        screen.Display_Items()
+        screen.SelectItems(New ArrayList From {a.ID})
+        Clipboard.SetText("nothing yet")
+        ' The list's context menu › Copy text › Mail Address.
+        Click(FriendMember(Of Object)(screen, "rbtn_Action_CopyText_Mail1"))
+        ' The address block as the contact writes it (its street lines follow the computer's region).
+        Assert.Equal(CType(Current_Pipeline.ContactFind(a.ID), cls_Contact).Copy4ClipBoard_Address, Clipboard.GetText)
+    End Sub
 End Class

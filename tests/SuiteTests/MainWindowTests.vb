@@ -334,6 +334,70 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub DealsCallTaskOpensForTheSelectedDealNotTheSelectedContact()
+        common.Current_Pipeline = New cls_Pipeline
+        Dim Main As form_SalesOffice = ShowMainWindow()
+        Try
+            Dim Contacts As control_Contact_Display = Find(Of control_Contact_Display)(Main, "Control_Contact_Display1")
+            Dim Rita As New cls_Contact With {.Name_First = "Rita", .Name_Surname = "Hale"}
+            common.Current_Pipeline.ContactAdd(Rita)
+            Contacts.Display_Items()
+            Contacts.SelectItems(New ArrayList From {Rita.ID})
+            Dim Deals As control_Pipeline_Display = Find(Of control_Pipeline_Display)(Main, "pipeline_Deals")
+            Dim Deal1 As cls_Opportunity = NewDeal(100, Today), Deal2 As cls_Opportunity = NewDeal(200, Today)
+            common.Current_Pipeline.Opportunities.Add(Deal1.ID, Deal1)
+            common.Current_Pipeline.Opportunities.Add(Deal2.ID, Deal2)
+            Deals.Display_Items()
+            Deals.SelectItems(New ArrayList From {Deal2.ID})
+            ShowTab(Main, "Deals")
+            Button(Main, "rbtn_Deals_Task_Call").RaiseClick()
+            Dim Task As form_Task = Application.OpenForms.OfType(Of form_Task).Single()
+            Dim Links = CType(Task.Controls.Find("lst_Links", True)(0), ListBox).Items.Cast(Of cls_Link).Select(Function(l) l.Location)
+            Assert.Equal({Deal2.ID}, Links.ToArray)
+            Task.Dispose()
+        Finally
+            Main.Dispose()
+            common.Current_Pipeline = New cls_Pipeline
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub OptionsTemplateResetRelabelsTheCallingScreen()
+        Dim Company As Integer = cls_ItemList.cls_Field.Properties_Contact.Company
+        g.Contact_Template.Label(Company) = "Firm name"
+        Dim Main As form_SalesOffice = ShowMainWindow()
+        Dim CompanyBox As Controls.TextBoxX = Find(Of Controls.TextBoxX)(Find(Of Control)(Main, "Control_Calling1"), "TextBox_Company")
+        ' In the Options dialog: Reset template, answering its message, then close it.
+        Dim Answer As New Timer With {.Interval = 100}
+        AddHandler Answer.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+                                        If f.GetType.Name.Contains("MessageBox") Then f.Close()
+                                    Next
+                                    Dim Options As form_Options = Application.OpenForms.OfType(Of form_Options).FirstOrDefault
+                                    If Options Is Nothing OrElse Options.Tag IsNot Nothing Then Return
+                                    Options.Tag = "reset"
+                                    Options.BeginInvoke(Sub()
+                                                            ' A click on Reset template (its tab need not be in front).
+                                                            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Options.Controls.Find("rbtn_Template_Reset", True)(0), {EventArgs.Empty})
+                                                            Options.Close()
+                                                        End Sub)
+                                End Sub
+        Try
+            ShowTab(Main, "Calling")
+            Assert.Equal("Firm name", CompanyBox.WatermarkText)
+            Answer.Start()
+            Button(Main, "rbtn_Home_Options").RaiseClick()
+            Answer.Stop()
+            Assert.NotEqual("Firm name", g.Contact_Template.Label(Company))
+            Assert.Equal(g.Contact_Template.Label(Company), CompanyBox.WatermarkText)
+        Finally
+            Answer.Dispose()
+            Main.Dispose()
+            g.Contact_Template.SetContactFieldProperties()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ForecastShowsTheMonthsThatFitWhenTheDealsPanelNarrows()
         Dim Main As form_SalesOffice = ShowMainWindow()
         Try
