@@ -254,8 +254,12 @@ Public Class MainWindowTests
         common.Current_Campaign.Script1Name = "Gatekeeper"
         CType(g.Contact_Template.SortedColumns()(0), cls_FieldProperty).Label = "Renamed"
         CType(g.Deal_Template.SortedColumns()(0), cls_FieldProperty).Label = "Renamed"
+        Dim Company As Integer = cls_ItemList.cls_Field.Properties_Contact.Company
+        g.Contact_Template.Label(Company) = "Firm name"
         Dim Main As form_SalesOffice = ShowMainWindow()
         Dim Deals As control_Pipeline_Display = Find(Of control_Pipeline_Display)(Main, "pipeline_Deals")
+        Dim Calling As Control = Find(Of Control)(Main, "Control_Calling1")
+        Dim Countries As Integer = Find(Of ComboBox)(Calling, "cbo_Country").Items.Count
         Dim TemplateLoaded As Integer = 0
         AddHandler Deals.TemplateLoaded, Sub(TheTemplate) TemplateLoaded += 1
         ' In the Options dialog: Reset campaign, Reset template, answering their messages, then close it.
@@ -284,6 +288,9 @@ Public Class MainWindowTests
             Assert.NotEqual("Renamed", Find(Of ListView)(Find(Of Control)(Main, "Control_Contact_Display1"), "ListView_Items").Columns(0).Text)
             Assert.NotEqual("Renamed", Find(Of ListView)(Deals, "ListViewEx1").Columns(0).Text)
             Assert.True(TemplateLoaded > 0)
+            ' The calling screen is relabelled, and its choices are the template's, once.
+            Assert.Equal(g.Contact_Template.Label(Company), Find(Of Controls.TextBoxX)(Calling, "TextBox_Company").WatermarkText)
+            Assert.Equal(Countries, Find(Of ComboBox)(Calling, "cbo_Country").Items.Count)
         Finally
             Answer.Dispose()
             Main.Dispose()
@@ -358,42 +365,6 @@ Public Class MainWindowTests
         Finally
             Main.Dispose()
             common.Current_Pipeline = New cls_Pipeline
-        End Try
-    End Sub
-
-    <Fact>
-    Public Sub OptionsTemplateResetRelabelsTheCallingScreen()
-        Dim Company As Integer = cls_ItemList.cls_Field.Properties_Contact.Company
-        g.Contact_Template.Label(Company) = "Firm name"
-        Dim Main As form_SalesOffice = ShowMainWindow()
-        Dim CompanyBox As Controls.TextBoxX = Find(Of Controls.TextBoxX)(Find(Of Control)(Main, "Control_Calling1"), "TextBox_Company")
-        ' In the Options dialog: Reset template, answering its message, then close it.
-        Dim Answer As New Timer With {.Interval = 100}
-        AddHandler Answer.Tick, Sub()
-                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-                                        If f.GetType.Name.Contains("MessageBox") Then f.Close()
-                                    Next
-                                    Dim Options As form_Options = Application.OpenForms.OfType(Of form_Options).FirstOrDefault
-                                    If Options Is Nothing OrElse Options.Tag IsNot Nothing Then Return
-                                    Options.Tag = "reset"
-                                    Options.BeginInvoke(Sub()
-                                                            ' A click on Reset template (its tab need not be in front).
-                                                            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Options.Controls.Find("rbtn_Template_Reset", True)(0), {EventArgs.Empty})
-                                                            Options.Close()
-                                                        End Sub)
-                                End Sub
-        Try
-            ShowTab(Main, "Calling")
-            Assert.Equal("Firm name", CompanyBox.WatermarkText)
-            Answer.Start()
-            Button(Main, "rbtn_Home_Options").RaiseClick()
-            Answer.Stop()
-            Assert.NotEqual("Firm name", g.Contact_Template.Label(Company))
-            Assert.Equal(g.Contact_Template.Label(Company), CompanyBox.WatermarkText)
-        Finally
-            Answer.Dispose()
-            Main.Dispose()
-            g.Contact_Template.SetContactFieldProperties()
         End Try
     End Sub
 
