@@ -118,6 +118,27 @@ Public Class DocumentsTests
         Assert.Contains("«PAGE»", Editor(w).Memo.Text)
     End Sub
 
+    Private Shared Iterator Function Descendants(ByVal Parent As Control) As IEnumerable(Of Control)
+        For Each c As Control In Parent.Controls
+            Yield c
+            For Each d In Descendants(c)
+                Yield d
+            Next
+        Next
+    End Function
+
+    <Fact>
+    Public Sub WordManager_InsertTextBarHoldsItsButtonsUncovered()
+        Dim w = ShownWordManager()
+        CType(Member(w, "RibbonTabItem_Insert"), DevComponents.DotNetBar.RibbonTabItem).RaiseClick()
+        Application.DoEvents()
+        Dim Bar As Control = CType(Member(w, "RibbonBar_Insert_Text"), Control)
+        Dim Bounds As Rectangle = Bar.RectangleToScreen(Bar.ClientRectangle)
+        Assert.Contains(Descendants(Bar), Function(c) c.Text = "ButtonItem13" AndAlso c.Visible)
+        Assert.All(Descendants(Bar).Where(Function(c) c.Visible), Sub(c) Assert.True(Bounds.Contains(c.RectangleToScreen(c.ClientRectangle)), c.Text))
+        Assert.DoesNotContain(Bar.Parent.Controls.Cast(Of Control), Function(c) c IsNot Bar AndAlso c.Bounds.IntersectsWith(Bar.Bounds))
+    End Sub
+
     <Fact>
     Public Sub WordManager_SaveButtonWritesTheDocumentThatOpensAgain()
         Dim w = ShownWordManager()

@@ -242,6 +242,7 @@ Namespace DevComponents.DotNetBar
         Private ReadOnly _titleStyle As New ElementStyle()
         Private ReadOnly _titleStyleMouseOver As New ElementStyle()
         Private _orientation As eOrientation = eOrientation.Horizontal
+        Private _givenWidth As Integer ' by the designer or the program; docked Left or Right, the bar only widens from it
 
         ''' <summary>Raised by the small button at the right of the title.</summary>
         Public Event LaunchDialog As EventHandler
@@ -251,6 +252,8 @@ Namespace DevComponents.DotNetBar
             _items = New SubItemsCollection(Nothing) With {.ContainerControl = Me}
             _launcher.FlatAppearance.BorderSize = 0
             AddHandler _launcher.Click, Sub(s, e) RaiseEvent LaunchDialog(Me, EventArgs.Empty)
+            AutoSize = True ' docked Left or Right, the panel takes the bar's width from GetPreferredSize
+            AddHandler _panel.Layout, Sub(s, e) FitWidth()
             _titleRow.Controls.Add(_title)
             _titleRow.Controls.Add(_launcher)
             Controls.Add(_panel)
@@ -337,9 +340,33 @@ Namespace DevComponents.DotNetBar
             PerformLayout()
         End Sub
 
+        ''' <summary>Docked Left or Right: the width its items (in one row, or in columns of its height) and its title need, at least the width it was given.</summary>
+        Public Overrides Function GetPreferredSize(proposedSize As Size) As Size
+            If Dock <> DockStyle.Left AndAlso Dock <> DockStyle.Right Then Return Size
+            Dim h = If(proposedSize.Height > 0, proposedSize.Height, Height) - _titleRow.Height - Padding.Vertical
+            Dim w = Math.Max(_givenWidth - Padding.Horizontal, Math.Max(_panel.GetPreferredSize(New Size(0, h)).Width, _title.PreferredWidth))
+            ' A gallery wraps its items at the width it gets: widen until they are no taller than the bar (or than in one row).
+            Dim rowHeight = Math.Max(h, _panel.GetPreferredSize(New Size(Integer.MaxValue, h)).Height)
+            Do While _orientation = eOrientation.Horizontal AndAlso h > 0 AndAlso _panel.GetPreferredSize(New Size(w, h)).Height > rowHeight
+                w += 8
+            Loop
+            Return New Size(w + Padding.Horizontal, Height)
+        End Function
+
+        ''' <summary>Has the panel dock its bars again when this bar's items or title need another width.</summary>
+        Private Sub FitWidth()
+            If Parent IsNot Nothing AndAlso PreferredSize.Width <> Width Then Parent.PerformLayout()
+        End Sub
+
+        Protected Overrides Sub SetBoundsCore(x As Integer, y As Integer, width As Integer, height As Integer, specified As BoundsSpecified)
+            If (specified And BoundsSpecified.Width) <> 0 Then _givenWidth = width
+            MyBase.SetBoundsCore(x, y, width, height, specified)
+        End Sub
+
         Protected Overrides Sub OnTextChanged(e As EventArgs)
             MyBase.OnTextChanged(e)
             _title.Text = BaseItem.StripHtml(Text)
+            FitWidth()
         End Sub
     End Class
 
