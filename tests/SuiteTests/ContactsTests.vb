@@ -116,13 +116,14 @@ Public Class ContactsTests
         Assert.Same(a, Edited)
         Assert.Equal("ann.lee@example.com", CType(Current_Pipeline.ContactFind(a.ID), cls_Contact).EmailPrimary)
     End Sub
-    ''' <summary>Runs the action and closes the message boxes it opens (a modal box would wait for a click).</summary>
-    Private Shared Sub DismissingDialogs(Act As Action)
+    ''' <summary>Runs the action and closes the message boxes it opens (a modal box would wait for a click); returns them.</summary>
+    Private Shared Function DismissingDialogs(Act As Action) As List(Of Form)
         Dim Before As New List(Of Form)(Application.OpenForms.Cast(Of Form))
+        Dim Closed As New List(Of Form)
         Dim t As New Timer With {.Interval = 300}
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-                                   If Not Before.Contains(f) AndAlso f.Modal Then f.Close()
+                                   If Not Before.Contains(f) AndAlso f.Modal Then Closed.Add(f) : f.Close()
                                Next
                            End Sub
         t.Start()
@@ -131,7 +132,8 @@ Public Class ContactsTests
         Finally
             t.Stop()
         End Try
-    End Sub
+        Return Closed
+    End Function
 
     ''' <summary>The activity log that the main window gives the screens, writing in the test folder.</summary>
     Private Sub UseTestLog()
@@ -572,5 +574,36 @@ Public Class ContactsTests
         Dim Deal = Links.Single(Function(l) l.Type = cls_Link.LinkType.Deal)
         Assert.Equal("D1", Deal.Location)
         Assert.Equal(cls_Link.StateType.Verified, Deal.State)
+    End Sub
+
+    <Fact>
+    Public Sub ChangeOnTheRibbonOpensTheEditorAfterTheListHadTheFocus()
+        g.Settings.PipelinePath = ""
+        Dim Main As New form_SalesOffice
+        Main.Show()
+        Try
+            g.Storage.LogDisplay.Open(Path.Combine(Folder, "log.csv"))
+            Dim screen = CType(Main.Controls.Find("Control_Contact_Display1", True)(0), control_Contact_Display)
+            For Each Tab As DevComponents.DotNetBar.BaseItem In CType(Main.Controls.Find("RibbonControl_Main", True)(0), DevComponents.DotNetBar.RibbonControl).Items
+                If Tab.Text = "Contacts" Then Tab.RaiseClick()
+            Next
+            Dim a = NewContact("Ann", "Lee", "")
+            Current_Pipeline.ContactAdd(a)
+            screen.Display_Items()
+            screen.SelectItems(New ArrayList From {a.ID})
+            screen.ListView_Items.Select()
+            ' The mouse's press and release on the ribbon's Change, as the window system delivers them.
+            Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Dim Change = CType(GetType(DevComponents.DotNetBar.BaseItem).GetMethod("View", flags).Invoke(FriendMember(Of Object)(screen, "rbtn_Action_Edit"), Nothing), Control)
+            Dim WndProc = GetType(Control).GetMethod("WndProc", flags)
+            Dim Opened = DismissingDialogs(Sub()
+                                               For Each Msg In {&H201, &H202}
+                                                   WndProc.Invoke(Change, New Object() {Message.Create(Change.Handle, Msg, New IntPtr(&H202 - Msg), New IntPtr(&H50005))})
+                                               Next
+                                           End Sub)
+            Assert.Contains(Opened, Function(f) TypeOf f Is form_Contact)
+        Finally
+            Main.Dispose()
+        End Try
     End Sub
 End Class

@@ -42,6 +42,11 @@ Namespace DevComponents.DotNetBar
 
         Private _checked As Boolean
 
+        ''' <summary>Like DotNetBar's items, a click leaves the keyboard focus where it was.</summary>
+        Public Sub New()
+            SetStyle(ControlStyles.Selectable, False)
+        End Sub
+
         Public Property Checked As Boolean
             Get
                 Return _checked
