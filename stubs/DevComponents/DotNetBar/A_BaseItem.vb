@@ -223,6 +223,8 @@ Namespace DevComponents.DotNetBar
         ''' <summary>Makes the entry that shows the item in a drop-down menu.</summary>
         Friend Overridable Function CreateMenuItem() As ToolStripItem
             Dim host As New ToolStripControlHost(View())
+            ' The view is the item's (refilled menus host it again): no finalizer of a dropped entry may dispose it.
+            GC.SuppressFinalize(host)
             host.Visible = _visible
             Return host
         End Function
