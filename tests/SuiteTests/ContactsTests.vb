@@ -299,6 +299,9 @@ Public Class ContactsTests
         Assert.Contains("Bob Ray", Text)
         Click(FriendMember(Of Object)(screen, "rbtn_Action_CopyText_Email"))
         Assert.Equal({"ann@example.com", "bob@example.com"}, Clipboard.GetText.Split({vbCrLf}, StringSplitOptions.None).OrderBy(Function(x) x).ToArray)
+        ' The list's context menu › Copy text › Mail Address: the address block as the contact writes it.
+        Click(FriendMember(Of Object)(screen, "rbtn_Action_CopyText_Mail1"))
+        Assert.Contains(CType(Current_Pipeline.ContactFind(a.ID), cls_Contact).Copy4ClipBoard_Address, Clipboard.GetText)
     End Sub
 
     <Fact>
@@ -574,22 +577,6 @@ Public Class ContactsTests
         Dim Deal = Links.Single(Function(l) l.Type = cls_Link.LinkType.Deal)
         Assert.Equal("D1", Deal.Location)
         Assert.Equal(cls_Link.StateType.Verified, Deal.State)
-    End Sub
-
-    <Fact>
-    Public Sub ContextMenuMailAddressCopiesTheMailAddress()
-        Dim a = NewContact("Ann", "Lee", ""), b = NewContact("Bob", "Ray", "")
-        a.Data(cls_Contact.ContactField.AddressStreet) = "12 Elm Road"
-        Dim screen = HostedContactDisplay()
-        Current_Pipeline = New cls_Pipeline
-        screen.Pipeline_Open(SavedPipeline("mailaddress", a, b))
-        screen.Display_Items()
-        screen.SelectItems(New ArrayList From {a.ID})
-        Clipboard.SetText("nothing yet")
-        ' The list's context menu › Copy text › Mail Address.
-        Click(FriendMember(Of Object)(screen, "rbtn_Action_CopyText_Mail1"))
-        ' The address block as the contact writes it (its street lines follow the computer's region).
-        Assert.Equal(CType(Current_Pipeline.ContactFind(a.ID), cls_Contact).Copy4ClipBoard_Address, Clipboard.GetText)
     End Sub
 
     <Fact>

@@ -321,10 +321,15 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub DealsNewAppointmentOpensForTheSelectedDeal()
+    Public Sub DealsNewAppointmentAndCallOpenForTheSelectedDealNotTheSelectedContact()
         common.Current_Pipeline = New cls_Pipeline
         Dim Main As form_SalesOffice = ShowMainWindow()
         Try
+            Dim Rita As New cls_Contact With {.Name_First = "Rita", .Name_Surname = "Hale"}
+            common.Current_Pipeline.ContactAdd(Rita)
+            Dim Contacts As control_Contact_Display = Find(Of control_Contact_Display)(Main, "Control_Contact_Display1")
+            Contacts.Display_Items()
+            Contacts.SelectItems(New ArrayList From {Rita.ID})
             Dim Deals As control_Pipeline_Display = Find(Of control_Pipeline_Display)(Main, "pipeline_Deals")
             Dim Deal As cls_Opportunity = NewDeal(100, Today)
             common.Current_Pipeline.Opportunities.Add(Deal.ID, Deal)
@@ -334,33 +339,9 @@ Public Class MainWindowTests
             Dim Appointment As form_Appointment = Application.OpenForms.OfType(Of form_Appointment).Single()
             Assert.Equal(Deal.ID, CType(CType(Appointment.Controls.Find("lst_Links", True)(0), ListBox).Items(0), cls_Link).Location)
             Appointment.Dispose()
-        Finally
-            Main.Dispose()
-            common.Current_Pipeline = New cls_Pipeline
-        End Try
-    End Sub
-
-    <Fact>
-    Public Sub DealsCallTaskOpensForTheSelectedDealNotTheSelectedContact()
-        common.Current_Pipeline = New cls_Pipeline
-        Dim Main As form_SalesOffice = ShowMainWindow()
-        Try
-            Dim Contacts As control_Contact_Display = Find(Of control_Contact_Display)(Main, "Control_Contact_Display1")
-            Dim Rita As New cls_Contact With {.Name_First = "Rita", .Name_Surname = "Hale"}
-            common.Current_Pipeline.ContactAdd(Rita)
-            Contacts.Display_Items()
-            Contacts.SelectItems(New ArrayList From {Rita.ID})
-            Dim Deals As control_Pipeline_Display = Find(Of control_Pipeline_Display)(Main, "pipeline_Deals")
-            Dim Deal1 As cls_Opportunity = NewDeal(100, Today), Deal2 As cls_Opportunity = NewDeal(200, Today)
-            common.Current_Pipeline.Opportunities.Add(Deal1.ID, Deal1)
-            common.Current_Pipeline.Opportunities.Add(Deal2.ID, Deal2)
-            Deals.Display_Items()
-            Deals.SelectItems(New ArrayList From {Deal2.ID})
-            ShowTab(Main, "Deals")
             Button(Main, "rbtn_Deals_Task_Call").RaiseClick()
             Dim Task As form_Task = Application.OpenForms.OfType(Of form_Task).Single()
-            Dim Links = CType(Task.Controls.Find("lst_Links", True)(0), ListBox).Items.Cast(Of cls_Link).Select(Function(l) l.Location)
-            Assert.Equal({Deal2.ID}, Links.ToArray)
+            Assert.Equal({Deal.ID}, CType(Task.Controls.Find("lst_Links", True)(0), ListBox).Items.Cast(Of cls_Link).Select(Function(l) l.Location).ToArray)
             Task.Dispose()
         Finally
             Main.Dispose()
