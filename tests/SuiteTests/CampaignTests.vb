@@ -470,4 +470,28 @@ Public Class CampaignTests
         CallPrivate(Screen, "txt_URL_KeyUp", Url, New KeyEventArgs(Keys.Enter))
         Assert.True(Field(Of DevComponents.DotNetBar.Controls.CircularProgress)(Screen, "CircularProgress1").IsRunning)
     End Sub
+
+    ' Issue 31: the Calling tab's Records buttons step through the contacts, and the counter shows
+    ' the position over the count.
+    <Fact>
+    Public Sub CallingRecordsCounterShowsThePositionOverTheCount()
+        g.Settings.PipelinePath = ""
+        Dim Main As New form_SalesOffice
+        Main.Show()
+        Try
+            g.Storage.LogDisplay.Open(LogFile)
+            For Each Tab As DevComponents.DotNetBar.BaseItem In Field(Of DevComponents.DotNetBar.RibbonControl)(Main, "RibbonControl_Main").Items
+                If Tab.Text = "Calling" Then Tab.RaiseClick()
+            Next
+            NewContact() : NewContact() : NewContact()
+            Field(Of control_Contact_Display)(Main, "Control_Contact_Display1").Display_Items()
+            Dim Counter As DevComponents.DotNetBar.LabelItem = Field(Of DevComponents.DotNetBar.LabelItem)(Main, "lbl_Calling_DataRecords_Count")
+            Field(Of DevComponents.DotNetBar.ButtonItem)(Main, "rbtn_Calls_DataRecords_Last").RaiseClick()
+            Assert.Equal("3/3", Counter.Text)
+            Field(Of DevComponents.DotNetBar.ButtonItem)(Main, "rbtn_Calls_DataRecords_Back").RaiseClick()
+            Assert.Equal("2/3", Counter.Text)
+        Finally
+            Main.Dispose()
+        End Try
+    End Sub
 End Class

@@ -91,6 +91,9 @@ Public Class ContactsTests
         Assert.Equal("Ann", Created.Name_First)
         Assert.Equal("Acme", Created.Company)
         Assert.True(Current_Pipeline.Dirty)
+        ' The contacts list's context menu › New opens the editor for a new contact.
+        Dim screen = HostedContactDisplay()
+        Assert.Contains(DismissingDialogs(Sub() Click(FriendMember(Of Object)(screen, "cbtn_Listview_New"))), Function(e) TypeOf e Is form_Contact)
     End Sub
 
     <Fact>

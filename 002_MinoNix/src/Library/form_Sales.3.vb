@@ -261,6 +261,7 @@ Partial Public Class form_Sales
         If sender Is rbtn_Calls_DataRecords_Back Then Control_Calling1.Display_Item(Control_Contact_Display1.Record_By_Increment(-1))
         If sender Is rbtn_Calls_DataRecords_Next Then Control_Calling1.Display_Item(Control_Contact_Display1.Record_By_Increment(1))
         If sender Is rbtn_Calls_DataRecords_Last Then Control_Calling1.Display_Item(Control_Contact_Display1.Record_Last())
+        lbl_Calling_DataRecords_Count.Text = If(Control_Contact_Display1.RecordIndex = 0, "No records", Control_Contact_Display1.RecordIndex & "/" & Control_Contact_Display1.ListView_Items.Items.Count)
     End Sub
 
     ''' <summary>
@@ -268,6 +269,7 @@ Partial Public Class form_Sales
     ''' </summary>
     Private Sub Control_Calling1_RequestAdvance(ByVal Count As Int32) Handles Control_Calling1.RequestAdvance
         Control_Calling1.Display_Item(Control_Contact_Display1.Record_By_Increment(Count))
+        lbl_Calling_DataRecords_Count.Text = If(Control_Contact_Display1.RecordIndex = 0, "No records", Control_Contact_Display1.RecordIndex & "/" & Control_Contact_Display1.ListView_Items.Items.Count)
     End Sub
 
 #End Region

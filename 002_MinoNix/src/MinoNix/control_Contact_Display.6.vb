@@ -306,7 +306,7 @@ Partial Public Class control_Contact_Display
   End Sub
 
   Private Sub rbtn_Action_New_Click(ByVal sender As System.Object, _
-                                     ByVal e As System.EventArgs) Handles rbtn_Action_New.Click
+                                     ByVal e As System.EventArgs) Handles rbtn_Action_New.Click, cbtn_Listview_New.Click
     Item_Add(New ArrayList)
   End Sub
   Private Sub rbtn_Pipeline_New_Click(ByVal sender As System.Object,
