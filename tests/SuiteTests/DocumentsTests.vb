@@ -223,6 +223,24 @@ Public Class DocumentsTests
     End Sub
 
     <Fact>
+    Public Sub WordManager_ExitLeavesTheMainWindowsOptionsWorking()
+        Dim Main As New form_SalesOffice
+        Main.Show()
+        Application.DoEvents()
+        CType(Member(Main, "rbtn_Deals_Letter"), DevComponents.DotNetBar.ButtonItem).RaiseClick()
+        CType(Member(Application.OpenForms.OfType(Of form_WordManager).Single(), "rbtn_File_Exit"), DevComponents.DotNetBar.ButtonItem).RaiseClick()
+        Dim OptionsShown As Boolean = False
+        Answers.Add(Function(f)
+                        If TypeOf f IsNot form_Options Then Return False
+                        OptionsShown = True
+                        Return _Close(f, DialogResult.Cancel)
+                    End Function)
+        CType(Member(Main, "rbtn_Start_Options"), DevComponents.DotNetBar.ButtonItem).RaiseClick()
+        Assert.True(OptionsShown)
+        Assert.True(Main.Enabled)
+    End Sub
+
+    <Fact>
     Public Sub ReportEditor_PreviewPrintsTheTemplateForEachContact()
         Dim f As New form_ReportEditor
         f.ContactKeys.AddRange({Ann.ID, Bob.ID})

@@ -11,6 +11,13 @@ Public Class control_Browser
     Private m_LearningFile As String = ""
     Private m_CurrentURL As String = ""
 
+    Public Sub New()
+        InitializeComponent()
+        ' Mono's engine-less (null) browser takes its engine on first use, and one still unused when another browser
+        ' closes gets none, so the Refresh that Mono calls when a dialog disables the window fails: used once here.
+        WebBrowser1.Stop()
+    End Sub
+
     ''' <summary>
     ''' Sets the address of the web help; True also shows it. Reads True while that page is the one shown.
     ''' </summary>

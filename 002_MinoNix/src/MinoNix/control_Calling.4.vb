@@ -147,6 +147,9 @@ Partial Public Class control_Calling
 
     Public Sub New()
         InitializeComponent()
+        ' Mono's engine-less (null) browser takes its engine on first use, and one still unused when another browser
+        ' closes gets none, so the Refresh that Mono calls when a dialog disables the window fails: used once here.
+        WebBrowser_Search.Stop()
     End Sub
 
     Private Sub Call_Timer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Call_Timer.Tick
