@@ -147,8 +147,7 @@ Partial Public Class control_Calling
 
     Public Sub New()
         InitializeComponent()
-        ' Mono's engine-less (null) browser takes its engine on first use, and one still unused when another browser
-        ' closes gets none, so the Refresh that Mono calls when a dialog disables the window fails: used once here.
+        ' Used once here for Mono's engine-less (null) browser (see control_Browser.New for why).
         WebBrowser_Search.Stop()
     End Sub
 
