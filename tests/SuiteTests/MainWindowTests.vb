@@ -131,6 +131,21 @@ Public Class MainWindowTests
         End Try
     End Sub
 
+    ''' <summary>Types the text as the window system delivers keys: to the control that holds the focus.</summary>
+    Private Shared Sub TypeKeys(ByVal Main As Control, ByVal Text As String)
+        Dim WndProc = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Dim All As New List(Of Control) From {Main}
+        Dim i As Integer = 0
+        While i < All.Count
+            All.AddRange(All(i).Controls.Cast(Of Control))
+            i += 1
+        End While
+        Dim Focused As Control = All.Single(Function(c) c.Focused)
+        For Each Ch As Char In Text
+            WndProc.Invoke(Focused, New Object() {Message.Create(Focused.Handle, &H102, New IntPtr(AscW(Ch)), New IntPtr(1))})
+        Next
+    End Sub
+
     <Fact>
     Public Sub CallingTabShowsTheCallingScreen()
         Dim Main As form_SalesOffice = ShowMainWindow()
@@ -140,7 +155,17 @@ Public Class MainWindowTests
                 If Item.Text = "Calling" Then Item.RaiseClick()
             Next
             Application.DoEvents()
-            Assert.True(Find(Of control_Calling)(Main, "Control_Calling1").Visible)
+            Dim Calling As control_Calling = Find(Of control_Calling)(Main, "Control_Calling1")
+            Assert.True(Calling.Visible)
+            ' Keys typed after a change of the ribbon tab do not reach the first-name box that the tab hides.
+            Dim First As Control = Find(Of Control)(Calling, "TextBox_First")
+            First.Focus()
+            TypeKeys(Main, "Ben1")
+            For Each Item As BaseItem In Ribbon.Items
+                If Item.Text = "Contacts" Then Item.RaiseClick()
+            Next
+            TypeKeys(Main, "2")
+            Assert.Equal("Ben1", First.Text)
             Assert.Empty(ScreenErrors)
         Finally
             Main.Dispose()

@@ -99,12 +99,15 @@ Namespace DevComponents.DotNetBar
 
         Friend Sub ShowSelectedPanel()
             If _selected IsNot Nothing AndAlso Not _items.Contains(_selected) Then _selected = Nothing
+            Dim focusHidden = Tabs().Any(Function(t) t IsNot _selected AndAlso t.Panel IsNot Nothing AndAlso t.Panel.ContainsFocus)
             For Each t In Tabs()
                 If t.Panel IsNot Nothing Then
                     If t.Panel.Parent Is Nothing Then Controls.Add(t.Panel)
                     t.Panel.Visible = (t Is _selected)
                 End If
             Next
+            ' As WinForms does on Windows, the focus leaves a hidden panel: for the shown panel's first control, else the ribbon.
+            If focusHidden AndAlso Not (_selected?.Panel IsNot Nothing AndAlso _selected.Panel.SelectNextControl(Nothing, True, True, True, False)) Then Focus()
         End Sub
 
         Protected Overrides Sub OnCreateControl()

@@ -214,10 +214,13 @@ Namespace DevComponents.DotNetBar
                     m_AutoSelected = m_Selected IsNot Nothing
                 End If
             End If
+            Dim focusHidden = m_Tabs.Any(Function(t) t IsNot m_Selected AndAlso t.AttachedControl IsNot Nothing AndAlso t.AttachedControl.ContainsFocus)
             For Each t In m_Tabs
                 If t.AttachedControl IsNot Nothing Then t.AttachedControl.Visible = (t Is m_Selected)
             Next
             If m_Selected IsNot Nothing AndAlso m_Selected.AttachedControl IsNot Nothing Then m_Selected.AttachedControl.BringToFront()
+            ' As WinForms does on Windows, the focus leaves a hidden page: for the shown page's first control, else this control.
+            If focusHidden AndAlso Not (m_Selected?.AttachedControl IsNot Nothing AndAlso m_Selected.AttachedControl.SelectNextControl(Nothing, True, True, True, False)) Then Focus()
         End Sub
 
         Friend Sub OnTabsChanged()

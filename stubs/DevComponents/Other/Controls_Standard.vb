@@ -37,6 +37,28 @@ Namespace DevComponents.DotNetBar.Controls
 
         Public Property WatermarkBehavior As eWatermarkBehavior
 
+        Public Property WatermarkColor As Color = SystemColors.GrayText
+
+        ''' <summary>After the box's own painting, draws the watermark while the box is empty and (HideOnFocus) not focused.</summary>
+        Protected Overrides Sub WndProc(ByRef m As Message)
+            MyBase.WndProc(m)
+            If m.Msg = &HF AndAlso WatermarkText <> "" AndAlso TextLength = 0 AndAlso Not (Focused AndAlso WatermarkBehavior = eWatermarkBehavior.HideOnFocus) Then
+                Using g = CreateGraphics()
+                    TextRenderer.DrawText(g, WatermarkText, Font, ClientRectangle, WatermarkColor, TextFormatFlags.TextBoxControl)
+                End Using
+            End If
+        End Sub
+
+        Protected Overrides Sub OnGotFocus(e As EventArgs)
+            MyBase.OnGotFocus(e)
+            Invalidate()
+        End Sub
+
+        Protected Overrides Sub OnLostFocus(e As EventArgs)
+            MyBase.OnLostFocus(e)
+            Invalidate()
+        End Sub
+
         Private Sub RaiseButtonCustomClick()
             RaiseEvent ButtonCustomClick(Me, EventArgs.Empty)
         End Sub
