@@ -55,7 +55,7 @@ Namespace DevComponents.DotNetBar
                 If value = _checked Then Return
                 _checked = value
                 FlatStyle = If(value, FlatStyle.Flat, FlatStyle.Standard)
-                BackColor = If(value, SystemColors.ControlLight, SystemColors.Control)
+                BackColor = If(value, SystemColors.ControlLight, Color.Empty)
                 UseVisualStyleBackColor = Not value
             End Set
         End Property
