@@ -84,6 +84,33 @@ Public Class DealsTests
     End Sub
 
     <Fact>
+    Public Sub AtTheMainWindowsOpeningSize_TheDealsTabsBarsFitAndTheCollapsedClipboardCopiesTheDeal()
+        common.g.Settings.PipelinePath = ""
+        Dim Main As New form_SalesOffice With {.WindowState = FormWindowState.Normal}
+        Main.Show()
+        Application.DoEvents()
+        Try
+            common.g.Storage.LogDisplay.Open(Path.Combine(Folder, "Activity.csv"))
+            CType(Main.Controls.Find("RibbonControl_Main", True)(0), DevComponents.DotNetBar.RibbonControl).Items.Cast(Of DevComponents.DotNetBar.BaseItem).Single(Function(t) t.Text = "Deals").RaiseClick()
+            Application.DoEvents()
+            Dim d = NewDeal("A", Today)
+            Current_Pipeline.Opportunities.Add(d.ID, d)
+            Dim s = CType(Main.Controls.Find("pipeline_Deals", True)(0), control_Pipeline_Display)
+            s.Display_Items()
+            s.SelectItems(New ArrayList From {d.ID})
+            ' The Deals bar (New, Change, Delete) does not overflow; the bars before it collapse so that it fits.
+            Dim DealsBar = Main.Controls.Find("RibbonBar_Deals", True)(0)
+            Assert.InRange(DealsBar.Right, 1, DealsBar.Parent.ClientSize.Width)
+            Dim Clipboard = CType(Main.Controls.Find("RibbonBar_Clipboard", True)(0).Controls.OfType(Of ToolStrip).Single(Function(t) t.Visible).Items(0), ToolStripDropDownItem)
+            Clipboard.ShowDropDown()
+            Clipboard.DropDownItems.Cast(Of ToolStripItem).Single(Function(i) i.Text = "Copy").PerformClick()
+            Assert.Equal(1, g.Clipboard.DealCount)
+        Finally
+            Main.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub DealWithoutName_IsRefusedAndNothingIsAdded()
         Dim s = Screen()
         s.Item_Add()

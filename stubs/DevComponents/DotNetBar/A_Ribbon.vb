@@ -20,6 +20,7 @@ Namespace DevComponents.DotNetBar
         Private ReadOnly _quickPanel As New ItemLayoutPanel()
         Private ReadOnly _tabsPanel As New ItemLayoutPanel()
         Private _selected As RibbonTabItem
+        Private _farRoom As Integer ' put left of the first Far item of the tab row, so that the row ends at the ribbon's right end
 
         Public Event SelectedRibbonTabChanged As EventHandler
 
@@ -34,6 +35,31 @@ Namespace DevComponents.DotNetBar
             Controls.Add(_strip)
             _quickPanel.Bind(_quickItems)
             _tabsPanel.Bind(_items)
+            AddHandler _strip.Layout, Sub(s, e) FitStrip()
+        End Sub
+
+        ''' <summary>As DotNetBar places them: the items from the first Far one on sit at the row's right end; a row that lacks
+        ''' room narrows its buttons from a WinForms button's 75 px to their text.</summary>
+        Private Sub FitStrip()
+            Dim buttons = _quickPanel.Controls.OfType(Of ItemButton)().Concat(_tabsPanel.Controls.OfType(Of ItemButton)()).Where(Function(b) b.AutoSize).ToList()
+            Dim narrow = _strip.PreferredSize.Width - _farRoom + buttons.Sum(Function(b) Math.Max(75, b.PreferredSize.Width) - b.Width) > _strip.ClientSize.Width
+            For Each b In buttons
+                If narrow Then
+                    b.MinimumSize = New Size(24, b.Height) ' keeps the height, and an image button the room of an icon
+                    b.AutoSizeMode = AutoSizeMode.GrowAndShrink
+                Else
+                    b.AutoSizeMode = AutoSizeMode.GrowOnly
+                    b.MinimumSize = Size.Empty
+                    b.Width = Math.Max(75, b.PreferredSize.Width)
+                End If
+            Next
+            Dim far = _items.FirstOrDefault(Function(it) it.Visible AndAlso it.ItemAlignment = eItemAlignment.Far)
+            If far Is Nothing Then Return
+            Dim room = Math.Max(0, _strip.ClientSize.Width - _strip.PreferredSize.Width + _farRoom)
+            If room = _farRoom Then Return
+            Dim v = far.View(), m = v.Margin
+            v.Margin = New Padding(m.Left - _farRoom + room, m.Top, m.Right, m.Bottom)
+            _farRoom = room
         End Sub
 
         ''' <summary>The tabs (and any other items of the tab row).</summary>
@@ -226,6 +252,20 @@ Namespace DevComponents.DotNetBar
                 Return _styleMouseOver
             End Get
         End Property
+
+        ''' <summary>Bars that do not fit collapse (those with AutoOverflowEnabled), the rightmost (the front one) first.</summary>
+        Protected Overrides Sub OnLayout(levent As LayoutEventArgs)
+            If Visible Then
+                Dim bars = Controls.OfType(Of RibbonBar)().Where(Function(b) b.Visible AndAlso (b.Dock = DockStyle.Left OrElse b.Dock = DockStyle.Right)).ToList()
+                Dim room = DisplayRectangle.Width - bars.Sum(Function(b) b.ExpandedWidth(b.Height))
+                For Each b In bars
+                    Dim saved = b.ExpandedWidth(b.Height) - b.CollapsedWidth()
+                    b.Collapsed = room < 0 AndAlso b.AutoOverflowEnabled AndAlso saved > 0
+                    If b.Collapsed Then room += saved
+                Next
+            End If
+            MyBase.OnLayout(levent)
+        End Sub
     End Class
 
     ''' <summary>A group of items on a ribbon panel, with its title below.</summary>
@@ -243,6 +283,9 @@ Namespace DevComponents.DotNetBar
         Private ReadOnly _titleStyleMouseOver As New ElementStyle()
         Private _orientation As eOrientation = eOrientation.Horizontal
         Private _givenWidth As Integer ' by the designer or the program; docked Left or Right, the bar only widens from it
+        Private ReadOnly _overflow As New ToolStrip() With {.Dock = DockStyle.Fill, .GripStyle = ToolStripGripStyle.Hidden, .RenderMode = ToolStripRenderMode.System, .CanOverflow = False, .Visible = False}
+        Private ReadOnly _overflowButton As New ToolStripDropDownButton()
+        Private _collapsed As Boolean
 
         ''' <summary>Raised by the small button at the right of the title.</summary>
         Public Event LaunchDialog As EventHandler
@@ -256,8 +299,13 @@ Namespace DevComponents.DotNetBar
             AddHandler _panel.Layout, Sub(s, e) FitWidth()
             _titleRow.Controls.Add(_title)
             _titleRow.Controls.Add(_launcher)
+            _overflow.Items.Add(_overflowButton)
+            _overflow.Font = Font
+            AddHandler _overflowButton.DropDownOpening, Sub(s, e) FillOverflow()
+            ItemMenus.KeepOpenForItems(_overflowButton.DropDown)
             Controls.Add(_panel)
             Controls.Add(_titleRow)
+            Controls.Add(_overflow)
             _panel.Bind(_items)
         End Sub
 
@@ -340,18 +388,58 @@ Namespace DevComponents.DotNetBar
             PerformLayout()
         End Sub
 
-        ''' <summary>Docked Left or Right: the width its items (in one row, or in columns of its height) and its title need, at least the width it was given.</summary>
+        ''' <summary>Docked Left or Right: the width its items (in one row, or in columns of its height) and its title need, at least the width it was given;
+        ''' collapsed, the width of its button.</summary>
         Public Overrides Function GetPreferredSize(proposedSize As Size) As Size
             If Dock <> DockStyle.Left AndAlso Dock <> DockStyle.Right Then Return Size
-            Dim h = If(proposedSize.Height > 0, proposedSize.Height, Height) - _titleRow.Height - Padding.Vertical
+            Return New Size(If(_collapsed, CollapsedWidth(), ExpandedWidth(proposedSize.Height)), Height)
+        End Function
+
+        Friend Function CollapsedWidth() As Integer
+            Return _overflowButton.GetPreferredSize(Size.Empty).Width + _overflowButton.Margin.Horizontal + _overflow.Padding.Horizontal + Padding.Horizontal
+        End Function
+
+        Friend Function ExpandedWidth(proposedHeight As Integer) As Integer
+            Dim h = If(proposedHeight > 0, proposedHeight, Height) - _titleRow.Height - Padding.Vertical
             Dim w = Math.Max(_givenWidth - Padding.Horizontal, Math.Max(_panel.GetPreferredSize(New Size(0, h)).Width, _title.PreferredWidth))
             ' A gallery wraps its items at the width it gets: widen until they are no taller than the bar (or than in one row).
             Dim rowHeight = Math.Max(h, _panel.GetPreferredSize(New Size(Integer.MaxValue, h)).Height)
             Do While _orientation = eOrientation.Horizontal AndAlso h > 0 AndAlso _panel.GetPreferredSize(New Size(w, h)).Height > rowHeight
                 w += 8
             Loop
-            Return New Size(w + Padding.Horizontal, Height)
+            Return w + Padding.Horizontal
         End Function
+
+        ''' <summary>With AutoOverflowEnabled, a bar that does not fit on its panel collapses into one button with its title,
+        ''' whose click drops its items down (as menu entries).</summary>
+        Friend Property Collapsed As Boolean
+            Get
+                Return _collapsed
+            End Get
+            Set(value As Boolean)
+                If value = _collapsed Then Return
+                _collapsed = value
+                _overflow.Visible = value
+                _panel.Visible = Not value
+                _titleRow.Visible = Not value
+                If value Then FillOverflow() : Return
+                ' The drop-down hosted some items' views (text boxes ...): the bar takes them back.
+                _overflowButton.DropDownItems.Clear()
+                TakeBackViews(_items, _panel)
+            End Set
+        End Property
+
+        Private Sub FillOverflow()
+            _overflowButton.DropDownItems.Clear()
+            ItemMenus.Fill(_overflowButton.DropDownItems, _items)
+        End Sub
+
+        Private Shared Sub TakeBackViews(items As SubItemsCollection, panel As ItemLayoutPanel)
+            If items.Any(Function(it) it.View().Parent IsNot panel) Then panel.Rebuild()
+            For Each c In items.OfType(Of ItemContainer)()
+                TakeBackViews(c.SubItems, DirectCast(c.View(), ItemLayoutPanel))
+            Next
+        End Sub
 
         ''' <summary>Has the panel dock its bars again when this bar's items or title need another width.</summary>
         Private Sub FitWidth()
@@ -363,9 +451,15 @@ Namespace DevComponents.DotNetBar
             MyBase.SetBoundsCore(x, y, width, height, specified)
         End Sub
 
+        Protected Overrides Sub OnFontChanged(e As EventArgs)
+            MyBase.OnFontChanged(e)
+            _overflow.Font = Font
+        End Sub
+
         Protected Overrides Sub OnTextChanged(e As EventArgs)
             MyBase.OnTextChanged(e)
             _title.Text = BaseItem.StripHtml(Text)
+            _overflowButton.Text = _title.Text
             FitWidth()
         End Sub
     End Class
