@@ -37,14 +37,12 @@ Namespace DevComponents.DotNetBar.Controls
 
         Public Property WatermarkBehavior As eWatermarkBehavior
 
-        Public Property WatermarkColor As Color = SystemColors.GrayText
-
-        ''' <summary>After the box's own painting, draws the watermark while the box is empty and (HideOnFocus) not focused.</summary>
+        ''' <summary>After the box's own painting, draws the watermark in grey while the box is empty and (HideOnFocus) not focused.</summary>
         Protected Overrides Sub WndProc(ByRef m As Message)
             MyBase.WndProc(m)
             If m.Msg = &HF AndAlso WatermarkText <> "" AndAlso TextLength = 0 AndAlso Not (Focused AndAlso WatermarkBehavior = eWatermarkBehavior.HideOnFocus) Then
                 Using g = CreateGraphics()
-                    TextRenderer.DrawText(g, WatermarkText, Font, ClientRectangle, WatermarkColor, TextFormatFlags.TextBoxControl)
+                    TextRenderer.DrawText(g, WatermarkText, Font, ClientRectangle, SystemColors.GrayText, TextFormatFlags.TextBoxControl)
                 End Using
             End If
         End Sub
