@@ -461,6 +461,16 @@ Public Class ContactsTests
     End Sub
 
     <Fact>
+    Public Sub PostCodeWithFourNoughtsIsKeptThroughSaveAndOpen()
+        Dim a = NewContact("Boris", "Kovac", "")
+        a.Data(cls_Contact.ContactField.AddressCity) = "Zagreb"
+        a.Data(cls_Contact.ContactField.AddressZipCode) = "10000"
+        Dim q As New cls_Pipeline
+        Assert.True(q.Load(SavedPipeline("postcode", a)))
+        Assert.Equal("10000", CType(q.ContactFind(a.ID), cls_Contact).Data(cls_Contact.ContactField.AddressZipCode))
+    End Sub
+
+    <Fact>
     Public Sub UpdatingWithoutChangesKeepsEveryField()
         Current_Pipeline = New cls_Pipeline
         Dim a = NewContact("Ann", "Lee", "ann@example.com")

@@ -760,7 +760,6 @@ Public Class cls_Contact
                 Else
                     If Index = 111 Then
                         Dim TheValue As String = Replace(myFields(Index), ".0000", "")
-                        TheValue = Replace(TheValue, "0000", "")
                         RetVal = TheValue
                     Else
                         If Index = 1 Then
@@ -893,7 +892,6 @@ Public Class cls_Contact
                 Else
                     If theIndex = 111 Then
                         Dim TheValue As String = Replace(myFields(theIndex), ".0000", "")
-                        TheValue = Replace(TheValue, "0000", "")
                         RetVal = TheValue
                     Else
                         RetVal = myFields(theIndex)
