@@ -52,6 +52,9 @@ namespace WPDynamic
       Box.HideSelection = false;
       Box.TextChanged += (s, e) => { if (!showing) { source = null; merged = null; } Events.OnChangeText(Number); };
       Box.Enter += (s, e) => Events.OnEnterEditor(Number);
+      // A click gives the editor the keyboard focus, as the engine's own editor does: under Mono, once a
+      // modal dialog has closed, a click on a RichTextBox no longer gives it the focus (a TextBox still takes it).
+      Box.MouseDown += (s, e) => Box.Focus();
       Box.SelectionChanged += (s, e) => UpdateGUI();
       Box.VisibleChanged += (s, e) => { if (Box.Visible) UpdateGUI(); };
     }

@@ -241,6 +241,25 @@ Public Class DocumentsTests
     End Sub
 
     <Fact>
+    Public Sub WordManager_DocumentClickedAfterADialogTakesTheKeys()
+        Dim Main As New form_SalesOffice
+        Main.Show()
+        Application.DoEvents()
+        CType(Member(Main, "rbtn_Deals_Letter"), DevComponents.DotNetBar.ButtonItem).RaiseClick()
+        Dim w = Application.OpenForms.OfType(Of form_WordManager).Single()
+        Answers.Add(Function(f) TypeOf f Is form_Options AndAlso _Close(f, DialogResult.OK))
+        CType(Member(w, "rbtn_File_Options"), DevComponents.DotNetBar.ButtonItem).RaiseClick()
+        ' The mouse's press and release in the document, and then keys, as the window system delivers them.
+        Dim Document As Control = Editor(w).Controls(0)
+        Dim WndProc = GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance)
+        For Each Msg In {&H201, &H202}
+            WndProc.Invoke(Document, New Object() {Message.Create(Document.Handle, Msg, New IntPtr(&H202 - Msg), New IntPtr(&H50005))})
+        Next
+        GetType(MainWindowTests).GetMethod("TypeKeys", BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, New Object() {w, "typed after"})
+        Assert.Equal("typed after", Editor(w).Memo.Text)
+    End Sub
+
+    <Fact>
     Public Sub ReportEditor_PreviewPrintsTheTemplateForEachContact()
         Dim f As New form_ReportEditor
         f.ContactKeys.AddRange({Ann.ID, Bob.ID})
