@@ -255,7 +255,7 @@ Public Class DocumentsTests
         For Each Msg In {&H201, &H202}
             WndProc.Invoke(Document, New Object() {Message.Create(Document.Handle, Msg, New IntPtr(&H202 - Msg), New IntPtr(&H50005))})
         Next
-        GetType(MainWindowTests).GetMethod("TypeKeys", BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, New Object() {w, "typed after"})
+        MainWindowTests.TypeKeys(w, "typed after")
         Assert.Equal("typed after", Editor(w).Memo.Text)
     End Sub
 

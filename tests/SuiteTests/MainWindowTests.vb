@@ -132,7 +132,7 @@ Public Class MainWindowTests
     End Sub
 
     ''' <summary>Types the text as the window system delivers keys: to the control that holds the focus.</summary>
-    Private Shared Sub TypeKeys(ByVal Main As Control, ByVal Text As String)
+    Friend Shared Sub TypeKeys(ByVal Main As Control, ByVal Text As String)
         Dim WndProc = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         Dim All As New List(Of Control) From {Main}
         Dim i As Integer = 0
