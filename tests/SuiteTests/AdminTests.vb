@@ -170,6 +170,30 @@ Public Class AdminTests
         Assert.True(Main.IsDisposed)
     End Sub
 
+    ''' <summary>The Campaign page's Call Result panels (Anchor None) are where they were after three returns from Template.</summary>
+    <Fact>
+    Public Sub CampaignResultPanelsStayPutOnReturnsToTheCampaignPage()
+        Dim Main As New form_SalesOfficeAdministrator
+        Dim Manager = Part(Of control_CampaignManager)(Main, "Control_CampaignManager1")
+        Dim Panels = {"GroupPanel1", "GroupPanel2", "GroupPanel3", "GroupPanel4"}.Select(Function(n) Part(Of Control)(Manager, n)).ToArray
+        Dim First As Point() = Nothing
+        Dim Last As Point() = Nothing
+        WithDialogs(Sub() Main.Show(),
+                    Function(f)
+                        If TypeOf f Is form_SOA_License_Registration Then
+                            Click(Main, "RibbonTabItem_Campaign_Click")
+                            First = Panels.Select(Function(p) p.Location).ToArray
+                            For i As Integer = 1 To 3
+                                Click(Main, "RibbonTabItem_Template_Click")
+                                Click(Main, "RibbonTabItem_Campaign_Click")
+                            Next
+                            Last = Panels.Select(Function(p) p.Location).ToArray
+                        End If
+                        Return DialogResult.Cancel
+                    End Function)
+        Assert.Equal(First, Last)
+    End Sub
+
     ''' <summary>The licence dialog refuses an empty and a malformed key and keeps the program unlicensed.</summary>
     <Fact>
     Public Sub LicenceDialogRefusesEmptyAndMalformedKeys()

@@ -75,12 +75,53 @@ Namespace DevComponents.DotNetBar
         Private m_ExpandedSize As Integer = -1
         Private m_ExpandButtonVisible As Boolean = True
         Private m_CollapseDirection As eCollapseDirection = eCollapseDirection.BottomToTop
+        Private ReadOnly m_Title As TitleBar
 
         Public Event ExpandedChanged(sender As Object, e As ExpandedChangeEventArgs)
 
         Public Sub New()
             MyBase.New()
             SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer, True)
+            m_Title = New TitleBar(Me)
+            Controls.Add(m_Title)
+        End Sub
+
+        ''' <summary>
+        ''' The title is a child docked at the top, not a band cut off the DisplayRectangle: Mono centres Anchor None
+        ''' children as if the DisplayRectangle began at 0 but measures their gap from its bottom, so a title band
+        ''' moved them up by half its height each time the panel was shown again.
+        ''' </summary>
+        Private Class TitleBar
+            Inherits Control
+
+            Private ReadOnly m_Owner As ExpandablePanel
+
+            Public Sub New(owner As ExpandablePanel)
+                m_Owner = owner
+                SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer, True)
+                SetStyle(ControlStyles.Selectable, False)
+                Dock = DockStyle.Top
+            End Sub
+
+            ''' <summary>Stays TitleHeight high (the form's scaling does not grow it).</summary>
+            Protected Overrides Sub SetBoundsCore(x As Integer, y As Integer, width As Integer, height As Integer, specified As BoundsSpecified)
+                MyBase.SetBoundsCore(x, y, width, m_Owner.m_TitleHeight, specified)
+            End Sub
+
+            Protected Overrides Sub OnPaint(e As PaintEventArgs)
+                m_Owner.PaintTitle(e.Graphics)
+            End Sub
+
+            Protected Overrides Sub OnMouseClick(e As MouseEventArgs)
+                MyBase.OnMouseClick(e)
+                m_Owner.TitleClick(e)
+            End Sub
+        End Class
+
+        ''' <summary>Keeps the title last among the children, so that it docks first, at the very top.</summary>
+        Protected Overrides Sub OnControlAdded(e As ControlEventArgs)
+            MyBase.OnControlAdded(e)
+            If e.Control IsNot m_Title Then m_Title.SendToBack()
         End Sub
 
         Public Property CanvasColor As Color = SystemColors.Control
@@ -111,7 +152,7 @@ Namespace DevComponents.DotNetBar
             End Get
             Set(value As String)
                 m_TitleText = If(value, "")
-                Invalidate(TitleRect)
+                m_Title.Invalidate()
             End Set
         End Property
 
@@ -121,6 +162,7 @@ Namespace DevComponents.DotNetBar
             End Get
             Set(value As Integer)
                 m_TitleHeight = Math.Max(0, value)
+                m_Title.Height = m_TitleHeight
                 If Not m_Expanded Then ApplyCollapsedSize()
                 PerformLayout()
                 Invalidate()
@@ -133,7 +175,7 @@ Namespace DevComponents.DotNetBar
             End Get
             Set(value As Boolean)
                 m_ExpandButtonVisible = value
-                Invalidate(TitleRect)
+                m_Title.Invalidate()
             End Set
         End Property
 
@@ -169,7 +211,7 @@ Namespace DevComponents.DotNetBar
                 Else
                     ApplyCollapsedSize()
                 End If
-                Invalidate()
+                Invalidate(True)
                 RaiseEvent ExpandedChanged(Me, New ExpandedChangeEventArgs())
             End Set
         End Property
@@ -204,33 +246,24 @@ Namespace DevComponents.DotNetBar
             End Get
         End Property
 
-        Public Overrides ReadOnly Property DisplayRectangle As Rectangle
-            Get
-                Dim r = MyBase.DisplayRectangle
-                Return New Rectangle(r.Left, r.Top + m_TitleHeight, r.Width, Math.Max(0, r.Height - m_TitleHeight))
-            End Get
-        End Property
-
-        Protected Overrides Sub OnPaint(e As PaintEventArgs)
-            MyBase.OnPaint(e)
+        Private Sub PaintTitle(g As Graphics)
             Dim t = TitleRect
             If t.Height <= 0 Then Return
             Dim back = If(m_TitleStyle.BackColor1.Color.IsEmpty, SystemColors.ControlLight, m_TitleStyle.BackColor1.Color)
             Using b As New SolidBrush(back)
-                e.Graphics.FillRectangle(b, t)
+                g.FillRectangle(b, t)
             End Using
             Dim fore = If(m_TitleStyle.ForeColor.Color.IsEmpty, SystemColors.ControlText, m_TitleStyle.ForeColor.Color)
             Dim textRect = New Rectangle(t.Left + 4 + m_TitleStyle.MarginLeft, t.Top, t.Width - 8 - If(m_ExpandButtonVisible, m_TitleHeight, 0), t.Height)
-            TextRenderer.DrawText(e.Graphics, BaseItem.StripHtml(m_TitleText), If(m_TitleStyle.Font, Font), textRect, fore,
+            TextRenderer.DrawText(g, BaseItem.StripHtml(m_TitleText), If(m_TitleStyle.Font, Font), textRect, fore,
                                   TextFormatFlags.VerticalCenter Or TextFormatFlags.Left Or TextFormatFlags.EndEllipsis Or TextFormatFlags.SingleLine)
             If m_ExpandButtonVisible Then
-                TextRenderer.DrawText(e.Graphics, If(m_Expanded, "▲", "▼"), Font, ButtonRect, fore,
+                TextRenderer.DrawText(g, If(m_Expanded, "▲", "▼"), Font, ButtonRect, fore,
                                       TextFormatFlags.VerticalCenter Or TextFormatFlags.HorizontalCenter)
             End If
         End Sub
 
-        Protected Overrides Sub OnMouseClick(e As MouseEventArgs)
-            MyBase.OnMouseClick(e)
+        Private Sub TitleClick(e As MouseEventArgs)
             If e.Button <> MouseButtons.Left OrElse Not TitleRect.Contains(e.Location) Then Return
             If ExpandOnTitleClick OrElse (m_ExpandButtonVisible AndAlso ButtonRect.Contains(e.Location)) Then Expanded = Not m_Expanded
         End Sub
