@@ -104,6 +104,25 @@ Public Class TemplateTests
         Assert.True(Desktop.F.Rows.Count > 0)
     End Sub
 
+    ''' <summary>At the main window's opening size the Computer bar is collapsed; Open in its drop-down opens a file, as Open does in the bar.</summary>
+    <Fact>
+    Public Sub CollapsedComputerBarsOpenOpensAFile()
+        Dim Main As New form_SalesOfficeAdministrator
+        Dim Ribbon = Part(Of DevComponents.DotNetBar.RibbonControl)(Main, "RibbonControl1")
+        Host.ClientSize = Main.ClientSize
+        Host.Controls.Add(Ribbon)
+        Dim Merge = Part(Of DevComponents.DotNetBar.RibbonBarMergeContainer)(Tm, "RibbonBarMergeContainer_TemplateEditor")
+        Merge.MergeIntoRibbonTabItemName = Part(Of DevComponents.DotNetBar.RibbonTabItem)(Main, "RibbonTabItem_Template").Name
+        Merge.MergeRibbonBars(Ribbon)
+        Application.DoEvents()
+        Dim Computer = CType(Part(Of Control)(Tm, "RibbonBar1").Controls.OfType(Of ToolStrip).Single(Function(t) t.Visible).Items(0), ToolStripDropDownItem)
+        Computer.ShowDropDown()
+        Tm.IsDirty = False
+        Dim Seen = WithDialogs(Sub() Computer.DropDownItems.Cast(Of ToolStripItem).Single(Function(i) i.Text = "Open").PerformClick(), Function(f) DialogResult.Cancel)
+        Assert.Contains(Seen, Function(f) f.Text = "Open")
+        Main.Dispose()
+    End Sub
+
     ''' <summary>A field with e-mail validation refuses a value that is no e-mail address.</summary>
     <Fact>
     Public Sub EmailFieldRefusesAValueThatIsNoAddress()

@@ -450,6 +450,7 @@ Namespace DevComponents.DotNetBar
     ''' <summary>A text box (with optional caption) in a bar or menu.</summary>
     Public Class TextBoxItem
         Inherits BaseItem
+        Implements IMessageFilter
 
         Private ReadOnly _textBox As New System.Windows.Forms.TextBox() With {.Width = 64}
         Private ReadOnly _caption As New Label() With {.AutoSize = True, .Margin = New Padding(3, 6, 0, 0), .Visible = False}
@@ -572,6 +573,19 @@ Namespace DevComponents.DotNetBar
             _caption.Text = StripHtml(_captionText)
             _caption.Visible = _captionText.Length > 0
         End Sub
+
+        ''' <summary>Lent to a drop-down, the item takes the box's key releases from the message loop: Mono hands none to a box in an open drop-down.</summary>
+        Friend Overrides Function CreateMenuItem() As ToolStripItem
+            Application.RemoveMessageFilter(Me)
+            Application.AddMessageFilter(Me)
+            Return MyBase.CreateMenuItem()
+        End Function
+
+        Private Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
+            If m.Msg <> &H101 OrElse Not _textBox.IsHandleCreated OrElse m.HWnd <> _textBox.Handle OrElse Not TypeOf View().Parent Is ToolStripDropDown Then Return False
+            RaiseEvent KeyUp(Me, New KeyEventArgs(CType(m.WParam.ToInt32(), Keys) Or Control.ModifierKeys))
+            Return True
+        End Function
     End Class
 
     ''' <summary>A combo box (with optional caption) in a bar or menu.</summary>

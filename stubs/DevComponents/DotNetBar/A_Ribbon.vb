@@ -435,6 +435,17 @@ Namespace DevComponents.DotNetBar
         Private Sub FillOverflow()
             _overflowButton.DropDownItems.Clear()
             ItemMenus.Fill(_overflowButton.DropDownItems, _items)
+            For Each entry As ToolStripItem In _overflowButton.DropDownItems
+                ' Mono places a lent view before it moves it into the drop-down: left on its panel, that panel would put it back in its old place.
+                If TypeOf entry Is ToolStripControlHost Then DirectCast(entry, ToolStripControlHost).Control.Parent = Nothing
+                ' A button with sub-items does what it does in the bar: a click runs it, its sub-items stay in its sub-menu.
+                Dim b = TryCast(entry.Tag, ButtonItem)
+                If b Is Nothing OrElse b.SubItems.Count = 0 Then Continue For
+                AddHandler entry.Click, Sub(s, e)
+                                            _overflowButton.HideDropDown()
+                                            b.DoClick()
+                                        End Sub
+            Next
         End Sub
 
         Private Shared Sub TakeBackViews(items As SubItemsCollection, panel As ItemLayoutPanel)
