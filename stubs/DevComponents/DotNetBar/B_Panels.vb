@@ -103,9 +103,9 @@ Namespace DevComponents.DotNetBar
                 Dock = DockStyle.Top
             End Sub
 
-            ''' <summary>Stays TitleHeight high (the form's scaling does not grow it).</summary>
+            ''' <summary>Spans the panel's top, over its Padding, and stays TitleHeight high (the form's scaling does not grow it).</summary>
             Protected Overrides Sub SetBoundsCore(x As Integer, y As Integer, width As Integer, height As Integer, specified As BoundsSpecified)
-                MyBase.SetBoundsCore(x, y, width, m_Owner.m_TitleHeight, specified)
+                MyBase.SetBoundsCore(0, 0, m_Owner.ClientSize.Width, m_Owner.m_TitleHeight, specified)
             End Sub
 
             Protected Overrides Sub OnPaint(e As PaintEventArgs)
