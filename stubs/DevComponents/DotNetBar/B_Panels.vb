@@ -81,7 +81,6 @@ Namespace DevComponents.DotNetBar
 
         Public Sub New()
             MyBase.New()
-            SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer, True)
             m_Title = New TitleBar(Me)
             Controls.Add(m_Title)
         End Sub
@@ -211,7 +210,7 @@ Namespace DevComponents.DotNetBar
                 Else
                     ApplyCollapsedSize()
                 End If
-                Invalidate(True)
+                m_Title.Invalidate()
                 RaiseEvent ExpandedChanged(Me, New ExpandedChangeEventArgs())
             End Set
         End Property
