@@ -149,6 +149,11 @@ Public Class AdminTests
     Public Sub New(ByVal Cloud As CloudStandIn)
         TempRoot()
         Cloud.PointClients()
+        ' The runner calls these tests on its own threads. Under Mono, a WCF call from a thread with a WinForms
+        ' context could wait out its timeout (seen after the Template tests had made forms on another thread, on
+        ' one or two slow cores): the tests' thread keeps no WinForms context.
+        WindowsFormsSynchronizationContext.AutoInstall = False
+        Threading.SynchronizationContext.SetSynchronizationContext(Nothing)
     End Sub
 
     ''' <summary>The start: the main window merges its managers' bars, then the licence gate stops it; Cancel closes it.</summary>
