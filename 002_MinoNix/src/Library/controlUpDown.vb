@@ -20,7 +20,6 @@ Public Class controlUpDown
         m_Label.Dock = DockStyle.Left
         m_Label.TextAlign = ContentAlignment.MiddleLeft
         m_UpDown.Dock = DockStyle.Fill
-        m_UpDown.TextAlign = HorizontalAlignment.Right
         Me.Controls.Add(m_UpDown)
         Me.Controls.Add(m_Label)
         _SetIncrement()
