@@ -117,10 +117,14 @@ Namespace DevComponents.DotNetBar
             End Sub
         End Class
 
-        ''' <summary>Keeps the title last among the children, so that it docks first, at the very top.</summary>
+        ''' <summary>
+        ''' Keeps the title last among the children, so that it docks first, at the very top. A panel collapsed to its height
+        ''' is all title: there the title is first (ApplyCollapsedSize), drawn over the children that anchoring moves onto it;
+        ''' collapsed to its width, the panel keeps its docked children below the title.
+        ''' </summary>
         Protected Overrides Sub OnControlAdded(e As ControlEventArgs)
             MyBase.OnControlAdded(e)
-            If e.Control IsNot m_Title Then m_Title.SendToBack()
+            If e.Control IsNot m_Title AndAlso (m_Expanded OrElse CollapsesWidth) Then m_Title.SendToBack()
         End Sub
 
         Public Property CanvasColor As Color = SystemColors.Control
@@ -204,6 +208,7 @@ Namespace DevComponents.DotNetBar
                 If Not value Then m_ExpandedSize = If(CollapsesWidth, Width, Height)
                 m_Expanded = value
                 If value Then
+                    m_Title.SendToBack()
                     If m_ExpandedSize >= 0 Then
                         If CollapsesWidth Then Width = m_ExpandedSize Else Height = m_ExpandedSize
                     End If
@@ -216,7 +221,7 @@ Namespace DevComponents.DotNetBar
         End Property
 
         Private Sub ApplyCollapsedSize()
-            If CollapsesWidth Then Width = m_TitleHeight Else Height = m_TitleHeight
+            If CollapsesWidth Then Width = m_TitleHeight Else m_Title.BringToFront() : Height = m_TitleHeight
         End Sub
 
         ''' <summary>While collapsed, a size asked for is kept for the next expand and the panel stays at its title's size.</summary>
