@@ -38,6 +38,33 @@ Public Class MainWindowTests
         Assert.Contains("Could not open", Text)
     End Sub
 
+    <Fact>
+    Public Sub LogRegroupsOnEachColumnClickAndLaysOutAfterwards()
+        ' As the program does (My.Application); Mono's ListView lays out groups only with visual styles.
+        Application.EnableVisualStyles()
+        Dim Log As New control_Log With {.Dock = DockStyle.Fill}
+        For i As Integer = 1 To 6
+            Log.Add(New cls_LogRecord(If(i Mod 2 = 0, "Edit Contact", "New Deal"), "ID" & i, "Contact", "Name " & i, Now, "", ""), False)
+        Next
+        Using Host As New Form With {.Size = New Size(900, 400)}
+            Host.Controls.Add(Log)
+            Host.Show()
+            Application.DoEvents()
+            Dim List As ListView = Find(Of ListView)(Log, "ListViewEx1")
+            Dim ColumnClick = GetType(ListView).GetMethod("OnColumnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            ' Email twice, then Type, as the header raises its clicks; then a resize lays the list out.
+            For Each Column As Integer In {11, 11, 0}
+                ColumnClick.Invoke(List, {New ColumnClickEventArgs(Column)})
+                Application.DoEvents()
+            Next
+            Host.Width -= 100
+            Application.DoEvents()
+            For Each Item As ListViewItem In List.Items
+                Assert.Equal(Item.Text, Item.Group.Header)
+            Next
+        End Using
+    End Sub
+
     Private Shared Function Find(Of T As Class)(ByVal Main As Control, ByVal Name As String) As T
         Return TryCast(Main.Controls.Find(Name, True)(0), T)
     End Function

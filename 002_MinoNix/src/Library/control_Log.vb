@@ -126,6 +126,9 @@ Public Class control_Log
 #End Region
 
     Private Sub SetGroups(ByVal column As Integer)
+        ' No layout until every item has its new group: Mono's ListView cannot lay out items whose
+        ' group was cleared.
+        ListViewEx1.BeginUpdate()
         ' Before anything else, clear all the groups.
         ListViewEx1.Groups.Clear()
         ' Build the groups table
@@ -161,6 +164,7 @@ Public Class control_Log
             ' Keeps the value from passing Maximum.
             If ProgressBarItem1.Value < ProgressBarItem1.Maximum Then ProgressBarItem1.Value += 1
         Next
+        ListViewEx1.EndUpdate()
 
         ProgressBarItem1.Value = ProgressBarItem1.Maximum
 
