@@ -104,10 +104,8 @@ Public Class TemplateTests
         Assert.True(Desktop.F.Rows.Count > 0)
     End Sub
 
-    ''' <summary>At the main window's opening size the Computer bar is collapsed; Open in its drop-down opens a file, as Open does in the bar.</summary>
-    <Fact>
-    Public Sub CollapsedComputerBarsOpenOpensAFile()
-        Dim Main As New form_SalesOfficeAdministrator
+    ''' <summary>The main window's ribbon at that window's size, with the template bars joined as Load joins them: the drop-down button of a collapsed bar.</summary>
+    Private Function CollapsedBar(ByVal Main As form_SalesOfficeAdministrator, ByVal Bar As String) As ToolStripDropDownItem
         Dim Ribbon = Part(Of DevComponents.DotNetBar.RibbonControl)(Main, "RibbonControl1")
         Host.ClientSize = Main.ClientSize
         Host.Controls.Add(Ribbon)
@@ -115,11 +113,33 @@ Public Class TemplateTests
         Merge.MergeIntoRibbonTabItemName = Part(Of DevComponents.DotNetBar.RibbonTabItem)(Main, "RibbonTabItem_Template").Name
         Merge.MergeRibbonBars(Ribbon)
         Application.DoEvents()
-        Dim Computer = CType(Part(Of Control)(Tm, "RibbonBar1").Controls.OfType(Of ToolStrip).Single(Function(t) t.Visible).Items(0), ToolStripDropDownItem)
+        Return CType(Part(Of Control)(Tm, Bar).Controls.OfType(Of ToolStrip).Single(Function(t) t.Visible).Items(0), ToolStripDropDownItem)
+    End Function
+
+    ''' <summary>At the main window's opening size the Computer bar is collapsed; Open in its drop-down opens a file, as Open does in the bar.</summary>
+    <Fact>
+    Public Sub CollapsedComputerBarsOpenOpensAFile()
+        Dim Main As New form_SalesOfficeAdministrator
+        Dim Computer = CollapsedBar(Main, "RibbonBar1")
         Computer.ShowDropDown()
         Tm.IsDirty = False
         Dim Seen = WithDialogs(Sub() Computer.DropDownItems.Cast(Of ToolStripItem).Single(Function(i) i.Text = "Open").PerformClick(), Function(f) DialogResult.Cancel)
         Assert.Contains(Seen, Function(f) f.Text = "Open")
+        Main.Dispose()
+    End Sub
+
+    ''' <summary>At 800 px the Template Properties bar is collapsed: its drop-down opened a second time still shows its Name box.</summary>
+    <Fact>
+    Public Sub CollapsedBarsTextBoxShowsAgainOnTheNextOpening()
+        Dim Main As New form_SalesOfficeAdministrator With {.ClientSize = New Size(800, 588)}
+        Dim Properties = CollapsedBar(Main, "RibbonBar3")
+        Dim Name = Part(Of DevComponents.DotNetBar.TextBoxItem)(Tm, "txt_TemplateName").TextBox
+        Properties.ShowDropDown()
+        Properties.HideDropDown()
+        Properties.ShowDropDown()
+        Dim Shown = Properties.DropDown.Contains(Name) AndAlso Name.Visible
+        Properties.HideDropDown()
+        Assert.True(Shown)
         Main.Dispose()
     End Sub
 
