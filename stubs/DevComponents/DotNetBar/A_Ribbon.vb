@@ -438,7 +438,7 @@ Namespace DevComponents.DotNetBar
             For Each entry As ToolStripItem In _overflowButton.DropDownItems
                 ' Mono places a lent view before it moves it into the drop-down: left on its panel, that panel would put it back in its old place.
                 ' Once the drop-down has been laid out, Mono puts the view into it as its entry is added: there it stays.
-                If TypeOf entry Is ToolStripControlHost AndAlso TypeOf DirectCast(entry, ToolStripControlHost).Control.Parent Is ItemLayoutPanel Then DirectCast(entry, ToolStripControlHost).Control.Parent = Nothing
+                If TypeOf TryCast(entry, ToolStripControlHost)?.Control.Parent Is ItemLayoutPanel Then DirectCast(entry, ToolStripControlHost).Control.Parent = Nothing
                 ' A button with sub-items does what it does in the bar: a click runs it, its sub-items stay in its sub-menu.
                 Dim b = TryCast(entry.Tag, ButtonItem)
                 If b Is Nothing OrElse b.SubItems.Count = 0 Then Continue For
