@@ -176,7 +176,7 @@ namespace WPDynamic
       {
         ThisWPDLLInt.eOnReportState(ThisWPDLLInt, Name, State, Band, ref Abort);
       }
-      else Abort = true;
+      else Abort = false;
       // The band is released after the handler returns, so it is valid only during the call.
       Marshal.ReleaseComObject(Band);
     }
