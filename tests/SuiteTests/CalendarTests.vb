@@ -68,7 +68,7 @@ Public Class CalendarTests
         CType(Owner.Controls.Find(ButtonName, True)(0), Button).PerformClick()
     End Sub
 
-    ' Job 43: appointments are stored and found again after a restart.
+    ' Appointments are stored and found again after a restart.
     <Fact>
     Public Sub AppointmentIsFoundAgainAfterTheStoreIsReloaded()
         Dim A As cls_Appointment = NewAppointment("Quarterly review", New Date(2031, 3, 4, 9, 30, 0))
@@ -90,7 +90,7 @@ Public Class CalendarTests
         Assert.Equal(cls_Shared.Calendars_Supported.Desktop, Found.Storage)
     End Sub
 
-    ' Job 40: a changed appointment is stored changed; a deleted one is gone.
+    ' A changed appointment is stored changed; a deleted one is gone.
     <Fact>
     Public Sub ChangedAppointmentIsStoredAndDeletedOneIsGone()
         Dim Keep As cls_Appointment = NewAppointment("Keep", New Date(2031, 1, 1, 10, 0, 0))
@@ -121,7 +121,7 @@ Public Class CalendarTests
         Assert.Equal(0, Reloaded().Count)
     End Sub
 
-    ' Jobs 21 and 39: in the calendar, "New" for selected contacts opens the editor; OK stores the
+    ' In the calendar, "New" for selected contacts opens the editor; OK stores the
     ' appointment linked to the contact, puts it on the calendar and journals it on the contact.
     <Fact>
     Public Sub NewAppointmentInTheCalendarIsLinkedToTheContact()
@@ -145,7 +145,7 @@ Public Class CalendarTests
         Host.Close()
     End Sub
 
-    ' Job 40 in the calendar: Change opens the editor on the stored appointment and OK stores the change.
+    ' In the calendar, Change opens the editor on the stored appointment and OK stores the change.
     <Fact>
     Public Sub ChangeInTheCalendarIsStored()
         Dim A As cls_Appointment = NewAppointment("Call back", New Date(2031, 2, 2, 11, 0, 0))
@@ -165,7 +165,7 @@ Public Class CalendarTests
         Host.Close()
     End Sub
 
-    ' Job 41: the view buttons set the number of days shown; Next moves to the first of next month.
+    ' The view buttons set the number of days shown; Next moves to the first of next month.
     <Fact>
     Public Sub ViewButtonsSwitchTheCalendarView()
         Dim Host As New Form
@@ -184,7 +184,7 @@ Public Class CalendarTests
         Host.Close()
     End Sub
 
-    ' Job 42: printing draws the calendar onto the page (what the print preview shows).
+    ' Printing draws the calendar onto the page (what the print preview shows).
     <Fact>
     Public Sub PrintDrawsTheCalendarPage()
         Dim Host As New Form
@@ -209,7 +209,7 @@ Public Class CalendarTests
         Host.Close()
     End Sub
 
-    ' Job 22: a task for contacts is stored as a task linked to them, and NewTask gives its ID.
+    ' A task for contacts is stored as a task linked to them, and NewTask gives its ID.
     <Fact>
     Public Sub TaskForContactsIsStored()
         Dim Contact As cls_Contact = NewContact("Jones")
@@ -229,7 +229,7 @@ Public Class CalendarTests
         Assert.True(Stored.Links.Contains(Contact.ID))
     End Sub
 
-    ' Job 44: the reminders list shows only what is due, soonest first, and the form counts them.
+    ' The reminders list shows only what is due, soonest first, and the form counts them.
     <Fact>
     Public Sub DueRemindersAreListedInOrder()
         Dim AsOf As New Date(2031, 6, 10, 12, 0, 0)

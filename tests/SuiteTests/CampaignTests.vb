@@ -100,7 +100,7 @@ Public Class CampaignTests
         Return C
     End Function
 
-    ' Jobs 99-100: a campaign saved to its file and opened again keeps its scripts and results.
+    ' A campaign saved to its file and opened again keeps its scripts and results.
     <Fact>
     Public Sub SavedCampaignReopensWithItsScriptsAndResults()
         Dim C As New cls_Campaign
@@ -159,7 +159,7 @@ Public Class CampaignTests
         Assert.False(C.SaveToFile(""))
     End Sub
 
-    ' Job 101: install the campaign on this computer; the programs load the installed one.
+    ' Install the campaign on this computer; the programs load the installed one.
     <Fact>
     Public Sub InstalledCampaignIsTheOneLoadInstalledReads()
         Dim Fresh As New cls_Campaign
@@ -180,7 +180,7 @@ Public Class CampaignTests
         Assert.Equal("", Loaded.PathName)
     End Sub
 
-    ' Job 50: the three scripts, personalised with the contact's fields and named by the campaign.
+    ' The three scripts, personalised with the contact's fields and named by the campaign.
     <Fact>
     Public Sub CallingScreenShowsTheScriptsPersonalisedWithTheContactsFields()
         Dim FirstLabel As String = g.Contact_Template.Label(PC.First)
@@ -203,7 +203,7 @@ Public Class CampaignTests
         Assert.Equal("Voicemail", Panel2.Controls.Find("lbl_Title", True)(0).Text)
     End Sub
 
-    ' Job 48: applying a call result sets the contact's field and rating and writes the activity log.
+    ' Applying a call result sets the contact's field and rating and writes the activity log.
     <Fact>
     Public Sub ApplyingACallResultSetsTheContactsFieldAndWritesTheLog()
         AddResult(common.Current_Campaign, Result("Call back"))
@@ -224,7 +224,7 @@ Public Class CampaignTests
         Assert.Contains("Contact call results", File.ReadAllText(LogFile))
     End Sub
 
-    ' Job 52: a Skype call link is formed from the number and handed on to open.
+    ' A Skype call link is formed from the number and handed on to open.
     <Fact>
     Public Sub SkypeCallLinkIsFormedFromThePhoneNumber()
         Dim Screen As control_Calling = Hosted(New control_Calling)
@@ -240,7 +240,7 @@ Public Class CampaignTests
         Assert.Single(Opened)
     End Sub
 
-    ' Job 49: the Results Wizard edits the campaign's call results and installs them on Finish.
+    ' The Results Wizard edits the campaign's call results and installs them on Finish.
     <Fact>
     Public Sub ResultsWizardSavesANewResultIntoTheCampaignAndInstallsIt()
         Dim Wizard As New form_ResultsWizard
@@ -279,7 +279,7 @@ Public Class CampaignTests
         Assert.True(Browser.Help("www.minonix.com/userguides/index"))
     End Sub
 
-    ' Jobs 98-100, 103: the administrator's Campaign tab: new campaign, scripts, save as, open.
+    ' The administrator's Campaign tab: new campaign, scripts, save as, open.
     <Fact>
     Public Sub AdministratorSavesANewCampaignAsAFileAndOpensItAgain()
         Dim Manager As SalesOfficeAdministrator.control_CampaignManager = Hosted(New SalesOfficeAdministrator.control_CampaignManager)
@@ -331,7 +331,7 @@ Public Class CampaignTests
         Assert.Equal(Enumerable.Range(1, 300).Count(Function(i) g.Contact_Template.Label(i).Length > 0), Fields.Count)
     End Sub
 
-    ' Job 104: define a call result in the administrator; it goes into the campaign's results.
+    ' Define a call result in the administrator; it goes into the campaign's results.
     <Fact>
     Public Sub AdministratorDefinesACallResultThatTheCampaignKeeps()
         Dim Manager As SalesOfficeAdministrator.control_CampaignManager = Hosted(New SalesOfficeAdministrator.control_CampaignManager)
@@ -353,7 +353,7 @@ Public Class CampaignTests
         Return Owner.GetType.GetMethod(Name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Owner, Args)
     End Function
 
-    ' Job 45: time a call and write its length into the contact's journal.
+    ' Time a call and write its length into the contact's journal.
     <Fact>
     Public Sub CallTimerWritesTheCallLengthIntoTheJournal()
         Dim Screen As control_Calling = Hosted(New control_Calling)
@@ -364,7 +364,7 @@ Public Class CampaignTests
         Assert.Contains("Length: 00:00:0", Journal)
     End Sub
 
-    ' Job 46: a colleague of the shown contact: same company, no name, added to the pipeline.
+    ' A colleague of the shown contact: same company, no name, added to the pipeline.
     <Fact>
     Public Sub ColleagueOfTheContactKeepsTheCompanyAndIsAdded()
         Dim Screen As control_Calling = Hosted(New control_Calling)
@@ -381,7 +381,7 @@ Public Class CampaignTests
         Assert.Equal("", Field(Of Control)(Screen, "TextBox_First").Text)
     End Sub
 
-    ' Job 47: save the edited contact from the calling screen, then delete it.
+    ' Save the edited contact from the calling screen, then delete it.
     <Fact>
     Public Sub SavedEditReachesThePipelineAndDeleteRemovesTheContact()
         Dim Screen As control_Calling = Hosted(New control_Calling)
@@ -397,7 +397,7 @@ Public Class CampaignTests
         Assert.Contains("Deleted Contact", File.ReadAllText(LogFile))
     End Sub
 
-    ' Job 55: the e-mail search for a contact is built from the names and the site's domain.
+    ' The e-mail search for a contact is built from the names and the site's domain.
     <Fact>
     Public Sub EmailSearchIsBuiltFromTheNamesAndTheDomain()
         Dim Screen As New control_Calling
@@ -405,7 +405,7 @@ Public Class CampaignTests
         Assert.Equal("@acme.com", CallPrivateFunction(Screen, "_GoogleEmailAddressSearchString", "", "", "www.acme.com"))
     End Sub
 
-    ' Job 57: a task and an appointment from the calling screen are linked to the contact.
+    ' A task and an appointment from the calling screen are linked to the contact.
     <Fact>
     Public Sub TaskAndAppointmentFromTheCallingScreenOpenWithTheContact()
         Dim Screen As control_Calling = Hosted(New control_Calling)
@@ -417,7 +417,7 @@ Public Class CampaignTests
         Assert.NotEmpty(Application.OpenForms.OfType(Of form_Appointment))
     End Sub
 
-    ' Job 89: the administrator's call preview shows a made-up contact on the calling screen.
+    ' The administrator's call preview shows a made-up contact on the calling screen.
     <Fact>
     Public Sub CallPreviewShowsAMadeUpContactWithTheCampaignsScripts()
         common.Current_Campaign.Script1 = "Hello «" & g.Contact_Template.Label(PC.Company) & "»"
@@ -431,7 +431,7 @@ Public Class CampaignTests
         Assert.Equal("Hello " & Company, Panel1.Controls.Find("txt_Script", True)(0).Text)
     End Sub
 
-    ' Job 101: the administrator installs the campaign on this computer.
+    ' The administrator installs the campaign on this computer.
     <Fact>
     Public Sub AdministratorInstallsTheCampaign()
         Dim Manager As SalesOfficeAdministrator.control_CampaignManager = Hosted(New SalesOfficeAdministrator.control_CampaignManager)
@@ -442,7 +442,7 @@ Public Class CampaignTests
         Assert.True(Installed.Load_Installed(), Installed.ErrorMessage)
         Assert.Equal("To install", Installed.Name)
     End Sub
-    ' Jobs 53-54: web research turns to the in-panel browser, and the page's address becomes a link
+    ' Web research turns to the in-panel browser, and the page's address becomes a link
     ' of the contact. (Mono's WebBrowser has no engine: it shows no page and no page title.)
     <Fact>
     Public Sub WebResearchOpensTheBrowserTabAndThePageBecomesALinkOfTheContact()
@@ -460,7 +460,7 @@ Public Class CampaignTests
         Assert.Contains(Saved.Links.Cast(Of cls_Link), Function(l) l.Location = "http://www.acme.example/team")
     End Sub
 
-    ' Job 53: an address typed into the research browser and Enter navigates (the page's e-mail list
+    ' An address typed into the research browser and Enter navigates (the page's e-mail list
     ' is cleared first). Mono's WebBrowser has no engine: it shows no page.
     <Fact>
     Public Sub AddressEnteredInTheBrowserNavigates()
@@ -471,7 +471,7 @@ Public Class CampaignTests
         Assert.True(Field(Of DevComponents.DotNetBar.Controls.CircularProgress)(Screen, "CircularProgress1").IsRunning)
     End Sub
 
-    ' Issue 31: the Calling tab's Records buttons step through the contacts, and the counter shows
+    ' The Calling tab's Records buttons step through the contacts, and the counter shows
     ' the position over the count.
     <Fact>
     Public Sub CallingRecordsCounterShowsThePositionOverTheCount()

@@ -2,7 +2,7 @@ Imports System.IO
 Imports MinoNix
 Imports Xunit
 
-''' <summary>The Contacts screen's jobs (jobs.md 5-18, 24, 25, 58-60), through the program's own classes.</summary>
+''' <summary>The Contacts screen's jobs, through the program's own classes.</summary>
 <Collection("Current_Pipeline")>
 Public Class ContactsTests
     Private ReadOnly Folder As String
