@@ -9,7 +9,7 @@ Imports System.ComponentModel
 Namespace DevComponents.DotNetBar
 
     ''' <summary>Lays out and draws a plain tab strip (shared by TabControl and SuperTabControl).</summary>
-    Friend NotInheritable Class BTabStrip
+    Friend NotInheritable Class PlainTabStrip
         Private Sub New()
         End Sub
 
@@ -240,29 +240,29 @@ Namespace DevComponents.DotNetBar
         End Function
 
         Private Function StripSize(shown As List(Of TabItem)) As Integer
-            Return BTabStrip.Thickness(m_TabAlignment, shown.Select(Function(t) BTabStrip.TabWidth(t.Text, t.Image, Font)).ToList())
+            Return PlainTabStrip.Thickness(m_TabAlignment, shown.Select(Function(t) PlainTabStrip.TabWidth(t.Text, t.Image, Font)).ToList())
         End Function
 
         Public Overrides ReadOnly Property DisplayRectangle As Rectangle
             Get
                 If Not m_TabsVisible Then Return ClientRectangle
-                Return BTabStrip.ContentRect(ClientRectangle, m_TabAlignment, StripSize(ShownTabs()))
+                Return PlainTabStrip.ContentRect(ClientRectangle, m_TabAlignment, StripSize(ShownTabs()))
             End Get
         End Property
 
         Private Function TabRects(shown As List(Of TabItem)) As Rectangle()
-            Dim widths = shown.Select(Function(t) BTabStrip.TabWidth(t.Text, t.Image, Font)).ToList()
-            Dim strip = BTabStrip.StripRect(ClientRectangle, m_TabAlignment, BTabStrip.Thickness(m_TabAlignment, widths))
-            Return BTabStrip.TabRects(strip, BTabStrip.IsVertical(m_TabAlignment), widths)
+            Dim widths = shown.Select(Function(t) PlainTabStrip.TabWidth(t.Text, t.Image, Font)).ToList()
+            Dim strip = PlainTabStrip.StripRect(ClientRectangle, m_TabAlignment, PlainTabStrip.Thickness(m_TabAlignment, widths))
+            Return PlainTabStrip.TabRects(strip, PlainTabStrip.IsVertical(m_TabAlignment), widths)
         End Function
 
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
             If Not m_TabsVisible Then Return
             Dim shown = ShownTabs()
-            Dim widths = shown.Select(Function(t) BTabStrip.TabWidth(t.Text, t.Image, Font)).ToList()
-            Dim strip = BTabStrip.StripRect(ClientRectangle, m_TabAlignment, BTabStrip.Thickness(m_TabAlignment, widths))
-            BTabStrip.Paint(e.Graphics, strip, BTabStrip.TabRects(strip, BTabStrip.IsVertical(m_TabAlignment), widths),
+            Dim widths = shown.Select(Function(t) PlainTabStrip.TabWidth(t.Text, t.Image, Font)).ToList()
+            Dim strip = PlainTabStrip.StripRect(ClientRectangle, m_TabAlignment, PlainTabStrip.Thickness(m_TabAlignment, widths))
+            PlainTabStrip.Paint(e.Graphics, strip, PlainTabStrip.TabRects(strip, PlainTabStrip.IsVertical(m_TabAlignment), widths),
                             shown.Select(Function(t) t.Text).ToList(), shown.Select(Function(t) t.Image).ToList(),
                             shown.IndexOf(m_Selected), Font, m_SelectedTabFont, ForeColor)
         End Sub
@@ -271,7 +271,7 @@ Namespace DevComponents.DotNetBar
             MyBase.OnMouseDown(e)
             If Not m_TabsVisible OrElse e.Button <> MouseButtons.Left Then Return
             Dim shown = ShownTabs()
-            Dim i = BTabStrip.HitTest(TabRects(shown), e.Location)
+            Dim i = PlainTabStrip.HitTest(TabRects(shown), e.Location)
             If i < 0 Then Return
             SelectTab(shown(i))
             shown(i).PerformClick()
@@ -570,19 +570,19 @@ Namespace DevComponents.DotNetBar
         Private Function Widths(shown As List(Of SuperTabItem)) As List(Of Integer)
             Dim f = TabFont
             Dim sf = If(m_SelectedTabFont, f)
-            Return shown.Select(Function(t) Math.Max(BTabStrip.TabWidth(t.Text, t.Image, f), BTabStrip.TabWidth(t.Text, t.Image, sf))).ToList()
+            Return shown.Select(Function(t) Math.Max(PlainTabStrip.TabWidth(t.Text, t.Image, f), PlainTabStrip.TabWidth(t.Text, t.Image, sf))).ToList()
         End Function
 
         Public Overrides ReadOnly Property DisplayRectangle As Rectangle
             Get
-                Return BTabStrip.ContentRect(ClientRectangle, m_TabAlignment, BTabStrip.Thickness(m_TabAlignment, Widths(ShownTabs())))
+                Return PlainTabStrip.ContentRect(ClientRectangle, m_TabAlignment, PlainTabStrip.Thickness(m_TabAlignment, Widths(ShownTabs())))
             End Get
         End Property
 
         Private Function TabRects(shown As List(Of SuperTabItem), ByRef strip As Rectangle) As Rectangle()
             Dim w = Widths(shown)
-            strip = BTabStrip.StripRect(ClientRectangle, m_TabAlignment, BTabStrip.Thickness(m_TabAlignment, w))
-            Return BTabStrip.TabRects(strip, BTabStrip.IsVertical(m_TabAlignment), w)
+            strip = PlainTabStrip.StripRect(ClientRectangle, m_TabAlignment, PlainTabStrip.Thickness(m_TabAlignment, w))
+            Return PlainTabStrip.TabRects(strip, PlainTabStrip.IsVertical(m_TabAlignment), w)
         End Function
 
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
@@ -590,7 +590,7 @@ Namespace DevComponents.DotNetBar
             Dim shown = ShownTabs()
             Dim strip As Rectangle
             Dim rects = TabRects(shown, strip)
-            BTabStrip.Paint(e.Graphics, strip, rects, shown.Select(Function(t) t.Text).ToList(), shown.Select(Function(t) t.Image).ToList(),
+            PlainTabStrip.Paint(e.Graphics, strip, rects, shown.Select(Function(t) t.Text).ToList(), shown.Select(Function(t) t.Image).ToList(),
                             shown.IndexOf(m_Selected), TabFont, m_SelectedTabFont, ForeColor)
         End Sub
 
@@ -599,7 +599,7 @@ Namespace DevComponents.DotNetBar
             If e.Button <> MouseButtons.Left Then Return
             Dim shown = ShownTabs()
             Dim strip As Rectangle
-            Dim i = BTabStrip.HitTest(TabRects(shown, strip), e.Location)
+            Dim i = PlainTabStrip.HitTest(TabRects(shown, strip), e.Location)
             If i >= 0 Then shown(i).RaiseClick()
         End Sub
 
