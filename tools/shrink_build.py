@@ -1,6 +1,6 @@
 #!/usr/bin/env python3
 # Recomputes a project's "Does not compile yet" list: builds, moves files with errors (and the other piece files of
-# their class) onto the list, until the project builds. Usage: shrink.py path/to/X.vbproj [--keep]
+# their class) onto the list, until the project builds. Usage: tools/shrink_build.py path/to/X.vbproj [--keep]
 import re, subprocess, sys, os
 proj = os.path.abspath(sys.argv[1]); d = os.path.dirname(proj)
 MARK = "<!-- Does not compile yet"
