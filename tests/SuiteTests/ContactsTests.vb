@@ -117,7 +117,7 @@ Public Class ContactsTests
         FieldOf(f, cls_Contact.ContactField.Email1).Text = "ann.lee@example.com"
         f.AcceptButton.PerformClick()
         Assert.Same(a, Edited)
-        Assert.Equal("ann.lee@example.com", CType(Current_Pipeline.ContactFind(a.ID), cls_Contact).EmailPrimary)
+        Assert.Equal("ann.lee@example.com", Current_Pipeline.ContactFind(a.ID).EmailPrimary)
     End Sub
     ''' <summary>Runs the action and closes the message boxes it opens (a modal box would wait for a click); returns them.</summary>
     Private Shared Function DismissingDialogs(Act As Action) As List(Of Form)
@@ -206,7 +206,7 @@ Public Class ContactsTests
             Assert.Equal("Globex", Changed.Company)
             Assert.Contains("Asked for a quote", Changed.Journal1)
         Next
-        Assert.Equal("Acme", CType(Current_Pipeline.ContactFind(c.ID), cls_Contact).Company)
+        Assert.Equal("Acme", Current_Pipeline.ContactFind(c.ID).Company)
         Assert.True(Current_Pipeline.Dirty)
     End Sub
 
@@ -304,7 +304,7 @@ Public Class ContactsTests
         Assert.Equal({"ann@example.com", "bob@example.com"}, Clipboard.GetText.Split({vbCrLf}, StringSplitOptions.None).OrderBy(Function(x) x).ToArray)
         ' The list's context menu › Copy text › Mail Address: the address block as the contact writes it.
         Click(FriendMember(Of Object)(screen, "rbtn_Action_CopyText_Mail1"))
-        Assert.Contains(CType(Current_Pipeline.ContactFind(a.ID), cls_Contact).Copy4ClipBoard_Address, Clipboard.GetText)
+        Assert.Contains(Current_Pipeline.ContactFind(a.ID).Copy4ClipBoard_Address, Clipboard.GetText)
     End Sub
 
     <Fact>
@@ -467,7 +467,7 @@ Public Class ContactsTests
         a.Data(cls_Contact.ContactField.AddressZipCode) = "10000"
         Dim q As New cls_Pipeline
         Assert.True(q.Load(SavedPipeline("postcode", a)))
-        Assert.Equal("10000", CType(q.ContactFind(a.ID), cls_Contact).Data(cls_Contact.ContactField.AddressZipCode))
+        Assert.Equal("10000", q.ContactFind(a.ID).Data(cls_Contact.ContactField.AddressZipCode))
     End Sub
 
     <Fact>
@@ -583,7 +583,7 @@ Public Class ContactsTests
         a.Links.Add(New cls_Link("D1", "Big deal", cls_Link.LinkType.Deal, False, cls_Link.StateType.Verified), "D1")
         Dim q As New cls_Pipeline
         Assert.True(q.Load(SavedPipeline("links", a)))
-        Dim Links = CType(q.ContactFind(a.ID), cls_Contact).Links.Cast(Of cls_Link).ToList
+        Dim Links = q.ContactFind(a.ID).Links.Cast(Of cls_Link).ToList
         Assert.Equal(2, Links.Count)
         Dim Web = Links.Single(Function(l) l.Is_URL)
         Assert.Equal("http://www.example.com/ann", Web.Location)
