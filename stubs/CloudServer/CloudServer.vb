@@ -184,11 +184,11 @@ Module Program
                 Return ItemXml(list, Page(ItemsOf(list, Num(P("ItemType")), P("SalesOwners")), P("StartIndex"), P("EndIndex")))
             Case "Items_View", "Items_View_ByOwner"
                 list = NeedList(P("ListName"))
-                Dim sorted As List(Of XElement) = Sorted_(list, ItemsOf(list, Num(P("ItemType")), P("Owner")), Num(P("SortFieldIndex")))
+                Dim sorted As List(Of XElement) = SortedByField(list, ItemsOf(list, Num(P("ItemType")), P("Owner")), Num(P("SortFieldIndex")))
                 Return ItemXml(list, Page(sorted, P("StartItem"), P("EndItem")))
             Case "Item_RowNumber", "xItem_RowNumber"
                 list = NeedList(P("ListName"))
-                Dim sorted As List(Of XElement) = Sorted_(list, ItemsOf(list, Num(P("ItemType")), ""), Num(P("SortFieldIndex")))
+                Dim sorted As List(Of XElement) = SortedByField(list, ItemsOf(list, Num(P("ItemType")), ""), Num(P("SortFieldIndex")))
                 Return CLng(sorted.FindIndex(Function(i) Key(Child(i, "IID")) = Key(P("ItemID"))))
             Case "Items_Count", "Items_CountByOwners"
                 list = NeedList(P("ListName"))
@@ -359,7 +359,7 @@ Module Program
         Return If(f Is Nothing, "", Child(f, "D"))
     End Function
 
-    Private Function Sorted_(ByVal list As XElement, ByVal items As List(Of XElement), ByVal fieldIndex As Long) As List(Of XElement)
+    Private Function SortedByField(ByVal list As XElement, ByVal items As List(Of XElement), ByVal fieldIndex As Long) As List(Of XElement)
         Dim values As New Dictionary(Of String, String)
         For Each f As XElement In list.Element("Items").Elements().Where(Function(e) e.Name.LocalName = "Field" AndAlso Num(Child(e, "I")) = fieldIndex)
             If Not values.ContainsKey(Key(Child(f, "IID"))) Then values(Key(Child(f, "IID"))) = Child(f, "D")
