@@ -32,7 +32,7 @@ Public Class ContactsTests
         p.ContactAdd(a)
         p.ContactAdd(b)
         Dim d As New cls_Opportunity
-        d.Data(1) = "Big deal"
+        d.Data(cls_Opportunity.DealField.Name) = "Big deal"
         p.Opportunities.Add(d.ID, d)
         Dim file = Path.Combine(Folder, "two.pipeline")
         Assert.True(p.Save(file), p.ErrorMessage)
@@ -47,7 +47,7 @@ Public Class ContactsTests
         Assert.Equal("bob@example.com", b2.EmailPrimary)
         Assert.Equal("Acme", b2.Company)
         Assert.Equal(b.Journal, b2.Journal)
-        Assert.Equal("Big deal", CType(q.Opportunities(d.ID), cls_Opportunity).Data(1))
+        Assert.Equal("Big deal", CType(q.Opportunities(d.ID), cls_Opportunity).Data(cls_Opportunity.DealField.Name))
     End Sub
 
     <Fact>
