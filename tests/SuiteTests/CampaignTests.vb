@@ -328,7 +328,7 @@ Public Class CampaignTests
         Manager.CampaignNew()
         Dim Editor1 = Field(Of SalesOfficeAdministrator.control_ScriptEditor)(Manager, "Control_ScriptEditor1")
         Dim Fields = Field(Of DevComponents.DotNetBar.ButtonX)(Editor1, "rbtn_insertFields").SubItems
-        Assert.Equal(Enumerable.Range(1, 300).Count(Function(i) g.Contact_Template.Label(i).Length > 0), Fields.Count)
+        Assert.Equal(Enumerable.Range(1, cls_Template.FieldCount).Count(Function(i) g.Contact_Template.Label(i).Length > 0), Fields.Count)
     End Sub
 
     ' Define a call result in the administrator; it goes into the campaign's results.
