@@ -29,7 +29,7 @@ Public Class DocumentsTests
         Current_Pipeline.Contacts.Add(Ann.ID, Ann)
         Current_Pipeline.Contacts.Add(Bob.ID, Bob)
         g.Settings.PipelinePath = ""
-        AddHandler Timer.Tick, AddressOf _AnswerDialogs
+        AddHandler Timer.Tick, AddressOf AnswerDialogs
         Timer.Start()
     End Sub
 
@@ -64,7 +64,7 @@ Public Class DocumentsTests
     End Function
 
     ''' <summary>Modal dialogs opened during a test are answered by the first answer that takes them; message boxes are closed.</summary>
-    Private Sub _AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Not f.Modal Then Continue For
             If Answers.Any(Function(a) a(f)) Then Continue For
@@ -189,8 +189,8 @@ Public Class DocumentsTests
     <Fact>
     Public Sub WordManager_LabelMergeMakesALabelPerDealWithItsContact()
         Dim w = ShownWordManager()
-        Answers.Add(Function(f) TypeOf f Is form_Word_Label_Creator AndAlso _Close(f, DialogResult.OK))
-        Answers.Add(Function(f) TypeOf f Is form_Word_LabelManager AndAlso _Close(f, DialogResult.OK))
+        Answers.Add(Function(f) TypeOf f Is form_Word_Label_Creator AndAlso AnswerWith(f, DialogResult.OK))
+        Answers.Add(Function(f) TypeOf f Is form_Word_LabelManager AndAlso AnswerWith(f, DialogResult.OK))
         CType(Member(w, "rbtn_Mailing_Merge_Labels"), DevComponents.DotNetBar.ButtonItem).RaiseClick()
         Dim Text As String = Editor(w).Memo.Text
         Assert.Contains("Ann Ashford", Text)
@@ -198,7 +198,7 @@ Public Class DocumentsTests
         Assert.True(Editor(w).Memo.LabelDef.Active)
     End Sub
 
-    Private Shared Function _Close(ByVal f As Form, ByVal Result As DialogResult) As Boolean
+    Private Shared Function AnswerWith(ByVal f As Form, ByVal Result As DialogResult) As Boolean
         f.DialogResult = Result
         Return True
     End Function
@@ -233,7 +233,7 @@ Public Class DocumentsTests
         Answers.Add(Function(f)
                         If TypeOf f IsNot form_Options Then Return False
                         OptionsShown = True
-                        Return _Close(f, DialogResult.Cancel)
+                        Return AnswerWith(f, DialogResult.Cancel)
                     End Function)
         CType(Member(Main, "rbtn_Start_Options"), DevComponents.DotNetBar.ButtonItem).RaiseClick()
         Assert.True(OptionsShown)
@@ -247,7 +247,7 @@ Public Class DocumentsTests
         Application.DoEvents()
         CType(Member(Main, "rbtn_Deals_Letter"), DevComponents.DotNetBar.ButtonItem).RaiseClick()
         Dim w = Application.OpenForms.OfType(Of form_WordManager).Single()
-        Answers.Add(Function(f) TypeOf f Is form_Options AndAlso _Close(f, DialogResult.OK))
+        Answers.Add(Function(f) TypeOf f Is form_Options AndAlso AnswerWith(f, DialogResult.OK))
         CType(Member(w, "rbtn_File_Options"), DevComponents.DotNetBar.ButtonItem).RaiseClick()
         ' The mouse's press and release in the document, and then keys, as the window system delivers them.
         Dim Document As Control = Editor(w).Controls(0)

@@ -37,7 +37,7 @@ Public Class PrefsTests
         ' The program's My.Settings and settings, as at a first start with this temp folder.
         DefaultSettings.SetValue(Nothing, Activator.CreateInstance(SettingsType, True))
         g.Settings = New RegistrySettings
-        AddHandler Timer.Tick, AddressOf _AnswerMessageBoxes
+        AddHandler Timer.Tick, AddressOf AnswerMessageBoxes
         Timer.Start()
     End Sub
 
@@ -56,7 +56,7 @@ Public Class PrefsTests
     End Sub
 
     ''' <summary>Notes the text of each message box and closes it.</summary>
-    Private Sub _AnswerMessageBoxes(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub AnswerMessageBoxes(ByVal sender As Object, ByVal e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.Modal AndAlso f.GetType().Name.Contains("MessageBox") Then
                 Dim Text As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
