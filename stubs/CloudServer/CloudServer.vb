@@ -47,13 +47,13 @@ Module Program
                 request = XElement.Parse(reader.ReadToEnd())
             End Using
             soap = request.Name.Namespace
-            Dim call_ As XElement = request.Elements().First(Function(e) e.Name.LocalName = "Body").Elements().First()
+            Dim operation As XElement = request.Elements().First(Function(e) e.Name.LocalName = "Body").Elements().First()
             Dim a As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
-            For Each p As XElement In call_.Elements()
+            For Each p As XElement In operation.Elements()
                 a(p.Name.LocalName) = p.Value
             Next
-            Dim op As String = call_.Name.LocalName
-            Dim ns As XNamespace = call_.Name.Namespace
+            Dim op As String = operation.Name.LocalName
+            Dim ns As XNamespace = operation.Name.Namespace
             Dim result As Object = Dispatch(op, a)
             Console.WriteLine(Now.ToString("HH:mm:ss") & " " & op)
             answer = New XElement(ns + (op & "Response"))
