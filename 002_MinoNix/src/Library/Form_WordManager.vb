@@ -76,7 +76,7 @@ Partial Public Class form_WordManager
         If Current_Pipeline.Dirty = True Then Current_Pipeline.Save()
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub form_WordManager_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '****************************************************************************************************************
         ' Inputs: Form load event arguements
         ' Returns: None

@@ -40,7 +40,7 @@ Partial Public Class clsJudgementPopUp
 
     End Sub
 
-	Private Sub OK_Hover_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles OK_Normal.MouseEnter
+	Private Sub OK_Normal_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles OK_Normal.MouseEnter
 		Me.OK_Hover.Visible = True
 		Me.OK_Normal.Visible = False
 	End Sub

@@ -430,7 +430,7 @@ Public Class control_Log
 
     End Sub
 
-    Private Sub ButtonItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Layout_Autosize.Click
+    Private Sub rbtn_Layout_Autosize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Layout_Autosize.Click
         Me.ListViewEx1.AutoResizeColumns(ColumnHeaderAutoResizeStyle.ColumnContent)
     End Sub
 

@@ -37,7 +37,7 @@ Partial Public Class form_Edit
 	''' <summary>
 	''' The layout is saved on every auto-hide change or resize of the bottom bar.
 	''' </summary>
-	Private Sub Bar2_AutoHideChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Bar_Bottom.AutoHideChanged, Bar_Bottom.Resize
+	Private Sub Bar_Bottom_AutoHideChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Bar_Bottom.AutoHideChanged, Bar_Bottom.Resize
 		_Update_Edit_Layout_Settings()
 	End Sub
 
@@ -46,7 +46,7 @@ Partial Public Class form_Edit
 		_Update_Edit_Layout_Settings()
   End Sub
 
-	Private Sub rbtn_Status_Unknown_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbtn_Status_Unknown.Click, rbtn_Status_Engaged.Click, rbtn_Status_Contract.Click, rbtn_Status_Won.Click, rbtn_Status_Lost.Click, rbtn_Status_Postponed.Click
+	Private Sub rbtn_Status_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbtn_Status_Unknown.Click, rbtn_Status_Engaged.Click, rbtn_Status_Contract.Click, rbtn_Status_Won.Click, rbtn_Status_Lost.Click, rbtn_Status_Postponed.Click
 
 		' Any exception skips the remaining steps, so the journal note and myOppStatus may not be
 		' updated.
@@ -120,7 +120,7 @@ Partial Public Class form_Edit
 		End Try
 	End Sub
 
-	Private Sub MultiField5_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MultiField1.Leave, _
+	Private Sub multifieldLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MultiField1.Leave, _
 	 MultiField2.Leave, _
 	 MultiField3.Leave, _
 	 MultiField4.Leave, _

@@ -93,7 +93,7 @@ Public Class form_Word_LabelManager
     Private Sub rbtn_Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Cancel.Click
         Me.Close()
     End Sub
-    Private Sub rbtn_Print_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Continue.Click
+    Private Sub rbtn_Continue_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Continue.Click
         ' Only Continue returns OK. Closing a modal form through Cancel leaves the result at
         ' Cancel.
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
