@@ -198,7 +198,7 @@ Partial Public Class form_WordManager
         _Update_Mailing_Records_Info()
     End Sub
 
-    Private Sub pipeline_All_ItemClicked(ByVal TabName As System.Collections.ArrayList) Handles pipeline_All.ItemClicked
+    Private Sub pipeline_All_ItemClicked(ByVal ItemKeys As System.Collections.ArrayList) Handles pipeline_All.ItemClicked
         '****************************************************************************************************************
         ' Inputs: One item in the list is clicked.
         ' Returns: None

@@ -223,7 +223,7 @@ Public Class cls_Desktop_Storage
             End Try
 
         End If
-        Dim z As Integer = 0
+        Dim LoadedCount As Integer = 0
         For Each theRow As dataset_AppointmentsTasks.AppointmentRow In ds.Appointment.Rows
             Dim Appointment As New cls_Appointment
             With Appointment
@@ -328,18 +328,18 @@ Public Class cls_Desktop_Storage
 
 
             Appointments.Add(Appointment, Appointment.ID)
-            z += 1
+            LoadedCount += 1
         Next
         For Each theRow As dataset_AppointmentsTasks.TasksRow In ds.Tasks.Rows
             Dim TheTask As cls_Appointment = _Row_2_Task(theRow)
             Appointments.Add(TheTask, TheTask.ID)
-            z += 1
+            LoadedCount += 1
         Next
 
         ErrorStatus = False
         ErrorMessage = ""
 
-        Return z
+        Return LoadedCount
     End Function
 
     Public Sub Calendar_Logoff() Implements Calendar_Storage.Calendar_Logoff

@@ -54,7 +54,7 @@ Partial Public Class control_Calendar
         Dim DeletedCount As Integer = 0
         Dim UnDeletedCount As Integer = 0
         Dim AttemptedCount As Integer = Calendar.Appointments.Selected.Length
-        Dim OkCount As Boolean = True
+        Dim WasFound As Boolean = True
         Dim DeletedList As New System.Collections.ArrayList
         ' The loop walks the selection from the last entry to the first while removing items from
         ' the calendar. AttemptedCount was fixed from the selection length before any removal.
@@ -67,11 +67,11 @@ Partial Public Class control_Calendar
                 ' A Tag that is not a key in Current_Appointments throws here. It is then counted
                 ' as missed instead of stopping the loop.
                 theAppt = Current_Appointments.Item(TheKey)
-                OkCount = True
+                WasFound = True
             Catch ex As Exception
-                OkCount = False
+                WasFound = False
             End Try
-            If OkCount Then
+            If WasFound Then
                 ' Only regular, non-recurring appointments are deleted. Milestones are counted as
                 ' missed because they belong to their sales item.
                 If theAppt.Type = cls_Appointment.AppointmentType.Appointment Then
