@@ -288,14 +288,14 @@ Partial Public Class form_Edit
 	''' </summary>
 	Public Sub Set_Labels()
 		Me.Text = common.g.Deal_Template.LabelForDeals
-		DockContainerItem_Journal.Text = common.g.Deal_Template.Label(104)
-		DockContainerItem_Journal1.Text = common.g.Deal_Template.Label(108)
-		DockContainerItem_Journal2.Text = common.g.Deal_Template.Label(109)
+		DockContainerItem_Journal.Text = common.g.Deal_Template.Label(cls_ItemList.cls_Field.Properties_Deal.Journal)
+		DockContainerItem_Journal1.Text = common.g.Deal_Template.Label(cls_ItemList.cls_Field.Properties_Deal.Journal1)
+		DockContainerItem_Journal2.Text = common.g.Deal_Template.Label(cls_ItemList.cls_Field.Properties_Deal.Journal2)
 		Dim _Fields_ As multiField() = _Fields()
 		Dim _Next As Integer = 0
 		For Each oField As cls_FieldProperty In common.g.Deal_Template.SortedColumns()
 			Select Case oField.Index
-				Case 100, 104, 108, 109, 110
+				Case cls_ItemList.cls_Field.Properties_Deal.Revenue, cls_ItemList.cls_Field.Properties_Deal.Journal, cls_ItemList.cls_Field.Properties_Deal.Journal1, cls_ItemList.cls_Field.Properties_Deal.Journal2, cls_ItemList.cls_Field.Properties_Deal.Links
 				Case Else
 					If oField.Label.Length > 0 And _Next < _Fields_.Length Then
 						_Fields_(_Next).FieldProperties = oField
