@@ -189,7 +189,7 @@ Public Class form_Word_LabelManager
 
     Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
         ' Enter commits the caption even when the box is empty.
-        If CStr(e.KeyChar) = ChrW(13) Then Me.Editor.CurrMemo.LabelDef.Caption = Me.TextBox1.Text
+        If CStr(e.KeyChar) = ControlChars.Cr Then Me.Editor.CurrMemo.LabelDef.Caption = Me.TextBox1.Text
     End Sub
     Private Sub TextBox1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox1.Leave
         ' Leaving the box commits only non-empty text, so leaving it empty keeps the previous
