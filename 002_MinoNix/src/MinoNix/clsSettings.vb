@@ -37,8 +37,7 @@ Public Class clsSettings
 
     Public Function Load_SettingsFromFile(Optional ByVal FileName As String = "") As Boolean
         Dim FullFileName As String = Environment.GetFolderPath(Environment.SpecialFolder.Templates) & "/" & Me.DefaultFileName
-        Dim Retval As Boolean = _Load_SettingsFromFile(FullFileName)
-        Return Retval
+        Return _Load_SettingsFromFile(FullFileName)
     End Function
 
     Public Sub DeleteSettingsFile()
@@ -116,8 +115,7 @@ Public Class clsSettings
 
     Public Function SaveSettingsToFile(Optional ByVal FileName As String = "") As Boolean
         Dim FullFileName As String = Environment.GetFolderPath(Environment.SpecialFolder.Templates) & "/" & Me.DefaultFileName
-        Dim Retval As Boolean = _SaveSettingsToFile(FullFileName)
-        Return Retval
+        Return _SaveSettingsToFile(FullFileName)
     End Function
     Public Function _SaveSettingsToIsolatedStorage(Optional ByVal FileName As String = "") As Boolean
         ' Modified from https://support.microsoft.com/en-us/kb/307030

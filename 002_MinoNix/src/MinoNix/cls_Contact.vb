@@ -298,8 +298,7 @@ Public Class cls_Contact
             ' Collapses the gaps left by empty parts. For example, "" " ann" " lee" "" becomes
             ' "ann lee", then "Ann Lee".
             RetVal = Regex.Replace(RetVal, "\s+", " ").Trim()
-            Dim Result As String = TitleCase(RetVal)
-            Return Result
+            Return TitleCase(RetVal)
 
         End Get
         Set(value As String)
@@ -538,8 +537,7 @@ Public Class cls_Contact
     End Property
     Public Property Birthday() As Date
         Get
-            Dim RetVal As Date = common.DateAndString.String2Date(myFields(126))
-            Return RetVal
+            Return common.DateAndString.String2Date(myFields(126))
         End Get
         Set(ByVal value As Date)
             myFields(126) = common.DateAndString.Date2String(value, False)
@@ -651,8 +649,7 @@ Public Class cls_Contact
             End Try
             ' Whole days by integer division of minutes. For example, 1439 minutes gives 0 days
             ' and 2880 gives 2. A future date gives a negative count.
-            Dim Days As Integer = CInt(Minutes \ (60 * 24))
-            Return Days
+            Return CInt(Minutes \ (60 * 24))
 
         End Get
     End Property
@@ -669,8 +666,7 @@ Public Class cls_Contact
             Catch ex As ArgumentException
                 Minutes = 0
             End Try
-            Dim Days As Integer = CInt(Minutes \ (60 * 24))
-            Return Days
+            Return CInt(Minutes \ (60 * 24))
         End Get
     End Property
     ''' <summary>
@@ -983,11 +979,9 @@ Public Class cls_Contact
     End Property
     Public Property KeyWords(Optional ByVal Delimiter As String = "^") As String
         Get
-            Dim RetVal As String
             ' Keywords are stored with "^" between them. For example, "a^b" read with "," gives
             ' "a,b".
-            RetVal = Replace(myFields(133), "^", Delimiter)
-            Return RetVal
+            Return Replace(myFields(133), "^", Delimiter)
         End Get
         Set(value As String)
             ' Stored exactly as given, so the value is expected to use "^" between keywords.
@@ -1497,8 +1491,7 @@ Public Class cls_Contact
         End With
     End Sub
     Public Function Copy4ClipBoard_All() As String
-        Dim RetVal As String = ToString()
-        Return RetVal
+        Return ToString()
     End Function
     Public Function Copy4ClipBoard_Email() As String
         Dim RetVal As String = ""
@@ -1518,8 +1511,7 @@ Public Class cls_Contact
         For I As Integer = 0 To 5
             Address(I) = myFields(107 + I)
         Next
-        Dim RetVal As String = AddressWithNameCompany(True, True)
-        Return RetVal
+        Return AddressWithNameCompany(True, True)
     End Function
     Public Function Copy4ClipBoard_Name() As String
         Dim RetVal As String = ""

@@ -97,8 +97,7 @@ Public Class cls_EmailAddress
         ' Quotes are stripped rather than doubled, so a quoted field never holds a quote.
         Field = Replace(Field, Chr(34), "")
         If InStr(Field, Delimiter) > 0 Then Field = Chr(34) & Field.Trim & Chr(34)
-        Dim Result As String = Source & Field & Delimiter & " "
-        Return Result
+        Return Source & Field & Delimiter & " "
     End Function
 
     Public Function IsValid(Optional ByVal EmailAddress As String = "") As Boolean

@@ -24,8 +24,7 @@ Partial Public Class control_Contact_Display
             ' CInt rounds the Single size to the nearest integer, with halves going to the even
             ' number. For example, 8.25 reads back as 8 and 10.5 as 10, so reading and writing
             ' back can change a fractional size.
-            Dim aa As Integer = CInt(ListView_Items.Font.Size)
-            Return aa
+            Return CInt(ListView_Items.Font.Size)
 
         End Get
         Set(value As Integer)

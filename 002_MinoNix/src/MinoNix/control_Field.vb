@@ -49,8 +49,7 @@ Public Class control_Field
     ''' </summary>
     Friend Property ValueOfDate() As Date
         Get
-            Dim date_return = common.DateAndString.String2Date(Me.Text)
-            Return date_return
+            Return common.DateAndString.String2Date(Me.Text)
         End Get
         Set(ByVal value As Date)
             If (IsNothing(value)) Then Exit Property

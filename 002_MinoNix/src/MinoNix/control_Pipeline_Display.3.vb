@@ -21,9 +21,7 @@ Partial Public Class control_Pipeline_Display
 
 #Region "     Get First Of Month "
     Private Function getfirstOfMonth(ByRef Dt As Date) As Date
-        Dim firstOfMonth As Date
-        firstOfMonth = New Date(Dt.Year, Dt.Month, 1, 0, 0, 0)
-        Return firstOfMonth
+        Return New Date(Dt.Year, Dt.Month, 1, 0, 0, 0)
     End Function
 #End Region
 
@@ -40,11 +38,9 @@ Partial Public Class control_Pipeline_Display
 
 #Region "     Get first Of Week "
     Private Function getfirstOfWeek(ByRef Dt As Date) As Date
-        Dim firstWeekDate As Date
         ' DayOfWeek counts Sunday as 0, so weeks start on Sunday and the time is dropped. A
         ' Wednesday (3) steps back 3 days to Sunday at midnight.
-        firstWeekDate = Dt.Date.AddDays(-CInt(Dt.DayOfWeek))
-        Return firstWeekDate
+        Return Dt.Date.AddDays(-CInt(Dt.DayOfWeek))
     End Function
 #End Region
 

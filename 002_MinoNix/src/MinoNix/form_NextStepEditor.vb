@@ -12,14 +12,12 @@ Public Class form_NextStepEditor
 
     Public ReadOnly Property DealsUpdated As Integer
         Get
-            Dim RetVal As Integer = m_DealsUpdated
-            Return RetVal
+            Return m_DealsUpdated
         End Get
     End Property
     Public ReadOnly Property ContactsUpdated As Integer
         Get
-            Dim RetVal As Integer = m_ContactsUpdated
-            Return RetVal
+            Return m_ContactsUpdated
         End Get
     End Property
 

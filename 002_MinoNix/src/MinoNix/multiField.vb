@@ -297,11 +297,8 @@ Namespace MinoNix
 
         Public Property SplitterPosition() As Double
             Get
-                Dim mPos As Double
-
                 ' This reads the label's share of the total width: 130 of 520 returns 0.25.
-                mPos = Me.panLabelContainer.Width / Me.Width
-                Return mPos
+                Return Me.panLabelContainer.Width / Me.Width
 
             End Get
             Set(ByVal value As Double)
