@@ -295,8 +295,7 @@ Public Class clsSettings
         Try
             Dim t As dataSetRegistry.SettingsRow = ds.Settings.NewSettingsRow
             t.Key = _Combined_Key(Category, Key)
-            Dim bValue As String = Value.ToString
-            t.Value = bValue
+            t.Value = Value.ToString
             ds.Settings.AddSettingsRow(t)
         Catch
 

@@ -755,8 +755,7 @@ Public Class cls_Contact
                     RetVal = Links_To_String()
                 Else
                     If Index = 111 Then
-                        Dim TheValue As String = Replace(myFields(Index), ".0000", "")
-                        RetVal = TheValue
+                        RetVal = Replace(myFields(Index), ".0000", "")
                     Else
                         If Index = 1 Then
                             ' Field 1 is returned title-cased, so anything comparing through Data
@@ -887,8 +886,7 @@ Public Class cls_Contact
                     RetVal = Links_To_String()
                 Else
                     If theIndex = 111 Then
-                        Dim TheValue As String = Replace(myFields(theIndex), ".0000", "")
-                        RetVal = TheValue
+                        RetVal = Replace(myFields(theIndex), ".0000", "")
                     Else
                         RetVal = myFields(theIndex)
                         ' Any value IsDate accepts is turned into its sortable form, even in a

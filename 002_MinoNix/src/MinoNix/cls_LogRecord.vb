@@ -139,8 +139,7 @@ Public Class cls_LogRecord
         ' convert cs1 (comas not in str) into tabs (not in str)
 
         ' push everything into an array of characters
-        Dim result As String = theString
-        Dim PostProcessArray() As Char = result.ToCharArray
+        Dim PostProcessArray() As Char = theString.ToCharArray
         ' read each char; set the inQuote flag to know where/when in a quoted string
         ' to allow for commas (or whatever) embedded WITHIN a quoted string
         Dim DelimiterChar As Char = ","c
