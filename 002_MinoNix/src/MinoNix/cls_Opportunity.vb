@@ -474,7 +474,7 @@ Public Class cls_Opportunity
 
             ThisDate = Now
             ' Only date parts are compared, so time of day never matters.
-            If CDate(ThisDate.Date) = CDate(BookingDate(cls_Opportunity.BookingDateType.Day).Date) Then
+            If ThisDate.Date = BookingDate(cls_Opportunity.BookingDateType.Day).Date Then
                 IsDue = True
             End If
 

@@ -202,7 +202,7 @@ Public Class form_ReportEditor
                 Contents.StringValue = Now.ToShortDateString & " " & Now.ToShortTimeString
                 Return
             Case "revenue"
-                Contents.StringValue = CStr(Me.Total(cls_ItemList.cls_Field.Properties_Deal.Revenue).ToString("c"))
+                Contents.StringValue = Me.Total(cls_ItemList.cls_Field.Properties_Deal.Revenue).ToString("c")
                 Return
         End Select
         ' The field name is read as flags plus a number. The flags are stripped in this order:
