@@ -182,8 +182,8 @@ Partial Public Class control_Contact_Display
         Implements IComparer
         Private Column As Integer
         Public FieldIndex As Integer
-        Private xOpp As cls_Contact
-        Private yOpp As cls_Contact
+        Private xContact As cls_Contact
+        Private yContact As cls_Contact
 
         Public Function Compare(ByVal x As Object, ByVal y As Object) As Integer _
        Implements IComparer.Compare
@@ -192,15 +192,15 @@ Partial Public Class control_Contact_Display
             Dim Item1 As ListViewItem = CType(y, ListViewItem)
             Dim Item2 As ListViewItem = CType(x, ListViewItem)
 
-            xOpp = Contacts(Item1.Tag)    'It'simportant to change compare using its Tag, since in the case
-            yOpp = Contacts(Item2.Tag)   '  of a ListView without Details view, its SubItems is empty
+            xContact = Contacts(Item1.Tag)    'It'simportant to change compare using its Tag, since in the case
+            yContact = Contacts(Item2.Tag)   '  of a ListView without Details view, its SubItems is empty
 
             ' Contacts are ordered by the String in DataKey(FieldIndex), so numbers and dates held
             ' there compare as text.
-            Dim xOppAge As String = xOpp.DataKey(FieldIndex)
-            Dim yOppAge As String = yOpp.DataKey(FieldIndex)
+            Dim xKey As String = xContact.DataKey(FieldIndex)
+            Dim yKey As String = yContact.DataKey(FieldIndex)
 
-            Return (xOppAge).CompareTo(yOppAge)
+            Return (xKey).CompareTo(yKey)
 
         End Function
 
@@ -217,8 +217,8 @@ Partial Public Class control_Contact_Display
     Private Class Ascend
         Implements IComparer
         Private Column As Integer
-        Private xOpp As cls_Contact
-        Private yOpp As cls_Contact
+        Private xContact As cls_Contact
+        Private yContact As cls_Contact
         Public FieldIndex As Integer
 
         Public Function Compare(ByVal x As Object, ByVal y As Object) As Integer Implements System.Collections.IComparer.Compare
@@ -226,9 +226,9 @@ Partial Public Class control_Contact_Display
             Dim Item2 As ListViewItem = CType(y, ListViewItem)
             ' Items are looked up by Tag, the same way Descend does, but compared in the order
             ' they are given, so this sorts ascending.
-            xOpp = Contacts(Item1.Tag)
-            yOpp = Contacts(Item2.Tag)
-            Return xOpp.DataKey(FieldIndex).CompareTo(yOpp.DataKey(FieldIndex))
+            xContact = Contacts(Item1.Tag)
+            yContact = Contacts(Item2.Tag)
+            Return xContact.DataKey(FieldIndex).CompareTo(yContact.DataKey(FieldIndex))
         End Function
 
         Public Contacts As Collections.Hashtable

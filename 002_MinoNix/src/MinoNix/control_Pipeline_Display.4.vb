@@ -316,14 +316,14 @@ Partial Public Class control_Pipeline_Display
    Public Sub ShowMessage(ByVal Title As String, ByVal Message As String, ByVal DetailTitle As String, ByVal DetailMessage As String)
       Try
          Panel_Information.TitleText = Title
-         Dim InfossageString As String = Message
+         Dim InfoMessageString As String = Message
          ' The detail heading and text are added only when DetailMessage has text.
          If DetailMessage.Length > 0 Then
-            InfossageString &= g.Summary_Line(DetailTitle, False)
-            InfossageString &= DetailMessage
+            InfoMessageString &= g.Summary_Line(DetailTitle, False)
+            InfoMessageString &= DetailMessage
          End If
 
-         Panel_Information.Text = InfossageString
+         Panel_Information.Text = InfoMessageString
       Catch ex As Exception
       End Try
    End Sub

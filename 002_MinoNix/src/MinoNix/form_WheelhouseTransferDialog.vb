@@ -14,8 +14,8 @@ Public Class form_WheelhouseTransferDialog
             Column = aColumn
         End Sub
         Public FieldIndex As Integer
-        Private xOpp As cls_Contact
-        Private yOpp As cls_Contact
+        Private xContact As cls_Contact
+        Private yContact As cls_Contact
         Public Contacts As Hashtable
         ''' <summary>
         ''' Descending order comes from swapping the arguments: objItemx is bound to y and objItemy
@@ -24,9 +24,9 @@ Public Class form_WheelhouseTransferDialog
         Public Function Compare(ByVal x As Object, ByVal y As Object) As Integer Implements System.Collections.IComparer.Compare
             Dim objItemx As ListViewItem = y
             Dim objItemy As ListViewItem = x
-            xOpp = CType(Contacts(objItemx.Tag), cls_Contact)
-            yOpp = CType(Contacts(objItemy.Tag), cls_Contact)
-            Return xOpp.DataKey(FieldIndex).CompareTo(yOpp.DataKey(FieldIndex))
+            xContact = CType(Contacts(objItemx.Tag), cls_Contact)
+            yContact = CType(Contacts(objItemy.Tag), cls_Contact)
+            Return xContact.DataKey(FieldIndex).CompareTo(yContact.DataKey(FieldIndex))
         End Function
     End Class
     ''' <summary>
@@ -40,15 +40,15 @@ Public Class form_WheelhouseTransferDialog
             Column = aColumn
         End Sub
         Public FieldIndex As Integer
-        Private xOpp As cls_Contact
-        Private yOpp As cls_Contact
+        Private xContact As cls_Contact
+        Private yContact As cls_Contact
         Public Contacts As Hashtable
         Public Function Compare(ByVal x As Object, ByVal y As Object) As Integer Implements System.Collections.IComparer.Compare
             Dim objItemX As ListViewItem = x
             Dim objItemy As ListViewItem = y
-            xOpp = CType(Contacts(objItemX.Tag), cls_Contact)
-            yOpp = CType(Contacts(objItemy.Tag), cls_Contact)
-            Return xOpp.DataKey(FieldIndex).CompareTo(yOpp.DataKey(FieldIndex))
+            xContact = CType(Contacts(objItemX.Tag), cls_Contact)
+            yContact = CType(Contacts(objItemy.Tag), cls_Contact)
+            Return xContact.DataKey(FieldIndex).CompareTo(yContact.DataKey(FieldIndex))
         End Function
     End Class
 
