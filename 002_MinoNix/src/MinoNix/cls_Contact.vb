@@ -141,10 +141,10 @@ Public Class cls_Contact
     Public Property NextStep As String
         Get
             ' Reads and writes go through Data, so the 256-character cap applies.
-            Return Data(124)
+            Return Data(cls_ItemList.cls_Field.Properties_Contact.NextStep)
         End Get
         Set(value As String)
-            Data(124) = value
+            Data(cls_ItemList.cls_Field.Properties_Contact.NextStep) = value
         End Set
     End Property
     ''' <summary>
@@ -158,12 +158,12 @@ Public Class cls_Contact
             ' A missing or unparsable field 125 leaves the Date default (1 January 0001), which
             ' HasNextDate reads as "no date".
             Dim ThisDate As Date = Nothing
-            Dim DateString As String = myFields(125)
+            Dim DateString As String = myFields(cls_ItemList.cls_Field.Properties_Contact.NextDate)
             If IsDate(DateString) Then ThisDate = common.DateAndString.String2Date(DateString)
             Return ThisDate
         End Get
         Set(value As Date)
-            myFields(125) = common.DateAndString.Date2String(value, False)
+            myFields(cls_ItemList.cls_Field.Properties_Contact.NextDate) = common.DateAndString.Date2String(value, False)
         End Set
     End Property
     ''' <summary>
@@ -201,7 +201,7 @@ Public Class cls_Contact
     Public Function KeyWordSearch(ByVal TheWord As String) As Boolean
         ' Option Compare Binary makes this case-sensitive. It matches substrings across keyword
         ' boundaries, so "art" matches "party^smart".
-        If InStr(myFields(133), TheWord) > 0 Then Return True
+        If InStr(myFields(cls_ItemList.cls_Field.Properties_Contact.Keywords), TheWord) > 0 Then Return True
         Return False
     End Function
     ''' <summary>
@@ -223,8 +223,8 @@ Public Class cls_Contact
             Dim RetVal As Short = 0
             ' A numeric string outside the Short range, such as "40000", passes IsNumeric but
             ' makes CShort throw. CShort rounds halves to even, so "2.5" gives 2.
-            If IsNumeric(myFields(5)) Then
-                RetVal = CShort(myFields(5))
+            If IsNumeric(myFields(cls_ItemList.cls_Field.Properties_Contact.Rating)) Then
+                RetVal = CShort(myFields(cls_ItemList.cls_Field.Properties_Contact.Rating))
                 If RetVal < 0 Then RetVal = 0
                 If RetVal > 5 Then RetVal = 5
             End If
@@ -234,14 +234,14 @@ Public Class cls_Contact
             ' Stored values are always clamped to 0..5.
             If value < 0 Then value = 0
             If value > 5 Then value = 5
-            myFields(5) = value.ToString()
+            myFields(cls_ItemList.cls_Field.Properties_Contact.Rating) = value.ToString()
         End Set
     End Property
     Public Property Progress() As Short
         Get
             Dim RetVal As Short = 0
-            If IsNumeric(myFields(6)) Then
-                RetVal = CShort(myFields(6))
+            If IsNumeric(myFields(cls_ItemList.cls_Field.Properties_Contact.Progress)) Then
+                RetVal = CShort(myFields(cls_ItemList.cls_Field.Properties_Contact.Progress))
                 If RetVal < 0 Then RetVal = 0
                 If RetVal > 100 Then RetVal = 100
             End If
@@ -251,15 +251,15 @@ Public Class cls_Contact
             ' Stored values are always clamped to 0..100.
             If value < 0 Then value = 0
             If value > 100 Then value = 100
-            myFields(6) = value.ToString()
+            myFields(cls_ItemList.cls_Field.Properties_Contact.Progress) = value.ToString()
         End Set
     End Property
     Public Property Journal() As String
         Get
-            Return myFields(114)
+            Return myFields(cls_ItemList.cls_Field.Properties_Contact.Journal)
         End Get
         Set(value As String)
-            myFields(114) = value
+            myFields(cls_ItemList.cls_Field.Properties_Contact.Journal) = value
         End Set
     End Property
     Public Function JournalAbbreviation(ByVal Length As Integer) As String
@@ -277,18 +277,18 @@ Public Class cls_Contact
     End Function
     Public Property Journal1() As String
         Get
-            Return myFields(130)
+            Return myFields(cls_ItemList.cls_Field.Properties_Contact.Journal1)
         End Get
         Set(value As String)
-            myFields(130) = value
+            myFields(cls_ItemList.cls_Field.Properties_Contact.Journal1) = value
         End Set
     End Property
     Public Property Journal2() As String
         Get
-            Return myFields(131)
+            Return myFields(cls_ItemList.cls_Field.Properties_Contact.Journal2)
         End Get
         Set(value As String)
-            myFields(131) = value
+            myFields(cls_ItemList.cls_Field.Properties_Contact.Journal2) = value
         End Set
     End Property
     Public Property Name_FullName() As String
@@ -307,46 +307,46 @@ Public Class cls_Contact
     End Property
     Public Property Name_Surname As String
         Get
-            Return Trim(myFields(103))
+            Return Trim(myFields(cls_ItemList.cls_Field.Properties_Contact.Surname))
         End Get
         Set(ByVal value As String)
-            myFields(103) = value
+            myFields(cls_ItemList.cls_Field.Properties_Contact.Surname) = value
             ' Field 1 is the sort key and is rebuilt whenever the surname or first name changes.
             ' Middle name, salutation and suffix do not affect it.
-            myFields(1) = Name_Sortable
+            myFields(cls_ItemList.cls_Field.Properties_Contact.Name) = Name_Sortable
         End Set
     End Property
     Public Property Name_First As String
         Get
-            Return myFields(101)
+            Return myFields(cls_ItemList.cls_Field.Properties_Contact.First)
         End Get
         Set(ByVal value As String)
-            myFields(101) = value
-            myFields(1) = Name_Sortable
+            myFields(cls_ItemList.cls_Field.Properties_Contact.First) = value
+            myFields(cls_ItemList.cls_Field.Properties_Contact.Name) = Name_Sortable
         End Set
     End Property
     Public Property Name_Middle As String
         Get
-            Return Trim(myFields(102))
+            Return Trim(myFields(cls_ItemList.cls_Field.Properties_Contact.Middle))
         End Get
         Set(ByVal value As String)
-            myFields(102) = value
+            myFields(cls_ItemList.cls_Field.Properties_Contact.Middle) = value
         End Set
     End Property
     Public Property Name_Salutation() As String
         Get
-            Return Trim(myFields(100))
+            Return Trim(myFields(cls_ItemList.cls_Field.Properties_Contact.Salutation))
         End Get
         Set(value As String)
-            myFields(100) = value
+            myFields(cls_ItemList.cls_Field.Properties_Contact.Salutation) = value
         End Set
     End Property
     Public Property Name_Suffix() As String
         Get
-            Return Trim(myFields(104))
+            Return Trim(myFields(cls_ItemList.cls_Field.Properties_Contact.Suffix))
         End Get
         Set(value As String)
-            myFields(104) = value
+            myFields(cls_ItemList.cls_Field.Properties_Contact.Suffix) = value
         End Set
     End Property
     Public Property DateCreated() As Date
@@ -354,15 +354,15 @@ Public Class cls_Contact
             ' Reading has a side effect. If field 2 is not a date, the current time is written
             ' there, so the first read stamps the creation date.
             Dim RetVal As Date = Now
-            If IsDate(myFields(2)) Then
-                RetVal = common.DateAndString.String2Date(myFields(2))
+            If IsDate(myFields(cls_ItemList.cls_Field.Properties_Contact.Created)) Then
+                RetVal = common.DateAndString.String2Date(myFields(cls_ItemList.cls_Field.Properties_Contact.Created))
             Else
-                myFields(2) = common.DateAndString.Date2String(Now, False)
+                myFields(cls_ItemList.cls_Field.Properties_Contact.Created) = common.DateAndString.Date2String(Now, False)
             End If
             Return RetVal
         End Get
         Set(value As Date)
-            myFields(2) = common.DateAndString.Date2String(value, False)
+            myFields(cls_ItemList.cls_Field.Properties_Contact.Created) = common.DateAndString.Date2String(value, False)
         End Set
     End Property
     Public Property DateModified() As Date
@@ -370,13 +370,13 @@ Public Class cls_Contact
             ' Unlike DateCreated, an unparsable field 3 is not stored. The getter returns Now each
             ' time, so ModifiedDaysAgo reads 0.
             Dim RetVal As Date = Now
-            If IsDate(myFields(3)) Then
-                RetVal = common.DateAndString.String2Date(myFields(3))
+            If IsDate(myFields(cls_ItemList.cls_Field.Properties_Contact.Modified)) Then
+                RetVal = common.DateAndString.String2Date(myFields(cls_ItemList.cls_Field.Properties_Contact.Modified))
             End If
             Return RetVal
         End Get
         Set(value As Date)
-            myFields(3) = common.DateAndString.Date2String(value, False)
+            myFields(cls_ItemList.cls_Field.Properties_Contact.Modified) = common.DateAndString.Date2String(value, False)
         End Set
     End Property
     Public ReadOnly Property AddressArray As String()
@@ -477,7 +477,7 @@ Public Class cls_Contact
             Dim RetVal As String = "None"
             ' Reads the raw field 1, not the title-cased Data(1), so the letter keeps the case it
             ' was entered in.
-            If myFields(1).Length > 0 Then RetVal = Left(myFields(1), 1)
+            If myFields(cls_ItemList.cls_Field.Properties_Contact.Name).Length > 0 Then RetVal = Left(myFields(cls_ItemList.cls_Field.Properties_Contact.Name), 1)
             Return RetVal
         End Get
     End Property
@@ -485,7 +485,7 @@ Public Class cls_Contact
         Get
             Dim RetVal As String = "Role not identified"
 
-            RetVal = Me.Data(Index:=117)
+            RetVal = Me.Data(Index:=cls_ItemList.cls_Field.Properties_Contact.Role)
 
             Return RetVal
         End Get
@@ -494,31 +494,31 @@ Public Class cls_Contact
         Get
             Dim Name As String = ""
             ' Raw fields, with no title casing or whitespace collapsing, unlike Name_FullName.
-            Name = Data(Index:=101) & " " & Data(Index:=103)
+            Name = Data(Index:=cls_ItemList.cls_Field.Properties_Contact.First) & " " & Data(Index:=cls_ItemList.cls_Field.Properties_Contact.Surname)
             Return Name.Trim()
         End Get
     End Property
     Public ReadOnly Property Phone() As String
         Get
             Dim RetVal As String = ""
-            RetVal = Me.Data(105)
+            RetVal = Me.Data(cls_ItemList.cls_Field.Properties_Contact.PrimaryPhone)
             Return RetVal
         End Get
     End Property
     Public ReadOnly Property PhoneList() As String
         Get
             Dim RetVal As String = ""
-            Dim HomePhone As String = Me.Data(105)
-            Dim Mobile As String = Me.Data(113)
-            Dim WorkPhone As String = Me.Data(121)
-            Dim WorkAltPhone As String = Me.Data(123)
-            Dim FaxPhone As String = Me.Data(118)
+            Dim HomePhone As String = Me.Data(cls_ItemList.cls_Field.Properties_Contact.PrimaryPhone)
+            Dim Mobile As String = Me.Data(cls_ItemList.cls_Field.Properties_Contact.MobilePhone)
+            Dim WorkPhone As String = Me.Data(cls_ItemList.cls_Field.Properties_Contact.FAX)
+            Dim WorkAltPhone As String = Me.Data(cls_ItemList.cls_Field.Properties_Contact.SkypeName)
+            Dim FaxPhone As String = Me.Data(cls_ItemList.cls_Field.Properties_Contact.HomePhone)
 
-            If HomePhone.Length > 0 Then RetVal &= common.g.Contact_Template.Label(105) & ": " & HomePhone & " "
-            If Mobile.Length > 0 Then RetVal &= common.g.Contact_Template.Label(113) & ": " & Mobile & " "
-            If WorkPhone.Length > 0 Then RetVal &= common.g.Contact_Template.Label(121) & " " & WorkPhone & " "
-            If FaxPhone.Length > 0 Then RetVal &= common.g.Contact_Template.Label(118) & ": " & FaxPhone & " "
-            If WorkAltPhone.Length > 0 Then RetVal &= common.g.Contact_Template.Label(123) & ": " & WorkAltPhone & " "
+            If HomePhone.Length > 0 Then RetVal &= common.g.Contact_Template.Label(cls_ItemList.cls_Field.Properties_Contact.PrimaryPhone) & ": " & HomePhone & " "
+            If Mobile.Length > 0 Then RetVal &= common.g.Contact_Template.Label(cls_ItemList.cls_Field.Properties_Contact.MobilePhone) & ": " & Mobile & " "
+            If WorkPhone.Length > 0 Then RetVal &= common.g.Contact_Template.Label(cls_ItemList.cls_Field.Properties_Contact.FAX) & " " & WorkPhone & " "
+            If FaxPhone.Length > 0 Then RetVal &= common.g.Contact_Template.Label(cls_ItemList.cls_Field.Properties_Contact.HomePhone) & ": " & FaxPhone & " "
+            If WorkAltPhone.Length > 0 Then RetVal &= common.g.Contact_Template.Label(cls_ItemList.cls_Field.Properties_Contact.SkypeName) & ": " & WorkAltPhone & " "
             ' One Replace pass turns four spaces into two, so the loop repeats until no double
             ' space remains.
             While InStr(RetVal, "  ") > 0
@@ -531,16 +531,16 @@ Public Class cls_Contact
     Public ReadOnly Property Mobile() As String
         Get
             Dim RetVal As String = ""
-            RetVal = Me.Data(113)
+            RetVal = Me.Data(cls_ItemList.cls_Field.Properties_Contact.MobilePhone)
             Return RetVal
         End Get
     End Property
     Public Property Birthday() As Date
         Get
-            Return common.DateAndString.String2Date(myFields(126))
+            Return common.DateAndString.String2Date(myFields(cls_ItemList.cls_Field.Properties_Contact.BirthDay))
         End Get
         Set(ByVal value As Date)
-            myFields(126) = common.DateAndString.Date2String(value, False)
+            myFields(cls_ItemList.cls_Field.Properties_Contact.BirthDay) = common.DateAndString.Date2String(value, False)
         End Set
     End Property
     Public ReadOnly Property PhonePresent() As Boolean
@@ -553,25 +553,25 @@ Public Class cls_Contact
     Public ReadOnly Property EmailAddressPresent() As Boolean
         Get
             Dim RetVal As Boolean = False
-            If Not String.IsNullOrWhiteSpace(myFields(106)) Then RetVal = True
-            If Not String.IsNullOrWhiteSpace(myFields(119)) Then RetVal = True
+            If Not String.IsNullOrWhiteSpace(myFields(cls_ItemList.cls_Field.Properties_Contact.PrimaryEmail)) Then RetVal = True
+            If Not String.IsNullOrWhiteSpace(myFields(cls_ItemList.cls_Field.Properties_Contact.Email2)) Then RetVal = True
             Return RetVal
         End Get
     End Property
     Public Property EmailPrimary() As String
         Get
-            Return Me.Data(106)
+            Return Me.Data(cls_ItemList.cls_Field.Properties_Contact.PrimaryEmail)
         End Get
         Set(value As String)
-            Me.Data(106) = value
+            Me.Data(cls_ItemList.cls_Field.Properties_Contact.PrimaryEmail) = value
         End Set
     End Property
     Public Property EmailSecondary() As String
         Get
-            Return Me.Data(119)
+            Return Me.Data(cls_ItemList.cls_Field.Properties_Contact.Email2)
         End Get
         Set(value As String)
-            Me.Data(119) = value
+            Me.Data(cls_ItemList.cls_Field.Properties_Contact.Email2) = value
         End Set
     End Property
     Public Function EmailListByChoice(ByVal Primary As Boolean, ByVal Secondary As Boolean, ByVal Others As Boolean) As ArrayList
@@ -625,10 +625,10 @@ Public Class cls_Contact
     End Property
     Public Property Company() As String
         Get
-            Return Me.Data(115)
+            Return Me.Data(cls_ItemList.cls_Field.Properties_Contact.Company)
         End Get
         Set(value As String)
-            Me.Data(115) = value
+            Me.Data(cls_ItemList.cls_Field.Properties_Contact.Company) = value
         End Set
     End Property
     ''' <summary>
@@ -751,13 +751,13 @@ Public Class cls_Contact
             ' rather than stored. Field 111 has ".0000" stripped, so "25.0000" reads "25".
             Dim RetVal As String = ""
             If Index > 0 And Index <= FieldCount Then
-                If Index = 132 Then
+                If Index = cls_ItemList.cls_Field.Properties_Contact.Links Then
                     RetVal = Links_To_String()
                 Else
-                    If Index = 111 Then
+                    If Index = cls_ItemList.cls_Field.Properties_Contact.PrimaryPostalCode Then
                         RetVal = Replace(myFields(Index), ".0000", "")
                     Else
-                        If Index = 1 Then
+                        If Index = cls_ItemList.cls_Field.Properties_Contact.Name Then
                             ' Field 1 is returned title-cased, so anything comparing through Data
                             ' ignores its case.
                             RetVal = TitleCase(myFields(Index))
@@ -773,12 +773,12 @@ Public Class cls_Contact
         Set(Value As String)
             ' Writes outside 1..300 are ignored.
             If Index > 0 And Index <= FieldCount Then
-                If Index = 132 Then
+                If Index = cls_ItemList.cls_Field.Properties_Contact.Links Then
                     ' Parsed links are added to the existing collection, not swapped in. Links
                     ' whose ID is already present are dropped.
                     Links_From_String(Value)
                 Else
-                    If Index = 114 Or Index = 130 Or Index = 131 Or Index = 133 Then
+                    If Index = cls_ItemList.cls_Field.Properties_Contact.Journal Or Index = cls_ItemList.cls_Field.Properties_Contact.Journal1 Or Index = cls_ItemList.cls_Field.Properties_Contact.Journal2 Or Index = cls_ItemList.cls_Field.Properties_Contact.Keywords Then
                         myFields(Index) = Value
                     Else
                         ' Every field except the journals (114, 130, 131) and keywords (133) is
@@ -797,26 +797,26 @@ Public Class cls_Contact
                 ' The lookup runs before the special cases. If it throws, the Catch returns "" for
                 ' every field, special ones included.
                 Dim TheProp As cls_FieldProperty = common.g.Contact_Template.FieldProperties(Index.ToString)
-                If Index = 132 Then
+                If Index = cls_ItemList.cls_Field.Properties_Contact.Links Then
                     'Links 
                     RetVal = Links_To_FormattedString()
                     Exit Try
                 End If
-                If Index = 6 Then
+                If Index = cls_ItemList.cls_Field.Properties_Contact.Progress Then
                     RetVal = FormatPercent(Progress / 100, 0)
                     Exit Try
                 End If
-                If Index = 111 Then
+                If Index = cls_ItemList.cls_Field.Properties_Contact.PrimaryPostalCode Then
                     RetVal = Data(Index)
                     Exit Try
                 End If
-                If Index = 133 Then
+                If Index = cls_ItemList.cls_Field.Properties_Contact.Keywords Then
                     RetVal = KeyWords(",")
                     Exit Try
                 End If
                 ' Journals return "" unless Journals is True. Line breaks are kept only when
                 ' AllowJournalCR is also True.
-                If Index = 131 Or Index = 114 Or Index = 130 Then
+                If Index = cls_ItemList.cls_Field.Properties_Contact.Journal2 Or Index = cls_ItemList.cls_Field.Properties_Contact.Journal Or Index = cls_ItemList.cls_Field.Properties_Contact.Journal1 Then
                     If Journals Then
                         If AllowJournalCR Then
                             RetVal = myFields(Index)
@@ -827,7 +827,7 @@ Public Class cls_Contact
                     End If
                     Exit Try
                 End If
-                If Index = 5 Then
+                If Index = cls_ItemList.cls_Field.Properties_Contact.Rating Then
                     RetVal = RatingDescription()
                     Exit Try
                 End If
@@ -858,7 +858,7 @@ Public Class cls_Contact
     End Property
     Public Function RatingDescription() As String
         Dim RetVal As String = ""
-        Dim TheData = myFields(5)
+        Dim TheData = myFields(cls_ItemList.cls_Field.Properties_Contact.Rating)
         RetVal = "Not Rated"
         ' Compares the raw text, so "0", "6" and " 3" all give "Not Rated", even though Rating
         ' would clamp them.
@@ -881,11 +881,11 @@ Public Class cls_Contact
         Get
             Dim RetVal As String = ""
             If theIndex > 0 And theIndex <= FieldCount Then
-                If theIndex = 132 Then
+                If theIndex = cls_ItemList.cls_Field.Properties_Contact.Links Then
                     'Links 
                     RetVal = Links_To_String()
                 Else
-                    If theIndex = 111 Then
+                    If theIndex = cls_ItemList.cls_Field.Properties_Contact.PrimaryPostalCode Then
                         RetVal = Replace(myFields(theIndex), ".0000", "")
                     Else
                         RetVal = myFields(theIndex)
@@ -901,10 +901,10 @@ Public Class cls_Contact
     End Property
     Public Property SalesOwner() As String
         Get
-            Return Me.Data(4)
+            Return Me.Data(cls_ItemList.cls_Field.Properties_Contact.Owner)
         End Get
         Set(value As String)
-            Me.Data(4) = value
+            Me.Data(cls_ItemList.cls_Field.Properties_Contact.Owner) = value
         End Set
     End Property
     Public Function vCardWrite(ByVal Path As String) As Boolean
@@ -922,8 +922,8 @@ Public Class cls_Contact
             ' All four phone numbers and both emails are added even when empty.
             .Phones.Add(New vCardPhone(Phone, vCardPhoneTypes.Work))
             .Phones.Add(New vCardPhone(Mobile, vCardPhoneTypes.Cellular))
-            .Phones.Add(New vCardPhone(Data(121), vCardPhoneTypes.Fax))
-            .Phones.Add(New vCardPhone(Data(118), vCardPhoneTypes.Home))
+            .Phones.Add(New vCardPhone(Data(cls_ItemList.cls_Field.Properties_Contact.FAX), vCardPhoneTypes.Fax))
+            .Phones.Add(New vCardPhone(Data(cls_ItemList.cls_Field.Properties_Contact.HomePhone), vCardPhoneTypes.Home))
             Dim TheAddress As New cls_Address(AddressArray)
             Dim vCardAddress As vCardDeliveryAddress = TheAddress.vCardDeliveryAddress()
             vCardAddress.AddressType = vCardDeliveryAddressTypes.Home
@@ -933,7 +933,7 @@ Public Class cls_Contact
             Dim vcJournal As New vCardNote(Journal & vbCrLf & Journal1 & vbCrLf & Journal2)
             .Notes.Add(vcJournal)
             .EmailAddresses.Add(New vCardEmailAddress(EmailPrimary, vCardEmailAddressType.Internet))
-            .EmailAddresses.Add(New vCardEmailAddress(Data(119), vCardEmailAddressType.Internet))
+            .EmailAddresses.Add(New vCardEmailAddress(Data(cls_ItemList.cls_Field.Properties_Contact.Email2), vCardEmailAddressType.Internet))
             ' An empty keyword field splits into one empty string, which becomes one empty
             ' category.
             Dim KeyWordArray As String() = Split(KeyWords("^"), "^")
@@ -955,17 +955,17 @@ Public Class cls_Contact
         ' The delimiter is stripped so one keyword cannot later split into two. No duplicate check
         ' is made.
         NewKeyword = Replace(NewKeyword, Delimiter, "")
-        If myFields(133).Length = 0 Then
-            myFields(133) = NewKeyword
+        If myFields(cls_ItemList.cls_Field.Properties_Contact.Keywords).Length = 0 Then
+            myFields(cls_ItemList.cls_Field.Properties_Contact.Keywords) = NewKeyword
         Else
-            myFields(133) = myFields(133) & Delimiter & NewKeyword
+            myFields(cls_ItemList.cls_Field.Properties_Contact.Keywords) = myFields(cls_ItemList.cls_Field.Properties_Contact.Keywords) & Delimiter & NewKeyword
         End If
     End Sub
     Public Property KeywordArray(Optional ByVal Delimiter As String = "^") As String()
         Get
             Dim RetVal() As String
             ' Always splits on "^", whatever Delimiter is passed.
-            RetVal = Split(myFields(133), "^")
+            RetVal = Split(myFields(cls_ItemList.cls_Field.Properties_Contact.Keywords), "^")
             Return RetVal
         End Get
         Set(value As String())
@@ -979,11 +979,11 @@ Public Class cls_Contact
         Get
             ' Keywords are stored with "^" between them. For example, "a^b" read with "," gives
             ' "a,b".
-            Return Replace(myFields(133), "^", Delimiter)
+            Return Replace(myFields(cls_ItemList.cls_Field.Properties_Contact.Keywords), "^", Delimiter)
         End Get
         Set(value As String)
             ' Stored exactly as given, so the value is expected to use "^" between keywords.
-            myFields(133) = value
+            myFields(cls_ItemList.cls_Field.Properties_Contact.Keywords) = value
         End Set
     End Property
     Public Function LogRecentActivityViaChanges(ByVal OldContact As cls_Contact) As String
@@ -996,10 +996,10 @@ Public Class cls_Contact
             Select Case I
                 ' Journal changes are logged by label only, without their text. Field 3, the
                 ' modified date, is never logged.
-                Case 130, 114, 131
+                Case cls_ItemList.cls_Field.Properties_Contact.Journal1, cls_ItemList.cls_Field.Properties_Contact.Journal, cls_ItemList.cls_Field.Properties_Contact.Journal2
                     'No need to log work on journal
                     LogRecentActivity = Trim(LogRecentActivity & " " & common.g.Contact_Template.Label(I) & " changed.")
-                Case 3
+                Case cls_ItemList.cls_Field.Properties_Contact.Modified
                 Case Else
                     LogRecentActivity = Trim(LogRecentActivity & " " & common.g.Contact_Template.Label(I) & ": " & DataFormatted(I))
             End Select
@@ -1032,13 +1032,13 @@ Public Class cls_Contact
         For I As Integer = 1 To FieldCount
             If Not String.IsNullOrEmpty(Me.Data(Index:=I)) Then
                 Select Case I
-                    Case 130, 114, 131
+                    Case cls_ItemList.cls_Field.Properties_Contact.Journal1, cls_ItemList.cls_Field.Properties_Contact.Journal, cls_ItemList.cls_Field.Properties_Contact.Journal2
                         Dim tmp As String = Me.Data(Index:=I)
                         ' Journals longer than 20 characters keep 19 characters plus "...". For
                         ' example, 25 characters become 22.
                         If tmp.Length > 20 Then tmp = tmp.Substring(0, 19) & "..."
                         TheComment = Trim(TheComment & " " & common.g.Contact_Template.Label(I) & tmp)
-                    Case 3
+                    Case cls_ItemList.cls_Field.Properties_Contact.Modified
                     Case Else
                         TheComment = Trim(TheComment & " " & common.g.Contact_Template.Label(I) & ": " & Data(Index:=I))
                 End Select
@@ -1051,20 +1051,20 @@ Public Class cls_Contact
             Dim RetVal As String
             If ShortVersion Then
                 ' The short version has the name line without its label.
-                RetVal = _Add_Line_2_Summary("", Data(Index:=1))
+                RetVal = _Add_Line_2_Summary("", Data(Index:=cls_ItemList.cls_Field.Properties_Contact.Name))
             Else
-                RetVal = _Add_Line_2_Summary(common.g.Contact_Template.Label(1), Data(Index:=1))
+                RetVal = _Add_Line_2_Summary(common.g.Contact_Template.Label(cls_ItemList.cls_Field.Properties_Contact.Name), Data(Index:=cls_ItemList.cls_Field.Properties_Contact.Name))
             End If
             If HasNextDate Then
-                RetVal &= _Add_Line_2_Summary(common.g.Contact_Template.Label(124), NextStep)
+                RetVal &= _Add_Line_2_Summary(common.g.Contact_Template.Label(cls_ItemList.cls_Field.Properties_Contact.NextStep), NextStep)
                 ' CStr formats the date with the current culture.
-                RetVal &= _Add_Line_2_Summary(common.g.Contact_Template.Label(125), CStr(NextDate))
+                RetVal &= _Add_Line_2_Summary(common.g.Contact_Template.Label(cls_ItemList.cls_Field.Properties_Contact.NextDate), CStr(NextDate))
             End If
-            If PhonePresent Then RetVal &= _Add_Line_2_Summary(common.g.Contact_Template.Label(105), Phone)
-            If EmailAddressPresent Then RetVal &= _Add_Line_2_Summary(common.g.Contact_Template.Label(106), EmailPrimary)
+            If PhonePresent Then RetVal &= _Add_Line_2_Summary(common.g.Contact_Template.Label(cls_ItemList.cls_Field.Properties_Contact.PrimaryPhone), Phone)
+            If EmailAddressPresent Then RetVal &= _Add_Line_2_Summary(common.g.Contact_Template.Label(cls_ItemList.cls_Field.Properties_Contact.PrimaryEmail), EmailPrimary)
             ' -1 decimal places uses the regional default. Progress 45 is passed as 0.45.
-            RetVal &= _Add_Line_2_Summary(common.g.Contact_Template.Label(6), FormatPercent(Progress / 100, -1))
-            RetVal &= _Add_Line_2_Summary(common.g.Contact_Template.Label(5), CStr(Rating))
+            RetVal &= _Add_Line_2_Summary(common.g.Contact_Template.Label(cls_ItemList.cls_Field.Properties_Contact.Progress), FormatPercent(Progress / 100, -1))
+            RetVal &= _Add_Line_2_Summary(common.g.Contact_Template.Label(cls_ItemList.cls_Field.Properties_Contact.Rating), CStr(Rating))
             RetVal &= _Add_Line_2_Summary("Age", Me.AgeString)
             Return RetVal
         End Get
@@ -1104,7 +1104,7 @@ Public Class cls_Contact
         With TheAppointment
             Dim TheName As String = NextStep.Trim
 
-            If String.IsNullOrWhiteSpace(TheName) Then TheName = common.g.Contact_Template.Label(124)
+            If String.IsNullOrWhiteSpace(TheName) Then TheName = common.g.Contact_Template.Label(cls_ItemList.cls_Field.Properties_Contact.NextStep)
             .Subject = TheName & ": " & Name_Sortable
             ' Marks calendar appointments that come from a contact's next step, so they can be
             ' told apart from other appointments.
@@ -1133,7 +1133,7 @@ Public Class cls_Contact
             Else
                 .SubItems.Add("")
             End If
-            .SubItems.Add("Contact - " & common.g.Contact_Template.Label(124))
+            .SubItems.Add("Contact - " & common.g.Contact_Template.Label(cls_ItemList.cls_Field.Properties_Contact.NextStep))
             .SubItems.Add(NextStep)
             .SubItems.Add(Name_FullName)
 
@@ -1211,9 +1211,9 @@ Public Class cls_Contact
     ''' <param name="Overwrite"></param>
     ''' <remarks></remarks>
     Public Sub SetNameFromFirstLast(Optional ByVal Overwrite As Boolean = True)
-        Dim Name As String = Me.Data(Index:=1)
-        If Me.Data(Index:=1).Length > 0 And Overwrite = True Then Return
-        Me.Data(Index:=1) = Name_Sortable
+        Dim Name As String = Me.Data(Index:=cls_ItemList.cls_Field.Properties_Contact.Name)
+        If Me.Data(Index:=cls_ItemList.cls_Field.Properties_Contact.Name).Length > 0 And Overwrite = True Then Return
+        Me.Data(Index:=cls_ItemList.cls_Field.Properties_Contact.Name) = Name_Sortable
     End Sub
     ''' <summary>
     ''' Sets the first and last name of the contact
@@ -1235,7 +1235,7 @@ Public Class cls_Contact
         Get
             Dim RetVal As New cls_ItemList.cls_Item
             With RetVal
-                .Name = Me.Data(1)
+                .Name = Me.Data(cls_ItemList.cls_Field.Properties_Contact.Name)
                 .Progress = Progress()
                 .Rating = Rating()
                 .IID = New Guid(ID)
@@ -1244,7 +1244,7 @@ Public Class cls_Contact
             Return RetVal
         End Get
         Set(value As cls_ItemList.cls_Item)
-            Me.Data(1) = value.Name
+            Me.Data(cls_ItemList.cls_Field.Properties_Contact.Name) = value.Name
             Me.Progress = value.Progress
             Me.Rating = value.Rating
             Me.ID = value.IID.ToString
