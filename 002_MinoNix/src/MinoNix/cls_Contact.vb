@@ -508,17 +508,17 @@ Public Class cls_Contact
     Public ReadOnly Property PhoneList() As String
         Get
             Dim RetVal As String = ""
-            Dim HomePhone As String = Me.Data(cls_ItemList.cls_Field.Properties_Contact.PrimaryPhone)
+            Dim PrimaryPhone As String = Me.Data(cls_ItemList.cls_Field.Properties_Contact.PrimaryPhone)
             Dim Mobile As String = Me.Data(cls_ItemList.cls_Field.Properties_Contact.MobilePhone)
-            Dim WorkPhone As String = Me.Data(cls_ItemList.cls_Field.Properties_Contact.FAX)
-            Dim WorkAltPhone As String = Me.Data(cls_ItemList.cls_Field.Properties_Contact.SkypeName)
-            Dim FaxPhone As String = Me.Data(cls_ItemList.cls_Field.Properties_Contact.HomePhone)
+            Dim Fax As String = Me.Data(cls_ItemList.cls_Field.Properties_Contact.FAX)
+            Dim SkypeName As String = Me.Data(cls_ItemList.cls_Field.Properties_Contact.SkypeName)
+            Dim HomePhone As String = Me.Data(cls_ItemList.cls_Field.Properties_Contact.HomePhone)
 
-            If HomePhone.Length > 0 Then RetVal &= common.g.Contact_Template.Label(cls_ItemList.cls_Field.Properties_Contact.PrimaryPhone) & ": " & HomePhone & " "
+            If PrimaryPhone.Length > 0 Then RetVal &= common.g.Contact_Template.Label(cls_ItemList.cls_Field.Properties_Contact.PrimaryPhone) & ": " & PrimaryPhone & " "
             If Mobile.Length > 0 Then RetVal &= common.g.Contact_Template.Label(cls_ItemList.cls_Field.Properties_Contact.MobilePhone) & ": " & Mobile & " "
-            If WorkPhone.Length > 0 Then RetVal &= common.g.Contact_Template.Label(cls_ItemList.cls_Field.Properties_Contact.FAX) & " " & WorkPhone & " "
-            If FaxPhone.Length > 0 Then RetVal &= common.g.Contact_Template.Label(cls_ItemList.cls_Field.Properties_Contact.HomePhone) & ": " & FaxPhone & " "
-            If WorkAltPhone.Length > 0 Then RetVal &= common.g.Contact_Template.Label(cls_ItemList.cls_Field.Properties_Contact.SkypeName) & ": " & WorkAltPhone & " "
+            If Fax.Length > 0 Then RetVal &= common.g.Contact_Template.Label(cls_ItemList.cls_Field.Properties_Contact.FAX) & " " & Fax & " "
+            If HomePhone.Length > 0 Then RetVal &= common.g.Contact_Template.Label(cls_ItemList.cls_Field.Properties_Contact.HomePhone) & ": " & HomePhone & " "
+            If SkypeName.Length > 0 Then RetVal &= common.g.Contact_Template.Label(cls_ItemList.cls_Field.Properties_Contact.SkypeName) & ": " & SkypeName & " "
             ' One Replace pass turns four spaces into two, so the loop repeats until no double
             ' space remains.
             While InStr(RetVal, "  ") > 0
