@@ -39,7 +39,7 @@ Public Class cls_Opportunity
         Pipeline_ID = ""
 
         'Change from default of 0
-        myFields(102) = "25"
+        myFields(cls_ItemList.cls_Field.Properties_Deal.Probability) = "25"
 
     End Sub
 
@@ -86,7 +86,7 @@ Public Class cls_Opportunity
     Public Function KeyWordSearch(ByVal TheWord As String) As Boolean
         ' This is a substring match on the joined keyword string. Part of a word, or text spanning
         ' two keywords, can also match.
-        If InStr(myFields(133), TheWord) > 0 Then
+        If InStr(myFields(cls_ItemList.cls_Field.Properties_Deal.Keywords), TheWord) > 0 Then
             Return True
         Else
             Return False
@@ -94,10 +94,10 @@ Public Class cls_Opportunity
     End Function
     Public Property KeyWords As String
         Get
-            Return myFields(133)
+            Return myFields(cls_ItemList.cls_Field.Properties_Deal.Keywords)
         End Get
         Set(value As String)
-            myFields(133) = value
+            myFields(cls_ItemList.cls_Field.Properties_Deal.Keywords) = value
         End Set
     End Property
     Public ReadOnly Property IsEmpty As Boolean
@@ -121,44 +121,44 @@ Public Class cls_Opportunity
     End Property
     Public Property Journal As String
         Get
-            Return Data(104)
+            Return Data(cls_ItemList.cls_Field.Properties_Deal.Journal)
         End Get
         Set(value As String)
-            Data(104) = value
+            Data(cls_ItemList.cls_Field.Properties_Deal.Journal) = value
         End Set
     End Property
     Public Property Journal1 As String
         Get
-            Return Data(108)
+            Return Data(cls_ItemList.cls_Field.Properties_Deal.Journal1)
         End Get
         Set(value As String)
-            Data(108) = value
+            Data(cls_ItemList.cls_Field.Properties_Deal.Journal1) = value
         End Set
     End Property
     Public Property Journal2 As String
         Get
-            Return Data(109)
+            Return Data(cls_ItemList.cls_Field.Properties_Deal.Journal2)
         End Get
         Set(value As String)
-            Data(109) = value
+            Data(cls_ItemList.cls_Field.Properties_Deal.Journal2) = value
         End Set
     End Property
     Public Property Name As String
         Get
-            If String.IsNullOrEmpty(myFields(1)) Then
+            If String.IsNullOrEmpty(myFields(cls_ItemList.cls_Field.Properties_Deal.Name)) Then
                 Return "None"
             End If
-            Return Data(1)
+            Return Data(cls_ItemList.cls_Field.Properties_Deal.Name)
         End Get
         Set(value As String)
-            Data(1) = value
+            Data(cls_ItemList.cls_Field.Properties_Deal.Name) = value
         End Set
     End Property
     Public Property Progress As Integer
         Get
             Dim myProgress As Integer = 0, myString As String
             ' Both "40%" and "40" read as 40. Non-numeric text reads as 0.
-            myString = Replace(Data(6), "%", "")
+            myString = Replace(Data(cls_ItemList.cls_Field.Properties_Deal.Progress), "%", "")
             If IsNumeric(myString) Then myProgress = CInt(myString)
             Return myProgress
         End Get
@@ -168,11 +168,11 @@ Public Class cls_Opportunity
             If value > 0 And value <= 100 Then
                 newProgress = value
             End If
-            Data(6) = newProgress.ToString + "%"
+            Data(cls_ItemList.cls_Field.Properties_Deal.Progress) = newProgress.ToString + "%"
         End Set
     End Property
     Public Function RatingDescription() As String
-        Dim tRating As String = myFields(5)
+        Dim tRating As String = myFields(cls_ItemList.cls_Field.Properties_Deal.Rating)
         Dim tS As String = "Not Rated"
         ' Only "1" to "5" get a star text. Blank, "0" or other text is "Not Rated".
         Select Case tRating
@@ -187,14 +187,14 @@ Public Class cls_Opportunity
         Get
             Dim myRating As Integer = 0
             ' myRating generates int32 zero if blank
-            If IsNumeric(Data(5)) Then myRating = Data(5)
+            If IsNumeric(Data(cls_ItemList.cls_Field.Properties_Deal.Rating)) Then myRating = Data(cls_ItemList.cls_Field.Properties_Deal.Rating)
             Return myRating
         End Get
         Set(value As Integer)
             Dim myRating As Integer = 0
             ' Values outside 0–5 are stored as "0".
             If value >= 0 And value <= 5 Then myRating = value
-            Data(5) = myRating.ToString
+            Data(cls_ItemList.cls_Field.Properties_Deal.Rating) = myRating.ToString
         End Set
     End Property
     Public ReadOnly Property PropertyString(Optional ByVal IsFirstLine As Boolean = True) As String
@@ -207,8 +207,8 @@ Public Class cls_Opportunity
             Msg &= g.Summary_Line("Weighted", FormatCurrency(RevenueWeighted), False)
             Msg &= g.Summary_Line("Timing", False)
             Msg &= g.Summary_Line("Due", DaysUntilClosingString, False)
-            Msg &= g.Summary_Line("Expected Date", Data_Formatted(101), False)
-            Msg &= g.Summary_Line("Created", Data_Formatted(2), False)
+            Msg &= g.Summary_Line("Expected Date", Data_Formatted(cls_ItemList.cls_Field.Properties_Deal.ExpectedDate), False)
+            Msg &= g.Summary_Line("Created", Data_Formatted(cls_ItemList.cls_Field.Properties_Deal.Created), False)
             Msg &= g.Summary_Line("Age", AgeInDays.ToString & " days", False)
             Msg &= g.Summary_Line("Modified", LastModified.ToShortDateString, False)
             Msg &= g.Summary_Line("Other Properties", False)
@@ -226,22 +226,22 @@ Public Class cls_Opportunity
 
             If ShortVersion Then
                 ' The short version omits the name label and shows only the name.
-                Msg = _Add_Line_2_Summary("", Data(1))
+                Msg = _Add_Line_2_Summary("", Data(cls_ItemList.cls_Field.Properties_Deal.Name))
             Else
-                Msg = _Add_Line_2_Summary(g.Deal_Template.Label(1), Data(1))
+                Msg = _Add_Line_2_Summary(g.Deal_Template.Label(cls_ItemList.cls_Field.Properties_Deal.Name), Data(cls_ItemList.cls_Field.Properties_Deal.Name))
             End If
-            Msg &= _Add_Line_2_Summary(g.Deal_Template.Label(101), Data_Formatted(101))
+            Msg &= _Add_Line_2_Summary(g.Deal_Template.Label(cls_ItemList.cls_Field.Properties_Deal.ExpectedDate), Data_Formatted(cls_ItemList.cls_Field.Properties_Deal.ExpectedDate))
 
             ' The next-step lines appear only when field 115 holds a real, non-default date.
             If HasNextStepDate Then
-                Msg &= _Add_Line_2_Summary(g.Deal_Template.Label(116), NextStep)
-                Msg &= _Add_Line_2_Summary(g.Deal_Template.Label(115), NextDate)
+                Msg &= _Add_Line_2_Summary(g.Deal_Template.Label(cls_ItemList.cls_Field.Properties_Deal.NextStep), NextStep)
+                Msg &= _Add_Line_2_Summary(g.Deal_Template.Label(cls_ItemList.cls_Field.Properties_Deal.NextDate), NextDate)
             End If
 
             ' Currency formatting in _Add_Line_2_Summary applies only when the label is exactly
             ' "Revenue". Other labels show the plain decimal text.
-            Msg &= _Add_Line_2_Summary(g.Deal_Template.Label(100), Revenue)
-            Msg &= _Add_Line_2_Summary(g.Deal_Template.Label(102), ProbabilityString)
+            Msg &= _Add_Line_2_Summary(g.Deal_Template.Label(cls_ItemList.cls_Field.Properties_Deal.Revenue), Revenue)
+            Msg &= _Add_Line_2_Summary(g.Deal_Template.Label(cls_ItemList.cls_Field.Properties_Deal.Probability), ProbabilityString)
             Msg &= _Add_Line_2_Summary("Age", AgeString)
 
             Return Msg
@@ -301,8 +301,8 @@ Public Class cls_Opportunity
             Dim str As String = "None"
 
             ' An empty name gives "None" instead of a letter.
-            If myFields(1).Length > 0 Then
-                str = Left(myFields(1), 1)
+            If myFields(cls_ItemList.cls_Field.Properties_Deal.Name).Length > 0 Then
+                str = Left(myFields(cls_ItemList.cls_Field.Properties_Deal.Name), 1)
             End If
             Return str
         End Get
@@ -534,29 +534,29 @@ Public Class cls_Opportunity
     End Property
     Public Property NextStep As String
         Get
-            Return Data(116)
+            Return Data(cls_ItemList.cls_Field.Properties_Deal.NextStep)
         End Get
         Set(value As String)
-            Data(116) = value
+            Data(cls_ItemList.cls_Field.Properties_Deal.NextStep) = value
         End Set
     End Property
     Public Property NextDate As Date
         Get
             Dim str As String
             Dim resu As Date = New Date
-            str = myFields(115)
+            str = myFields(cls_ItemList.cls_Field.Properties_Deal.NextDate)
             If IsDate(str) Then
                 resu = DateAndString.String2Date(str)
             End If
             Return resu
         End Get
         Set(value As Date)
-            myFields(115) = DateAndString.Date2String(value, False)
+            myFields(cls_ItemList.cls_Field.Properties_Deal.NextDate) = DateAndString.Date2String(value, False)
         End Set
     End Property
     Public ReadOnly Property HasNextStepDate As Boolean
         Get
-            Dim str As String = Data(115)
+            Dim str As String = Data(cls_ItemList.cls_Field.Properties_Deal.NextDate)
             If String.IsNullOrEmpty(str) Then Return False
             If IsDate(str) Then
                 Dim tDate As Date = DateAndString.String2Date(str)
@@ -573,7 +573,7 @@ Public Class cls_Opportunity
     End Property
     Public ReadOnly Property HasBookingDate As Boolean
         Get
-            Dim str As String = Data(101)
+            Dim str As String = Data(cls_ItemList.cls_Field.Properties_Deal.ExpectedDate)
             If String.IsNullOrEmpty(str) Then Return False
             If IsDate(str) Then
                 ' Only this exact text is treated as an unset date. Any other parsable text counts
@@ -596,7 +596,7 @@ Public Class cls_Opportunity
             ' Lost and Won are read from the probability field 102, not from the status field 217.
             ' A value of 0 or unreadable text means Lost. Only 100 or more means Won. Values from
             ' 1 to 99 are neither lost nor won.
-            myString = cls_Shared.Digits(myFields(102))
+            myString = cls_Shared.Digits(myFields(cls_ItemList.cls_Field.Properties_Deal.Probability))
 
             If IsNumeric(myString) Then
                 If CInt(myString) > 0 Then myResult = False
@@ -605,8 +605,8 @@ Public Class cls_Opportunity
         End Get
         Set(value As Boolean)
             ' Lost = True writes "0". Lost = False writes "100", which also makes Won read True.
-            myFields(102) = "0"
-            If Not value Then myFields(102) = "100"
+            myFields(cls_ItemList.cls_Field.Properties_Deal.Probability) = "0"
+            If Not value Then myFields(cls_ItemList.cls_Field.Properties_Deal.Probability) = "100"
         End Set
     End Property
     Public Property Won As Boolean
@@ -614,7 +614,7 @@ Public Class cls_Opportunity
             Dim myResult As Boolean = False
             Dim myProbability As Double = 0, myString As String
 
-            myString = cls_Shared.Digits(myFields(102))
+            myString = cls_Shared.Digits(myFields(cls_ItemList.cls_Field.Properties_Deal.Probability))
             If IsNumeric(myString) Then
                 If CInt(myString) > 99 Then myResult = True
             End If
@@ -623,14 +623,14 @@ Public Class cls_Opportunity
         End Get
         Set(value As Boolean)
             ' Won = False writes "0", which also makes Lost read True.
-            myFields(102) = "0"
-            If value Then myFields(102) = "100"
+            myFields(cls_ItemList.cls_Field.Properties_Deal.Probability) = "0"
+            If value Then myFields(cls_ItemList.cls_Field.Properties_Deal.Probability) = "100"
         End Set
     End Property
     Public ReadOnly Property IsClosed_And_Won As Boolean
         Get
             If IsClosed Then
-                Dim myString As String = Data(217)
+                Dim myString As String = Data(cls_ItemList.cls_Field.Properties_Deal.Conclusion)
                 ' The match is a case-insensitive substring search on status field 217. It is
                 ' independent of the Won property.
                 If InStr(myString.ToLower, "won") > 0 Then
@@ -646,7 +646,7 @@ Public Class cls_Opportunity
     Public ReadOnly Property IsClosed_And_Lost As Boolean
         Get
             If IsClosed Then
-                Dim myString As String = Data(217)
+                Dim myString As String = Data(cls_ItemList.cls_Field.Properties_Deal.Conclusion)
                 If InStr(myString.ToLower, "lost") > 0 Then
                     Return True
                 Else
@@ -659,7 +659,7 @@ Public Class cls_Opportunity
     End Property
     Public ReadOnly Property IsClosed As Boolean
         Get
-            Dim myString As String = Data(217)
+            Dim myString As String = Data(cls_ItemList.cls_Field.Properties_Deal.Conclusion)
             If myString.Length > 0 Then
                 ' Any non-empty status that lacks "open" counts as closed. "Reopened" is open,
                 ' while "Pending" is closed. An empty status is open.
@@ -694,13 +694,13 @@ Public Class cls_Opportunity
     ''' <summary> Product Name or Service Name </summary>
     Public Property Product As String
         Get
-            Return myFields(103)
+            Return myFields(cls_ItemList.cls_Field.Properties_Deal.Product)
         End Get
         Set(value As String)
             Try
-                myFields(103) = value
+                myFields(cls_ItemList.cls_Field.Properties_Deal.Product) = value
             Catch ex As Exception
-                myFields(103) = ""
+                myFields(cls_ItemList.cls_Field.Properties_Deal.Product) = ""
             End Try
         End Set
     End Property
@@ -708,16 +708,16 @@ Public Class cls_Opportunity
     Public Property Quantity As Decimal
         Get
             Dim myQuantity As Decimal = 0
-            If IsNumeric(myFields(106)) Then
-                myQuantity = CInt(myFields(106))
+            If IsNumeric(myFields(cls_ItemList.cls_Field.Properties_Deal.Quantity)) Then
+                myQuantity = CInt(myFields(cls_ItemList.cls_Field.Properties_Deal.Quantity))
             End If
             Return myQuantity
         End Get
         Set(value As Decimal)
             Try
-                myFields(106) = value.ToString
+                myFields(cls_ItemList.cls_Field.Properties_Deal.Quantity) = value.ToString
             Catch ex As Exception
-                myFields(106) = "0"
+                myFields(cls_ItemList.cls_Field.Properties_Deal.Quantity) = "0"
             End Try
         End Set
     End Property
@@ -726,7 +726,7 @@ Public Class cls_Opportunity
             Dim myString As String
             Dim myResult As Double = 0
 
-            myString = cls_Shared.Digits(myFields(107))
+            myString = cls_Shared.Digits(myFields(cls_ItemList.cls_Field.Properties_Deal.Discount))
             If IsNumeric(myString) Then
                 myResult = myString
             End If
@@ -734,38 +734,38 @@ Public Class cls_Opportunity
         End Get
         Set(value As Double)
             Try
-                myFields(107) = value.ToString
+                myFields(cls_ItemList.cls_Field.Properties_Deal.Discount) = value.ToString
             Catch ex As Exception
-                myFields(107) = "0"
+                myFields(cls_ItemList.cls_Field.Properties_Deal.Discount) = "0"
             End Try
         End Set
     End Property
     Public Property Price As Decimal
         Get
             Dim myPrice As Decimal = 0
-            If IsNumeric(myFields(105)) Then
-                myPrice = myFields(105)
+            If IsNumeric(myFields(cls_ItemList.cls_Field.Properties_Deal.Price)) Then
+                myPrice = myFields(cls_ItemList.cls_Field.Properties_Deal.Price)
             End If
             Return myPrice
         End Get
         Set(value As Decimal)
             Try
-                myFields(105) = value.ToString
+                myFields(cls_ItemList.cls_Field.Properties_Deal.Price) = value.ToString
             Catch ex As Exception
-                myFields(105) = "0"
+                myFields(cls_ItemList.cls_Field.Properties_Deal.Price) = "0"
             End Try
         End Set
     End Property
     Public Property ExpectedDate As Date
         Get
             Dim tDate As Date = New Date
-            If IsDate(myFields(101)) Then
-                tDate = DateAndString.String2Date(myFields(101))
+            If IsDate(myFields(cls_ItemList.cls_Field.Properties_Deal.ExpectedDate)) Then
+                tDate = DateAndString.String2Date(myFields(cls_ItemList.cls_Field.Properties_Deal.ExpectedDate))
             End If
             Return tDate
         End Get
         Set(value As Date)
-            myFields(101) = DateAndString.Date2String(value, False)
+            myFields(cls_ItemList.cls_Field.Properties_Deal.ExpectedDate) = DateAndString.Date2String(value, False)
         End Set
     End Property
 
@@ -788,12 +788,12 @@ Public Class cls_Opportunity
 
             ' An empty or unparsable field 101 returns the default Date. Callers test for that
             ' value to mean no booking date.
-            If IsDate(myFields(101)) = False Then
+            If IsDate(myFields(cls_ItemList.cls_Field.Properties_Deal.ExpectedDate)) = False Then
                 ' Nothing - null field
             Else
                 Dim DateValue As Date
                 Try
-                    DateValue = DateAndString.String2Date(myFields(101))
+                    DateValue = DateAndString.String2Date(myFields(cls_ItemList.cls_Field.Properties_Deal.ExpectedDate))
                 Catch ex As Exception
                     Exit Property
                 End Try
@@ -852,8 +852,8 @@ Public Class cls_Opportunity
             Dim myPriceString As String, myQuantityString As String
 
             Try
-                myPriceString = cls_Shared.Digits(myFields(105))
-                myQuantityString = cls_Shared.Digits(myFields(106))
+                myPriceString = cls_Shared.Digits(myFields(cls_ItemList.cls_Field.Properties_Deal.Price))
+                myQuantityString = cls_Shared.Digits(myFields(cls_ItemList.cls_Field.Properties_Deal.Quantity))
 
                 If IsNumeric(myPriceString) Then
                     thePrice = CDec(myPriceString)
@@ -891,7 +891,7 @@ Public Class cls_Opportunity
             myDiscount = 0.0
 
             Try
-                myDiscountString = cls_Shared.Digits(myFields(107))
+                myDiscountString = cls_Shared.Digits(myFields(cls_ItemList.cls_Field.Properties_Deal.Discount))
                 If String.IsNullOrEmpty(myDiscountString) Then Exit Try
 
                 myDiscount = Val(myDiscountString)
@@ -933,7 +933,7 @@ Public Class cls_Opportunity
             Dim theValue As Double = 0
             Dim myString As String
 
-            myString = cls_Shared.Digits(myFields(102))
+            myString = cls_Shared.Digits(myFields(cls_ItemList.cls_Field.Properties_Deal.Probability))
 
             If IsNumeric(myString) Then
                 ' The raw value is clamped to 0–100 and returned as a fraction. "25" gives 0.25.
@@ -945,7 +945,7 @@ Public Class cls_Opportunity
             Return theValue / 100
         End Get
         Set(value As Double)
-            myFields(102) = value.ToString
+            myFields(cls_ItemList.cls_Field.Properties_Deal.Probability) = value.ToString
         End Set
     End Property
     Public ReadOnly Property RevenueWeighted As Decimal
@@ -1050,13 +1050,13 @@ Public Class cls_Opportunity
         Get
             ' An unparsable value returns the current time without storing it.
             Dim myDate As Date = Now
-            If IsDate(Data(3)) Then
-                myDate = DateAndString.String2Date(Data(3))
+            If IsDate(Data(cls_ItemList.cls_Field.Properties_Deal.Modified)) Then
+                myDate = DateAndString.String2Date(Data(cls_ItemList.cls_Field.Properties_Deal.Modified))
             End If
             Return myDate
         End Get
         Set(value As Date)
-            myFields(3) = DateAndString.Date2String(value, False)
+            myFields(cls_ItemList.cls_Field.Properties_Deal.Modified) = DateAndString.Date2String(value, False)
         End Set
     End Property
 
@@ -1170,7 +1170,7 @@ Public Class cls_Opportunity
     End Enum
     Public Property State() As OpportunityState
         Get
-            Dim Status As String = Data(217).ToLower
+            Dim Status As String = Data(cls_ItemList.cls_Field.Properties_Deal.Conclusion).ToLower
             For Each Value As OpportunityState In [Enum].GetValues(GetType(OpportunityState))
                 If InStr(Status, Value.ToString.ToLower) > 0 Then Return Value
             Next
@@ -1180,14 +1180,14 @@ Public Class cls_Opportunity
             Select Case value
                 Case OpportunityState.Won
                     Won = True
-                    Data(217) = "Won"
+                    Data(cls_ItemList.cls_Field.Properties_Deal.Conclusion) = "Won"
                 Case OpportunityState.Lost
                     Lost = True
-                    Data(217) = "Lost"
+                    Data(cls_ItemList.cls_Field.Properties_Deal.Conclusion) = "Lost"
                 Case OpportunityState.Postponed
-                    Data(217) = "Postponed"
+                    Data(cls_ItemList.cls_Field.Properties_Deal.Conclusion) = "Postponed"
                 Case Else
-                    Data(217) = "Open/" & value.ToString
+                    Data(cls_ItemList.cls_Field.Properties_Deal.Conclusion) = "Open/" & value.ToString
             End Select
         End Set
     End Property
@@ -1223,11 +1223,11 @@ Public Class cls_Opportunity
             ' Fields 100 and 110 are never read from myFields. Revenue is computed, and links are
             ' serialized from the Links collection. Writing index 100 stores text that this getter
             ' never returns.
-            If Index = 110 Then ' cls_DEAL_BASE.field_links
+            If Index = cls_ItemList.cls_Field.Properties_Deal.Links Then ' cls_DEAL_BASE.field_links
                 ' Convert XMLtag ... Links... to string output
                 MyVal = Links_To_String()
 
-            ElseIf Index = 100 Then ' cls_DEAL_BASE.field_Revenue
+            ElseIf Index = cls_ItemList.cls_Field.Properties_Deal.Revenue Then ' cls_DEAL_BASE.field_Revenue
                 ' Special handling for Revenue
                 MyVal = Revenue.ToString
 
@@ -1243,7 +1243,7 @@ Public Class cls_Opportunity
             If Index > 0 And Index <= FieldCount Then
                 ' Writing index 110 adds parsed links to the existing collection without clearing
                 ' it. Links whose ID is already present are skipped.
-                If Index = 110 Then
+                If Index = cls_ItemList.cls_Field.Properties_Deal.Links Then
                     ' Reconstitute Links collection from string value
                     Links_From_String(value)
                 Else
@@ -1256,10 +1256,10 @@ Public Class cls_Opportunity
         Get
             Dim myString As String = ""
             If theIndex > 0 And theIndex <= FieldCount Then
-                If theIndex = 110 Then
+                If theIndex = cls_ItemList.cls_Field.Properties_Deal.Links Then
                     ' Special handling for Links
                     myString = Links_To_String()
-                ElseIf theIndex = 100 Then
+                ElseIf theIndex = cls_ItemList.cls_Field.Properties_Deal.Revenue Then
                     ' Special handling for Revenue
                     myString = Revenue.ToString
                 ElseIf Not IsNothing(g) Then
@@ -1279,16 +1279,16 @@ Public Class cls_Opportunity
         Get
             ' Reading an unparsable creation date writes the current time into field 2. From then
             ' on the age is counted from that read.
-            Dim tString As String = myFields(2)
+            Dim tString As String = myFields(cls_ItemList.cls_Field.Properties_Deal.Created)
             If IsDate(tString) Then
                 Return DateAndString.String2Date(tString)
             Else
-                myFields(2) = DateAndString.Date2String(Now, False)
+                myFields(cls_ItemList.cls_Field.Properties_Deal.Created) = DateAndString.Date2String(Now, False)
                 Return Now
             End If
         End Get
         Set(value As Date)
-            myFields(2) = DateAndString.Date2String(value, False)
+            myFields(cls_ItemList.cls_Field.Properties_Deal.Created) = DateAndString.Date2String(value, False)
         End Set
     End Property
     Public Property Modified As Date
@@ -1296,24 +1296,24 @@ Public Class cls_Opportunity
             Dim myDate As Date
             ' As with DateCreated, reading an unparsable value stores Now into field 3.
             ' LastModified instead returns Now without storing it.
-            If IsDate(myFields(3)) Then
-                myDate = DateAndString.String2Date(myFields(3))
+            If IsDate(myFields(cls_ItemList.cls_Field.Properties_Deal.Modified)) Then
+                myDate = DateAndString.String2Date(myFields(cls_ItemList.cls_Field.Properties_Deal.Modified))
             Else
-                myFields(3) = DateAndString.Date2String(Now, False)
+                myFields(cls_ItemList.cls_Field.Properties_Deal.Modified) = DateAndString.Date2String(Now, False)
                 Return Now
             End If
             Return myDate
         End Get
         Set(value As Date)
-            myFields(3) = DateAndString.Date2String(value, False)
+            myFields(cls_ItemList.cls_Field.Properties_Deal.Modified) = DateAndString.Date2String(value, False)
         End Set
     End Property
     Public Property SalesOwner As String
         Get
-            Return Data(4)
+            Return Data(cls_ItemList.cls_Field.Properties_Deal.Owner)
         End Get
         Set(value As String)
-            Data(4) = value
+            Data(cls_ItemList.cls_Field.Properties_Deal.Owner) = value
         End Set
     End Property
 
@@ -1328,7 +1328,7 @@ Public Class cls_Opportunity
         Else
             tItem.SubItems.Add("")
         End If
-        tItem.SubItems.Add("Deal - " & g.Deal_Template.Label(116))
+        tItem.SubItems.Add("Deal - " & g.Deal_Template.Label(cls_ItemList.cls_Field.Properties_Deal.NextStep))
         tItem.SubItems.Add(NextStep)
         tItem.SubItems.Add(Name)
         tItem.Tag = ID
@@ -1354,11 +1354,11 @@ Public Class cls_Opportunity
         For i = 1 To FieldCount
             If Data(i) <> OldDeal.Data(i) Then
                 Select Case i
-                    Case 104, 108, 109
+                    Case cls_ItemList.cls_Field.Properties_Deal.Journal, cls_ItemList.cls_Field.Properties_Deal.Journal1, cls_ItemList.cls_Field.Properties_Deal.Journal2
                         LogRecentActivity = Trim(LogRecentActivity & " " & g.Deal_Template.Label(i) & " changed.")
                     ' Field 3 changes on every save, so including it would put noise in every
                     ' entry.
-                    Case 3
+                    Case cls_ItemList.cls_Field.Properties_Deal.Modified
                         ' Do not mention 'modified' in change log.
                     Case Else
                         LogRecentActivity = Trim(LogRecentActivity & " " & g.Deal_Template.Label(i) & ": " & Data(i))
@@ -1382,13 +1382,13 @@ Public Class cls_Opportunity
         For i = 1 To FieldCount
             If Not String.IsNullOrEmpty(Data(i)) Then
                 Select Case i
-                    Case 104, 108, 109
+                    Case cls_ItemList.cls_Field.Properties_Deal.Journal, cls_ItemList.cls_Field.Properties_Deal.Journal1, cls_ItemList.cls_Field.Properties_Deal.Journal2
                         Dim tJournal As String = Data(i)
                         ' Long journal text is cut so that a full journal does not fill the log
                         ' entry.
                         If tJournal.Length > 20 Then tJournal = tJournal.Substring(0, 19) & "..."
                         tComments = Trim(tComments & " " & g.Deal_Template.Label(i) & tJournal)
-                    Case 3
+                    Case cls_ItemList.cls_Field.Properties_Deal.Modified
                         ' Do not mention 'modified' in change log.
                     Case Else
                         tComments = Trim(tComments & " " & g.Deal_Template.Label(i) & ": " & Data_Formatted(i))
@@ -1428,7 +1428,7 @@ Public Class cls_Opportunity
     Public Sub AppointmentDueUpdate(ByRef TheAppointment As Appointment)
         With TheAppointment
             Dim what As String = "Expected"
-            If Not String.IsNullOrWhiteSpace(g.Deal_Template.Label(101)) Then what = g.Deal_Template.Label(101) & " " & Name
+            If Not String.IsNullOrWhiteSpace(g.Deal_Template.Label(cls_ItemList.cls_Field.Properties_Deal.ExpectedDate)) Then what = g.Deal_Template.Label(cls_ItemList.cls_Field.Properties_Deal.ExpectedDate) & " " & Name
             ' Currency appears in the subject only when revenue is positive.
             .Subject = "Deal " & IIf(Revenue > 0, what & ", " & FormatCurrency(Revenue), what).ToString
             ' The owner keys tell due-date and next-step appointments apart. Tag carries the deal
@@ -1453,12 +1453,12 @@ Public Class cls_Opportunity
         With TheAppointment
             Dim what As String = NextStep.Trim
             If String.IsNullOrWhiteSpace(what) Then
-                what = g.Deal_Template.Label(116)
+                what = g.Deal_Template.Label(cls_ItemList.cls_Field.Properties_Deal.NextStep)
             End If
             .Subject = what & ": " & Name
             .OwnerKey = AppointmentNextStepOwnerKey
             .Tooltip = "Deal " & what & vbCrLf & Summary(True)
-            .Description = Data(116)
+            .Description = Data(cls_ItemList.cls_Field.Properties_Deal.NextStep)
             ' An unset next date gives a default-Date start.
             .StartTime = NextDate
             .EndTime = .StartTime.AddDays(1)
@@ -1473,7 +1473,7 @@ Public Class cls_Opportunity
         Get
             Dim RetVal As New cls_ItemList.cls_Item
             RetVal.ListName = ListName
-            RetVal.Name = Data(1)
+            RetVal.Name = Data(cls_ItemList.cls_Field.Properties_Deal.Name)
             RetVal.Type = cls_ItemList.cls_Item.ItemType.Deal
             RetVal.Progress = CShort(Progress)
             RetVal.Rating = CShort(Rating)
@@ -1484,7 +1484,7 @@ Public Class cls_Opportunity
         Set(value As cls_ItemList.cls_Item)
             ' Setting an item replaces this object's ID, so the deal takes on the list item's
             ' identity.
-            Data(1) = value.Name
+            Data(cls_ItemList.cls_Field.Properties_Deal.Name) = value.Name
             Progress = value.Progress
             Rating = value.Rating
             ID = value.IID.ToString
