@@ -1056,7 +1056,7 @@ Namespace MinoNix
                     myLocalOpp = Opportunities.Item(Index)
 
                     ' *** is current Opportunity owned by <uWorkName>? ***
-                    If myLocalOpp.myFields(4) = w_Name Then uCount += 1
+                    If myLocalOpp.myFields(cls_ItemList.cls_Field.Properties_Deal.Owner) = w_Name Then uCount += 1
                 End If
             Next Index
         End If
@@ -1068,7 +1068,7 @@ Namespace MinoNix
                     m_Contact = Contacts.Item(Index)
 
                     ' *** is current Contact owned by <uWorkName>? ***
-                    If m_Contact.myFields(4) = w_Name Then uCount += 1
+                    If m_Contact.myFields(cls_ItemList.cls_Field.Properties_Contact.Owner) = w_Name Then uCount += 1
                 End If
             Next Index
         End If

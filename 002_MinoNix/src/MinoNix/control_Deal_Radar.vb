@@ -67,7 +67,7 @@ Public Class control_Deal_Radar
                 Dim Value As String
                 Select Case m_Category
                     Case ComboBox_Value.Status
-                        Value = Deal.Data(217)
+                        Value = Deal.Data(cls_ItemList.cls_Field.Properties_Deal.Conclusion)
                     Case ComboBox_Value.Product
                         Value = Deal.Product
                     Case ComboBox_Value.Rating

@@ -81,8 +81,8 @@ Public Class form_Contact_Import
                     ' instead.
                     Dim TagValue As Integer = Control_Import2text1.Columns(i).Tag
                     Select Case TagValue
-                        Case 132 : Contact.Link_Add(DataRow(i).ToString, DataRow(i).ToString)
-                        Case 133 : Contact.KeywordAdd(DataRow(i).ToString, "^")
+                        Case cls_ItemList.cls_Field.Properties_Contact.Links : Contact.Link_Add(DataRow(i).ToString, DataRow(i).ToString)
+                        Case cls_ItemList.cls_Field.Properties_Contact.Keywords : Contact.KeywordAdd(DataRow(i).ToString, "^")
                         Case Else : Contact.Data(Control_Import2text1.ColumnTag(i)) = DataRow(i).ToString
                     End Select
                 Next
@@ -107,8 +107,8 @@ Public Class form_Contact_Import
                 For i As Integer = 0 To Control_Import2text1.Columns.Count - 1
                     Dim TagValue As Integer = Control_Import2text1.Columns(i).Tag
                     Select Case TagValue
-                        Case 132 : Contact.Link_Add(DataRow(i).ToString, DataRow(i).ToString)
-                        Case 133 : Contact.KeywordAdd(DataRow(i).ToString, "^")
+                        Case cls_ItemList.cls_Field.Properties_Contact.Links : Contact.Link_Add(DataRow(i).ToString, DataRow(i).ToString)
+                        Case cls_ItemList.cls_Field.Properties_Contact.Keywords : Contact.KeywordAdd(DataRow(i).ToString, "^")
                         Case Else : Contact.Data(Control_Import2text1.ColumnTag(i)) = DataRow(i).ToString
                     End Select
                 Next

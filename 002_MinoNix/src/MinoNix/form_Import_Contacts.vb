@@ -77,17 +77,17 @@ Public Class form_Import_Contacts
                             'nop
                         Else
                             'got something to add to the field
-                            If TableColumn = 1 Then
+                            If TableColumn = cls_ItemList.cls_Field.Properties_Contact.Name Then
                                 ' Field 1 holds the combined name. The sortable form goes back
                                 ' into field 1, 101 and 103 get proper-cased parts, and 104 gets
                                 ' the suffix. The order chosen in the name format dialog is passed
                                 ' negated.
                                 thisContact.Data(TableColumn) = StrConv(Me.m_address.SortableName(CStr(drow(DataIndex)), Not Me.m_IsFirstSurname), VbStrConv.ProperCase)
-                                thisContact.Data(101) = StrConv(Me.m_address(CStr(drow(DataIndex)), Not Me.m_IsFirstSurname), VbStrConv.ProperCase)
-                                thisContact.Data(103) = StrConv(Me.m_address.LastName(CStr(drow(DataIndex)), Not Me.m_IsFirstSurname), VbStrConv.ProperCase)
-                                thisContact.Data(104) = Me.m_address.Suffix(CStr(drow(DataIndex)))
+                                thisContact.Data(cls_ItemList.cls_Field.Properties_Contact.First) = StrConv(Me.m_address(CStr(drow(DataIndex)), Not Me.m_IsFirstSurname), VbStrConv.ProperCase)
+                                thisContact.Data(cls_ItemList.cls_Field.Properties_Contact.Surname) = StrConv(Me.m_address.LastName(CStr(drow(DataIndex)), Not Me.m_IsFirstSurname), VbStrConv.ProperCase)
+                                thisContact.Data(cls_ItemList.cls_Field.Properties_Contact.Suffix) = Me.m_address.Suffix(CStr(drow(DataIndex)))
 
-                            ElseIf TableColumn = 101 Or TableColumn = 103 Then
+                            ElseIf TableColumn = cls_ItemList.cls_Field.Properties_Contact.First Or TableColumn = cls_ItemList.cls_Field.Properties_Contact.Surname Then
                                 thisContact.Data(TableColumn) = StrConv(CStr(drow(DataIndex)), VbStrConv.ProperCase)
                             Else
                                 thisContact.Data(TableColumn) = CStr(drow(DataIndex))
