@@ -39,8 +39,8 @@ Public Class form_Contact_Change
 
         ' The order here fixes the journal index: 0 is "Journal", 1 is label 130, 2 is label 131.
         cbo_Journal.Items.Add("Journal")
-        cbo_Journal.Items.Add(TheTemplate.Label(130))
-        cbo_Journal.Items.Add(TheTemplate.Label(131))
+        cbo_Journal.Items.Add(TheTemplate.Label(cls_ItemList.cls_Field.Properties_Contact.Journal1))
+        cbo_Journal.Items.Add(TheTemplate.Label(cls_ItemList.cls_Field.Properties_Contact.Journal2))
 
     End Sub
 

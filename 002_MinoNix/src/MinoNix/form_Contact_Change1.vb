@@ -32,8 +32,8 @@ Public Class form_Contact_Change1
         Next
         ' The first picker item keeps its designer text. The other two take their names from the
         ' template.
-        cbo_Item_Journal1.Text = TheTemplate.Label(130)
-        cbo_Item_Journal2.Text = TheTemplate.Label(131)
+        cbo_Item_Journal1.Text = TheTemplate.Label(cls_ItemList.cls_Field.Properties_Contact.Journal1)
+        cbo_Item_Journal2.Text = TheTemplate.Label(cls_ItemList.cls_Field.Properties_Contact.Journal2)
         ' A journal is preselected so that Add Entry has a target without the user choosing one.
         cbo_JournalPicker.SelectedItem = cbo_Item_Journal
         'Keywords

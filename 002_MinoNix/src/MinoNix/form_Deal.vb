@@ -127,7 +127,7 @@ Public Class form_Deal
         ErrorMessage = ""
         If IsNothing(m_Deal) Then m_Deal = New cls_Opportunity
         If FieldText(1).Trim.Length = 0 Then
-            ErrorMessage = "A " & g.Deal_Template.LabelForDeals & " needs a " & g.Deal_Template.Label(1) & "."
+            ErrorMessage = "A " & g.Deal_Template.LabelForDeals & " needs a " & g.Deal_Template.Label(cls_ItemList.cls_Field.Properties_Deal.Name) & "."
             If m_Fields.ContainsKey("1") Then CType(m_Fields("1"), TextBox).BackColor = Color.MistyRose
             Return False
         End If
