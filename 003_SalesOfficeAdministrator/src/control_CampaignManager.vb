@@ -52,7 +52,7 @@ Public Class control_CampaignManager
       ' Labels 1 to 300 are scanned and blank ones are skipped. A position in the dropdown
       ' therefore does not match the field number, which is why Get_Call_Results maps the chosen
       ' text back through IndexFromLabel.
-      For i = 1 To 300
+      For i = 1 To cls_Template.FieldCount
         Dim s As String = common.g.Contact_Template.Label(i)
         If s.Length > 0 Then cbo_TemplateFieldNames.Items.Add(s)
       Next

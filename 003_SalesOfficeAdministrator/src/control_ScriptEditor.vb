@@ -206,7 +206,7 @@ Public Class control_ScriptEditor
         Dim bi As DevComponents.DotNetBar.ButtonItem
         ' Same loop as Load_Template_FieldNames, clearing the existing field items first.
         rbtn_insertFields.SubItems.Clear()
-        For x As Integer = 1 To 300
+        For x As Integer = 1 To MinoNix.cls_Template.FieldCount
             If MinoNix.common.g.Contact_Template.Label(x).Length > 0 Then
                 'insert script button place holder
                 bi = New DevComponents.DotNetBar.ButtonItem
@@ -291,7 +291,7 @@ Public Class control_ScriptEditor
         'set all script buttonItems
         Dim bi As DevComponents.DotNetBar.ButtonItem
         ' Template labels are read from 1 to 300. Only labels that are not empty get a menu item.
-        For x As Integer = 1 To 300
+        For x As Integer = 1 To MinoNix.cls_Template.FieldCount
             If TheTemplate.Label(x).Length > 0 Then
                 'insert script button place holder
                 bi = New DevComponents.DotNetBar.ButtonItem
