@@ -483,8 +483,8 @@ Partial Public Class control_TemplateManager
         Loop
         ' These slider lookups are not guarded by Contains. Both templates must hold keys "5" and
         ' "6", and the deal template must also hold "102".
-        Control_Slider_Contact_Rating.FieldProperties = g.Contact_Template.FieldProperties.Item((5).ToString)
-        Control_Slider_Contact_Progress.FieldProperties = g.Contact_Template.FieldProperties.Item((6).ToString)
+        Control_Slider_Contact_Rating.FieldProperties = g.Contact_Template.FieldProperties.Item(CInt(cls_ItemList.cls_Field.Properties_Contact.Rating).ToString)
+        Control_Slider_Contact_Progress.FieldProperties = g.Contact_Template.FieldProperties.Item(CInt(cls_ItemList.cls_Field.Properties_Contact.Progress).ToString)
 
 
         'Now     update    the    tabs    and    other    controls
@@ -496,9 +496,9 @@ Partial Public Class control_TemplateManager
         tab_Contact_KeyWords_Journal.Text = "Keywords && Journals"
 
         '=========================================    D E A L S
-        Control_Slider_Deal_Rating.FieldProperties = g.Deal_Template.FieldProperties.Item((5).ToString)
-        Control_Slider_Deal_Progress.FieldProperties = g.Deal_Template.FieldProperties.Item((6).ToString)
-        Control_Slider_Deal_Probability.FieldProperties = g.Deal_Template.FieldProperties.Item((102).ToString)
+        Control_Slider_Deal_Rating.FieldProperties = g.Deal_Template.FieldProperties.Item(CInt(cls_ItemList.cls_Field.Properties_Deal.Rating).ToString)
+        Control_Slider_Deal_Progress.FieldProperties = g.Deal_Template.FieldProperties.Item(CInt(cls_ItemList.cls_Field.Properties_Deal.Progress).ToString)
+        Control_Slider_Deal_Probability.FieldProperties = g.Deal_Template.FieldProperties.Item(CInt(cls_ItemList.cls_Field.Properties_Deal.Probability).ToString)
 
         tab_Deal_1.Text = g.Deal_Template.TemplateProperty(cls_Template.TemplateIndexes.TabDealLabel1)
         tab_Deal_2.Text = g.Deal_Template.TemplateProperty(cls_Template.TemplateIndexes.TabDealLabel2)
