@@ -563,13 +563,13 @@ Partial Public Class control_DefinitionCloudManager
 
             'SAVE...
             If IO.File.Exists(DLG.FileName) Then IO.File.Delete(DLG.FileName)
-            Dim CAMPAIGN As DataSet = If(TheTemplate, CType(New dataset_Template_10, DataSet), New dataset_Campaign)
+            Dim DS As DataSet = If(TheTemplate, CType(New dataset_Template_10, DataSet), New dataset_Campaign)
             Dim r As New System.IO.StringReader(xml)
-            CAMPAIGN.ReadXml(r)
+            DS.ReadXml(r)
             ' The file holds the dataset's own XML output of the parsed reply, not the raw reply
             ' text.
-            CAMPAIGN.WriteXml(DLG.FileName)
-            CAMPAIGN.Dispose()
+            DS.WriteXml(DLG.FileName)
+            DS.Dispose()
 
             'DONE...
             DevComponents.DotNetBar.MessageBoxEx.Show("Saved as " & DLG.FileName, "S a v e...", MessageBoxButtons.OK, MessageBoxIcon.Information)
