@@ -174,11 +174,11 @@ Partial Public Class control_TemplateManager
             Exit Sub
         End If
 
-        Dim OpenDialog As New MinoNix.dataset_Template_10
+        Dim TheTemplate As New MinoNix.dataset_Template_10
         Try
             ' The file is read into a separate dataset before anything is cleared. A file that
             ' fails to read therefore leaves the current template untouched.
-            OpenDialog.ReadXml(FileBrowser.FileName)
+            TheTemplate.ReadXml(FileBrowser.FileName)
         Catch ex As Exception
             MessageBoxEx.Show("Error opening template: " & ex.Message, "O p e n  T e m p l a t e...", MessageBoxButtons.OK, MessageBoxIcon.Error)
             FileBrowser.Dispose()
@@ -190,9 +190,9 @@ Partial Public Class control_TemplateManager
         ' Each template is cleared before loading so no properties from the previous template
         ' survive.
         g.Contact_Template.ClearProperties()
-        g.Contact_Template.FromDataSet(OpenDialog, False, True)
+        g.Contact_Template.FromDataSet(TheTemplate, False, True)
         g.Deal_Template.ClearProperties()
-        g.Deal_Template.FromDataSet(OpenDialog, True, False)
+        g.Deal_Template.FromDataSet(TheTemplate, True, False)
         Display()
 
         SuperTabControl1.SelectedTab = tab_Contact_1
