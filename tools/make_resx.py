@@ -85,10 +85,10 @@ def write(path, keys):
         print("wrote", path)
 def kept_out_for_good(path):
     """The older copies that App.vbproj keeps out of the build for good get no resources."""
-    proj = "002_MinoNix/src/App.vbproj"; rel = os.path.relpath(path, "002_MinoNix/src")
+    proj = "App/App.vbproj"; rel = os.path.relpath(path, "App")
     block = open(proj).read().split("Kept out for good")[1].split("</ItemGroup>")[0]
     return any(fnmatch.fnmatch(rel, g) for g in re.findall(r'Compile Remove="([^"]+)"', block))
-for top in ("001_MinoNix/src", "002_MinoNix/src", "003_SalesOfficeAdministrator/src"):
+for top in ("MinoNix", "App", "SalesOfficeAdministrator"):
     for root, dirs, files in os.walk(top):
         dirs[:] = [d for d in dirs if d not in ("bin", "obj")]
         for n in files:
