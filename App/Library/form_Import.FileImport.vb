@@ -49,9 +49,8 @@ Partial Public Class form_Import
         End Try
 
         ExampleText = LineInput_Field_Aware()
-        ' An empty file lands here, and so does a file whose first record has no line break after
-        ' it.
-        If sr_EOF Then
+        ' An empty file lands here.
+        If sr_EOF AndAlso ExampleText.Length = 0 Then
 
             Me.Cursor = Cursors.Default
             MessageBoxEx.Show("Unable to read information from the input file" + ControlChars.CrLf + _
@@ -109,11 +108,12 @@ Partial Public Class form_Import
         RowIndex = 0
         sr_EOF = False
         ' Reopen the text file
+        sr.Close()
         sr = New StreamReader(theFilename)
         ' The file is read again from the start, so the first line is stored as row 0 too. A
         ' heading line is dropped later, in CreateContactsInPipeline, not here.
         ExampleText = LineInput_Field_Aware()
-        Do Until sr_EOF
+        Do Until sr_EOF AndAlso ExampleText.Length = 0
 
             If CSVFile Then
                 TextArray = csvText2Array(ExampleText)
@@ -262,8 +262,7 @@ Partial Public Class form_Import
                 ' sr.peek returns an integer (-1) when all the data has been read
                 eofFound = True
                 ' If the stream ends before a line break, the text gathered so far is still
-                ' returned with sr_EOF set. The read loops stop on sr_EOF without storing it, so
-                ' the last record needs a trailing line break.
+                ' returned with sr_EOF set. The read loop still stores it when it is not empty.
                 sr_EOF = True
             End If
         Loop
@@ -698,7 +697,7 @@ Partial Public Class form_Import
         theRowText = rawData.Tables(0).Rows(DataRowIndex)
 
         For i = 0 To rawData.Tables(0).Columns.Count - 1
-            s = theRowText.Item(i)
+            s = theRowText.Item(i).ToString
             ' Remove any leading or trailing space
             s = Trim(s)
             ' If the field has no data then enter "(No Data)" as an indicator
