@@ -33,6 +33,9 @@ Public Class ballon_Dialing
             serialPort.Open()
         Catch ex As Exception
             MsgBox(ex.ToString)
+            LabelX_Port.ForeColor = Color.Coral
+            LabelX_Port.Text = ex.Message
+            Exit Sub
         End Try
 
         Try
@@ -69,7 +72,7 @@ Public Class ballon_Dialing
 
         Try
             ' hangup
-            serialPort.Write("H0")
+            serialPort.Write("ATH0" & vbCrLf)
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
