@@ -98,7 +98,7 @@ Public Class clsAddress
             ' the last name, middle names included. "Dr. John Paul Smith" gives "Paul Smith".
             FirstName = Me.FirstName(TheLastName)
 
-            TheLastName = Replace(TheLastName, FirstName, "")
+            TheLastName = Replace(TheLastName, FirstName, "", 1, 1)
             TheLastName = TheLastName.Trim
 
 
@@ -107,7 +107,7 @@ Public Class clsAddress
     End Property
 
     ''' <summary>
-    ''' The first root that matches wins, in the order listed. A match can be anywhere in the name,
+    ''' The first root that matches wins, in the order listed. A match must start a word of the name,
     ''' ignoring case, with the root followed by "." or a space. FullName must not be Nothing,
     ''' because _HasGotSalutation calls ToLower on it. Returns "" when no root matches.
     ''' </summary>
@@ -157,8 +157,8 @@ Public Class clsAddress
         TheSalutation = TheSalutation.ToLower
         HasGotSalutation = False
 
-        If InStr(TheFullName, TheSalutation & ".") > 0 Then HasGotSalutation = True
-        If InStr(TheFullName, TheSalutation & " ") > 0 Then HasGotSalutation = True
+        If InStr(" " & TheFullName, " " & TheSalutation & ".") > 0 Then HasGotSalutation = True
+        If InStr(" " & TheFullName, " " & TheSalutation & " ") > 0 Then HasGotSalutation = True
 
         Return HasGotSalutation
 
@@ -330,6 +330,7 @@ Public Class clsAddress
         If IsNothing(theAddress) Then theAddress = ""
         If theAddress.Length = 0 Then
             'leave address in blank state
+            myAddressString = ""
             ReDim mylines(AddressField_Count) 'reload the lines as blank lines
             For i = 0 To 5
                 mylines(i) = ""
@@ -758,6 +759,13 @@ Public Class clsAddress
                     Address(5) = ""
 
 
+                ' Two lines are taken as street, then the town line, which may carry the postcode.
+                Case 1
+
+                    Address(0) = mylines(0)
+                    Address(2) = mylines(1)
+
+
                 ' Three lines are taken as street, town and postcode. The second street line and
                 ' the county stay blank.
                 Case 2
@@ -773,7 +781,7 @@ Public Class clsAddress
 
                 Case 3
 
-                    If HasNumbers(mylines(5)) Then
+                    If HasNumbers(mylines(3)) Then
                         Address(0) = mylines(0)
                         Address(1) = mylines(1)
                         Address(2) = mylines(2)
@@ -792,7 +800,7 @@ Public Class clsAddress
 
                 Case 4
 
-                    If HasNumbers(mylines(4)) Then ' the last line holds the postcode, so there is no country line
+                    If Regex.IsMatch(mylines(4), "[0-9]") Then ' the last line holds the postcode, so there is no country line
                         Address(0) = mylines(0)
                         Address(1) = mylines(1)
                         Address(2) = mylines(2)
@@ -915,6 +923,18 @@ Public Class clsAddress
                     Address(5) = mylines(3)
 
 
+                ' Five or six lines keep the last two as the city line and the country. The
+                ' leading lines are joined with ", " into the first street line.
+                Case 4, 5
+                    Dim lastLine As Integer = mylines.Length - 1
+                    Address(0) = String.Join(", ", mylines, 0, lastLine - 2)
+                    Address(1) = mylines(lastLine - 2)
+                    Address(2) = GetUSCity(mylines(lastLine - 1))
+                    Address(3) = GetUSState(mylines(lastLine - 1))
+                    Address(4) = GetUSPostalCode(mylines(lastLine - 1))
+                    Address(5) = mylines(lastLine)
+
+
                 Case Else
 
                     Address(0) = ""
@@ -999,10 +1019,10 @@ Public Class clsAddress
 
         If Address(3).Length > 0 Then 'if a state code, find where it starts in the original address
 
-            ' InStr takes the first match anywhere in the line, the city included. Everything
+            ' InStr takes the first match after the city text in the line. Everything
             ' after that match, with commas and outer spaces removed, is the zip. "Austin, TX
             ' 78701" with state "TX" gives "78701". An empty state leaves the zip empty.
-            Dim PostcodeStart As Integer = InStr(theline, Address(3))
+            Dim PostcodeStart As Integer = InStr(InStr(theline, Address(2)) + Address(2).Length, theline, Address(3))
             zipcode = Mid(theline, PostcodeStart + Address(3).Length)
             zipcode = NoCommas(zipcode).TrimStart(New Char() {" "c}).TrimEnd(New Char() {" "c})
 
