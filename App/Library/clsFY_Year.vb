@@ -11,7 +11,7 @@ Public Class clsFY_Year
 	
 	Public Sub New()
 		
-		myFYStartOfYear = VB.DateAndTime.Today '     'default to calendar year
+		myFYStartOfYear = New Date(VB.DateAndTime.Today.Year, 1, 1) '     'default to calendar year
 		
 	End Sub
 	
