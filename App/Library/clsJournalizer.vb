@@ -136,7 +136,7 @@ Public Class clsJournalizer
 			End If
 			
 			If FoundDate Then '  if we have found a date then message is to be accumated
-				TempMessage = aLine & TempMessage
+				TempMessage = TempMessage & aLine
 			End If
 			
 			pos = InStr(JournalData, Crb)
