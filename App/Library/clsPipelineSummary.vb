@@ -60,6 +60,17 @@ Public Class clsPipelineSummary
 		
 		Try
 			AllItems = Split(TheProfileString, delim)
+			If UBound(AllItems) > 10 Then
+				' Comment may itself contain the delimiter; rejoin its pieces
+				Dim Extra As Integer = UBound(AllItems) - 10
+				Dim i As Integer
+				For i = 4 To 3 + Extra
+					AllItems(3) = AllItems(3) & delim & AllItems(i)
+				Next
+				For i = 4 To 10
+					AllItems(i) = AllItems(i + Extra)
+				Next
+			End If
 			Name = AllItems(0)
 			PostOfficeGUID = AllItems(1)
 			MailboxGUID = AllItems(2)
