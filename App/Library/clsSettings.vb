@@ -68,6 +68,7 @@ Namespace Library
                         Result = False
                         ErrorMessage = ex.Message
                     Finally
+                        isoStream.Close()
                         reader = Nothing
                     End Try
 
@@ -279,9 +280,21 @@ Namespace Library
             Return Result
 
         End Function
+        Private Function _UpdateExisting(ByVal Category As String, ByVal Key As String, ByVal Value As String) As Boolean
+            Dim curKey As String = _Combined_Key(Category, Key)
+            For Each curRow As dataSetRegistry.SettingsRow In ds.Settings.Rows
+                If Not curRow.IsKeyNull() AndAlso curRow.Key = curKey Then
+                    curRow.Value = Value
+                    Return True
+                End If
+            Next
+            Return False
+        End Function
         Public Overloads Sub SaveSetting(ByVal Category As String, ByVal Key As String, ByVal Value As String)
 
             Try
+                If _UpdateExisting(Category, Key, Value) Then Return
+
                 Dim NewRow As dataSetRegistry.SettingsRow = ds.Settings.NewSettingsRow
 
                 NewRow.Key = _Combined_Key(Category, Key)
@@ -296,6 +309,7 @@ Namespace Library
         Public Overloads Sub SaveSetting(ByVal Category As String, ByVal Key As String, ByVal Value As Boolean)
 
             Try
+                If _UpdateExisting(Category, Key, Value.ToString) Then Return
                 Dim NewRow As dataSetRegistry.SettingsRow = ds.Settings.NewSettingsRow
 
                 NewRow.Key = _Combined_Key(Category, Key)
@@ -310,6 +324,7 @@ Namespace Library
 
         Public Overloads Sub SaveSetting(ByVal Category As String, ByVal Key As String, ByVal Value As Integer)
             Try
+                If _UpdateExisting(Category, Key, Value.ToString) Then Return
                 Dim NewRow As dataSetRegistry.SettingsRow = ds.Settings.NewSettingsRow
 
                 NewRow.Key = _Combined_Key(Category, Key)
@@ -323,6 +338,7 @@ Namespace Library
 
         Public Overloads Sub SaveSetting(ByVal Category As String, ByVal Key As String, ByVal Value As Decimal)
             Try
+                If _UpdateExisting(Category, Key, Value.ToString) Then Return
                 Dim NewRow As dataSetRegistry.SettingsRow = ds.Settings.NewSettingsRow
 
                 NewRow.Key = _Combined_Key(Category, Key)
@@ -335,6 +351,7 @@ Namespace Library
         End Sub
         Public Overloads Sub SaveSetting(ByVal Category As String, ByVal Key As String, ByVal Value As Double)
             Try
+                If _UpdateExisting(Category, Key, Value.ToString) Then Return
                 Dim NewRow As dataSetRegistry.SettingsRow = ds.Settings.NewSettingsRow
 
                 NewRow.Key = _Combined_Key(Category, Key)
