@@ -655,7 +655,8 @@ Public Class cls_Contact
             If Not Me.IsActive Then Exit Property
             Try
                 ' The parameter is a field index, passed on to NextDateByPeriod, not a date.
-                If Me.NextDateByPeriod(NextStepDate, BookingDateType.Day) < Today Then Return True
+                Dim d As Date = Me.NextDateByPeriod(NextStepDate, BookingDateType.Day)
+                If d <> NullDate AndAlso d < Today Then Return True
             Catch
                 Return False
             End Try
@@ -1122,7 +1123,7 @@ Public Class cls_Contact
         Dim line As String
         For Each L In Links
             line = L.Export2String
-            Replace(line, Delimiter, "")
+            line = Replace(line, Delimiter, "")
             If line.Length > 0 Then s &= line & Delimiter
         Next
         ' This drops one trailing character, which is the whole delimiter only while Delimiter is
