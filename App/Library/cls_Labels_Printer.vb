@@ -102,9 +102,9 @@ Public Class cls_Labels_Printer
         AddLabel("Avery 15160, 18160, 18660, 5160, 5260, 5520, 5960, 8160, 8250, 8460, 8660", 1, 2.625!, 30, "Address Labels", 10, 3, 1, 11 - 2.5, 11, 0.125)
         AddLabel("Avery 5161, 5261, 5961, 8161, 8461", 1, 4.0!, 20, "Address Labels", 10, 2, 2, 8.5, 11, 0.0781)
         AddLabel("Avery 15162, 18162, 18662, 5162, 5262, 5522, 5962, 8162, 8252, 8462, 8662", 1.33, 4.0!, 14, "Address Labels", 7, 2, 3, 8.5, 11, 0.187)
-        ' This Category ends with a tab character, so it compares unequal to the plain "Address
-        ' Labels" text of the other entries.
-        AddLabel("Avery 15163, 18163, 5163, 5263, 5523, 5963, 5978, 8163, 8253, 8463, 8663, 8763", 2.0!, 4.0!, 10, "Address Labels" & vbTab, 5, 2, 4, 8.5, 11, 0.1719)
+        ' This Category is the plain "Address Labels" text, so it compares equal to the other
+        ' entries.
+        AddLabel("Avery 15163, 18163, 5163, 5263, 5523, 5963, 5978, 8163, 8253, 8463, 8663, 8763", 2.0!, 4.0!, 10, "Address Labels", 5, 2, 4, 8.5, 11, 0.1719)
         AddLabel("Avery  5164, 5264, 5524, 8164, 8254, 8464", 3.33, 4.0!, 6, "Shipping Labels", 3, 2, 5, 8.5, 11, 0.19)
         ' 1 / 2 is floating-point division in Visual Basic, giving 0.5. There are 20 rows × 4
         ' columns = 80 labels.
