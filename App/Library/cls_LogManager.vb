@@ -35,6 +35,7 @@ Public Class cls_LogManager
       ' for this row.
       RaiseEvent WriteDatasetNow()
     End If
+    Return True
   End Function
 
 #Region "Export functions"
