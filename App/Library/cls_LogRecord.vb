@@ -152,7 +152,7 @@ Public Class cls_LogRecord
     ' A token that contains a comma is wrapped in double quotes. For example, "a, b" becomes
     ' ",""a, b""" on the line. theStringToAdd must not be Nothing, because Replace is called on it
     ' below.
-    If theDelimiter = "," And InStr(theToken, ",", CompareMethod.Text) > 0 Then theToken = Chr(34) & theToken & Chr(34)
+    If theDelimiter = "," And (InStr(theToken, ",", CompareMethod.Text) > 0 Or InStr(theToken, Chr(34), CompareMethod.Text) > 0) Then theToken = Chr(34) & theToken.Replace(Chr(34), Chr(34) & Chr(34)) & Chr(34)
 
     ' CRLF is replaced before CR and LF on their own, so a CRLF pair becomes a single space rather
     ' than two. For example, "a" & vbCrLf & "b" becomes "a b".
@@ -204,7 +204,7 @@ Public Class cls_LogRecord
     Rating = "Neutral"
     Progress = 0
     Contact = ""
-    Company = "'"
+    Company = ""
     Phone = ""
     Email = ""
     Address = ""
