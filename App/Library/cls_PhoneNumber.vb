@@ -25,7 +25,8 @@ Public Class cls_PhoneNumber
             ' Example: "(02) 9451 4542" becomes "294514542", which has 9 digits.
             If strPhoneNumber.Length > 7 Then
                 Try
-                    If Left(ThePhoneNumber, 3) = Left(MyAreaCode, 3) Then
+                    Dim strAreaCode As String = Left(CleanAndRemoveAccessCode(MyAreaCode), 3)
+                    If strAreaCode.Length > 0 AndAlso Left(strPhoneNumber, strAreaCode.Length) = strAreaCode Then
                         Return False
                     Else
                         Return True
