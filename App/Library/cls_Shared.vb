@@ -112,8 +112,8 @@ Public Class cls_Shared
     Public Google As New cls_Google
 
     ''summary form
-    Public ListForeColor As Color = Color.FromArgb(RGB(255, 255, 255))
-    Public ListBackColor As Color = Color.FromArgb(RGB(220, 220, 220))
+    Public ListForeColor As Color = Color.FromArgb(255, 255, 255)
+    Public ListBackColor As Color = Color.FromArgb(220, 220, 220)
     ''' <summary>
     ''' Despite the name, this font is underlined, not bold, at 9 point.
     ''' </summary>
@@ -306,11 +306,15 @@ Public Class cls_Shared
             If UseMinoNixServer Then
                 'send email from the vendor's server
                 With myConfiguration
+                    .Fields(cdoSendUsingMethod).Value = cdoSendUsingPort
                     .Fields(cdoSMTPServer).Value = "mail.sender.example"
                     .Fields(cdoSMTPAuthenticate).Value = cdoBasic 'basic authentication with a user name and password
                     .Fields(cdoSendUserName).Value = "YOUR_SMTP_USER"
                     .Fields(cdoSendPassword).Value = "YOUR_SMTP_PASSWORD"
+                    .Fields.Update()
                 End With
+
+                MyMessage.Configuration = myConfiguration
             Else
                 'Set the Configuration
                 With myConfiguration
@@ -353,7 +357,7 @@ Public Class cls_Shared
             ' Matched on the exception's message text. When it matches, the code treats it as
             ' rejected credentials and returns Cancel without offering a retry choice.
             If InStr(ex.Message, "0x80040217") > 0 Then
-                MessageBoxEx.Show("Your Outgoing Email Server (SMTP) User Name or Password are not correct. Changge these settings through Options.", "Send email...", MessageBoxButtons.OK, MessageBoxIcon.Question)
+                MessageBoxEx.Show("Your Outgoing Email Server (SMTP) User Name or Password are not correct. Changge these settings through Options.", "Send email...", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 theResult = Windows.Forms.DialogResult.Cancel
             Else
                 theResult = MessageBoxEx.Show("Unable to send your email: " & ex.Message, _
@@ -916,10 +920,11 @@ Public Class cls_Shared
 
         Dim theResult As Boolean = False
         Dim myReg As Microsoft.Win32.RegistryKey
-        myReg = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows CE Services", True)
+        myReg = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows CE Services", False)
         If Not myReg Is Nothing Then
             ''registry entry exists
             theResult = True
+            myReg.Close()
         End If
         Return theResult
 
@@ -1065,7 +1070,7 @@ Public Class cls_Shared
             BackSlash = System.IO.Path.DirectorySeparatorChar
             theResult = theResult.Replace(BackSlash, " ")
             theResult = theResult.TrimStart(" ")
-            theResult.TrimEnd(" ")
+            theResult = theResult.TrimEnd(" ")
         End If
         Return theResult
     End Function
