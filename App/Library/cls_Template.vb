@@ -145,7 +145,7 @@ Public Class cls_Template
       Get
          OutlookMapExists = False
          If theIndex > 0 And theIndex <= 20 Then
-            If myOutlookMap(theIndex).Length > 0 Then OutlookMapExists = True
+            If Not String.IsNullOrEmpty(myOutlookMap(theIndex)) Then OutlookMapExists = True
          End If
       End Get
    End Property
@@ -342,12 +342,14 @@ Public Class cls_Template
             Return False
          End Try
 
-         Dim file_stream As New System.IO.IsolatedStorage.IsolatedStorageFileStream(template_Working_Filename, IO.FileMode.OpenOrCreate, file)
-         Dim objWriter As New System.IO.StreamWriter(file_stream)
+         Using file_stream As New System.IO.IsolatedStorage.IsolatedStorageFileStream(template_Working_Filename, IO.FileMode.OpenOrCreate, file)
+            Using objWriter As New System.IO.StreamWriter(file_stream)
 
-         ds.WriteXml(objWriter)
-         ' Closing the writer flushes it and also closes the isolated storage stream under it.
-         objWriter.Close()
+               ds.WriteXml(objWriter)
+               ' Closing the writer flushes it and also closes the isolated storage stream under it.
+               objWriter.Close()
+            End Using
+         End Using
 
       Catch ex As Exception
          Save = False
@@ -400,6 +402,8 @@ Public Class cls_Template
             ds = Nothing
             ErrorMessage = ex.Message
             Return Nothing
+         Finally
+            objReader.Close()
          End Try
       Else
          ds = Nothing
