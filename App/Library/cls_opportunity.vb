@@ -233,7 +233,7 @@ Public Class cls_Opportunity
         ' The requested rating is clamped to 0..100 before the search.
         If TheRating < 0 Then TheRating = 0
         If TheRating > 100 Then TheRating = 100
-        Dim AnalysisItems As Integer() = Me.AnalysisItem
+        Dim AnalysisItems As Integer() = CType(Me.AnalysisItem.Clone(), Integer())
         Dim faked As Boolean = False
         ' Tries uniform values 0 to 100 on items 0 to 4 and stops at the lowest one whose
         ' composite reaches the requested rating. Items 5 and up are not changed.
@@ -1684,7 +1684,7 @@ Public Class cls_Opportunity
         Dim myLink As cls_Link
         For Each myLink In Me.Links
             Dim addString As String = myLink.Export2String
-            Replace(addString, Me.Delimiter, "")
+            addString = Replace(addString, Me.Delimiter, "")
             If addString.Length > 0 Then
                 myReturn &= addString & Me.Delimiter
             End If
@@ -1727,7 +1727,7 @@ Public Class cls_Opportunity
         If InStr(URL.ToLower, "http:") > 0 Then theLink.Is_URL = True
         If InStr(URL.ToLower, "www.") > 0 Then theLink.Is_URL = True
         If InStr(URL.ToLower, "ftp.") > 0 Then theLink.Is_URL = True
-        If InStr(URL.ToLower, "https.") > 0 Then theLink.Is_URL = True
+        If InStr(URL.ToLower, "https:") > 0 Then theLink.Is_URL = True
         theLink.Location = ""
         If URL.Length > 0 Then theLink.Location = URL
         Try
@@ -1958,7 +1958,7 @@ Public Class cls_Opportunity
         Dim myFieldCounter As Integer = Common.g.Labels.FieldCount
         If theLabels.FieldCount < Common.g.Labels.FieldCount Then myFieldCounter = theLabels.FieldCount
         Dim myCounter As Integer
-        For myCounter = 1 To Common.g.Labels.FieldCount
+        For myCounter = 1 To myFieldCounter
             Me.myKeyWords(myCounter) = theLabels.Label(myCounter)
         Next
     End Sub
