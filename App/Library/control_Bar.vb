@@ -24,6 +24,7 @@ Partial Public Class control_Bar
     Public Sub New()
         ' This call is required by the Windows Form Designer.
         InitializeComponent()
+        AddHandler PanelBarBackground.Resize, AddressOf PanelBarBackground_SizeChanged_Handler
     End Sub
 
 #End Region
@@ -188,6 +189,11 @@ Partial Public Class control_Bar
 #End Region
 
 #Region " Events "
+
+    Private Sub PanelBarBackground_SizeChanged_Handler(ByVal sender As Object, ByVal e As EventArgs)
+        _Set_Bar()
+    End Sub
+
 #End Region
 
 End Class
