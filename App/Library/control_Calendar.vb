@@ -83,6 +83,8 @@ Partial Public Class control_Calendar
                         Calendar.Appointments.Remove(CalAppt)
                         Calendar.Refresh()
                         DeletedCount += 1
+                    Else
+                        UnDeletedCount += 1
                     End If
                 Else
                     UnDeletedCount += 1
@@ -598,6 +600,7 @@ Partial Public Class control_Calendar
                 WasFound = True
             Catch
             End Try
+            If WasFound = False Then Exit Sub
             OriginalDate = theAppt.Start
             OriginalDuration = theAppt.Duration
             ' Only regular appointments take the new time and length from the calendar. Milestones
