@@ -196,7 +196,7 @@ Partial Public Class control_Calling
                         If TheEndingsIWant(i) = ".co." Then
                             Domain = Strings.Left(TheURL, startdex + TheEndingsIWant(i).Length + 2)
                         Else
-                            Domain = Strings.Left(TheURL, startdex + TheEndingsIWant(i).Length)
+                            Domain = Strings.Left(TheURL, startdex - 1 + TheEndingsIWant(i).Length)
                         End If
                         Exit For
                     End If
@@ -379,7 +379,7 @@ Partial Public Class control_Calling
                 ThePhrase2 = Replace(ThePhrase2, "  ", " ")
                 ThePhrase2 = Replace(ThePhrase2, "  ", " ")
                 ThePhrase2 = Replace(ThePhrase2, "  ", " ")
-                ThePhrase2 = Replace(SearchForStr, " ", "+")
+                ThePhrase2 = Replace(ThePhrase2, " ", "+")
                 ThePhrase2 = Trim(ThePhrase2)
             End If
         End If
@@ -407,7 +407,7 @@ Partial Public Class control_Calling
                 ThePhrase2 = Replace(ThePhrase2, "  ", " ")
                 ThePhrase2 = Replace(ThePhrase2, "  ", " ")
                 ThePhrase2 = Replace(ThePhrase2, "  ", " ")
-                ThePhrase2 = Replace(SearchForStr, " ", "+")
+                ThePhrase2 = Replace(ThePhrase2, " ", "+")
                 ThePhrase2 = Trim(ThePhrase2)
             End If
         End If
