@@ -579,7 +579,7 @@ Partial Public Class control_Calling
 
         Next
 
-        If localkeys.Count > 0 Then RaiseEvent Item_Deleted(ItemKeys)
+        If localkeys.Count > 0 Then RaiseEvent Item_Deleted(localkeys)
 
     End Sub
     '------------------------------------------------------------------------- 
@@ -626,10 +626,11 @@ Partial Public Class control_Calling
         If My.Settings.CallPortName = "" Then Exit Sub
 
         Dim dlg As New ballon_Dialing
-        dlg.PhoneNumber = Me.TextBox_Phone.Text
+        dlg.PhoneNumber = Me._ActivePhoneNumber()
 
         dlg.SerialPortName = Me.cbo_Dialer.ControlText
         dlg.ShowDialog()
+        dlg.Dispose()
     End Sub
 
     Private Sub rbtn_Results_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -682,6 +683,7 @@ Partial Public Class control_Calling
 
 
         dlg.ShowDialog()
+        dlg.Dispose()
 
     End Sub
 #End Region
