@@ -26,8 +26,9 @@ Partial Public Class control_Calling
                                MessageBoxIcon.Question) = DialogResult.No Then Exit Sub
 
 
-            Dim _form As New form_Options
-            If _form.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
+            Using _form As New form_Options
+                If _form.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
+            End Using
         Loop
 
         ' Field edits are pushed into the contact before the mail form reads it by ID, and the
@@ -218,7 +219,7 @@ Partial Public Class control_Calling
 
     Private Sub _DialSerialPort(ByVal PortName As String, ByVal Prefix As String, ByVal PhoneNumber As String, ByVal MyAreaCode As String, _
                                 ByVal LDPrefix As String, ByVal OutsideLine As String)
-        Dim _ballon As New ballon_Dialing
+        Using _ballon As New ballon_Dialing
         Dim _Point As Point
         _Point = Cursor.Position
         ' The dialing balloon is placed 9 pixels left of the cursor. For example, a cursor at
@@ -232,6 +233,7 @@ Partial Public Class control_Calling
         _ballon.PrefixLongDistance = LDPrefix
         _ballon.AreaCode = MyAreaCode
         _ballon.ShowDialog()
+        End Using
     End Sub
 
     Private Sub TextBoxItem_AreaCode_InputTextChanged(ByVal sender As Object)
@@ -284,7 +286,7 @@ Partial Public Class control_Calling
         ' With no email, the user is asked until something is entered or the dialog is cancelled.
         ' The current page's domain is offered unless the page is a Google one or none is shown.
         Do Until _EmailAddress.Length > 0
-            Dim _form As New form_WebsiteURL
+            Using _form As New form_WebsiteURL
             _form.AddLinks(Local_Contact.Links)
             _form.AddFields(TheTemplate, Local_Contact)
             If _EmailAddress.Length = 0 And InStr(TextBox_URL.Text, "http://www.google.com") = 0 And TextBox_URL.TextLength > 0 Then
@@ -292,6 +294,7 @@ Partial Public Class control_Calling
             End If
             If _form.ShowDialog() = DialogResult.Cancel Then Exit Sub
             _EmailAddress = _form.TextBox_URL.Text
+            End Using
         Loop
         ' A value without "@" is taken as a domain and turned into a search string built from the
         ' names.
@@ -383,6 +386,7 @@ Partial Public Class control_Calling
     End Sub
 
     Private Sub rbtn_StrikeIron_DiscoverEmail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If Local_Contact Is Nothing Then Exit Sub
         Dim _EmailDiscove As New form_StrikeIronEmailDiscover
         _EmailDiscove.Local_Contact = Local_Contact
         _EmailDiscove.Pipeline = ThePipeline
