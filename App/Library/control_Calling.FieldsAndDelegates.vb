@@ -64,7 +64,7 @@ Partial Public Class control_Calling
         SetContactPanelTitle()
     End Sub
 
-    Private Sub TextBox_Company_MouseCaptureChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_Fax.MouseCaptureChanged, TextBox_Mobile.MouseCaptureChanged, TextBox_HomePhone.MouseCaptureChanged, TextBox_Email.ModifiedChanged
+    Private Sub TextBox_Company_MouseCaptureChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_Fax.MouseCaptureChanged, TextBox_Mobile.MouseCaptureChanged, TextBox_HomePhone.MouseCaptureChanged, TextBox_Email.MouseCaptureChanged
         Dim Textbox As DevComponents.DotNetBar.Controls.TextBoxX = CType(sender, DevComponents.DotNetBar.Controls.TextBoxX)
         m_SelText_Start = Textbox.SelectionStart
         m_selText_Length = Textbox.SelectionLength
@@ -106,7 +106,7 @@ Partial Public Class control_Calling
         ' accepted from Copy or Move.
         DoDragDropEffects = Textbox.DoDragDrop(DragDropObject, DoDragDropEffects)
 
-        If DoDragDropEffects = DragDropEffects.Copy Then
+        If DoDragDropEffects = DragDropEffects.Move Then
             If Textbox.SelectionLength = 0 Then
                 Textbox.Text = ""
             Else
