@@ -566,18 +566,22 @@ Partial Public Class control_Contact_Display
         Dim NewPipeline As cls_Pipeline
         Dim idx As Integer
         Dim entry_total As Integer = 0
+        Dim load_errors As String = ""
 
         For Each FileName In PipelineFileNames
             NewPipeline = New cls_Pipeline
+            If Not NewPipeline.Load(FileName) Then
+                load_errors &= g.Summary_Warning(FileName & ": " & NewPipeline.ErrorMessage)
+                Continue For
+            End If
             idx += 1
-            NewPipeline.Load(FileName)
             entry_total += NewPipeline.Contacts.Count
             ' items_count adds up what MergeContacts returns for each file, and idx counts the
             ' files.
             items_count += ThePipeline.MergeContacts(NewPipeline, False, True)
         Next
         If ThePipeline.Contacts.Count = 0 Then
-            ShowMessage("Merge...", g.Summary_Warning("There are no items to merge"))
+            ShowMessage("Merge...", g.Summary_Warning("There are no items to merge") & load_errors)
             Exit Sub
         End If
         Dim itm As System.Collections.DictionaryEntry
@@ -588,14 +592,15 @@ Partial Public Class control_Contact_Display
             RaiseEvent Item_Created(TheContact)
 
         Next
-        Current_Pipeline.MergeContacts(ThePipeline, False, True)
+        Dim merged_count As Integer = Current_Pipeline.MergeContacts(ThePipeline, False, True)
         Reset()
         Dim msg As String = Current_Pipeline.SummaryContacts(True) & NewLine & g.Summary_Line("Pipelines merged", idx.ToString, False)
-        msg &= g.Summary_Line("Items attempted", ThePipeline.Contacts.Count.ToString, False)
-        msg &= g.Summary_Line("Items merged", items_count.ToString, False)
-        ' This is the number of gathered contacts minus the sum returned by the per-file merges.
-        Dim missing As Integer = ThePipeline.Contacts.Count - items_count
+        msg &= g.Summary_Line("Items attempted", entry_total.ToString, False)
+        msg &= g.Summary_Line("Items merged", merged_count.ToString, False)
+        ' This is the number of loaded contacts minus the number merged into the current pipeline.
+        Dim missing As Integer = entry_total - merged_count
         msg &= g.Summary_Line("Items not merged", missing.ToString, False)
+        msg &= load_errors
         ShowMessage("Merge...", msg)
 
     End Sub
