@@ -455,7 +455,7 @@ Partial Public Class control_Contact_Display
         ' No row is added when the first column maps to field 0.
         If theIndex = 0 Then Exit Sub
 
-        lvItem.Text = ""
+        lvItem.Text = TheItem.Data(theIndex)
         lvItem.UseItemStyleForSubItems = True
         lvItem.ImageIndex = TheItem.RatingValue
         lvItem.Tag = TheItem.ID
@@ -494,6 +494,8 @@ Partial Public Class control_Contact_Display
 
         Dim nextRefresh As Date
         Dim theEntry As DictionaryEntry
+        Dim failedCount As Integer = 0
+        Dim loadError As String = ""
 
         If Not Me.chk_Display_GroupSort.Checked Then Me.ListView_Items.Groups.Clear()
         ' The sorter is removed so rows keep the order in which they are added.
@@ -507,14 +509,19 @@ Partial Public Class control_Contact_Display
         Try
             Me.m_Kontact = New cls_Contact
             For Each theEntry In Current_Pipeline.Contacts
-                Me.m_Kontact = CType(theEntry.Value, cls_Contact)
-                Call Me.Display_Item(Me.m_Kontact, False)
+                Try
+                    Me.m_Kontact = CType(theEntry.Value, cls_Contact)
+                    Call Me.Display_Item(Me.m_Kontact, False)
+                Catch
+                    failedCount += 1
+                End Try
                 If Now > nextRefresh Then
                     nextRefresh = DateAdd("S", 3, Now)
                     Application.DoEvents()
                 End If
             Next theEntry
-        Catch
+        Catch ex As Exception
+            loadError = ex.Message
         End Try
 
         Call _ListColorize(False)
@@ -522,7 +529,10 @@ Partial Public Class control_Contact_Display
         Application.DoEvents()
 
         Try
-            ShowMessage(Current_Pipeline.WindowName, Current_Pipeline.SummaryContacts(False))
+            Dim theMessage As String = Current_Pipeline.SummaryContacts(False)
+            If failedCount > 0 Then theMessage = g.Summary_Warning("Items not shown: " & failedCount.ToString) & NewLine & theMessage
+            If loadError.Length > 0 Then theMessage = g.Summary_Warning(loadError) & NewLine & theMessage
+            ShowMessage(Current_Pipeline.WindowName, theMessage)
         Catch e1 As Exception
         End Try
 
