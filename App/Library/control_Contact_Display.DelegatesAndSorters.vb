@@ -34,8 +34,8 @@ Partial Public Class control_Contact_Display
         Try
 
 
-            ' Any exception in this block is swallowed. A failure at any step skips all the steps
-            ' after it, including loading the template labels.
+            ' Any exception in this block is reported. A failure at any step skips the later steps
+            ' of this block, but the template labels below are still loaded.
             panel_Information.Expanded = My.Settings.Pipeline_Display_Info_Expanded
 
             chk_Colorize.Checked = g.Settings.Colorize
@@ -45,13 +45,18 @@ Partial Public Class control_Contact_Display
             SliderItemFrom.TextColor = panel_Information.Style.ForeColor.Color
             SliderItemTo.TextColor = panel_Information.Style.ForeColor.Color
 
+        Catch ex As Exception
+            MessageBoxEx.Show(ex.Message, "Contact display...")
+        End Try
+
+        Try
             ' Load template fields
             Contact_Template = New cls_Template
             Contact_Template.Set_Contacts_Data_Labels()
             _LoadLabels2Control(Contact_Template)
 
         Catch ex As Exception
-
+            MessageBoxEx.Show(ex.Message, "Contact display...")
         End Try
 
     End Sub
@@ -368,11 +373,12 @@ Partial Public Class control_Contact_Display
                 Exit Sub
             End If
 
-            Dim o As New form_Options
-            If o.ShowDialog = Windows.Forms.DialogResult.Cancel Then
-                ParentForm.Cursor = Cursors.Default
-                Exit Sub
-            End If
+            Using o As New form_Options
+                If o.ShowDialog = Windows.Forms.DialogResult.Cancel Then
+                    ParentForm.Cursor = Cursors.Default
+                    Exit Sub
+                End If
+            End Using
         End While
 
         UseAddress = form_Email.AddressCombination.Either
