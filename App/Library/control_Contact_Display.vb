@@ -156,6 +156,7 @@ Partial Public Class control_Contact_Display
         frm.IsContact()
         frm.Display_Addresses(ContactList, Current_Pipeline, g.Contact_Template)
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 #End Region
 #End Region
@@ -216,11 +217,12 @@ Partial Public Class control_Contact_Display
         ' Appointment.ErrorMessage.
         If Not Appointment.Add Then
             ShowMessage("New Appointment...", "Unable to save your appointment: " & Appointment.ErrorMessage)
+            Exit Sub
         Else
             ShowMessage("New Appointment...", Appointment.Summary)
         End If
 
-        ' Stored under Appointment.ID after the save attempt, so the ID is read once Add has run.
+        ' Stored under Appointment.ID after a successful save, so the ID is read once Add has run.
         Current_Appointments.Add(Appointment, Appointment.ID)
 
         ' Journal entries are written only when logging is enabled. Contact and deal links are
