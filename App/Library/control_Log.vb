@@ -13,18 +13,19 @@ Public Class control_Log
             order = theOrder
         End Sub
         Public Function Compare(ByVal x As Object, ByVal y As Object) As Integer Implements System.Collections.IComparer.Compare
-            ' The kind of comparison is chosen from x alone; y is converted the same way, so every
-            ' group header in one column must parse as the same kind or the conversion throws.
+            ' Dates or numbers are compared as such only when both headers parse as that kind;
+            ' otherwise the headers are compared as text.
             Dim aValue As String = Replace(x.ToString, "%", "")
+            Dim bValue As String = Replace(y.ToString, "%", "")
             Dim theResult As Integer
-            If IsDate(aValue) Then
+            If IsDate(aValue) AndAlso IsDate(bValue) Then
                 ' ToString of a ListViewGroup returns its header, so dates are compared as dates,
                 ' not as text.
                 theResult = Date.Compare(CType(x.ToString, Date), CType(y.ToString, Date))
-            ElseIf IsNumeric(aValue) Then
+            ElseIf IsNumeric(aValue) AndAlso IsNumeric(bValue) Then
                 ' A trailing or embedded "%" is stripped first, so "75%" and "100%" compare as 75
                 ' and 100.
-                theResult = Decimal.Compare(CType(aValue, Decimal), CType(Replace(y.ToString, "%", ""), Decimal))
+                theResult = Decimal.Compare(CType(aValue, Decimal), CType(bValue, Decimal))
             Else
                 theResult = String.Compare(CType(x, ListViewGroup).Header, CType(y, ListViewGroup).Header)
             End If
@@ -51,6 +52,7 @@ Public Class control_Log
     Private m_ErrorMessage As String = ""
     Public ByPass As Boolean
     Private isRunningXPOrLater As Boolean
+    Private groupColumn As Integer = -1
     Private groupTables As Hashtable()
 
     Public ReadOnly Property ErrorMessage() As String Implements Interface_Log.ErrorMessage
@@ -472,14 +474,14 @@ Public Class control_Log
     End Sub
 
     Private Sub ListViewEx1_ColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) Handles ListViewEx1.ColumnClick
-        ' On themed systems this test always passes, so every column click sets Ascending and
-        ' groups are always sorted A to Z; Descending is only reachable on systems without themes.
-        If ListViewEx1.Sorting = System.Windows.Forms.SortOrder.Descending OrElse isRunningXPOrLater Then
+        ' A new column starts Ascending; clicking the same column again toggles the order.
+        If ListViewEx1.Sorting = System.Windows.Forms.SortOrder.Descending OrElse (isRunningXPOrLater AndAlso e.Column <> groupColumn) Then
             ' Vary the sort order.
             ListViewEx1.Sorting = System.Windows.Forms.SortOrder.Ascending
         Else
             ListViewEx1.Sorting = System.Windows.Forms.SortOrder.Descending
         End If
+        groupColumn = e.Column
         If isRunningXPOrLater Then
             ' Set the groups that correspond to the column that was clicked.
             SetGroups(e.Column)
