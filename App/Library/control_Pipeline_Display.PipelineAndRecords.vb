@@ -178,7 +178,7 @@ Partial Public Class control_Pipeline_Display
       Try
         ' The current row's key is read before the rows are removed, so the position can be found
         ' again after the list changes.
-        Current = CStr(Me.ListView_Items.Items(Me.RecordIndex).Tag)
+        Current = CStr(Me.ListView_Items.Items(Me.RecordIndex - 1).Tag)
       Catch Exception As Exception
       End Try
 
@@ -307,7 +307,11 @@ Partial Public Class control_Pipeline_Display
       Pipeline = New cls_Pipeline
 
       Count_Pipelines += 1
-      Pipeline.Load(File_Name)
+      If Not Pipeline.Load(File_Name) Then
+        Me.ShowMessage("Merge...", common.g.Summary_Warning(Pipeline.ErrorMessage))
+
+        Return
+      End If
       Attempted += Pipeline.Opportunities.Count
       Merged_Count += Merged.MergeOpportunities(Pipeline, False, True)
     Next File_Name
@@ -331,6 +335,7 @@ Partial Public Class control_Pipeline_Display
       ' Cancelling the closing-date dialog stops the whole merge before the current pipeline is
       ' touched.
       If Closed_Dialog.ShowDialog = Windows.Forms.DialogResult.Cancel Then
+        Closed_Dialog.Dispose()
         Return
       Else
         ClosingDate = Closed_Dialog.dateClosing.Value
@@ -367,11 +372,11 @@ Partial Public Class control_Pipeline_Display
 
     Result = CStr(common.Current_Pipeline.Summary(0)) & NewLine & _
      common.g.Summary_Line("Pipelines merged", Count_Pipelines.ToString, False) & _
-     common.g.Summary_Line("Items attempted", Merged.Opportunities.Count.ToString, False)
+     common.g.Summary_Line("Items attempted", Attempted.ToString, False)
 
     Result &= common.g.Summary_Line("Items merged", Merged_Count.ToString, False)
-    ' For example, 5 items in the merged set with 3 reported merged gives 2 not merged.
-    Not_Merged_Count = Merged.Opportunities.Count - Merged_Count
+    ' For example, 5 items attempted with 3 reported merged gives 2 not merged.
+    Not_Merged_Count = Attempted - Merged_Count
     Result &= common.g.Summary_Line("Items not merged", Not_Merged_Count.ToString, False)
     Me.ShowMessage("Merge...", Result)
 
