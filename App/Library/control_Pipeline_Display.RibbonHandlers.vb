@@ -523,9 +523,8 @@ Partial Public Class control_Pipeline_Display
 		' With 40 items in total and 25 shown, this reports 15 filtered.
 		FilteredItems = Current_Pipeline.Opportunities.Count - ListView_Items.Items.Count
 		m_Message &= g.Summary_Line("Filtered items", FilteredItems.ToString, False)
-		' This reports the stored m_DateRangeDescription, not the argument, so after a Find it
-		' still shows the last period chosen.
-		m_Message &= g.Summary_Line("Date range", IIf(m_DateRangeDescription.Length > 0, m_DateRangeDescription, "None"), False)
+		' This reports the period passed in, so after a Find it shows None.
+		m_Message &= g.Summary_Line("Date range", IIf(DateRangeDescription.Length > 0, DateRangeDescription, "None"), False)
 		m_Message &= g.Summary_Line("Contains text", IIf(cbo_Find.Text.Length > 0, cbo_Find.Text, "None specified"), False)
 
 		m_Message &= g.Summary_Line("Show Unknown", chk_Filter_Status_Unknown.Checked.ToString, False)
