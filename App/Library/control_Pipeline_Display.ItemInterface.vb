@@ -320,11 +320,12 @@ Partial Public Class control_Pipeline_Display : Inherits UserControl : Implement
 
   Public Sub PipelineClose() Implements interface_Item_Control.PipelineClose
     ' The save prompt appears only when there are unsaved changes. Answering No discards them, and
-    ' closing goes on even if the save fails.
+    ' closing stops if the save fails.
     If Current_Pipeline.Dirty Then
       If MessageBoxEx.Show("Save your changes?", "Save...", MessageBoxButtons.yesno, MessageBoxIcon.question) = DialogResult.Yes Then
         if not Current_Pipeline.Save() then
           MessageBoxEx.Show(Current_Pipeline.ErrorMessage, "Error saving pipeline...", MessageBoxButtons.OK, MessageBoxIcon.error)
+          Exit Sub
         End If
       End If
     End If
