@@ -130,9 +130,9 @@ Partial Public Class control_Pipeline_Display
 
         Dim TemplateName As String
         TemplateName = System.IO.Path.GetFileName(OpenFileDialog1.FileName)
-        ' This always drops exactly four characters, so "Consulting.sos" gives "Consulting". The
-        ' name is only used in messages.
-        TemplateName = Microsoft.VisualBasic.Left(TemplateName, TemplateName.Length - 4)
+        ' This drops exactly four characters from any name at least that long, so "Consulting.sos"
+        ' gives "Consulting". The name is only used in messages.
+        If TemplateName.Length >= 4 Then TemplateName = Microsoft.VisualBasic.Left(TemplateName, TemplateName.Length - 4)
         TemplateLoad(OpenFileDialog1.FileName, TemplateName)
 
     End Sub
