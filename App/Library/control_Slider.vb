@@ -136,6 +136,7 @@ Partial Public Class control_Slider
 
         ' Add any initialization after the InitializeComponent() call.
         m_sliderstyle = Sliderstyle.Rating
+        _SetStyleRating()
 
     End Sub
 
