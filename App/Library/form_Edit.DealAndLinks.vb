@@ -182,7 +182,10 @@ Partial Public Class form_Edit
     ' Create a new Link form and shows it.
     ' Add new links to listview.
     Dim _form As form_Link = New form_Link
-    If _form.ShowDialog = DialogResult.Cancel Then Return
+    If _form.ShowDialog = DialogResult.Cancel Then
+      _form.Dispose()
+      Return
+    End If
 
     Dim _Link As cls_Link = New cls_Link
     ' Append a title to the list of Links.
