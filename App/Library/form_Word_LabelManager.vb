@@ -142,6 +142,7 @@ Public Class form_Word_LabelManager
     ''' message.
     ''' </summary>
     Private Sub ControlUpDown_Label_Vertz_AmountChanged(ByVal value As Single) Handles ControlUpDown_Label_Vertz.AmountChanged
+        If Me.IgnoreInterrupts Then Exit Sub
         Try
             Me.Editor.CurrMemo.LabelDef.Vertical = value
             Editor.CurrMemo.ReformatAll(True, True)
@@ -151,6 +152,7 @@ Public Class form_Word_LabelManager
     End Sub
 
     Private Sub ControlUpDown_Label_Horz_AmountChanged(ByVal value As Single) Handles ControlUpDown_Label_Horz.AmountChanged
+        If Me.IgnoreInterrupts Then Exit Sub
         Try
             Me.Editor.CurrMemo.LabelDef.Horizontal = value
             Editor.CurrMemo.ReformatAll(True, True)
@@ -160,6 +162,7 @@ Public Class form_Word_LabelManager
     End Sub
 
     Private Sub ControlUpDown_FirstLabel_AmountChanged(ByVal value As Single) Handles ControlUpDown_FirstLabel.AmountChanged
+        If Me.IgnoreInterrupts Then Exit Sub
         Try
             ' The spinner has no decimal digits, so CInt only ever sees whole numbers.
             Me.Editor.CurrMemo.LabelDef.StartNr = CInt(value)
@@ -170,6 +173,7 @@ Public Class form_Word_LabelManager
     End Sub
 
     Private Sub ControlUpDown_Rows_AmountChanged(ByVal value As Single) Handles ControlUpDown_Rows.AmountChanged
+        If Me.IgnoreInterrupts Then Exit Sub
         Try
             Me.Editor.CurrMemo.LabelDef.RowCount = CInt(value)
             Editor.CurrMemo.ReformatAll(True, True)
@@ -179,6 +183,7 @@ Public Class form_Word_LabelManager
     End Sub
 
     Private Sub ControlUpDown_Columns_AmountChanged(ByVal value As Single) Handles ControlUpDown_Columns.AmountChanged
+        If Me.IgnoreInterrupts Then Exit Sub
         Try
             Me.Editor.CurrMemo.LabelDef.ColumnCount = CInt(value)
             Editor.CurrMemo.ReformatAll(True, True)
@@ -198,6 +203,7 @@ Public Class form_Word_LabelManager
     End Sub
 
     Private Sub ControlUpDown_SheetBottomMargin_AmountChanged(ByVal value As Single) Handles ControlUpDown_SheetBottomMargin.AmountChanged
+        If Me.IgnoreInterrupts Then Exit Sub
         Try
             ' The control shows inches or centimetres, but LabelDef always stores centimetres. For
             ' example, 0.5 inch is stored as 1.27 cm.
@@ -211,6 +217,7 @@ Public Class form_Word_LabelManager
     End Sub
 
     Private Sub ControlUpDown_SheetTopMargin_AmountChanged(ByVal value As Single) Handles ControlUpDown_SheetTopMargin.AmountChanged
+        If Me.IgnoreInterrupts Then Exit Sub
         Try
             Dim cm_Value As Single = CType(IIf(common.g.Settings.Word_DisplayIsInches, value * 2.54, value), Single)
 
@@ -222,6 +229,7 @@ Public Class form_Word_LabelManager
     End Sub
 
     Private Sub ControlUpDown_SheetLeftMargin_AmountChanged(ByVal value As Single) Handles ControlUpDown_SheetLeftMargin.AmountChanged
+        If Me.IgnoreInterrupts Then Exit Sub
         Try
             Dim cm_Value As Single = CType(IIf(common.g.Settings.Word_DisplayIsInches, value * 2.54, value), Single)
 
@@ -233,6 +241,7 @@ Public Class form_Word_LabelManager
     End Sub
 
     Private Sub ControlUpDown_SheetRightMargin_AmountChanged(ByVal value As Single) Handles ControlUpDown_SheetRightMargin.AmountChanged
+        If Me.IgnoreInterrupts Then Exit Sub
         Try
             Dim cm_Value As Single = CType(IIf(common.g.Settings.Word_DisplayIsInches, value * 2.54, value), Single)
 
@@ -244,6 +253,7 @@ Public Class form_Word_LabelManager
     End Sub
 
     Private Sub ControlUpDown_SheetHeight_AmountChanged(ByVal value As Single) Handles ControlUpDown_SheetHeight.AmountChanged
+        If Me.IgnoreInterrupts Then Exit Sub
         Try
             Dim cm_Value As Single = CType(IIf(common.g.Settings.Word_DisplayIsInches, value * 2.54, value), Single)
 
@@ -255,6 +265,7 @@ Public Class form_Word_LabelManager
     End Sub
 
     Private Sub ControlUpDown_SheetWidth_AmountChanged(ByVal value As Single) Handles ControlUpDown_SheetWidth.AmountChanged
+        If Me.IgnoreInterrupts Then Exit Sub
         Try
             ' Same inch-to-centimetre rule as the margins. For example, 8.5 inches is stored as
             ' 21.59 cm.
