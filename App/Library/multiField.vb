@@ -603,6 +603,7 @@ Public Class multiField
 
             ' Cancel leaves the field unchanged.
             If m_Form.ShowDialog() = DialogResult.Cancel Then
+                m_Form.Dispose()
                 Exit Sub
             End If
 
