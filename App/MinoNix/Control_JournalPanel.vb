@@ -69,7 +69,6 @@ Public Class control_JournalPanel
             Return
         End If
         Me.TextBox.SelectedText = e.Data.GetData(DataFormats.Text)
-        RaiseEvent TextChanged(Me, e)
     End Sub
 
     Private Sub TextBox_DragEnter(sender As Object, e As System.Windows.Forms.DragEventArgs) Handles TextBox.DragEnter
