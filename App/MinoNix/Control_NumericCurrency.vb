@@ -29,7 +29,6 @@ Public Class control_NumericCurrency
             TextFormatted = Me.Value.ToString
             If IsNumeric(TextFormatted) Then
                 TextFormatted = Format(CDec(TextFormatted), StandardNumericFormat)
-                MsgBox(TextFormatted)
             End If
         End Get
     End Property
