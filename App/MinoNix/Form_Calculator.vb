@@ -18,7 +18,8 @@ Public Class form_Calculator
         Set(ByVal value As Decimal)
             ' Zero is written as "0" so the next digit replaces it instead of being appended after
             ' it.
-            If value = 0 Then lbl_Display.Text = "0" Else lbl_Display.Text = value.ToString
+            If value = 0 Then lbl_Display.Text = "0" Else lbl_Display.Text = Math.Abs(value).ToString
+            If value < 0 Then lbl_Sign.Text = "-" Else lbl_Sign.Text = ""
             ' Seeding the register lets the next operation chain from the value passed in.
             m_Register = value
         End Set
@@ -163,7 +164,7 @@ Public Class form_Calculator
         Else
             ' A negative result is shown as its magnitude with "-" in the sign label, e.g. -2.5
             ' shows "2.5" with sign "-".
-            lbl_Display.Text = CStr(-CType(m_Register.ToString, Double))
+            lbl_Display.Text = (-m_Register).ToString
             lbl_Sign.Text = "-"
         End If
 
@@ -218,7 +219,7 @@ Public Class form_Calculator
             lbl_Display.Text = m_Register.ToString
             lbl_Sign.Text = ""
         Else
-            lbl_Display.Text = CStr(-CType(m_Register.ToString, Double))
+            lbl_Display.Text = (-m_Register).ToString
             lbl_Sign.Text = "-"
         End If
 
