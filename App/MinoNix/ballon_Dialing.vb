@@ -73,7 +73,7 @@ Public Class ballon_Dialing
         End Try
 
         Try
-            serialPort.Write("H0")
+            serialPort.Write("ATH0" & vbCrLf)
 
         Catch ex As Exception
             MsgBox(ex.ToString)
