@@ -75,6 +75,7 @@ Public Class clsSettings
                     Retval = False
                     ErrorMessage = ex.Message
                 Finally
+                    settingsStream.Close()
                     settingsReader = Nothing
                 End Try
 
@@ -143,11 +144,14 @@ Public Class clsSettings
         ' Store the user's settings in the settings file.
         Try
             Dim settingsStream As IsolatedStorageFileStream = New IsolatedStorageFileStream(FileName, FileMode.CreateNew, currAssembly)
-            Dim settingsWriter As StreamWriter = New StreamWriter(settingsStream)
-            ds.WriteXml(settingsWriter)
-            IO.File.SetAttributes(FileName, IO.FileAttributes.Hidden)
+            Using settingsWriter As StreamWriter = New StreamWriter(settingsStream)
+                ds.WriteXml(settingsWriter)
+            End Using
+            Try
+                IO.File.SetAttributes(FileName, IO.FileAttributes.Hidden)
+            Catch
+            End Try
             Retval = True
-            settingsWriter.Close()
         Catch ex As Exception
             ErrorMessage = ex.Message
             Retval = False
@@ -277,11 +281,23 @@ Public Class clsSettings
     End Function
 
 
+    Private Function _UpdateExisting(ByVal Category As String, ByVal Key As String, ByVal Value As String) As Boolean
+        Dim FindKey As String = _Combined_Key(Category, Key)
+        For Each Setting As dataSetRegistry.SettingsRow In ds.Settings.Rows
+            If Not Setting.IsKeyNull AndAlso Setting.Key = FindKey Then
+                Setting.Value = Value
+                Return True
+            End If
+        Next
+        Return False
+    End Function
+
     ''' <summary>
-    ''' Each call appends a new row. Any failure is swallowed without setting ErrorMessage.
+    ''' Each call updates the row with the same key, or appends a new row. Any failure is swallowed without setting ErrorMessage.
     ''' </summary>
     Public Sub SaveSetting(ByVal Category As String, ByVal Key As String, ByVal Value As String)
         Try
+            If _UpdateExisting(Category, Key, Value) Then Return
             Dim t As dataSetRegistry.SettingsRow = ds.Settings.NewSettingsRow
             t.Key = _Combined_Key(Category, Key)
             t.Value = Value
@@ -293,6 +309,7 @@ Public Class clsSettings
     End Sub
     Public Sub SaveSetting(ByVal Category As String, ByVal Key As String, ByVal Value As Boolean)
         Try
+            If _UpdateExisting(Category, Key, Value.ToString) Then Return
             Dim t As dataSetRegistry.SettingsRow = ds.Settings.NewSettingsRow
             t.Key = _Combined_Key(Category, Key)
             t.Value = Value.ToString
@@ -304,6 +321,7 @@ Public Class clsSettings
     End Sub
     Public Sub SaveSetting(ByVal Category As String, ByVal Key As String, ByVal Value As Integer)
         Try
+            If _UpdateExisting(Category, Key, Value.ToString) Then Return
             Dim t As dataSetRegistry.SettingsRow = ds.Settings.NewSettingsRow
             t.Key = _Combined_Key(Category, Key)
             t.Value = Value.ToString
@@ -315,6 +333,7 @@ Public Class clsSettings
     End Sub
     Public Sub SaveSetting(ByVal Category As String, ByVal Key As String, ByVal Value As Decimal)
         Try
+            If _UpdateExisting(Category, Key, Value.ToString) Then Return
             Dim t As dataSetRegistry.SettingsRow = ds.Settings.NewSettingsRow
             t.Key = _Combined_Key(Category, Key)
             t.Value = Value.ToString
@@ -326,6 +345,7 @@ Public Class clsSettings
     End Sub
     Public Sub SaveSetting(ByVal Category As String, ByVal Key As String, ByVal Value As Double)
         Try
+            If _UpdateExisting(Category, Key, Value.ToString) Then Return
             Dim t As dataSetRegistry.SettingsRow = ds.Settings.NewSettingsRow
             t.Key = _Combined_Key(Category, Key)
             t.Value = Value.ToString
