@@ -63,8 +63,8 @@ Public Class cls_Address
     End Property
 
     Private Sub _ResetAddresses()
-        For Each anAddress As String In Me.Address
-            anAddress = ""
+        For i As Integer = 0 To Me.Address.Length - 1
+            Me.Address(i) = ""
         Next
     End Sub
 
@@ -218,8 +218,8 @@ Public Class cls_Address
     End Property
 
     ''' <summary>
-    ''' Case-insensitive. The root must be followed by "." or a space, and may occur anywhere in the
-    ''' name, not only at the start.
+    ''' Case-insensitive. The root must be followed by "." or a space, and must start a word of the
+    ''' name.
     ''' </summary>
     Private Function _HasGotSalutation(ByVal FullName As String, ByVal SalutationRoot As String) As Boolean
         Dim TheFullName As String = FullName.ToLower
@@ -228,8 +228,8 @@ Public Class cls_Address
 
         TheSalutation = TheSalutation.ToLower
         returnVal = False
-        If InStr(TheFullName, TheSalutation & ".") > 0 Then returnVal = True
-        If InStr(TheFullName, TheSalutation & " ") > 0 Then returnVal = True
+        If InStr(" " & TheFullName, " " & TheSalutation & ".") > 0 Then returnVal = True
+        If InStr(" " & TheFullName, " " & TheSalutation & " ") > 0 Then returnVal = True
 
         Return returnVal
 
@@ -427,27 +427,27 @@ Public Class cls_Address
         If InStr(t, "l p c /i") > 0 Then s_return = "L.P.C./I"
         If InStr(t, "l p c -i") > 0 Then s_return = "L.P.C.-I"
 
-        If InStr(t, "ab") > 0 Then s_return = "A.B."
-        If InStr(t, "ba") > 0 Then s_return = "B.A."
-        If InStr(t, "bfa") > 0 Then s_return = "B.F.A."
-        If InStr(t, "bsc") > 0 Then s_return = "B.Sc."
-        If InStr(t, "ma") > 0 Then s_return = "M.A."
-        If InStr(t, "mfa") > 0 Then s_return = "M.F.A."
-        If InStr(t, "mla") > 0 Then s_return = "M.L.A."
-        If InStr(t, "mba") > 0 Then s_return = "M.B.A."
-        If InStr(t, "md") > 0 Then s_return = "M.D."
-        If InStr(t, "jd") > 0 Then s_return = "J.D."
-        If InStr(t, "pharmd") > 0 Then s_return = "Pharm.D."
-        If InStr(t, "phd") > 0 Then s_return = "Ph.D."
-        If InStr(t, "dphil") > 0 Then s_return = "D.Phil."
-        If InStr(t, "engd") > 0 Then s_return = "Eng.D."
-        If InStr(t, "lpc") > 0 Then s_return = "L.P.C."
-        If InStr(t, "lcpc") > 0 Then s_return = "L.C.P.C."
-        If InStr(t, "lmhc") > 0 Then s_return = "L.M.H.C."
-        If InStr(t, "lac") > 0 Then s_return = "L.A.C."
-        If InStr(t, "lpcmh") > 0 Then s_return = "L.P.C.M.H."
-        If InStr(t, "lpc/i") > 0 Then s_return = "L.P.C./I"
-        If InStr(t, "lpc-i") > 0 Then s_return = "L.P.C.-I"
+        If _HasWord(t, "ab") Then s_return = "A.B."
+        If _HasWord(t, "ba") Then s_return = "B.A."
+        If _HasWord(t, "bfa") Then s_return = "B.F.A."
+        If _HasWord(t, "bsc") Then s_return = "B.Sc."
+        If _HasWord(t, "ma") Then s_return = "M.A."
+        If _HasWord(t, "mfa") Then s_return = "M.F.A."
+        If _HasWord(t, "mla") Then s_return = "M.L.A."
+        If _HasWord(t, "mba") Then s_return = "M.B.A."
+        If _HasWord(t, "md") Then s_return = "M.D."
+        If _HasWord(t, "jd") Then s_return = "J.D."
+        If _HasWord(t, "pharmd") Then s_return = "Pharm.D."
+        If _HasWord(t, "phd") Then s_return = "Ph.D."
+        If _HasWord(t, "dphil") Then s_return = "D.Phil."
+        If _HasWord(t, "engd") Then s_return = "Eng.D."
+        If _HasWord(t, "lpc") Then s_return = "L.P.C."
+        If _HasWord(t, "lcpc") Then s_return = "L.C.P.C."
+        If _HasWord(t, "lmhc") Then s_return = "L.M.H.C."
+        If _HasWord(t, "lac") Then s_return = "L.A.C."
+        If _HasWord(t, "lpcmh") Then s_return = "L.P.C.M.H."
+        If _HasWord(t, "lpc/i") Then s_return = "L.P.C./I"
+        If _HasWord(t, "lpc-i") Then s_return = "L.P.C.-I"
 
         ' These tests come last, so they override any degree found above.
         If InStr(t, "atty.") > 0 Then s_return = "Atty."
@@ -455,10 +455,14 @@ Public Class cls_Address
         If InStr(t, "jr.") > 0 Then s_return = "Jr."
         If InStr(t, "sr.") > 0 Then s_return = "Sr."
         ' For some reason we can't search for I
-        If InStr(t, "iii") > 0 Then s_return = "III"
-        If InStr(t, "iv") > 0 Then s_return = "IV"
+        If _HasWord(t, "iii") Then s_return = "III"
+        If _HasWord(t, "iv") Then s_return = "IV"
         Return s_return
 
+    End Function
+
+    Private Function _HasWord(ByVal theText As String, ByVal theWord As String) As Boolean
+        Return System.Text.RegularExpressions.Regex.IsMatch(theText, "\b" & System.Text.RegularExpressions.Regex.Escape(theWord) & "\b")
     End Function
 
     ''' <summary>
@@ -508,7 +512,7 @@ Public Class cls_Address
                 ' FirstName runs on the already cleaned line with the surname-last order. Its text
                 ' is then cut out of the line.
                 Dim s_FirstName As String = Me.FirstName(TheNameLine)
-                TheNameLine = Replace(TheNameLine, s_FirstName, "")
+                TheNameLine = Replace(TheNameLine, s_FirstName, "", 1, 1)
                 TheNameLine = Trim(TheNameLine)
             End If
 
@@ -552,7 +556,8 @@ Public Class cls_Address
         Get
             Dim s_return As String = Me.Address_Letter
 
-            If Me.Address(AddressIndex.Country).Length > 0 Then
+            Dim currentRegion As String = RegionInfo.CurrentRegion.ToString
+            If Me.Address(AddressIndex.Country).Length > 0 AndAlso (currentRegion = "US" OrElse currentRegion = "GB" OrElse Me.myAddressString.Length = 0) Then
                 s_return &= vbCrLf & Me.Address(AddressIndex.Country).Trim
             End If
 
@@ -659,6 +664,7 @@ Public Class cls_Address
 
         If IsNothing(theAddress) Then theAddress = ""
         If theAddress.Length = 0 Then
+            Me.myAddressString = ""
             ' ReDim to AddressField_Count gives seven empty entries. Both setters send a length of
             ' 7 to Case Else, so empty input clears every field.
             ReDim mylines(AddressField_Count)
@@ -916,9 +922,9 @@ Public Class cls_Address
                     Address(AddressIndex.Country) = ""
 
                 Case 4
-                    ' When the last line counts under HasNumbers it is read as the postcode and
+                    ' When the last line contains a digit it is read as the postcode and
                     ' both street lines are kept. Otherwise the last line is the country.
-                    If HasNumbers(mylines(3)) Then
+                    If System.Text.RegularExpressions.Regex.IsMatch(mylines(3), "[0-9]") Then
                         Address(AddressIndex.Address1) = mylines(0)
                         Address(AddressIndex.Address2) = mylines(1)
                         Address(AddressIndex.City) = mylines(2)
@@ -1113,7 +1119,7 @@ Public Class cls_Address
 
         ' Without a state no postcode is extracted, even if the line holds one.
         If Me.Address(AddressIndex.StateOrRegion).Length > 0 Then
-            iPos = InStr(theline, Me.Address(AddressIndex.StateOrRegion))
+            iPos = InStrRev(theline, Me.Address(AddressIndex.StateOrRegion))
             ' Everything after the state text is taken, so "IL 62701" yields "62701".
             Dim ThePost As String = Mid(theline, iPos + Me.Address(AddressIndex.StateOrRegion).Length)
             ThePost = NoCommas(ThePost)
