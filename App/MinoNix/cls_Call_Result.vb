@@ -140,6 +140,8 @@ Public Class cls_Call_Result
             If .IsDescriptionNull = False Then Description = .Description
             If .IsLogNull = False Then CreateLogEntry = .Log
             If .IsNameNull = False Then NameOfResult = .Name
+            ' RowOfResult leaves Status null when the status is used.
+            StatusIsUsed = (.IsStatusNull OrElse .Status <> StatusNotUsedString)
             If .IsProgressNull = False Then
                 ' Any negative value, including the -1 written by _SetValue, means the progress is
                 ' not used.
