@@ -154,9 +154,13 @@ Public Class cls_DocumentPersonalization
                             Dim IDString As String = templateTableCell.Id
                             Dim Content As String = common.DateAndString.Digits(IDString)
                             Dim FieldIDString As String = ""
-                            ' Spans whose id gives no numeric content keep the copied template
+                            ' The combined name-and-address span is filled from the contact; other
+                            ' spans whose id gives no numeric content keep the copied template
                             ' text unchanged.
-                            If IsNumeric(Content) Then
+                            If IDString = "nameaddress" Then
+                                Contact = common.Current_Pipeline.Contacts(AddressKey)
+                                templateTableCell.InnerHtml = cls_Address.LetterNameAddressHTML(Contact)
+                            ElseIf IsNumeric(Content) Then
                                 Dim FieldIDNumeric As Integer = Content
                                 ' Check if it is a string cPersonalizedField, being an indicator of segment / content
                                 If IDString.Contains("CF") Then
