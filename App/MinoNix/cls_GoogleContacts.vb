@@ -30,8 +30,8 @@ Public Class cls_GoogleContacts
                 If Not IsNothing(mContact) AndAlso Not IsNothing(mContact.Name) Then
                     mName = mContact.Name
 
-                    If Not IsNothing(mName.GivenName) Then MsgBox(mName.GivenName)
                 End If
+                Results.Add(entry)
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
