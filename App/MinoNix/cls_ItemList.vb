@@ -298,8 +298,8 @@ Public Class cls_ItemList
         Return Results
     End Function
     ''' <summary>
-    ''' With no items nothing is written and the result is still True, so an existing file is left
-    ''' as it was. Unlike ToString, a failing CDec here is not caught.
+    ''' With no items an empty list is written, replacing any existing file. As in ToString, a
+    ''' value CDec cannot convert is kept.
     ''' </summary>
     Public Function ToFile(ByVal Filename As String) As Boolean
         Dim Results As String = ""
@@ -325,9 +325,13 @@ Public Class cls_ItemList
                     If DataAsString.Length > 0 Then
                         Dim IsEmpty As Boolean = False
                         If IsNumeric(DataAsString) Then
-                            If CDec(DataAsString) = 0 Then
-                                IsEmpty = True
-                            End If
+                            Try
+                                If CDec(DataAsString) = 0 Then
+                                    IsEmpty = True
+                                End If
+                            Catch ex As Exception
+
+                            End Try
                         End If
                         If Not IsEmpty Then
                             Dim NewFieldRow As dataset_ItemList.FieldRow
@@ -342,6 +346,14 @@ Public Class cls_ItemList
             End If
             Try
                 MyDataSet.WriteXml(Filename)
+            Catch ex As Exception
+                ErrorMessage = ex.Message
+                Return False
+            End Try
+        Else
+            Try
+                Dim EmptyDataSet As New dataset_ItemList
+                EmptyDataSet.WriteXml(Filename)
             Catch ex As Exception
                 ErrorMessage = ex.Message
                 Return False
