@@ -108,10 +108,11 @@ Public Class cls_Journalizer
         ' InStr points at the CR of vbNewLine. JournalLine keeps the CR, and the rest skips both
         ' CR and LF.
         LineEnd = InStr(RestOfJournal, vbNewLine)
-        Do Until LineEnd = 0
+        Do Until RestOfJournal.Length = 0
+            If LineEnd = 0 Then LineEnd = RestOfJournal.Length
             JournalLine = Left(RestOfJournal, LineEnd)
             'Begin next loop on the rest of the journal
-            RestOfJournal = Right(RestOfJournal, RestOfJournal.Length - (LineEnd + 1))
+            RestOfJournal = Mid(RestOfJournal, LineEnd + 2)
             ' Only the text before the first colon is tested. In "January 5, 2024 10:30 AM" that
             ' leaves "January 5, 2024 10", and the year handling below trims the hour off.
             i = InStr(JournalLine, ":")
@@ -129,7 +130,7 @@ Public Class cls_Journalizer
                         'Year Starts with
                         'Allow Only upto the 4th number as this year is a potential date line start
                         i = InStr(Journal, " ")
-                        Journal = Left(Journal, i).Trim
+                        If i > 0 Then Journal = Left(Journal, i).Trim
                     Else
                         'This could work with a single Year entry...just remove months after last year
                         If LastYearX > 0 Then
