@@ -25,8 +25,7 @@ Public Class cls_List
         ' reset error message
         ErrorMessage = ""
 
-        ' simplest case: nothing to save; short circuit the save
-        If Items.Count = 0 Then Return True
+        ' an empty list is still written, so the file ends up with no entries
 
         ' prepare filename
         If Filename Is Nothing Then
@@ -98,9 +97,9 @@ Public Class cls_List
                 If tempText.Length > 0 Then
 
                     ' parse it
-                    Dim lines As String() = tempText.Split(ControlChars.Cr)
-                    ' Splitting on CR alone leaves the LF of a CRLF pair at the start of the next
-                    ' piece, and the replacements below remove it.
+                    Dim lines As String() = tempText.Split(New Char() {ControlChars.Cr, ControlChars.Lf})
+                    ' Splitting on both CR and LF leaves an empty piece between a CRLF pair, and the
+                    ' blank line check below skips it.
                     For Each l As String In lines
                         ' trim the line
                         Dim theLine As String = l
