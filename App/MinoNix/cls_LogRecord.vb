@@ -34,9 +34,8 @@ Public Class cls_LogRecord
     ' to collapse into a one line representation for writing to files etc
     Public Function ToCSV() As String
         ' Column order must match ToCSV_Header: Activity, ID, Source ID, Name, Date, Duration,
-        ' Comment. Activity starts the line as is; only the later fields pass through
-        ' BuildDelimitedString.
-        Dim line As String = Activity
+        ' Comment. Activity is quoted like the later fields, then its leading delimiter is dropped.
+        Dim line As String = BuildDelimitedString("", ",", Activity).Substring(1)
         line = BuildDelimitedString(line, ",", ID.ToString)
         line = BuildDelimitedString(line, ",", SourceID)
         line = BuildDelimitedString(line, ",", EntryName)
@@ -66,8 +65,8 @@ Public Class cls_LogRecord
         Dim result As String = theStringToAdd
         ' A value containing a comma is wrapped in double quotes, so Smith, J is added as ,"Smith,
         ' J". Quoting happens before the trim, so spaces inside the quotes are kept.
-        If theDelimiter = "," And InStr(result, ",", CompareMethod.Text) > 0 Then
-            result = Chr(34) + result + Chr(34)
+        If theDelimiter = "," And (InStr(result, ",", CompareMethod.Text) > 0 Or InStr(result, """", CompareMethod.Text) > 0) Then
+            result = Chr(34) + result.Replace("""", """""") + Chr(34)
         End If
 
         ' remove all linefeed and CR characters
