@@ -39,10 +39,10 @@ Public Class cls_PhoneNumber
         Dim Start As Integer = InStr(PhoneNumber, TheAreaCode2)
         If Start > 0 Then
             If Start < 4 Then
-                ' The offset is taken from the original string, not the cleaned one. Example:
-                ' '4155550100' with area '415' gives Right(10 - 1 - 2) = '5550100'.
-                PhoneNumber = Right(ThePhoneNumber, ThePhoneNumber.Length - _
-                                InStr(ThePhoneNumber, TheAreaCode2) - 2)
+                ' The offset is taken from the cleaned string. Example:
+                ' '4155550100' with area '415' gives Right(10 - 1 - 3 + 1) = '5550100'.
+                PhoneNumber = Right(PhoneNumber, PhoneNumber.Length - _
+                                Start - TheAreaCode2.Length + 1)
             End If
         Else
             PhoneNumber = ThePhoneNumber
@@ -56,12 +56,12 @@ Public Class cls_PhoneNumber
         If Not IsNothing(ThePhoneNumber) Then
             If ThePhoneNumber.Length > 0 Then
                 Results = ThePhoneNumber
-                ' Markers are tried in the order Ext, ext, X, x, and the cut is made at the first
+                ' Markers are tried in the order Ext, ext (any case), X, x, and the cut is made at the first
                 ' match. Example: '555-0100 ext 12' becomes '555-0100'.
                 If InStr(ThePhoneNumber, "Ext") > 0 Then
                     Results = Left(ThePhoneNumber, InStr(ThePhoneNumber, "Ext") - 1).Trim
-                ElseIf InStr(ThePhoneNumber, "ext") > 0 Then
-                    Results = Left(ThePhoneNumber, InStr(ThePhoneNumber, "ext") - 1).Trim
+                ElseIf InStr(1, ThePhoneNumber, "ext", CompareMethod.Text) > 0 Then
+                    Results = Left(ThePhoneNumber, InStr(1, ThePhoneNumber, "ext", CompareMethod.Text) - 1).Trim
                 ElseIf InStr(ThePhoneNumber, "X") > 0 Then
                     Results = Left(ThePhoneNumber, InStr(ThePhoneNumber, "X") - 1).Trim
                 ElseIf InStr(ThePhoneNumber, "x") > 0 Then
