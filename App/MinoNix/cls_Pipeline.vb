@@ -215,6 +215,7 @@ Namespace MinoNix
                 m_Contact = Contacts.Item(key)
                 g.Storage.LogDisplay.Add(m_Contact.LogEntry("Delete Contact"), True)
                 Contacts.Remove(key)
+                Dirty = True
                 ContactsRemove += 1
 
             End If
@@ -505,7 +506,7 @@ Namespace MinoNix
             Try : iAgeInDays = iAgeInDays / NumNotFiltered : Catch : iAgeInDays = 0 : End Try
             ' Rounded to even when stored: ratings 3 and 4 give 3.5, stored as 4.
             Try : iRating = iRating / NumNotFiltered : Catch : iRating = 0 : End Try
-            Try : sProgress /= NumNotFiltered : Catch : End Try
+            If NumNotFiltered > 0 Then sProgress /= NumNotFiltered
 
 
 
@@ -590,7 +591,7 @@ Namespace MinoNix
         Get
             Category_RevenueAverage = 0
             ' Decimal division by zero throws, so a category with no deals returns 0.
-            Try : Category_RevenueAverage = Revenue / Category_Count : Catch : Category_RevenueAverage = 0 : End Try
+            Try : Category_RevenueAverage = Category_Revenue(AmountIndex, QuantityIndex, DiscountIndex) / Category_Count : Catch : Category_RevenueAverage = 0 : End Try
         End Get
     End Property
 
@@ -1417,6 +1418,7 @@ Namespace MinoNix
                     If tNew > tOld Then
                         Opportunities.Remove(uID)
                         Opportunities.Add(uID, myLocalOpp)
+                        Dirty = True
                         ' *** log records ***
                         Me.MergeUpdateCount += 1
                     End If
@@ -1754,7 +1756,7 @@ Namespace MinoNix
             If TheContactKeys.Count > 0 Then
                 Dim itemID As String
                 For Each itemID In TheContactKeys
-                    If TheContactKeys.Contains(itemID) Then
+                    If Contacts.ContainsKey(itemID) Then
                         m_Contact = Contacts.Item(itemID)
 
                         ' items
@@ -1931,9 +1933,10 @@ Namespace MinoNix
         ' Save to disk
         Try
             ' *** Save notebook ***
-            Dim Data_File As New StreamWriter(FilePath)
-            Data_File.Write(sOut)
-            Data_File.Close()
+            Using Data_File As New StreamWriter(FilePath)
+                Data_File.Write(sOut)
+                Data_File.Close()
+            End Using
 
             ' *** Reset dirty flag ***
             Dirty = False
@@ -1965,6 +1968,7 @@ Namespace MinoNix
 
         ' *** Open export file destination ***
         Dim pnum As Integer = FreeFile()
+        Try
         FileOpen(pnum, theFileName, Microsoft.VisualBasic.OpenMode.Output, OpenAccess.Write, OpenShare.Shared)
 
         ' *** Prepare header line ***
@@ -2015,7 +2019,9 @@ Namespace MinoNix
 
         ' *** Return value ***
         ExportDeals = True
-        FileClose(pnum)
+        Finally
+            FileClose(pnum)
+        End Try
     End Function
 
     ''' <summary>
