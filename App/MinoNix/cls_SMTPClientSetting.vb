@@ -263,7 +263,7 @@ Namespace MinoNix
             End Select
         End Sub
         Public Function Hosts() As SortedList(Of String, String)
-            Dim MailHosts() As String = {HOST_ADELPHIA, HOST_AIRMAIL, HOST_AOL, HOST_ATT_BROADBAND, HOST_ATT_WORLDNET,
+            Dim MailHosts() As String = {HOST_ADELPHIA, HOST_AIRMAIL, HOST_AOL, HOST_ATT, HOST_ATT_BROADBAND, HOST_ATT_WORLDNET,
                                          HOST_BELL_ATLANTIC, HOST_BLUELIGHT, HOST_BLUEWIN, HOST_BSNL, HOST_BT_INTERNET,
                                          HOST_CLARA, HOST_COMCAST, HOST_EARTHLINK, HOST_FRONTIER, HOST_GMAIL, HOST_GMX,
                                          HOST_HOTMAIL, HOST_HOTPOP, HOST_ICLOUD, HOST_INBOX, HOST_LIBERO, HOST_LIVE, HOST_LYCOS,
