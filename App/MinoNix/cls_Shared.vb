@@ -117,7 +117,7 @@ Public Class cls_Shared
 
         If Title.Length > 0 Then
             Dim StartSpaces As String = "   " ' Space(3)
-            Line = StartSpaces & HTMLSafe(Title) & ": "
+            Line &= StartSpaces & HTMLSafe(Title) & ": "
         End If
         Line &= "<b>" & HTMLSafe(Data) & "</b><br></br>"
         Summary_Line = Line
@@ -265,8 +265,8 @@ Public Class cls_Shared
         SystemInfo &= "Version: " & My.Application.Info.Version.ToString & vbCrLf
         SystemInfo &= "Operating System: " & My.Computer.Info.OSFullName & vbCrLf
         SystemInfo &= "Culture: " & My.Computer.Info.InstalledUICulture.EnglishName & vbCrLf
-        SystemInfo &= "System User Name: " & My.User.Name
-        SystemInfo &= "Settings Folder: " & Environment.GetFolderPath(Environment.SpecialFolder.Templates)
+        SystemInfo &= "System User Name: " & My.User.Name & vbCrLf
+        SystemInfo &= "Settings Folder: " & Environment.GetFolderPath(Environment.SpecialFolder.Templates) & vbCrLf
         SystemInfo &= "DSO Name: " & Settings.UserInfo.Name + vbCrLf
         SystemInfo &= "DSO User Company: " & Settings.UserInfo.Company + vbCrLf
         SystemInfo &= "DSO User Email: " & Settings.UserInfo.Email + vbCrLf
