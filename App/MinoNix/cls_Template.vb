@@ -285,8 +285,8 @@ Public Class cls_Template
                            Optional ByVal IsFirstLine As Boolean = False)
         Dim TheSummary As String = ""
         If TemplateProperties.Count > 0 Then
-            TheSummary = common.g.Summary_Line("Template", CType(TemplateProperties(1), cls_TemplateInfoItem).Value, True)
-            TheSummary += common.g.Summary_Line("Version", CType(TemplateProperties(2), cls_TemplateInfoItem).Value, True)
+            TheSummary = common.g.Summary_Line("Template", TemplateProperty(TemplateIndexes.TemplateName), True)
+            TheSummary += common.g.Summary_Line("Version", TemplateProperty(TemplateIndexes.TemplateVersion), True)
         End If
         Return TheSummary
     End Function
@@ -332,15 +332,19 @@ Public Class cls_Template
                 Dim sw As Integer
                 sw = FreeFile()
                 FileOpen(sw, Path, OpenMode.Output, OpenAccess.Write)
-                Dim TheFieldProperty As cls_FieldProperty
-                For Each TheFieldProperty In FieldProperties
-                    ' The Visual Basic WriteLine wraps each string in double quotes, giving one
-                    ' quoted field definition per line.
-                    WriteLine(sw, TheFieldProperty.ToString)
-                Next
-                FileClose(sw)
+                Try
+                    Dim TheFieldProperty As cls_FieldProperty
+                    For Each TheFieldProperty In FieldProperties
+                        ' The Visual Basic WriteLine wraps each string in double quotes, giving one
+                        ' quoted field definition per line.
+                        WriteLine(sw, TheFieldProperty.ToString)
+                    Next
+                Finally
+                    FileClose(sw)
+                End Try
             Catch ex As Exception
-
+                ErrorMessage = ex.Message
+                Return False
             End Try
             ExportToCSVFile = True
         End If
@@ -958,7 +962,8 @@ Public Class cls_Template
             "Lead^Assess Business^Develop Solution^Present/Propose^Gain Commitment^Implement/Confirm", "Lead", True, True, True, True,
             "The stage of this deal in your sales process.")
         _addFieldProperty(213, True, False, 100, "Source", cls_FieldProperty.TypeOfField.FavoritesList,
-            "Advertisement^Internet^Campaign^Trade Show^Call In^Prospecting^Cold Call^Reference")
+            "Advertisement^Internet^Campaign^Trade Show^Call In^Prospecting^Cold Call^Reference",
+            "", True, True, True, True, "")
         _addFieldProperty(214, True, False, 100, "Channel", cls_FieldProperty.TypeOfField.FavoritesList,
             "Not Yet Known^Direct^Indirect^Federal Government^Fortune 100^ Fortune 500^Public^ Private^Small Business^State and Local Government^Partner^ Reseller",
             "Not Yet Known", True, True, True, True,
@@ -1011,7 +1016,7 @@ Public Class cls_Template
         ' Appointment and task fields are flagged as deal fields. FromDataSet therefore loads them
         ' only when LoadDeals is set, and LabelRestricted applies the deal index numbers to them.
         _addFieldProperty(1, True, True, 0, "Subject", cls_FieldProperty.TypeOfField.Text,
-            "", "", True, False, False, False, True)
+            "", "", True, False, False, False, "")
         _addFieldProperty(2, True, True, 60, "Created", cls_FieldProperty.TypeOfField.DateAndTime,
             "")
         _addFieldProperty(3, True, False, 100, "Modified", cls_FieldProperty.TypeOfField.DateAndTime,
@@ -1026,7 +1031,7 @@ Public Class cls_Template
             "", "", False, False, False, False, "")
         _addFieldProperty(101, True, True, 65, "Start", cls_FieldProperty.TypeOfField.DateField,
             "")
-        _addFieldProperty(102, True, True, 35, "End", cls_FieldProperty.TypeOfField.Percent,
+        _addFieldProperty(102, True, True, 35, "End", cls_FieldProperty.TypeOfField.DateField,
             "")
         _addFieldProperty(103, True, True, 10, "Reminder", cls_FieldProperty.TypeOfField.FavoritesList,
             "", "", True, False, False, True, "")
