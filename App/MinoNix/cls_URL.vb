@@ -21,9 +21,9 @@ Public Class cls_URL
             SourceURL = SourceURL.Trim
             SourceURL = SourceURL.ToLower
             SourceURL = SourceURL.Replace("\"c, "/"c)
-            ' The whole address, path included, is lowercased. Text without "http" gets that
-            ' scheme prefixed.
-            If Not SourceURL.Contains("http") Then
+            ' The whole address, path included, is lowercased. Text not starting with "http://"
+            ' or "https://" gets the http scheme prefixed.
+            If Not (SourceURL.StartsWith("http://", StringComparison.Ordinal) OrElse SourceURL.StartsWith("https://", StringComparison.Ordinal)) Then
                 SourceURL = SourceURL.Replace("://", "")
                 SourceURL = "http://" & SourceURL
             End If
