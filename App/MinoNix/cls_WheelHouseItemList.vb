@@ -117,9 +117,13 @@ Public Class cls_WheelhouseItemList
                     If sData.Length > 0 Then
                         Dim bRemoveField As Boolean = False
                         If IsNumeric(sData) = True Then
-                            If Convert.ToDouble(CDec(sData)) = 0 Then
-                                bRemoveField = True
-                            End If
+                            Try
+                                If Convert.ToDouble(CDec(sData)) = 0 Then
+                                    bRemoveField = True
+                                End If
+                            Catch ex As Exception
+
+                            End Try
                         End If
 
                         If bRemoveField = False Then
@@ -193,10 +197,12 @@ Public Class cls_WheelhouseItemList
 
     ''' <summary>
     ''' With Clear False the rows are merged, and an existing item wins over an incoming row with
-    ''' the same IID. Any exception ends the load without a report, and rows already added stay.
+    ''' the same IID. Any exception ends the load and is reported in ErrorMessage, and rows already
+    ''' added stay.
     ''' </summary>
     Public Sub FromString(ByVal XMLString As String, ByVal Clear As Boolean)
         Try
+            Me.ErrorMessage = ""
             If Clear = True Then
                 Me.Items = New Microsoft.VisualBasic.Collection
                 Me.Fields = New Microsoft.VisualBasic.Collection
@@ -230,7 +236,7 @@ Public Class cls_WheelhouseItemList
 
 
         Catch ex As Exception
-
+            Me.ErrorMessage = ex.Message
         End Try
 
     End Sub
