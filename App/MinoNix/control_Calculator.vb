@@ -12,12 +12,12 @@ Public Class control_Calculator
     ''' </summary>
     Property Value() As Decimal
         Get
-            Dim D As Decimal = CDec(lbl_Display.Text)
+            Dim D As Decimal = If(lbl_Display.Text = "", 0D, CDec(lbl_Display.Text))
             If lbl_sign.Text = "-" Then D = -D
             Return D
         End Get
         Set(ByVal Value As Decimal)
-            If (Value >= 0 And Value < 999999999) Then
+            If (Value >= 0) Then
                 lbl_Display.Text = Format(Value, "")
                 lbl_sign.Text = ""
             Else
@@ -79,7 +79,9 @@ Public Class control_Calculator
         _Backspace()
     End Sub
     Private Sub rbtn_point_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_point.Click
-        lbl_Display.Text = lbl_Display.Text + "."
+        If Not lbl_Display.Text.Contains(".") AndAlso lbl_Display.Text.Length < 14 Then
+            lbl_Display.Text = lbl_Display.Text + "."
+        End If
     End Sub
     Private Sub rbtn_close_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbtn_close.Click
         ' This is the only place ValueChanged is raised; the host reads Value here.
