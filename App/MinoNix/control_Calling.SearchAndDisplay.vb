@@ -28,7 +28,8 @@ Partial Public Class control_Calling
                     intFind = InStr(TheURL.ToLower, arrTLDs(intIndex))
                     If intFind > 0 Then
                         If arrTLDs(intIndex) = ".co." Then
-                            strDomain = Microsoft.VisualBasic.Left(TheURL, (intFind + arrTLDs(intIndex).Length - 1))
+                            ' The two-letter country code after ".co." is kept, e.g. "acme.co.uk".
+                            strDomain = Microsoft.VisualBasic.Left(TheURL, (intFind + arrTLDs(intIndex).Length + 1))
                             Exit For
                         Else
                             strDomain = Microsoft.VisualBasic.Left(TheURL, (intFind + arrTLDs(intIndex).Length - 1))
@@ -196,7 +197,7 @@ Partial Public Class control_Calling
 
         Try
             URL = URL & strSearch
-            Me.WebBrowser_Search.Navigate(URL)
+            TheWebBrowser.Navigate(URL)
         Catch
             TheWebBrowser.DocumentText = ""
         End Try
@@ -728,6 +729,7 @@ Partial Public Class control_Calling
         Dim TheResult As New cls_Call_Result
         Dim CallResultRow As dataset_Campaign.ResultsRow
 
+        If Current_Campaign IsNot Nothing Then
         For Each CallResultRow In Current_Campaign.Dataset.Results.Rows
 
             TheResult = New cls_Call_Result
@@ -755,6 +757,7 @@ Partial Public Class control_Calling
 
 
         Next
+        End If
 
         ' The wizard tile is added after the loop, so it is always last.
         item = New MetroTileItem
