@@ -189,6 +189,7 @@ Partial Public Class control_Calling
         Recipients.Add(Local_Contact.ID)
         FORM_Form.LoadRecipients(Recipients)
         FORM_Form.ShowDialog(Me.ParentForm)
+        FORM_Form.Dispose()
 
     End Sub
 
@@ -657,9 +658,11 @@ Partial Public Class control_Calling
             End If
 
             If UF.ShowDialog = DialogResult.Cancel Then
+                UF.Dispose()
                 Exit Sub
             End If
             URL = UF.TextBox_URL.Text
+            UF.Dispose()
         Loop
 
         ' Text without "@" is treated as a site and turned into an email search for the name; text
