@@ -99,8 +99,9 @@ Partial Public Class control_Calling
 
             ' Dropped text is placed above the existing journal text, newest first.
             Control_JournalZero.Text = DataString + vbCrLf + Control_JournalZero.Text
-        Catch ex As Exception
             Me.Dirty = True
+        Catch ex As Exception
+
         End Try
     End Sub
 
@@ -466,8 +467,11 @@ Partial Public Class control_Calling
                 ' Links from a page selection are added as untested, while the address bar link is
                 ' added as verified.
                 Dim TheLink As New cls_Link(URL, "Webpage Link", cls_Link.LinkType.Webpage, True, cls_Link.StateType.Untested)
-                Control_Links_Display2.LinkAdd(TheLink)
-                ToastNotification.Show(Me, "Your link has been added.")
+                If Control_Links_Display2.LinkAdd(TheLink) Then
+                    ToastNotification.Show(Me, "Your link has been added.")
+                Else
+                    ToastNotification.Show(Me, "Your link has NOT been added.")
+                End If
             Else
                 ToastNotification.Show(Me, "Could not create a webpage URL from the selected text.")
             End If
@@ -560,11 +564,11 @@ Partial Public Class control_Calling
         Clipboard.Clear()
         WebBrowser_Search.Document.ExecCommand("copy", False, Nothing)
         If Clipboard.ContainsText Then
-            Dim KeywordEntry As String = Trim(Clipboard.GetText)
+            Dim KeywordEntry As String = Trim(Replace(Clipboard.GetText, "^", ""))
             If Not String.IsNullOrWhiteSpace(KeywordEntry) Then
                 Dim Original As String = Control_FieldKeywords.Text
                 ' Keywords are stored in one string separated by "^".
-                Dim Revised As String = Original & "^" & KeywordEntry
+                Dim Revised As String = If(String.IsNullOrWhiteSpace(Original), KeywordEntry, Original & "^" & KeywordEntry)
                 Control_FieldKeywords.Text = Revised
                 ToastNotification.Show(Me, KeywordEntry & " added as a keyword for this contact")
             End If
@@ -613,7 +617,7 @@ Partial Public Class control_Calling
                 End While
 
                 ' Example: "Acme  Corp Boston" becomes "acme+corp+boston" in the search query.
-                SearchString = Replace(SearchString, " ", "+")
+                SearchString = Replace(Uri.EscapeDataString(SearchString), "%20", "+")
                 GoogleSearch = GoogleSearch & "/search?q=" & SearchString
                 txt_URL.Text = GoogleSearch
                 WebBrowser_Search.Navigate(GoogleSearch)
