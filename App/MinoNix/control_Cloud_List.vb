@@ -63,7 +63,7 @@ Public Class control_Cloud_List
         End Get
         Set(ByVal value As Boolean)
             m_ListEnabled = value
-            chk_Enabled.CheckState = value
+            chk_Enabled.Checked = value
         End Set
     End Property
 
@@ -348,7 +348,7 @@ Public Class control_Cloud_List
             Dim m_Y As String = itemY.SubItems(m_Column).Text
             ' Numeric text is compared as integers, so 10 ranks above 9 rather than by its first
             ' character.
-            If IsNumeric(m_X) Then
+            If IsNumeric(m_X) AndAlso IsNumeric(m_Y) Then
                 Dim values As New Integer
                 Dim values2 As New Integer
                 values = CInt(m_X)
@@ -374,7 +374,7 @@ Public Class control_Cloud_List
             Dim itemY As ListViewItem = CType(x, ListViewItem)
             Dim m_X As String = itemX.SubItems(m_Column).Text
             Dim m_Y As String = itemY.SubItems(m_Column).Text
-            If IsNumeric(m_X) Then
+            If IsNumeric(m_X) AndAlso IsNumeric(m_Y) Then
                 Dim values As New Integer
                 values = CInt(m_X)
                 Return CInt(m_Y).CompareTo(values)
