@@ -144,10 +144,10 @@ Partial Public Class control_Contact_Display : Inherits UserControl
             Dim aResults As Date
 
             aResults = New Date
-            ' DayOfWeek counts from Sunday = 0, so a Wednesday (3) moves forward 4 days and a
-            ' Sunday (0) moves forward 7. The result is always a later day than Dt, never Dt
-            ' itself.
-            aResults = Dt.AddDays(7 - Dt.DayOfWeek)
+            ' DayOfWeek counts from Sunday = 0, so a Wednesday (3) moves forward 3 days and a
+            ' Saturday (6) moves forward 0. The result is the Saturday ending Dt's week, which
+            ' may be Dt itself.
+            aResults = Dt.AddDays(6 - Dt.DayOfWeek)
             getlastOfWeek = New Date(aResults.Year, aResults.Month, aResults.Day, 23, 59, 59)
         End If
 
@@ -315,6 +315,7 @@ Partial Public Class control_Contact_Display : Inherits UserControl
             ' The document form is modal. A failure here is logged to the display log and not
             ' raised to the caller.
             form_New.ShowDialog(ParentForm)
+            form_New.Dispose()
         Catch ex As Exception
             g.Storage.LogDisplay.Add("Contact", "Error creating document form", ex.Message)
         End Try
@@ -389,7 +390,7 @@ Partial Public Class control_Contact_Display : Inherits UserControl
                             Dim m_opportunity As cls_Opportunity
                             m_opportunity = Current_Pipeline.Opportunities.Item(m_Link.Location)
                             m_opportunity.Journal_Add_Entry("Appt.", Appointment.Summary(True), Appointment.Start, 0)
-
+                            Current_Pipeline.Dirty = True
                         End If
                     End If
                 Next
