@@ -151,6 +151,7 @@ Partial Public Class control_Contact_Display
         ' The list is redisplayed whenever the import form reports that the pipeline changed.
         AddHandler myform.PipelineUpdated, AddressOf Display_Items
         myform.ShowDialog()
+        myform.Dispose()
     End Sub
 
     Public Sub ImportNewPipeEvent(ByVal ThePipeline As cls_Pipeline)
@@ -160,7 +161,8 @@ Partial Public Class control_Contact_Display
             ' Only Yes saves; No discards the changes, and there is no way to cancel the import.
             Select Case DevComponents.DotNetBar.MessageBoxEx.Show("Save the changes to " & Current_Pipeline.WindowName, "Import new pipeline...", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                 Case Windows.Forms.DialogResult.Yes
-                    Current_Pipeline.Save("")
+                    Pipeline_Save()
+                    If Current_Pipeline.Dirty Then Exit Sub
             End Select
         End If
 
@@ -241,7 +243,10 @@ Partial Public Class control_Contact_Display
             myresult = DevComponents.DotNetBar.MessageBoxEx.Show(mymessage, "N e w   p i p e l i n e...", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
             ' Cancel keeps the current pipeline; Yes saves it before it is replaced.
             If myresult = System.Windows.Forms.DialogResult.Cancel Then Exit Sub
-            If myresult = System.Windows.Forms.DialogResult.Yes Then Pipeline_Save()
+            If myresult = System.Windows.Forms.DialogResult.Yes Then
+                Pipeline_Save()
+                If Current_Pipeline.Dirty Then Exit Sub
+            End If
         End If
 
         Current_Pipeline = New cls_Pipeline
@@ -534,8 +539,14 @@ Partial Public Class control_Contact_Display
                 End If
             End With
 
-            Current_Pipeline = New cls_Pipeline
-            Current_Pipeline.Load(myOpenFileDialog.FileName, True, True)
+            Dim TmpPipeline As New cls_Pipeline
+            If TmpPipeline.Load(myOpenFileDialog.FileName, True, True) = False Then
+                myOpenFileDialog.Dispose()
+                ShowMessage("Open", g.Summary_Warning(TmpPipeline.ErrorMessage))
+                DevComponents.DotNetBar.MessageBoxEx.Show("Could not open this pipeline. " & TmpPipeline.ErrorMessage, "Open Pipeline...", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                Exit Sub
+            End If
+            Current_Pipeline = TmpPipeline
             myOpenFileDialog.Dispose()
         Else
             If Current_Pipeline.Load(FileName, True, True) = False Then
@@ -666,7 +677,7 @@ Partial Public Class control_Contact_Display
         Dim ColWidth As Integer
         ' Columns share the list width, kept within 75 to 200 pixels; 600 px over 4 columns gives
         ' 150, 1000 over 3 gives 200, and 200 over 4 gives 75.
-        ColWidth = CInt(Me.ListView_Items.Width / Me.ListView_Items.Columns.Count)
+        If Me.ListView_Items.Columns.Count > 0 Then ColWidth = CInt(Me.ListView_Items.Width / Me.ListView_Items.Columns.Count)
         If ColWidth < 75 Then ColWidth = 75
         If ColWidth > 200 Then ColWidth = 200
         For Each TmpColumn In Me.ListView_Items.Columns
