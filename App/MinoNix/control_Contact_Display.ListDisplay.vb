@@ -174,6 +174,7 @@ Partial Public Class control_Contact_Display
             Exit Sub
         End If
         Pipeline_Merge(Dlg.FileNames)
+        Dlg.Dispose()
     End Sub
 
     Private Sub rbtn_Actio_SaveAs_Click(ByVal sender As Object, ByVal e As EventArgs) Handles rbtn_pipeline_Save_As.Click
@@ -191,7 +192,7 @@ Partial Public Class control_Contact_Display
         If Not Current_Pipeline.ExportContacts(SaveFileDialog1.FileName, ",", ItemKeys) Then
             ShowMessage("Export", g.Summary_Warning(Current_Pipeline.ErrorMessage))
         Else
-            Dim Report As String = g.Summary_Line("Items exported", Current_Pipeline.ContactCount().ToString(), True)
+            Dim Report As String = g.Summary_Line("Items exported", ItemKeys.Count.ToString(), True)
             Report &= Current_Pipeline.SummaryContacts(False)
             ShowMessage("Export...", Report)
         End If
@@ -327,8 +328,8 @@ Partial Public Class control_Contact_Display
                     RecordIndex = ListView_Items.Items.Count
                     Exit For
                 End If
-                ProgressBarX1.Value += 1
             Next
+            ProgressBarX1.Value += 1
         Next
         ProgressBarX1.Visible = False
         Me.ListView_Items.EndUpdate()
@@ -390,6 +391,7 @@ Partial Public Class control_Contact_Display
                     LV.ImageIndex = 3
                     Exit Sub
                 Else
+                    LV.ImageIndex = -1
                     TheItem = Current_Pipeline.ContactFind(Key)
                     If Not IsNothing(TheItem) Then
                         Display_Change_Item(TheItem)
@@ -527,7 +529,7 @@ Partial Public Class control_Contact_Display
         ' the deleted rows are gone.
         Dim ActiveKey As String = ""
         Try
-            ActiveKey = ListView_Items.Items(RecordIndex).Tag
+            ActiveKey = ListView_Items.Items(RecordIndex - 1).Tag
         Catch ex As Exception
         End Try
 
