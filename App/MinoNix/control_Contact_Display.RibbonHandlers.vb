@@ -27,7 +27,7 @@ Partial Public Class control_Contact_Display
 
   ''' <summary>
   ''' Save only happens when the pipeline is dirty and the user answers Yes. If the save fails, the
-  ''' message is shown and the pipeline is still replaced below.
+  ''' message is shown and the pipeline is kept open.
   ''' </summary>
   Public Sub PipelineClose()
     If Current_Pipeline.Dirty Then
@@ -36,6 +36,7 @@ Partial Public Class control_Contact_Display
           MessageBoxEx.Show("Unable to save this pipeline. " & Current_Pipeline.ErrorMessage, _
                             "Close pipeline...", MessageBoxButtons.OK, _
                             MessageBoxIcon.Exclamation)
+          Return
         End If
       End If
     End If
@@ -219,6 +220,7 @@ Partial Public Class control_Contact_Display
     Dim email As New form_EmailHTML
     email.LoadRecipients(list)
     email.ShowDialog()
+    email.Dispose()
   End Sub
 
   Private Sub rbtn_Action_Document_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtn_Action_Document.Click
