@@ -115,7 +115,7 @@ Public Class control_Dial
             End If
             ' The bar is set here as well as in ValueChanged, so it matches the knob right after a
             ' default is applied.
-            ProgressBarX1.Value = KnobControl1.Value
+            ProgressBarX1.Value = Me.Value
         End Set
     End Property
 
@@ -227,6 +227,8 @@ Public Class control_Dial
     Private Sub _SetStyleProgress()
         Me.KnobControl1.Enabled = True
         Me.KnobControl1.Visible = True
+        Me.ProgressBarX1.Enabled = True
+        Me.ProgressBarX1.Visible = True
         m_prop_Validation = cls_FieldProperty.ValidationMethod.PercentageType
         With Me.KnobControl1
             .MinValue = 0
