@@ -149,6 +149,7 @@ Public Class control_Import2text
         Dim ColumnCounter As Integer = 0
 
         Dim template As New System.IO.StreamReader(FilePath)
+        Try
         Names.Clear()
         ' Data/File properties are saved in a list and separated by section.
         While template.Peek >= 0
@@ -166,7 +167,7 @@ Public Class control_Import2text
                     ' An empty or non-numeric tag becomes -1, which leaves the column's Tag unset.
                     ' A column saved with no Tag writes an empty tag, so it round-trips to no Tag.
                     Dim ColumnIndex As Integer = _getInteger(SectionSegments(0))
-                    If ColumnCounter <= SuperGridControl1.PrimaryGrid.Columns.Count Then
+                    If ColumnCounter >= SuperGridControl1.PrimaryGrid.Columns.Count Then
                         SuperGridControl1.PrimaryGrid.Columns.Add(New SuperGrid.GridColumn)
                     End If
                     If ColumnIndex > -1 Then ' Check for a valid Tag. Values from this section should be intergers representing existing or none columns from the data source. No text of any kind is permittd in this section.
@@ -182,7 +183,9 @@ Public Class control_Import2text
                 End If
             End If
         End While
-        template.Close()
+        Finally
+            template.Close()
+        End Try
     End Sub
 
     Private Function _getInteger(ByVal SourceString As String) As Integer
@@ -290,7 +293,7 @@ Public Class control_Import2text
         myLoadFile(FilePath)
         ' Set after myLoadFile because every failure path there calls Clear(True), which empties
         ' SourceFile.
-        SourceFile = FilePath ' We just want to this happen after the file loading routine says everything went OK.
+        If Data.Tables.Count > 0 Then SourceFile = FilePath ' We just want to this happen after the file loading routine says everything went OK.
     End Sub
 
     ''' <summary>
@@ -310,7 +313,7 @@ Public Class control_Import2text
 
         Do Until allDone
             ' Peek returns -1 at the end of the stream, which ends the record here.
-            If sr.Peek > 0 Then
+            If sr.Peek >= 0 Then
                 ch = sr.Read
                 Select Case ch
                     Case DQ ' Double Quote
@@ -334,7 +337,7 @@ Public Class control_Import2text
                         End If
                     Case Else
                         Try
-                            LastLine &= Chr(ch)
+                            LastLine &= ChrW(ch)
                         Catch ex As Exception
                             ' Do Nothing !!
                         End Try
