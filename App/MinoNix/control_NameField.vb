@@ -194,7 +194,7 @@ Public Class control_NameField
             ' The existing items, including the designer defaults, are dropped first, so an empty
             ' list leaves the combo with no choices.
             For Each Field In Split(DelimitedList, Delimiter)
-                If Trim(Field.Length) > 0 Then
+                If Trim(Field).Length > 0 Then
                     cbo_Salutation.Items.Add(Trim(Field))
                 End If
             Next
