@@ -50,8 +50,8 @@ Partial Public Class control_Pipeline_Display
         ' An unset date comes back unset, so it can be passed on as a missing end bound.
         If Dt > New Date Then
             Dim tempdate As New Date
-            ' A Wednesday (3) moves forward 4 days and a Sunday (0) moves forward 7.
-            tempdate = Dt.AddDays(7 - Dt.DayOfWeek)
+            ' A Wednesday (3) moves forward 3 days and a Sunday (0) moves forward 6.
+            tempdate = Dt.AddDays(6 - Dt.DayOfWeek)
             lastWeekDate = New Date(tempdate.Year, tempdate.Month, tempdate.Day, 23, 59, 59)
         End If
         Return lastWeekDate
@@ -93,6 +93,7 @@ Partial Public Class control_Pipeline_Display
         AddHandler Dlg.OpenLink, AddressOf _OpenLink_handler
         ' Only Cancel discards the deal; any other result counts as accepted.
         If Dlg.ShowDialog(Me.ParentForm) = Windows.Forms.DialogResult.Cancel Then
+            Dlg.Dispose()
             Return Nothing
         End If
         Try
@@ -106,6 +107,8 @@ Partial Public Class control_Pipeline_Display
         Catch ex As Exception
             Me.ShowMessage("Adding Deal", common.g.Summary_Warning(ex.Message))
             Return Nothing
+        Finally
+            Dlg.Dispose()
         End Try
     End Function
 
@@ -125,6 +128,7 @@ Partial Public Class control_Pipeline_Display
 
         AddHandler Dlg.OpenLink, AddressOf _OpenLink_handler
         If Dlg.ShowDialog(Me.ParentForm) = Windows.Forms.DialogResult.Cancel Then
+            Dlg.Dispose()
             Return Nothing
         End If
         Try
@@ -136,6 +140,8 @@ Partial Public Class control_Pipeline_Display
         Catch ex As Exception
             Me.ShowMessage("Adding Deal", common.g.Summary_Warning(ex.Message))
             Return Nothing
+        Finally
+            Dlg.Dispose()
         End Try
     End Function
 
