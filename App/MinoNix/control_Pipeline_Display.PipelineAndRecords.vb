@@ -133,7 +133,7 @@ Partial Public Class control_Pipeline_Display
          group_name = item.SubItems(column).Text
 
          'If sorting by CustomerName then use the first letter...makes far fewer groups
-         If Not String.IsNullOrWhiteSpace(group_name) And column = 0 Then group_name = group_name.Substring(0, 1).ToUpper
+         If Not String.IsNullOrEmpty(group_name) And column = 0 Then group_name = group_name.Substring(0, 1).ToUpper
 
          ' Assign the item to the matching group.
          item.Group = DirectCast(groupTable(group_name), ListViewGroup)
@@ -197,7 +197,7 @@ Partial Public Class control_Pipeline_Display
       ' writes Current_Pipeline; ThePipeline is only tested for Nothing and used in the
       ' confirmation text.
       If Current_Pipeline.Location = "" Then
-         Pipeline_SaveAs(Current_Pipeline, True)
+         Pipeline_SaveAs(Current_Pipeline, ShowSaveConfirmation)
       ElseIf Current_Pipeline.Is_ReadOnly Then
          ShowMessage("Save...", g.Summary_Warning("This file is read-only. It cannot be saved."))
       Else
@@ -249,7 +249,10 @@ Partial Public Class control_Pipeline_Display
          Dim result As DialogResult = MessageBoxEx.Show("You have unsaved changes in the current pipeline. Do you wish to save them?", "N e w   p i p e l i n e...", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
          ' Cancel keeps the current pipeline, Yes saves it first, and No drops the changes.
          If result = Windows.Forms.DialogResult.Cancel Then Exit Sub
-         If result = Windows.Forms.DialogResult.Yes Then Pipeline_Save(Current_Pipeline, True)
+         If result = Windows.Forms.DialogResult.Yes Then
+            Pipeline_Save(Current_Pipeline, True)
+            If Current_Pipeline.Dirty Then Exit Sub
+         End If
       End If
 
       Current_Pipeline = New cls_Pipeline
@@ -576,7 +579,8 @@ Partial Public Class control_Pipeline_Display
             TheOpp = kvp.Value
             If Not IsNothing(Closed_Dialog) Then TheOpp.ExpectedDate = Closed_Dialog.dateClosing.Value
          Next
-         ReturnBool = Current_Pipeline.MergeOpportunities(TempPipeline, False, True)
+         MergedItems = Current_Pipeline.MergeOpportunities(TempPipeline, False, True)
+         Display_Items()
          TheMessageString = Current_Pipeline.ToString(False) & NewLine
          TheMessageString &= g.Summary_Line("Pipelines merged", _ItemsImported.ToString, False)
          TheMessageString &= g.Summary_Line("Items attempted", TempPipeline.Opportunities.Count.ToString, False)
@@ -616,7 +620,7 @@ Partial Public Class control_Pipeline_Display
 
       ' All columns share one width, kept between 75 and 200. For example, 900 pixels over 6
       ' columns gives 150, and over 20 columns gives 75.
-      Dim ColumnWidth As Integer = CInt(ListViewEx1.Width / ListViewEx1.Columns.Count)
+      Dim ColumnWidth As Integer = CInt(ListViewEx1.Width / Math.Max(ListViewEx1.Columns.Count, 1))
       If ColumnWidth < 75 Then ColumnWidth = 75
       If ColumnWidth > 200 Then ColumnWidth = 200
       For Each oColumn As ColumnHeader In ListViewEx1.Columns
