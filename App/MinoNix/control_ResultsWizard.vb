@@ -85,6 +85,7 @@ Partial Public Class control_ResultsWizard
 
         ' The table is rebuilt from scratch, so its row order always follows the list order. This
         ' needs a current campaign.
+        If common.Current_Campaign Is Nothing Then Exit Sub
         common.Current_Campaign.Dataset.Results.Rows.Clear()
 
         For Each CampaignResult In ListBox_Results.Items
@@ -253,7 +254,10 @@ Partial Public Class control_ResultsWizard
             OFD.InitialDirectory = My.Application.Info.DirectoryPath & "\Campaigns"
         End If
 
-        If OFD.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
+        If OFD.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
+            OFD.Dispose()
+            Exit Sub
+        End If
 
         ' If loading fails, the earlier display and dirty flag are left as they were.
         If Not common.Current_Campaign.LoadFromFile(OFD.FileName) Then
@@ -279,7 +283,10 @@ Partial Public Class control_ResultsWizard
             Exit Sub
         End If
 
-        common.Current_Campaign.LoadFromFile(TheCampaignPath)
+        If Not common.Current_Campaign.LoadFromFile(TheCampaignPath) Then
+            MessageBoxEx.Show(common.Current_Campaign.ErrorMessage, "L o a d   C a m p a i g n...", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Exit Sub
+        End If
         Display()
         IsDirty = False
         RaiseEvent Loaded()
@@ -365,6 +372,7 @@ Partial Public Class control_ResultsWizard
                 Exit Sub
             End If
             PathName = SFD.FileName
+            SFD.Dispose()
         End If
 
         If Not common.Current_Campaign.SaveToFile(PathName) Then
@@ -435,7 +443,9 @@ Partial Public Class control_ResultsWizard
         _LoadContactFields()
         LoadResults(common.Current_Campaign)
         ' Starts with a blank editor and no selection.
+        Dim WasDirty As Boolean = IsDirty
         ResultNew()
+        IsDirty = WasDirty
         ByPass = False
     End Sub
 
