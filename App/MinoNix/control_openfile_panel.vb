@@ -51,7 +51,16 @@ Public Class control_openfile_panel
                 dir = CType(newItem.Tag, DirectoryInfo)
             End If
 
-            Dim subDirs As DirectoryInfo() = dir.GetDirectories()
+            If (dir Is Nothing) Then
+                Return
+            End If
+
+            Dim subDirs As DirectoryInfo()
+            Try
+                subDirs = dir.GetDirectories()
+            Catch ex As UnauthorizedAccessException
+                Return
+            End Try
             For Each subDir As DirectoryInfo In subDirs
                 Dim subItem As New CrumbBarItem()
                 subItem.Tag = subDir
