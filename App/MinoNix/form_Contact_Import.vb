@@ -90,7 +90,7 @@ Public Class form_Contact_Import
             End If
         Next
         Pipeline.Save_AutoSave(Me)
-        If Not (Pipeline.AutoSaveDelcined4ThisPipeline And Pipeline.ErrorStatus) Then
+        If Not (Pipeline.AutoSaveDelcined4ThisPipeline Or Pipeline.ErrorStatus) Then
             MessageBoxEx.Show(Control_Import2text1.Count().ToString & " contacts have been saved to " & Pipeline.WindowName, "Import contacts...", MessageBoxButtons.OK, MessageBoxIcon.Information)
             If Current_Pipeline.Location.Length > 0 Then g.Settings.PipelinePath = Current_Pipeline.Location
         End If
