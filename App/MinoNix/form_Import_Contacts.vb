@@ -259,7 +259,7 @@ Public Class form_Import_Contacts
         sr = New StreamReader(theFilename)
 
         thisTextLine = LineInput_Field_Aware()
-        Do Until sr_EOF
+        Do Until sr_EOF And thisTextLine.Length = 0
             'thisTextLine-contains a record and is in myFormatString
             If FileIsCommaDelimited Then
                 dataVals = csvText2Array(thisTextLine)
