@@ -55,7 +55,7 @@ Public Class form_LockManager
     End Sub
 
     Private Function _LockFileName(ByVal Key As String) As String
-        If Current_Pipeline.Location.Length = 0 Or InStr(Current_Pipeline.Location, "New") > 0 Or InStr(Current_Pipeline.Location, ".pipeline") = 0 Then
+        If Current_Pipeline.Location.Length = 0 Or InStr(Current_Pipeline.Location, ".pipeline") = 0 Then
             Return ""
         End If
 
