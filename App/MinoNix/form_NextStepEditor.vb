@@ -68,7 +68,9 @@ Public Class form_NextStepEditor
         Dim Template_Contact As cls_Template = g.Contact_Template
         Dim Template_Deal As cls_Template = g.Deal_Template
 
-        Dim nextstep_Contact As cls_FieldProperty = Template_Contact.FieldProperties.Item(CustomerFieldID.NextStep.ToString)
+        ' Copies, so the dialog's changes below leave the contact template as it is.
+        Dim nextstep_Contact As New cls_FieldProperty
+        nextstep_Contact.FromString(Template_Contact.FieldProperties.Item(CustomerFieldID.NextStep.ToString).ToString)
         Dim nextstep_deal As cls_FieldProperty = Template_Deal.FieldProperties.Item(DealFieldID.NextStep.ToString)
 
         ' Adds deal-only next-step choices to the contact list without duplicates, so one
@@ -84,7 +86,8 @@ Public Class form_NextStepEditor
         Control_Field_NextStep.Properties = nextstep_Contact
 
         ' Deals also take their next date from the contact template's date field.
-        Dim nextdate As cls_FieldProperty = Template_Contact.FieldProperties.Item(CustomerFieldID.NextDate.ToString)
+        Dim nextdate As New cls_FieldProperty
+        nextdate.FromString(Template_Contact.FieldProperties.Item(CustomerFieldID.NextDate.ToString).ToString)
         nextdate.Label = "Next date"
         Control_Field_NextDate.Properties = nextdate
 
