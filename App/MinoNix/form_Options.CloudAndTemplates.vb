@@ -124,12 +124,14 @@ Partial Public Class form_Options
         ' Cancelling, getting Nothing or getting an empty string all leave quietly, with the
         ' warning cleared and the password unchanged.
         If vPasswordChange.ShowDialog <> Windows.Forms.DialogResult.OK Then
+            vPasswordChange.Dispose()
             WarningBox1.Text = ""
             WarningBox1.Visible = False
             Cursor = Cursors.Default
             Exit Sub
         End If
         vNewPass = vPasswordChange.Password
+        vPasswordChange.Dispose()
         If IsNothing(vNewPass) Then
             WarningBox1.Text = ""
             WarningBox1.Visible = False
@@ -263,6 +265,7 @@ Partial Public Class form_Options
 
         ' modal dialog
         If Open_Campaign_Dialog.ShowDialog() = DialogResult.Cancel Then
+            Open_Campaign_Dialog.Dispose()
             Exit Sub
         End If
 
@@ -270,6 +273,7 @@ Partial Public Class form_Options
         If Not common.g.Campaign.LoadFromFile(Open_Campaign_Dialog.FileName) Then
             MessageBoxEx.Show(common.g.Campaign.ErrorMessage, "I n s t a l l   C a m p a i g n...", _
                               MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Open_Campaign_Dialog.Dispose()
             Exit Sub
         End If
         ' Install runs only after a successful load, and before listeners are told.
