@@ -19,6 +19,10 @@ Public Class form_ReportEditor
     ''' This is the position in the active key list, moved forward by StartRecord in OnReportState.
     ''' </summary>
     Private m_Index As Integer = 0
+    ''' <summary>
+    ''' The position whose deal revenue has already been added to the total, or -1 if none.
+    ''' </summary>
+    Private m_RevenueIndex As Integer = -1
     Private m_DataSource As DataSource = DataSource.Contact
     ''' <summary>
     ''' Both arrays hold indices 0 to 300.
@@ -56,8 +60,9 @@ Public Class form_ReportEditor
     End Sub
 
     Public Sub TotalsClear(ByVal Totals As Boolean, ByVal SubTotals As Boolean)
-        For i As Integer = 0 To 299
-            m_totals(i) = 0
+        For i As Integer = 0 To 300
+            If Totals Then m_totals(i) = 0
+            If SubTotals Then m_subtotals(i) = 0
         Next
     End Sub
     Public Sub SubTotalsClear()
@@ -172,6 +177,7 @@ Public Class form_ReportEditor
             ' Resetting the index and totals before each preview makes every run start at the
             ' first record with a zero revenue total.
             m_Index = 0
+            m_RevenueIndex = -1
             TotalsClear(True, True)
             WpdllInt2.Memo2.Clear(False, False)
             ' The template is copied from the editor in memory, so unsaved edits show in the
@@ -308,10 +314,13 @@ Public Class form_ReportEditor
                     Case DataSource.Deal
                         Try
                             m_Deal = CType(common.Current_Pipeline.Opportunities.Item(DealKeys.Item(m_Index)), cls_Opportunity)
-                            ' Revenue is added on every band start, so the total grows once per
-                            ' band started for the current deal. The revenue field reads this
+                            ' Revenue is added on the first band start of each deal, so the total
+                            ' grows once per deal. The revenue field reads this
                             ' value as a running sum.
-                            Total(cls_ItemList.cls_Field.Properties_Deal.Revenue) = Convert.ToInt32(Total(cls_ItemList.cls_Field.Properties_Deal.Revenue) + m_Deal.Revenue)
+                            If m_Index <> m_RevenueIndex Then
+                                Total(cls_ItemList.cls_Field.Properties_Deal.Revenue) = Convert.ToInt32(Total(cls_ItemList.cls_Field.Properties_Deal.Revenue) + m_Deal.Revenue)
+                                m_RevenueIndex = m_Index
+                            End If
                             Abort = False
                         Catch ex As Exception
                             Abort = True
