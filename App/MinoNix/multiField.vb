@@ -28,6 +28,10 @@ Namespace MinoNix
 
         Dim m_labelVisible As Boolean
 
+        Private m_DecimalMinValue As Double
+        Private m_DecimalMaxValue As Double
+        Private m_TextBackColor As Color
+
         Public RegExp_Percent As String
         Public RegExp_Email As String
         Public RegExp_Numeric As String
@@ -258,7 +262,7 @@ Namespace MinoNix
 
         Public Property WidthFirstName() As Integer
             Get
-                Me.WidthFirstName = my_Namefield.FirstName_Width
+                Return my_Namefield.FirstName_Width
             End Get
 
             Set(ByVal Value As Integer)
@@ -267,7 +271,7 @@ Namespace MinoNix
         End Property
         Public Property WidthMiddle() As Integer
             Get
-                Me.WidthMiddle = my_Namefield.MiddleWidth
+                Return my_Namefield.MiddleWidth
             End Get
 
             Set(ByVal Value As Integer)
@@ -329,6 +333,9 @@ Namespace MinoNix
                         ' The mask is cleared on every change so that a previous mask cannot block
                         ' input meant for the new validation.
                         myTextBox.Mask = ""
+                        Me.myTextBox.Enabled = True
+                        Me.myTextBox.BackColor = m_TextBackColor
+                        SuperValidator1.SetValidator1(Me.myTextBox, Nothing)
                         Select Case Value
                             Case cls_FieldProperty.ValidationMethod.FormulaType
                                 ' Formula fields are computed, not typed, so the text box is
@@ -369,9 +376,13 @@ Namespace MinoNix
                                 Me.myNumericDouble.Increment = 0.01
                             Case cls_FieldProperty.ValidationMethod.DecimalType
                                 Me.myNumericDouble.DisplayFormat = ""
+                                Me.myNumericDouble.MinValue = m_DecimalMinValue
+                                Me.myNumericDouble.MaxValue = m_DecimalMaxValue
                                 Me.myNumericDouble.Increment = 1.0
                             Case cls_FieldProperty.ValidationMethod.CurrencyType
                                 Me.myNumericDouble.DisplayFormat = "C"
+                                Me.myNumericDouble.MinValue = m_DecimalMinValue
+                                Me.myNumericDouble.MaxValue = m_DecimalMaxValue
                         End Select
                     End If
 
@@ -806,6 +817,9 @@ Namespace MinoNix
 
             ' This call is required by the Windows Form Designer.
             InitializeComponent()
+            m_DecimalMinValue = Me.myNumericDouble.MinValue
+            m_DecimalMaxValue = Me.myNumericDouble.MaxValue
+            m_TextBackColor = Me.myTextBox.BackColor
 
             ' Add any initialization after the InitializeComponent() call.
             AddHandler Me.myTextBox.MouseDown, AddressOf Me.clickMe
