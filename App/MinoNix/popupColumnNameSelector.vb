@@ -118,7 +118,7 @@ Public Class popupColumnNameSelector
         ' Clear is offered only for a column that already has a mapping in its Tag.
         If Not IsNothing(clickedColumnItem.Tag) Then
             Dim lvClear As New ListViewItem("Clear", ImageListIndex.Cancel)
-            lvSplitFirstLast.ToolTipText = "Clear this column"
+            lvClear.ToolTipText = "Clear this column"
             ListView1.Items.Add(lvClear)
         End If
 
