@@ -127,9 +127,9 @@ Partial Public Class control_TemplateManager
         Dim TheData As New dataset_Template_10()
         g.Deal_Template.Add2TemplateDataSet(TheData, True)
         g.Contact_Template.Add2TemplateDataSet(TheData, True)
-        Me.IsDirty = False
         Try
             TheData.WriteXml(m_CurrentTemplatePath)
+            Me.IsDirty = False
             MessageBoxEx.Show("Saved as " + m_CurrentTemplatePath, "S a v e  A s...", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception
             MessageBoxEx.Show("Error saving " + ex.Message, "S a v e  A s...", MessageBoxButtons.OK, MessageBoxIcon.Error)
