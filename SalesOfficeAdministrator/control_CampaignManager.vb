@@ -115,8 +115,12 @@ Public Class control_CampaignManager
   ''' <param name="TheResult">Result object to display</param>
   ''' <remarks></remarks>
   Public Sub Display_Call_Results(ByVal TheResult As cls_Call_Result)
+    Dim WasDirty As Boolean = IsDirty
     Results_Clear()
-    If IsNothing(TheResult) Then Exit Sub
+    If IsNothing(TheResult) Then
+      IsDirty = WasDirty
+      Exit Sub
+    End If
     '
     ' Update the screen
     '
@@ -161,6 +165,7 @@ Public Class control_CampaignManager
       chk_Log_Activity.Checked = .CreateLogEntry
       chk_Advance.Checked = .AdvanceAfterCall
     End With
+    IsDirty = WasDirty
   End Sub
   ''' <summary>
   ''' retrieves the changes made on the screen to the result object.
@@ -385,7 +390,10 @@ Public Class control_CampaignManager
       common.g.Campaign.PathName = ""
       Exit Sub
     End If
-    common.g.Campaign.LoadFromFile(TheCampaignPath)
+    If Not common.g.Campaign.LoadFromFile(TheCampaignPath) Then
+      DevComponents.DotNetBar.MessageBoxEx.Show(common.g.Campaign.ErrorMessage, "L o a d   C a m p a i g n...", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+      Exit Sub
+    End If
     Display()
     IsDirty = False
     '
@@ -483,7 +491,7 @@ Public Class control_CampaignManager
 
     If PathName.Length = 0 Then
       Dim sfd As New System.Windows.Forms.SaveFileDialog
-      sfd.Title = "Open Campaign..."
+      sfd.Title = "S a v e  C a m p a i g n..."
       sfd.Filter = "Campaign files (*.campaign)|*.campaign|All files (*.*)|*.*"
       sfd.ValidateNames = True
       sfd.AddExtension = True
@@ -862,12 +870,16 @@ Finished:
     '
     Dim frm As New form_DefinitionSelector
     frm.Style(False, True, "D o w n l o a d   @C l o u d...")
-    If frm.ShowDialog = Windows.Forms.DialogResult.Cancel Then Exit Sub
+    If frm.ShowDialog = Windows.Forms.DialogResult.Cancel Then
+      frm.Dispose()
+      Exit Sub
+    End If
     '
     ' change layout
     '
     txt_CampaignName.Text = frm.Definition_Name
     txt_CampaignVersion.Text = frm.Definition_Version
+    frm.Dispose()
     Display()
   End Sub
 
