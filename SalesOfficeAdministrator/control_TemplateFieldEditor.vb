@@ -595,6 +595,7 @@ Public Class control_TemplateFieldEditor
             Me.Edit(NewTemplate.FieldProperties(Me.m_TemplateFieldIndex.ToString))
         Else
             DevComponents.DotNetBar.MessageBoxEx.Show("Error - could not reset this field.", "Reset...", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End If
 
         ' Sends the default field to listeners so the reset takes effect without pressing Apply.
