@@ -219,6 +219,7 @@ Partial Public Class control_TemplateManager
         End If
 
         ' Both templates are reset to their default field properties.
+        m_CurrentTemplatePath = ""
         g.Deal_Template.SetDealFieldProperties()
         g.Contact_Template.SetContactFieldProperties()
         Display()
@@ -321,7 +322,10 @@ Partial Public Class control_TemplateManager
 
         ' This local hides the field of the same name, so uploads never change the field.
         Dim ErrorMessage As String = ""
-        If SaveDialog.ShowDialog = DialogResult.Cancel Then Return
+        If SaveDialog.ShowDialog = DialogResult.Cancel Then
+            SaveDialog.Dispose()
+            Return
+        End If
 
         Try
             Cursor = Cursors.WaitCursor
