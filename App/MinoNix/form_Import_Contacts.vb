@@ -215,7 +215,7 @@ Public Class form_Import_Contacts
         thisTextLine = LineInput_Field_Aware()
         ' An empty file sets sr_EOF on the first read, and the load stops with rawData holding no
         ' tables, so the Next handler cancels the page change.
-        If sr_EOF Then
+        If sr_EOF And thisTextLine.Length = 0 Then
             Cursor = Cursors.Default
             DevComponents.DotNetBar.MessageBoxEx.Show("Unable to read information from the input file" & vbCrLf & "The information that could not be read is: " & thisTextLine, "Input Text File", MessageBoxButtons.OK, MessageBoxIcon.Error)
             sr.Close()
