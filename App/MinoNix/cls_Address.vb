@@ -901,8 +901,7 @@ Public Class cls_Address
                 Address(i) = ""
             Next
 
-            ' Mapped counts are 1, 3, 4, 5 and 6. Any other count, including 2, clears every
-            ' field.
+            ' Mapped counts are 1 to 6. Any other count clears every field.
             Select Case mylines.Length
 
                 Case 1
@@ -912,6 +911,11 @@ Public Class cls_Address
                     Address(AddressIndex.StateOrRegion) = ""
                     Address(AddressIndex.PostalCode) = ""
                     Address(AddressIndex.Country) = ""
+
+                Case 2
+                    ' The street, then the town line, which may carry the postcode.
+                    Address(AddressIndex.Address1) = mylines(0)
+                    Address(AddressIndex.City) = mylines(1)
 
                 Case 3
                     Address(AddressIndex.Address1) = mylines(0)
