@@ -945,7 +945,7 @@ Public Class cls_Address
                     End If
 
                 Case 5
-                    If HasNumbers(mylines(4)) Then
+                    If System.Text.RegularExpressions.Regex.IsMatch(mylines(4), "[0-9]") Then
                         Address(AddressIndex.Address1) = mylines(0)
                         Address(AddressIndex.Address2) = mylines(1)
                         Address(AddressIndex.City) = mylines(2)
