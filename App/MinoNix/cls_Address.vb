@@ -991,8 +991,8 @@ Public Class cls_Address
                 Address(i) = ""
             Next
 
-            ' Only one to four lines are mapped. The Case Else branch clears every field for any
-            ' other count.
+            ' One to six lines are mapped. The Case Else branch clears every field for any other
+            ' count.
             Select Case mylines.Length
 
                 Case 1
@@ -1038,6 +1038,17 @@ Public Class cls_Address
                     Address(AddressIndex.StateOrRegion) = GetUSState(mylines(2))
                     Address(AddressIndex.PostalCode) = GetUSPostalCode(mylines(2))
                     Address(AddressIndex.Country) = mylines(3)
+
+                Case 5, 6
+                    ' The last two lines are the city line and the country, the one before them the
+                    ' second street line; the leading lines are joined with ", " into the first.
+                    Dim lastLine As Integer = mylines.Length - 1
+                    Address(AddressIndex.Address1) = String.Join(", ", mylines, 0, lastLine - 2)
+                    Address(AddressIndex.Address2) = mylines(lastLine - 2)
+                    Address(AddressIndex.City) = GetUSCity(mylines(lastLine - 1))
+                    Address(AddressIndex.StateOrRegion) = GetUSState(mylines(lastLine - 1))
+                    Address(AddressIndex.PostalCode) = GetUSPostalCode(mylines(lastLine - 1))
+                    Address(AddressIndex.Country) = mylines(lastLine)
 
                 Case Else
                     Address(AddressIndex.Address1) = ""
