@@ -781,7 +781,7 @@ Public Class clsAddress
 
                 Case 3
 
-                    If HasNumbers(mylines(3)) Then
+                    If Regex.IsMatch(mylines(3), "[0-9]") Then
                         Address(0) = mylines(0)
                         Address(1) = mylines(1)
                         Address(2) = mylines(2)
