@@ -238,7 +238,8 @@ Public Class clsAddress
             Dim Value As String = Address_Letter
             ' Address_Letter never includes the country, so Address(5) is added here on a line of
             ' its own.
-            If Address(5).Length > 0 Then Value &= vbCrLf & Address(5).Trim
+            Dim regioncode As String = System.Globalization.RegionInfo.CurrentRegion.ToString
+            If Address(5).Length > 0 AndAlso (regioncode = "US" OrElse regioncode = "GB" OrElse Len(myAddressString) = 0) Then Value &= vbCrLf & Address(5).Trim
             Return Value
         End Get
 
