@@ -143,8 +143,8 @@ Public Class form_Import_Contacts
         Buffer = ""
         peekChar = False
         Do Until peekChar = True
-            ' Peek returns -1 at end of file, and a character with code 0 also ends reading here.
-            If sr.Peek > 0 Then
+            ' Peek returns -1 at end of file.
+            If sr.Peek >= 0 Then
                 iChr = sr.Read
                 Select Case iChr
                     Case 34 '  "
