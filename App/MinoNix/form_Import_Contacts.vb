@@ -171,7 +171,7 @@ Public Class form_Import_Contacts
                         End If
                     Case Else
                         Try
-                            Buffer &= Chr(iChr)
+                            Buffer &= ChrW(iChr)
                         Catch ex As Exception
 
                         End Try
