@@ -227,9 +227,8 @@ Partial Public Class form_Import
         eofFound = False
         ' ^^^^^^^^^^^^^  R e a d   t h e   C S V   t e x t   f i l e  ^^^^^^^^^^^^^
         Do Until eofFound
-            ' Peek returns -1 at the end of the stream, but it also returns 0 for a NUL character,
-            ' so a NUL ends reading as if the file ended.
-            If sr.Peek() > 0 Then
+            ' Peek returns -1 at the end of the stream.
+            If sr.Peek() >= 0 Then
                 ' Read one character at a time
                 Dim RawIn_Integer As Int32 = sr.Read()
                 Select Case RawIn_Integer
