@@ -251,9 +251,7 @@ Partial Public Class form_Import
                         End If
                     Case Else
                         Try 'THE try IS TO COVER AGAINST LEGACY CODE PAGE EURO VALUES
-                            ' A value that Chr cannot convert raises, and that character is
-                            ' dropped instead of ending the read.
-                            LineInput_Field_Aware += Chr(RawIn_Integer)
+                            LineInput_Field_Aware += ChrW(RawIn_Integer)
                         Catch e
                         End Try
                 End Select
