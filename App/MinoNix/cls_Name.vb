@@ -171,8 +171,8 @@ Public Class cls_Name
     End Property
 
     ''' <summary>
-    ''' Matching is case-insensitive and can hit anywhere in the name. The root must be followed by
-    ''' a period or a space, e.g. "Dr. Who" contains "dr.".
+    ''' Matching is case-insensitive and the root must start a word of the name. It must be followed
+    ''' by a period or a space, e.g. "Dr. Who" contains "dr.".
     ''' </summary>
     Private Function HasGotSalutation(FullName As String, SalutationRoot As String) As Boolean
 
@@ -188,9 +188,9 @@ Public Class cls_Name
         'Default is
         HasGotSalutation = False 'WONT HAVE A SALUTATION
 
-        If InStr(TheFullName, TheSalutationRoot & ".", CompareMethod.Binary) > 0 Then HasGotSalutation = True
+        If InStr(" " & TheFullName, " " & TheSalutationRoot & ".", CompareMethod.Binary) > 0 Then HasGotSalutation = True
 
-        If InStr(TheFullName, TheSalutationRoot & " ", CompareMethod.Binary) > 0 Then HasGotSalutation = True
+        If InStr(" " & TheFullName, " " & TheSalutationRoot & " ", CompareMethod.Binary) > 0 Then HasGotSalutation = True
 
     End Function
 
