@@ -388,37 +388,41 @@ Public Class cls_Name
         If InStr(TheFullName, "l p c /i", CompareMethod.Binary) > 0 Then TheSuffix = "L.P.C./I"
         If InStr(TheFullName, "l p c -i", CompareMethod.Binary) > 0 Then TheSuffix = "L.P.C.-I"
         'REMOVE WITHOUT PERIODS OR SPACES
-        If InStr(TheFullName, "ab", CompareMethod.Binary) > 0 Then TheSuffix = "A.B."
-        If InStr(TheFullName, "ba", CompareMethod.Binary) > 0 Then TheSuffix = "B.A."
-        If InStr(TheFullName, "bfa", CompareMethod.Binary) > 0 Then TheSuffix = "B.F.A."
-        If InStr(TheFullName, "bsc", CompareMethod.Binary) > 0 Then TheSuffix = "B.Sc."
-        If InStr(TheFullName, "ma", CompareMethod.Binary) > 0 Then TheSuffix = "M.A."
-        If InStr(TheFullName, "mfa", CompareMethod.Binary) > 0 Then TheSuffix = "M.F.A."
-        If InStr(TheFullName, "mla", CompareMethod.Binary) > 0 Then TheSuffix = "M.L.A."
-        If InStr(TheFullName, "mba", CompareMethod.Binary) > 0 Then TheSuffix = "M.B.A."
-        If InStr(TheFullName, "md", CompareMethod.Binary) > 0 Then TheSuffix = "M.D."
-        If InStr(TheFullName, "jd", CompareMethod.Binary) > 0 Then TheSuffix = "J.D."
-        If InStr(TheFullName, "pharmd", CompareMethod.Binary) > 0 Then TheSuffix = "Pharm.D."
-        If InStr(TheFullName, "phd", CompareMethod.Binary) > 0 Then TheSuffix = "Ph.D."
-        If InStr(TheFullName, "dphil", CompareMethod.Binary) > 0 Then TheSuffix = "D.Phil."
-        If InStr(TheFullName, "engd", CompareMethod.Binary) > 0 Then TheSuffix = "Eng.D."
-        If InStr(TheFullName, "lpc", CompareMethod.Binary) > 0 Then TheSuffix = "L.P.C."
-        If InStr(TheFullName, "lcpc", CompareMethod.Binary) > 0 Then TheSuffix = "L.C.P.C."
-        If InStr(TheFullName, "lmhc", CompareMethod.Binary) > 0 Then TheSuffix = "L.M.H.C."
-        If InStr(TheFullName, "lac", CompareMethod.Binary) > 0 Then TheSuffix = "L.A.C."
-        If InStr(TheFullName, "lpcmh", CompareMethod.Binary) > 0 Then TheSuffix = "L.P.C.M.H."
-        If InStr(TheFullName, "lpc/i", CompareMethod.Binary) > 0 Then TheSuffix = "L.P.C./I"
-        If InStr(TheFullName, "lpc-i", CompareMethod.Binary) > 0 Then TheSuffix = "L.P.C.-I"
+        If HasWord(TheFullName, "ab") Then TheSuffix = "A.B."
+        If HasWord(TheFullName, "ba") Then TheSuffix = "B.A."
+        If HasWord(TheFullName, "bfa") Then TheSuffix = "B.F.A."
+        If HasWord(TheFullName, "bsc") Then TheSuffix = "B.Sc."
+        If HasWord(TheFullName, "ma") Then TheSuffix = "M.A."
+        If HasWord(TheFullName, "mfa") Then TheSuffix = "M.F.A."
+        If HasWord(TheFullName, "mla") Then TheSuffix = "M.L.A."
+        If HasWord(TheFullName, "mba") Then TheSuffix = "M.B.A."
+        If HasWord(TheFullName, "md") Then TheSuffix = "M.D."
+        If HasWord(TheFullName, "jd") Then TheSuffix = "J.D."
+        If HasWord(TheFullName, "pharmd") Then TheSuffix = "Pharm.D."
+        If HasWord(TheFullName, "phd") Then TheSuffix = "Ph.D."
+        If HasWord(TheFullName, "dphil") Then TheSuffix = "D.Phil."
+        If HasWord(TheFullName, "engd") Then TheSuffix = "Eng.D."
+        If HasWord(TheFullName, "lpc") Then TheSuffix = "L.P.C."
+        If HasWord(TheFullName, "lcpc") Then TheSuffix = "L.C.P.C."
+        If HasWord(TheFullName, "lmhc") Then TheSuffix = "L.M.H.C."
+        If HasWord(TheFullName, "lac") Then TheSuffix = "L.A.C."
+        If HasWord(TheFullName, "lpcmh") Then TheSuffix = "L.P.C.M.H."
+        If HasWord(TheFullName, "lpc/i") Then TheSuffix = "L.P.C./I"
+        If HasWord(TheFullName, "lpc-i") Then TheSuffix = "L.P.C.-I"
         'Other suffices
         If InStr(TheFullName, "atty.", CompareMethod.Binary) > 0 Then TheSuffix = "Atty."
         If InStr(TheFullName, "esq.", CompareMethod.Binary) > 0 Then TheSuffix = "Esq."
         If InStr(TheFullName, "jr.", CompareMethod.Binary) > 0 Then TheSuffix = "Jr."
         If InStr(TheFullName, "sr.", CompareMethod.Binary) > 0 Then TheSuffix = "Sr."
-        If InStr(TheFullName, "iii", CompareMethod.Binary) > 0 Then TheSuffix = "III"
-        If InStr(TheFullName, "iv", CompareMethod.Binary) > 0 Then TheSuffix = "IV"
+        If HasWord(TheFullName, "iii") Then TheSuffix = "III"
+        If HasWord(TheFullName, "iv") Then TheSuffix = "IV"
 
         Return TheSuffix
 
+    End Function
+
+    Private Function HasWord(TheText As String, TheWord As String) As Boolean
+        Return System.Text.RegularExpressions.Regex.IsMatch(TheText, "\b" & System.Text.RegularExpressions.Regex.Escape(TheWord) & "\b")
     End Function
 
     ''' <summary>
