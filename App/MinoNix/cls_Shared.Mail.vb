@@ -102,11 +102,15 @@ Partial Public Class cls_Shared
             If UseMinoNixServer Then
                 'send email from the vendor's server
                 With myConfiguration
+                    .Fields(cdoSendUsingMethod).Value = cdoSendUsingPort
                     .Fields(cdoSMTPServer).Value = "mail.sender.example"
                     .Fields(cdoSMTPAuthenticate).Value = cdoBasic 'basic authentication with a user name and password
                     .Fields(cdoSendUserName).Value = "YOUR_SMTP_USER"
                     .Fields(cdoSendPassword).Value = "YOUR_SMTP_PASSWORD"
+                    .Fields.Update()
                 End With
+
+                MyMessage.Configuration = myConfiguration
             Else
                 'Set the Configuration
                 With myConfiguration
@@ -149,7 +153,7 @@ Partial Public Class cls_Shared
             ' Matched on the exception's message text. When it matches, the code treats it as
             ' rejected credentials and returns Cancel without offering a retry choice.
             If InStr(ex.Message, "0x80040217") > 0 Then
-                MessageBoxEx.Show("Your Outgoing Email Server (SMTP) User Name or Password are not correct. Changge these settings through Options.", "Send email...", MessageBoxButtons.OK, MessageBoxIcon.Question)
+                MessageBoxEx.Show("Your Outgoing Email Server (SMTP) User Name or Password are not correct. Changge these settings through Options.", "Send email...", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 theResult = Windows.Forms.DialogResult.Cancel
             Else
                 theResult = MessageBoxEx.Show("Unable to send your email: " & ex.Message, _
