@@ -160,7 +160,7 @@ Partial Public Class form_Options
 
                 Me.Cursor = Cursors.Default
 
-                DevComponents.DotNetBar.MessageBoxEx.Show("Your Outgoing Email Server (SMTP) User Name or Password are not correct.", "Send email...", MessageBoxButtons.OK, MessageBoxIcon.Question)
+                DevComponents.DotNetBar.MessageBoxEx.Show("Your Outgoing Email Server (SMTP) User Name or Password are not correct.", "Send email...", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
             Else
 
