@@ -612,12 +612,15 @@ Partial Public Class control_Contact_Display
     End Sub
 
     ''' <summary>
-    ''' Declining to save, or a failed save, still closes the pipeline and discards the changes.
+    ''' Declining to save still closes the pipeline and discards the changes; a failed save keeps it open.
     ''' </summary>
     Public Sub PipelineClose()
         If Current_Pipeline.Dirty Then
             If DevComponents.DotNetBar.MessageBoxEx.Show("Save your changes?", "Save...", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
-                If Not Current_Pipeline.Save() Then DevComponents.DotNetBar.MessageBoxEx.Show(Current_Pipeline.ErrorMessage, "Error saving pipeline...", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                If Not Current_Pipeline.Save() Then
+                    DevComponents.DotNetBar.MessageBoxEx.Show(Current_Pipeline.ErrorMessage, "Error saving pipeline...", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Exit Sub
+                End If
             End If
         End If
 
