@@ -408,6 +408,7 @@ Partial Public Class control_Contact_Display
         ParentForm.Cursor = Cursors.Default
 
         m.ShowDialog()
+        m.Dispose()
     End Sub
 #End Region
 
