@@ -236,13 +236,13 @@ Partial Public Class control_Contact_Display
                             ' The entry is dated at the appointment's start rather than the
                             ' current time.
                             m_Kontact.Journal_Add_Entry(Appointment.Summary(True), True, Appointment.Start)
-                            ' Only contact entries set Dirty on the pipeline.
                             Current_Pipeline.Dirty = True
                         End If
                     ElseIf lnk.Type = cls_Link.LinkType.Deal Then
                         If Current_Pipeline.Opportunities.Contains(lnk.Location) Then
                             Opportunity = CType(Current_Pipeline.Opportunities.Item(lnk.Location), cls_Opportunity)
                             Opportunity.Journal_Add_Entry(Appointment.Summary(True), True, Appointment.Start)
+                            Current_Pipeline.Dirty = True
                         End If
                     End If
                 Next
