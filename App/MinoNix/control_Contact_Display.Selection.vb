@@ -368,9 +368,10 @@ Partial Public Class control_Contact_Display : Inherits UserControl
     End Sub
     Private Sub _AppointmentCreated_Handler(ByVal Appointment As cls_Appointment)
         If Appointment Is Nothing Then Exit Sub
-        ' Journal entries and the Appointment_New event below run whether or not Add succeeded.
+        ' Journal entries and the Appointment_New event below run only when Add succeeded.
         If Not Appointment.Add Then
             MessageBoxEx.Show("Error while saving an appointment...", "There was an error while saving your appointment on this system: " & Appointment.ErrorMessage)
+            Exit Sub
         Else
             ShowMessage("New Appointment...", Appointment.Summary(False))
         End If
