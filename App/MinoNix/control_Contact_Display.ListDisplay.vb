@@ -438,20 +438,23 @@ Partial Public Class control_Contact_Display
             ListView_Items.ResumeLayout()
             Exit Sub
         End If
-        Try
-            m_Kontact = New cls_Contact
-            For Each item In Current_Pipeline.Contacts
+        Dim NotShown As Integer = 0
+        m_Kontact = New cls_Contact
+        For Each item In Current_Pipeline.Contacts
+            Try
                 Dim entry As DictionaryEntry = item
                 m_Kontact = entry.Value
                 Display_Item(m_Kontact)
-                ProgressBarX1.Value += 1
-            Next
-        Catch
-        End Try
+            Catch
+                NotShown += 1
+            End Try
+            ProgressBarX1.Value += 1
+        Next
         ProgressBarX1.Visible = False
         ListView_Items.EndUpdate()
         Me.ListView_Items.ResumeLayout()
         ShowMessage()
+        If NotShown > 0 Then ShowMessage("Information...", g.Summary_Warning("Not shown: " & NotShown.ToString) & panel_Information.Text)
         RaiseEvent ListRefreshed()
         Application.DoEvents()
     End Sub
