@@ -530,7 +530,8 @@ Partial Public Class control_Contact_Display
             ' Choosing No throws away the open pipeline's unsaved changes, because the imported
             ' one replaces it just below.
             If DevComponents.DotNetBar.MessageBoxEx.Show(msg, "Import new pipeline...", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
-                common.Current_Pipeline.Save()
+                Pipeline_Save(common.Current_Pipeline)
+                If common.Current_Pipeline.Dirty Then Exit Sub
             End If
         End If
 
