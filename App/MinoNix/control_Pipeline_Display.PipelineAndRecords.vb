@@ -555,12 +555,16 @@ Partial Public Class control_Pipeline_Display
       MergedItems = 0
       ItemsToImport = 0
       ' Every file is first merged into TempPipeline, and only then is that merged into the
-      ' current pipeline in one step. _ItemsImported counts files attempted, including ones whose
-      ' Load returned False.
+      ' current pipeline in one step. _ItemsImported counts files attempted; a file that does not
+      ' load stops the merge with its error.
       For Each eachFileName In PipelineFileNames
          TempPipeToAdd = New cls_Pipeline
          _ItemsImported += 1
          ReturnBool = TempPipeToAdd.Load(eachFileName, True, True)
+         If Not ReturnBool Then
+            ShowMessage("Merge...", g.Summary_Warning(TempPipeToAdd.ErrorMessage))
+            Exit Sub
+         End If
          ItemsToImport += TempPipeToAdd.Opportunities.Count
          MergedItems += TempPipeline.MergeOpportunities(TempPipeToAdd, False, True)
       Next
