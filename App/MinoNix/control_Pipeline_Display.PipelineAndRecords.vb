@@ -577,7 +577,10 @@ Partial Public Class control_Pipeline_Display
          Dim Closed_Dialog As formOpportunityClose = Nothing
          If Me.Type = PipelineType.Completed Then
             Closed_Dialog = New formOpportunityClose
-            If Closed_Dialog.ShowDialog(Me.ParentForm) = Windows.Forms.DialogResult.Cancel Then Exit Sub
+            If Closed_Dialog.ShowDialog(Me.ParentForm) = Windows.Forms.DialogResult.Cancel Then
+               Closed_Dialog.Dispose()
+               Exit Sub
+            End If
          End If
          For Each kvp In TempPipeline.Opportunities
             TheOpp = kvp.Value
