@@ -171,11 +171,12 @@ Partial Public Class control_Pipeline_Display
 
 #Region " Pipeline Control "
     Public Sub PipelineClose() Implements interface_Item_Control.PipelineClose
-        ' Answering No discards the changes; closing goes on even if the save fails.
+        ' Answering No discards the changes; closing stops if the save fails.
         If Current_Pipeline.Dirty Then
             If MessageBoxEx.Show("Save your changes?", "Save...", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                 If Not Current_Pipeline.Save("") Then
                     MessageBoxEx.Show(Current_Pipeline.ErrorMessage, "Error saving pipeline...", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Exit Sub
                 End If
             End If
         End If
