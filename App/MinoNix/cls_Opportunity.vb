@@ -1578,7 +1578,7 @@ Public Class cls_Opportunity
         Dim myPhoneString As String
         For Each tLink In Links
             myPhoneString = tLink.Export2String
-            Replace(myPhoneString, Delimiter, "")
+            myPhoneString = Replace(myPhoneString, Delimiter, "")
             If myPhoneString.Length > 0 Then myString &= myPhoneString & Delimiter
         Next
         ' This drops the trailing delimiter left by the loop.
@@ -1620,7 +1620,7 @@ Public Class cls_Opportunity
         If InStr(URL.ToLower, "http:") > 0 Then newLink.Is_URL = True
         If InStr(URL.ToLower, "www.") > 0 Then newLink.Is_URL = True
         If InStr(URL.ToLower, "ftp.") > 0 Then newLink.Is_URL = True
-        If InStr(URL.ToLower, "https.") > 0 Then newLink.Is_URL = True
+        If InStr(URL.ToLower, "https:") > 0 Then newLink.Is_URL = True
         newLink.Location = ""
         If URL.Length > 0 Then newLink.Location = URL
 
