@@ -1,14 +1,13 @@
 Namespace MinoNix
 Public Class clsFY_Year
-    Private myFYStartOfYear As Date = Today
+    Private myFYStartOfYear As Date = New Date(Today.Year, 1, 1)
 
     Public Sub New()
 
     End Sub
 
     ''' <summary>
-    ''' Clamped to 1–28 so that this day exists in every month, even while the start is still the
-    ''' default of today.
+    ''' Clamped to 1–28 so that this day exists in every month.
     ''' </summary>
     Public ReadOnly Property Start_Day_Of_The_Month As Integer
         Get
