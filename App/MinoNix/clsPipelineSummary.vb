@@ -19,7 +19,7 @@ Public Class clsPipelineSummary
             'This gets stored in the Extended Properties of the card it is listed against.
 
             Dim s As String = ""
-            ' Field order here must match FromString, and no field may contain "^".
+            ' Field order here must match FromString, and no field but Comment may contain "^".
             s = Me.Name & delim
             s &= Me.PostOfficeGUID & delim
             s &= Me.MailboxGUID & delim
@@ -42,6 +42,16 @@ Public Class clsPipelineSummary
             ' Fewer than eleven fields returns False, but fields before the failing one have
             ' already been overwritten.
             Dim F() As String = Split(TheProfileString, delim)
+            If UBound(F) > 10 Then
+                ' Comment may itself contain the delimiter; rejoin its pieces
+                Dim Extra As Integer = UBound(F) - 10
+                For i As Integer = 4 To 3 + Extra
+                    F(3) &= delim & F(i)
+                Next
+                For i As Integer = 4 To 10
+                    F(i) = F(i + Extra)
+                Next
+            End If
             Name = F(0)
             PostOfficeGUID = F(1)
             MailboxGUID = F(2)
