@@ -219,14 +219,14 @@ Partial Public Class control_Calling
         ' If either name is missing the LinkedIn home page is opened instead of a directory
         ' search.
         If IsNothing(FirstName) Or IsNothing(LastName) Then
-            WebBrowser_Search.Navigate(URL)
+            TheWebBrowser.Navigate(URL)
             Exit Sub
         End If
 
         ' Or evaluates both sides. That is fine here only because both names were already checked
         ' for Nothing.
         If FirstName.Length = 0 Or LastName.Length = 0 Then
-            WebBrowser_Search.Navigate(URL)
+            TheWebBrowser.Navigate(URL)
             Exit Sub
         End If
 
@@ -238,7 +238,7 @@ Partial Public Class control_Calling
         URL = URL & strFirstName & "/" & strLastName
 
 
-        Me.WebBrowser_Search.Navigate(URL)
+        TheWebBrowser.Navigate(URL)
 
     End Sub
 #End Region
