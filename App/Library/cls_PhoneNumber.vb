@@ -82,10 +82,10 @@ Public Class cls_PhoneNumber
             ' Only a match starting in the first three positions counts as an area code. A later
             ' match leaves the cleaned number unchanged.
             If intStartPos < 4 Then
-                ' This keeps the last (Len - pos - 2) characters of the raw input, not the cleaned
-                ' one, so formatting after the area code survives. Example: "(02) 9451 4542" with
-                ' area code "2" gives 14 - 3 - 2 = 9 characters, "9451 4542".
-                strPhoneNumber = Right(ThePhoneNumber, CInt(ThePhoneNumber.Length) - CInt(InStr(ThePhoneNumber, strTrimmedAreaCode)) - 2)
+                ' This keeps what follows the area code in the cleaned number. Example: "(02) 9451
+                ' 4542" with area code "2" cleans to "294514542" and gives 9 - 1 - 1 + 1 = 8
+                ' characters, "94514542".
+                strPhoneNumber = Right(strPhoneNumber, strPhoneNumber.Length - intStartPos - strTrimmedAreaCode.Length + 1)
             End If
         Else
             ' When the area code is not found, the raw input is returned, not the cleaned number.
@@ -117,15 +117,15 @@ Public Class cls_PhoneNumber
                 strExactNumber = ThePhoneNumber
                 Dim intPos As Integer = 0
 
-                ' Markers are tried in this fixed order and matched case sensitively. The first
-                ' marker found wins, and everything from its first occurrence onward is dropped.
+                ' Markers are tried in this fixed order, "ext" in any case. The first marker found
+                ' wins, and everything from its first occurrence onward is dropped.
                 If InStr(ThePhoneNumber, "Ext") > 0 Then
                     ' InStr is 1-based, so subtracting 1 keeps only the text before the marker. A
                     ' marker at position 1 gives "".
                     strExactNumber = Microsoft.VisualBasic.Left$(ThePhoneNumber, InStr(ThePhoneNumber, "Ext") - 1).Trim
 
-                ElseIf InStr(ThePhoneNumber, "ext") > 0 Then
-                    strExactNumber = Microsoft.VisualBasic.Left$(ThePhoneNumber, InStr(ThePhoneNumber, "ext") - 1).Trim
+                ElseIf InStr(1, ThePhoneNumber, "ext", CompareMethod.Text) > 0 Then
+                    strExactNumber = Microsoft.VisualBasic.Left$(ThePhoneNumber, InStr(1, ThePhoneNumber, "ext", CompareMethod.Text) - 1).Trim
 
                 ElseIf InStr(ThePhoneNumber, "X") > 0 Then
                     strExactNumber = Microsoft.VisualBasic.Left$(ThePhoneNumber, InStr(ThePhoneNumber, "X") - 1).Trim
