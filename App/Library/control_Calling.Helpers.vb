@@ -194,7 +194,7 @@ Partial Public Class control_Calling
                         'even if we find one of these, 
                         'still need to remove everything before it
                         If TheEndingsIWant(i) = ".co." Then
-                            Domain = Strings.Left(TheURL, startdex + TheEndingsIWant(i).Length + 2)
+                            Domain = Strings.Left(TheURL, startdex + TheEndingsIWant(i).Length + 1)
                         Else
                             Domain = Strings.Left(TheURL, startdex - 1 + TheEndingsIWant(i).Length)
                         End If
