@@ -413,7 +413,7 @@ Partial Public Class control_Calling
         End If
         Try
             ThePhrase = ThePhrase & ThePhrase2
-            WebBrowser_Search.Navigate(ThePhrase)
+            TheWebBrowser.Navigate(ThePhrase)
         Catch
             TheWebBrowser.DocumentText = ""
         End Try
@@ -430,12 +430,12 @@ Partial Public Class control_Calling
         ' Both the first and last name are needed for the directory path; otherwise the LinkedIn
         ' home page is opened.
         If IsNothing(FirstName) Or IsNothing(LastName) Then
-            WebBrowser_Search.Navigate(ThePhrase)
+            TheWebBrowser.Navigate(ThePhrase)
             Exit Sub
         End If
 
         If FirstName.Length = 0 Or LastName.Length = 0 Then
-            WebBrowser_Search.Navigate(ThePhrase)
+            TheWebBrowser.Navigate(ThePhrase)
             Exit Sub
         End If
         ThePhrase = "http://www.linkedin.com/pub/dir/"
@@ -443,7 +443,7 @@ Partial Public Class control_Calling
         Dim TrimmedLast As String = Trim(LastName)
 
         ThePhrase = ThePhrase & TrimmedFirst & "/" & TrimmedLast
-        WebBrowser_Search.Navigate(ThePhrase)
+        TheWebBrowser.Navigate(ThePhrase)
     End Sub
     Sub StopTime()
         Call_Timer.Enabled = False
