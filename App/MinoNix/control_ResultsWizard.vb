@@ -362,7 +362,7 @@ Partial Public Class control_ResultsWizard
 
         If PathName.Length = 0 Then
             Dim SFD As New SaveFileDialog
-            SFD.Title = "Open Campaign..."
+            SFD.Title = "S a v e  C a m p a i g n..."
             SFD.Filter = "Campaign files (*.campaign)|*.campaign|All files (*.*)|*.*"
             SFD.ValidateNames = True
             SFD.AddExtension = True
