@@ -170,9 +170,7 @@ Public Class cls_Journalizer
                 End If
             End If
             If JournalTracker Then
-                ' Lines are put in front of the segment, so each segment holds its lines in
-                ' reverse order.
-                MessageSegment = JournalLine & MessageSegment
+                MessageSegment = MessageSegment & JournalLine
             End If
             LineEnd = InStr(RestOfJournal, vbNewLine)
         Loop
