@@ -89,10 +89,10 @@ Public Class clsJournalizer
 		TempMessage = ""
 		
 		pos = InStr(JournalData, Crb)
-		Do Until pos = 0
-			
+		Do Until JournalData.Length = 0
+			If pos = 0 Then pos = JournalData.Length
 			aLine = Left(JournalData, pos)
-			JournalData = Right(JournalData, JournalData.Length - (pos + 1))
+			JournalData = Mid(JournalData, pos + 2)
 			
 			Dim ColonPos As Integer
 			ColonPos = InStr(aLine, ":")
@@ -110,7 +110,7 @@ Public Class clsJournalizer
 					
 					If Left(LeftPart, 1) = "2" Then '                          If this is a 2008 style date stamp
 						ColonPos = InStr(LeftPart, Chr(32)) '          then get the first space not the colon
-						LeftPart = Left(LeftPart, ColonPos).Trim
+						If ColonPos > 0 Then LeftPart = Left(LeftPart, ColonPos).Trim
 					Else
 						If LastYearPos > 0 Then ColonPos = LastYearPos
 						If ThisYearPos > 0 Then ColonPos = ThisYearPos
