@@ -572,7 +572,6 @@ Public Class control_Field
         ' Dropped text replaces the current selection, or goes in at the caret. It is not placed
         ' where the mouse was released.
         cont.SelectedText = e.Data.GetData(DataFormats.Text)
-        RaiseEvent TextChanged(Me, e)
     End Sub
     Private Sub _event_TextDragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
         ' Only Copy is offered as the drop effect, so a drag into this box never removes text from
