@@ -410,11 +410,12 @@ Public Class cls_ItemList
         Return True
     End Function
     ''' <summary>
-    ''' Errors are swallowed, so the caller cannot tell a failed parse from an empty string. With
-    ''' Clear False, items already present win over incoming rows that have the same IID.
+    ''' A failed parse is reported in ErrorMessage. With Clear False, items already present win
+    ''' over incoming rows that have the same IID.
     ''' </summary>
     Public Sub FromString(ByVal XMLString As String, ByVal Clear As Boolean)
         Try
+            ErrorMessage = ""
             If Clear Then
                 Items = New Collection
                 Fields = New Collection
@@ -444,7 +445,7 @@ Public Class cls_ItemList
                 Fields.Add(NewField)
             Next
         Catch ex As Exception
-
+            ErrorMessage = ex.Message
         End Try
     End Sub
     ''' <summary>
