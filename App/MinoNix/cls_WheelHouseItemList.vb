@@ -144,6 +144,14 @@ Public Class cls_WheelhouseItemList
                 Me.ErrorMessage = ex.Message
                 Return False
             End Try
+        Else
+            Try
+                Dim oEmptyDataset As New dataset_ItemList
+                oEmptyDataset.WriteXml(Filename)
+            Catch ex As Exception
+                Me.ErrorMessage = ex.Message
+                Return False
+            End Try
         End If
 
         Return True
