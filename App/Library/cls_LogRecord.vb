@@ -65,9 +65,9 @@ Public Class cls_LogRecord
   Public Function ToCSV() As String
 
     Dim theCSV As String
-    ' Type starts the line as it is, with no leading delimiter. Every later field is prefixed with
-    ' "," and must follow the order of ToCSV_Header.
-    theCSV = Type
+    ' Type is quoted like the later fields, then its leading delimiter is dropped. Every later
+    ' field is prefixed with "," and must follow the order of ToCSV_Header.
+    theCSV = BuildDelimitedString("", ",", Type).Substring(1)
     theCSV = BuildDelimitedString(theCSV, ",", Author)
     ' DateCreated.ToString uses the current culture's date format, so the text can differ between
     ' machines.
