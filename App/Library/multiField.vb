@@ -156,9 +156,8 @@ Public Class multiField
         End Get
         Set(ByVal Value As ValidationType)
             myValidation = Value
-            ' Only FormulaType changes the text box. Choosing another type afterwards leaves it
-            ' disabled and tinted.
-            If myValidation = ValidationType.FormulaType Then Me.myTextbox.Enabled = False : Me.myTextbox.BackColor = Color.LightSteelBlue
+            ' FormulaType disables and tints the text box; any other type undoes that.
+            If myValidation = ValidationType.FormulaType Then Me.myTextbox.Enabled = False : Me.myTextbox.BackColor = Color.LightSteelBlue Else Me.myTextbox.Enabled = (Me.myStyle = ControlStyle.TextControl) : Me.myTextbox.BackColor = SystemColors.Window
         End Set
     End Property
 
