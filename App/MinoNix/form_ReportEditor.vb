@@ -66,7 +66,7 @@ Public Class form_ReportEditor
         Next
     End Sub
     Public Sub SubTotalsClear()
-        For i As Integer = 0 To 299
+        For i As Integer = 0 To 300
             m_subtotals(i) = 0
         Next
     End Sub
