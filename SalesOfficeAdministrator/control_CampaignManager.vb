@@ -803,7 +803,10 @@ Public Class control_CampaignManager
     End If
     Dim FrmDescription As New form_SaveDefinition()
     Dim Results As String = ""
-    If FrmDescription.ShowDialog = Windows.Forms.DialogResult.Cancel Then Exit Sub
+    If FrmDescription.ShowDialog = Windows.Forms.DialogResult.Cancel Then
+      FrmDescription.Dispose()
+      Exit Sub
+    End If
     '
     ' update the scripts
     '
