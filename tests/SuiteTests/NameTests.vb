@@ -10,4 +10,11 @@ Public Class NameTests
         Assert.Equal("Smith", n.LastName("Dr. John Smith"))
         Assert.Equal("Tom", n.FirstName("HANKS, Tom", True))
     End Sub
+
+    <Fact>
+    Public Sub SurnameThatStartsWithTheFirstNameIsKeptWhole()
+        Dim c As New cls_Contact
+        c.SetNameFromFirstLast("John Johnson")
+        Assert.Equal("Johnson", c.Name_Surname)
+    End Sub
 End Class
