@@ -245,6 +245,15 @@ Public Class ContactsTests
     End Sub
 
     <Fact>
+    Public Sub CsvImportKeepsLettersOutsideTheCodePage()
+        Dim csv = Path.Combine(Folder, "letters.csv")
+        File.WriteAllText(csv, "First,Last" & vbCrLf & "Łukasz,Wójcik" & vbCrLf)
+        Dim reader As New control_Import2text
+        reader.LoadFile(csv)
+        Assert.Equal({"Łukasz", "Wójcik"}, reader.Data.Tables(0).Rows(1).ItemArray)
+    End Sub
+
+    <Fact>
     Public Sub ContactsExportToCsvAndVCard()
         Dim p As New cls_Pipeline
         Dim a = NewContact("Ann", "Lee", "ann@example.com"), b = NewContact("Bob", "Ray", "bob@example.com")
