@@ -254,6 +254,21 @@ Public Class ContactsTests
     End Sub
 
     <Fact>
+    Public Sub AnImportTemplateLoadedOverItsFileKeepsTheColumns()
+        Dim csv = Path.Combine(Folder, "people.csv")
+        File.WriteAllText(csv, "First,Last,Email" & vbCrLf & "Ann,Lee,ann@example.com" & vbCrLf)
+        Dim reader As New control_Import2text
+        reader.LoadFile(csv)
+        reader.Columns(2).Tag = cls_Contact.ContactField.Email1
+        Dim template = Path.Combine(Folder, "people.importtemplate")
+        reader.SaveImportTemplate(template)
+        reader.LoadFile(csv)
+        reader.LoadImportTemplate(template)
+        Assert.Equal(3, reader.Columns.Count)
+        Assert.Equal(CInt(cls_Contact.ContactField.Email1), CInt(reader.ColumnTag(2)))
+    End Sub
+
+    <Fact>
     Public Sub ContactsExportToCsvAndVCard()
         Dim p As New cls_Pipeline
         Dim a = NewContact("Ann", "Lee", "ann@example.com"), b = NewContact("Bob", "Ray", "bob@example.com")
