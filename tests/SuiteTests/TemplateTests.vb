@@ -169,6 +169,27 @@ Public Class TemplateTests
         Assert.Equal(g.Contact_Template.Label(First.Index), First.Label)
     End Sub
 
+    ''' <summary>A file that cannot be written is reported, not exported.</summary>
+    <Fact>
+    Public Sub ContactTemplateExportToAMissingFolderFails()
+        Assert.False(g.Contact_Template.ExportToCSVFile(Path.Combine(Folder, "missing", "contact.csv")))
+    End Sub
+
+    ''' <summary>The built-in templates: the summary names the template and its version, the deal Source offers its sources, and an appointment ends on a date.</summary>
+    <Fact>
+    Public Sub BuiltInTemplatesSummaryAndFields()
+        Dim Contact As New cls_Template
+        Contact.SetContactFieldProperties()
+        Assert.Contains("Template: <b>Business2Business</b>", CStr(Contact.Summary_html()))
+        Assert.Contains("Version: <b>12</b>", CStr(Contact.Summary_html()))
+        Dim Deal As New cls_Template
+        Deal.SetDealFieldProperties()
+        Assert.Equal("Advertisement^Internet^Campaign^Trade Show^Call In^Prospecting^Cold Call^Reference", Deal.DelimitedList(213))
+        Dim Appointment As New cls_Template
+        Appointment.SetAppointTasklFieldProperties()
+        Assert.Equal(cls_FieldProperty.TypeOfField.DateField, Appointment.Type(102))
+    End Sub
+
     ''' <summary>The desktop program's options install a template file, and reset the template to the built-in one.</summary>
     <Fact>
     Public Sub DesktopOptionsInstallATemplateFileAndReset()
