@@ -260,6 +260,11 @@ Public Class PrefsTests
     End Sub
 
     <Fact>
+    Public Sub Url_WithoutScheme_GetsHttp()
+        Assert.Equal("http://www.httpbin.example/", cls_URL.WellFormedURL("www.httpbin.example"))
+    End Sub
+
+    <Fact>
     Public Sub Website_ThatCannotBeOpenedIsReported_AndAlertsShow()
         ' The URL dialog offers the contact's web links only, and a chosen link fills the address.
         Dim Links As New Collection
