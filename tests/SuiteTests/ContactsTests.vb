@@ -402,6 +402,18 @@ Public Class ContactsTests
         Click(FriendMember(Of Object)(screen, "rbtn_Shortcut_Reset"))
         Assert.Equal(2, screen.ListView_Items.Items.Count)
     End Sub
+
+    <Fact>
+    Public Sub TheThisWeekShortcutEndsOnSaturday()
+        Dim saturday = NewContact("Sat", "One", ""), sunday = NewContact("Sun", "One", "")
+        saturday.NextDate = Today.AddDays(6 - Today.DayOfWeek)
+        sunday.NextDate = Today.AddDays(7 - Today.DayOfWeek)
+        Dim screen = HostedContactDisplay()
+        Current_Pipeline = New cls_Pipeline
+        Current_Pipeline.ContactAdd(saturday) : Current_Pipeline.ContactAdd(sunday)
+        Click(FriendMember(Of Object)(screen, "rbtn_Shortcut_Next_ThisWeek"))
+        Assert.Equal({saturday.ID}, screen.ListView_Items.Items.Cast(Of ListViewItem).Select(Function(i) CStr(i.Tag)))
+    End Sub
     ''' <summary>Starts the cloud stand-in on a free loopback port with its data in the test folder and points the settings at it.</summary>
     Private Function StartCloud() As Process
         Dim root = AppDomain.CurrentDomain.BaseDirectory
