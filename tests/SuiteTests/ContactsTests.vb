@@ -414,6 +414,20 @@ Public Class ContactsTests
         Click(FriendMember(Of Object)(screen, "rbtn_Shortcut_Next_ThisWeek"))
         Assert.Equal({saturday.ID}, screen.ListView_Items.Items.Cast(Of ListViewItem).Select(Function(i) CStr(i.Tag)))
     End Sub
+
+    <Fact>
+    Public Sub TheListOpensWhenTheTemplateShowsNoColumn()
+        Dim screen = HostedContactDisplay()
+        Current_Pipeline = New cls_Pipeline
+        Dim Shown = g.Contact_Template.SortedColumns.Cast(Of cls_FieldProperty).Where(Function(f) f.VisibleAsColumn).ToList
+        Shown.ForEach(Sub(f) f.VisibleAsColumn = False)
+        Try
+            screen.Display_Items(True)
+            Assert.Equal(0, screen.ListView_Items.Columns.Count)
+        Finally
+            Shown.ForEach(Sub(f) f.VisibleAsColumn = True)
+        End Try
+    End Sub
     ''' <summary>Starts the cloud stand-in on a free loopback port with its data in the test folder and points the settings at it.</summary>
     Private Function StartCloud() As Process
         Dim root = AppDomain.CurrentDomain.BaseDirectory
