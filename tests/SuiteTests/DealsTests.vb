@@ -198,6 +198,18 @@ Public Class DealsTests
     End Sub
 
     <Fact>
+    Public Sub ChangesWhoseSaveFails_StayOpenAtCloseAndAtNew()
+        Dim s = Screen(NewDeal("A", Today))
+        Current_Pipeline.Dirty = True
+        Dim Changed = Current_Pipeline
+        ' Yes to saving; the pipeline has no file, so the save fails (Close) or its Save As is cancelled (New).
+        WithDialogs(Sub() s.PipelineClose(), Function(f) DialogResult.Yes)
+        Assert.Same(Changed, Current_Pipeline)
+        WithDialogs(Sub() s.Pipeline_New(), Function(f) If(f.Text.StartsWith("N e w"), DialogResult.Yes, DialogResult.Cancel))
+        Assert.Same(Changed, Current_Pipeline)
+    End Sub
+
+    <Fact>
     Public Sub MergeDeals_AddsTheDealsOfEachFile()
         Dim One = SavedPipeline("one.pipeline", NewDeal("A", Today))
         Dim Two = SavedPipeline("two.pipeline", NewDeal("B", Today))
