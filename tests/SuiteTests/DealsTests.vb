@@ -219,6 +219,18 @@ Public Class DealsTests
     End Sub
 
     <Fact>
+    Public Sub MergeOfANewerCopy_IsListedAndLeftToSave()
+        Dim d = NewDeal("Old name", Today)
+        Dim s = Screen(d)
+        Dim Newer = NewDeal("New name", Today)
+        Newer.ID = d.ID
+        Newer.LastModified = Now.AddDays(1)
+        s.Pipeline_Merge(New String() {SavedPipeline("newer.pipeline", Newer)})
+        Assert.True(Current_Pipeline.Dirty)
+        Assert.Contains(s.ListViewEx1.Items(0).SubItems.Cast(Of ListViewItem.ListViewSubItem), Function(i) i.Text = "New name")
+    End Sub
+
+    <Fact>
     Public Sub ExportDeals_WritesAHeaderAndOneLineADeal()
         Dim s = Screen(NewDeal("A", Today), NewDeal("B", Today))
         Dim FileName = Path.Combine(Folder, "deals.csv")
