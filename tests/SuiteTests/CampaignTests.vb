@@ -405,6 +405,13 @@ Public Class CampaignTests
         Assert.Equal("@acme.com", CallPrivateFunction(Screen, "_GoogleEmailAddressSearchString", "", "", "www.acme.com"))
     End Sub
 
+    ' A site on a country's .co. domain keeps its country code in the e-mail search.
+    <Fact>
+    Public Sub EmailSearchKeepsTheCountryCodeOfACoDomain()
+        Dim Screen As New control_Calling
+        Assert.Equal("ann+baker+@acme.co.uk", CallPrivateFunction(Screen, "_GoogleEmailAddressSearchString", "Ann", "Baker", "http://www.acme.co.uk/contact"))
+    End Sub
+
     ' A task and an appointment from the calling screen are linked to the contact.
     <Fact>
     Public Sub TaskAndAppointmentFromTheCallingScreenOpenWithTheContact()
