@@ -478,6 +478,17 @@ Public Class CampaignTests
         Assert.True(Field(Of DevComponents.DotNetBar.Controls.CircularProgress)(Screen, "CircularProgress1").IsRunning)
     End Sub
 
+    ' Text typed into the research browser that is not an address becomes a Google search,
+    ' its ampersand encoded so that the whole text is searched.
+    <Fact>
+    Public Sub TextEnteredInTheBrowserIsSearchedWhole()
+        Dim Screen As control_Calling = Hosted(New control_Calling)
+        Dim Url As Control = Field(Of Control)(Screen, "txt_URL")
+        Url.Text = "Baker & Sons"
+        CallPrivate(Screen, "txt_URL_KeyUp", Url, New KeyEventArgs(Keys.Enter))
+        Assert.Equal("http://www.google.com/search?q=baker+%26+sons", Url.Text)
+    End Sub
+
     ' The Calling tab's Records buttons step through the contacts, and the counter shows
     ' the position over the count.
     <Fact>
