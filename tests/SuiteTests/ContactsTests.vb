@@ -627,6 +627,16 @@ Public Class ContactsTests
         Assert.Equal(0, list.Items.Count)
     End Sub
     <Fact>
+    Public Sub LockManagerListsTheLocksOfAPipelineNamedNew()
+        Dim a = NewContact("Ann", "Lee", "")
+        Current_Pipeline = New cls_Pipeline
+        Current_Pipeline.Load(SavedPipeline("NewLeads", a))
+        Assert.True(Current_Pipeline.Lock(a.ID), Current_Pipeline.ErrorMessage)
+        Dim manager As New form_LockManager
+        manager.Show()
+        Assert.Equal(1, FriendMember(Of ListView)(manager, "ListViewEx1").Items.Count)
+    End Sub
+    <Fact>
     Public Sub LinksOfAContactAreKeptInThePipelineFile()
         Dim a = NewContact("Ann", "Lee", "")
         a.Link_Add("Home | page", "http://www.example.com/ann")
