@@ -39,6 +39,19 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub LogEntryWithQuotesIsReadBackFromTheLogFile()
+        Dim LogFile As String = Path.Combine(TempFolder(), "Activity.csv")
+        Dim Log As New control_Log
+        Assert.True(Log.Open(LogFile))
+        Log.Add(New cls_LogRecord("Edit Contact", "C1", "Contact", "Lee, Ann", Now, "", """Urgent"" call back"), True)
+        Dim Reopened As New control_Log
+        Assert.True(Reopened.Open(LogFile))
+        Dim List As ListView = Find(Of ListView)(Reopened, "ListViewEx1")
+        Assert.Equal(1, List.Items.Count)
+        Assert.Equal("""Urgent"" call back", List.Items(0).SubItems(7).Text)
+    End Sub
+
+    <Fact>
     Public Sub LogRegroupsOnEachColumnClickAndLaysOutAfterwards()
         ' As the program does (My.Application); Mono's ListView lays out groups only with visual styles.
         Application.EnableVisualStyles()
