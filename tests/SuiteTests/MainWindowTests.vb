@@ -78,6 +78,19 @@ Public Class MainWindowTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub LogGroupsAColumnOfNumbersAndText()
+        Application.EnableVisualStyles()
+        Dim Log As New control_Log
+        For Each Duration As String In {"5", "n/a", "10"}
+            Log.Add(New cls_LogRecord("Call", "ID", "Contact", "Ann", Now, Duration, ""), False)
+        Next
+        Dim List As ListView = Find(Of ListView)(Log, "ListViewEx1")
+        ' Duration
+        GetType(ListView).GetMethod("OnColumnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(List, {New ColumnClickEventArgs(3)})
+        Assert.Equal(3, List.Groups.Count)
+    End Sub
+
     Private Shared Function Find(Of T As Class)(ByVal Main As Control, ByVal Name As String) As T
         Return TryCast(Main.Controls.Find(Name, True)(0), T)
     End Function
