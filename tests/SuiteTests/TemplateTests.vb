@@ -157,6 +157,17 @@ Public Class TemplateTests
         Field.Dispose()
     End Sub
 
+    ''' <summary>A decimal field once shown as a percentage takes an ordinary amount again as currency.</summary>
+    <Fact>
+    Public Sub DecimalFieldTakesAnAmountAfterPercentage()
+        Dim Field As New multiField
+        Field.FieldProperties = New cls_FieldProperty(302, False, False, 1, "Rate", cls_FieldProperty.TypeOfField._Decimal, cls_FieldProperty.ValidationMethod.PercentageType, "", "")
+        Field.FieldProperties = New cls_FieldProperty(302, False, False, 1, "Amount", cls_FieldProperty.TypeOfField._Decimal, cls_FieldProperty.ValidationMethod.CurrencyType, "", "")
+        Field.Text = "250"
+        Assert.Equal(250.0, Part(Of DevComponents.Editors.DoubleInput)(Field, "myNumericDouble").Value)
+        Field.Dispose()
+    End Sub
+
     ''' <summary>The contact template exported to CSV: one quoted field definition a line.</summary>
     <Fact>
     Public Sub ContactTemplateExportsToCsv()
