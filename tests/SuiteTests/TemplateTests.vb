@@ -104,6 +104,24 @@ Public Class TemplateTests
         Assert.True(Desktop.F.Rows.Count > 0)
     End Sub
 
+    ''' <summary>New after a file was open: Save asks for a file and leaves the open one as it was; a save that fails leaves the template changed.</summary>
+    <Fact>
+    Public Sub NewTemplateSavesToANewFileAndAFailedSaveStaysChanged()
+        Dim File1 As String = Path.Combine(Folder, "opened.template")
+        File.WriteAllText(File1, "kept")
+        SetPart(Tm, "m_CurrentTemplatePath", File1)
+        Tm.IsDirty = False
+        WithDialogs(Sub() Click(Tm, "rbtn_File_New_Click"), Function(f) DialogResult.OK)
+        Dim Seen = WithDialogs(Sub() Click(Tm, "rbtn_File_Save_Click"), Function(f) If(f.Text = "Save As", DialogResult.Cancel, DialogResult.OK))
+        Assert.Contains(Seen, Function(f) f.Text = "Save As")
+        Assert.Equal("kept", File.ReadAllText(File1))
+
+        SetPart(Tm, "m_CurrentTemplatePath", Folder)
+        EditField(202, "Region", "Text", Nothing)
+        WithDialogs(Sub() Click(Tm, "rbtn_File_Save_Click"), Function(f) DialogResult.OK)
+        Assert.True(Tm.IsDirty)
+    End Sub
+
     ''' <summary>The main window's ribbon at that window's size, with the template bars joined as Load joins them: the drop-down button of a collapsed bar.</summary>
     Private Function CollapsedBar(ByVal Main As form_SalesOfficeAdministrator, ByVal Bar As String) As ToolStripDropDownItem
         Dim Ribbon = Part(Of DevComponents.DotNetBar.RibbonControl)(Main, "RibbonControl1")
