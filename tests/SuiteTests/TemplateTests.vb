@@ -122,6 +122,19 @@ Public Class TemplateTests
         Assert.True(Tm.IsDirty)
     End Sub
 
+    ''' <summary>Reset of a field that the built-in template lacks (deal field 215) says so and changes nothing.</summary>
+    <Fact>
+    Public Sub ResetOfAFieldTheDefaultsLackSaysSo()
+        Dim Editor As New control_TemplateFieldEditor
+        Dim Changed As cls_FieldProperty = Nothing
+        AddHandler Editor.Changed, Sub(p) Changed = p
+        Editor.Edit(New cls_FieldProperty(215, True, False, 0, "Extra", cls_FieldProperty.TypeOfField.Text, cls_FieldProperty.ValidationMethod.None, "", ""))
+        Dim Seen = WithDialogs(Sub() Click(Editor, "rbtn_Reset_Click"), Function(f) DialogResult.OK)
+        Assert.Single(Seen)
+        Assert.Null(Changed)
+        Editor.Dispose()
+    End Sub
+
     ''' <summary>The main window's ribbon at that window's size, with the template bars joined as Load joins them: the drop-down button of a collapsed bar.</summary>
     Private Function CollapsedBar(ByVal Main As form_SalesOfficeAdministrator, ByVal Bar As String) As ToolStripDropDownItem
         Dim Ribbon = Part(Of DevComponents.DotNetBar.RibbonControl)(Main, "RibbonControl1")
