@@ -99,10 +99,14 @@ Partial Public Class control_ResultsWizard
 
     Public Sub Display_Call_Results(ByVal TheResult As cls_Call_Result)
         ' Clearing first means a result whose save action matches no radio button shows none
-        ' checked. Nothing leaves the editor blank.
+        ' checked. Nothing leaves the editor blank. Showing a result leaves the dirty flag as it was.
+        Dim WasDirty As Boolean = IsDirty
         Results_Clear()
 
-        If TheResult Is Nothing Then Exit Sub
+        If TheResult Is Nothing Then
+            IsDirty = WasDirty
+            Exit Sub
+        End If
 
         With TheResult
             TextBox_Name.Text = .NameOfResult
@@ -130,6 +134,7 @@ Partial Public Class control_ResultsWizard
             chk_Log_Activity.Checked = .CreateLogEntry
             chk_Advance.Checked = .AdvanceAfterCall
         End With
+        IsDirty = WasDirty
     End Sub
 
     Public Sub Get_Call_Results(ByRef m_result As cls_Call_Result)
