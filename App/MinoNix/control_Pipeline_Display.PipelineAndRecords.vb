@@ -173,7 +173,10 @@ Partial Public Class control_Pipeline_Display
 #Region "Pipelines..."
    Public Sub ImportNewPipeEvent(ByVal ThePipeline As cls_Pipeline)
       If Current_Pipeline.Dirty Then
-         If MessageBoxEx.Show("Save the changes to " & Current_Pipeline.WindowName, "Import new pipeline...", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then Current_Pipeline.Save("")
+         If MessageBoxEx.Show("Save the changes to " & Current_Pipeline.WindowName, "Import new pipeline...", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+            Pipeline_Save(Current_Pipeline, True)
+            If Current_Pipeline.Dirty Then Exit Sub
+         End If
       End If
       Current_Pipeline = ThePipeline
       ' The imported pipeline is marked unsaved. Answering No to the prompt above discards the old
