@@ -782,7 +782,7 @@ Public Class clsAddress
 
                 Case 3
 
-                    If Regex.IsMatch(mylines(3), "[0-9]") Then
+                    If HasNumbers(mylines(3)) Then
                         Address(0) = mylines(0)
                         Address(1) = mylines(1)
                         Address(2) = mylines(2)
@@ -801,7 +801,7 @@ Public Class clsAddress
 
                 Case 4
 
-                    If Regex.IsMatch(mylines(4), "[0-9]") Then ' the last line holds the postcode, so there is no country line
+                    If HasNumbers(mylines(4)) Then ' the last line holds the postcode, so there is no country line
                         Address(0) = mylines(0)
                         Address(1) = mylines(1)
                         Address(2) = mylines(2)
@@ -1097,10 +1097,9 @@ Public Class clsAddress
     End Function
     Private Function HasNumbers(TheString As String) As Boolean
 
-        ' This is True for any text that is not purely ASCII letters. A space, a digit,
-        ' punctuation or an empty string all count. "SW1A 1AA" and "New Zealand" give True, and
-        ' "England" gives False.
-        Return Not IsAlpha.IsMatch(TheString)
+        ' This is True for text that holds a digit. "SW1A 1AA" gives True, and "New Zealand" and
+        ' "England" give False.
+        Return Regex.IsMatch(TheString, "[0-9]")
 
 
     End Function

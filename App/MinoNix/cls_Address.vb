@@ -926,9 +926,9 @@ Public Class cls_Address
                     Address(AddressIndex.Country) = ""
 
                 Case 4
-                    ' When the last line contains a digit it is read as the postcode and
+                    ' When the last line counts under HasNumbers it is read as the postcode and
                     ' both street lines are kept. Otherwise the last line is the country.
-                    If System.Text.RegularExpressions.Regex.IsMatch(mylines(3), "[0-9]") Then
+                    If HasNumbers(mylines(3)) Then
                         Address(AddressIndex.Address1) = mylines(0)
                         Address(AddressIndex.Address2) = mylines(1)
                         Address(AddressIndex.City) = mylines(2)
@@ -945,7 +945,7 @@ Public Class cls_Address
                     End If
 
                 Case 5
-                    If System.Text.RegularExpressions.Regex.IsMatch(mylines(4), "[0-9]") Then
+                    If HasNumbers(mylines(4)) Then
                         Address(AddressIndex.Address1) = mylines(0)
                         Address(AddressIndex.Address2) = mylines(1)
                         Address(AddressIndex.City) = mylines(2)
@@ -1207,11 +1207,10 @@ Public Class cls_Address
     End Function
 
     ''' <summary>
-    ''' True for any text that is not one unbroken run of ASCII letters, so spaces, punctuation and
-    ''' an empty string also count.
+    ''' True for text that holds a digit, so "SW1A 1AA" counts and "New Zealand" does not.
     ''' </summary>
     Private Function HasNumbers(ByVal TheString As String) As Boolean
-        Return Not Me.IsAlpha.IsMatch(TheString)
+        Return System.Text.RegularExpressions.Regex.IsMatch(TheString, "[0-9]")
     End Function
 
     ''' <summary>
