@@ -1193,15 +1193,22 @@ Public Class cls_Contact
             Return Nothing
         End Try
     End Function
-    Public Sub Journal_Add_Entry(ByVal Message As String, ByVal Add_TimeStamp As Boolean, ByVal Entry_Time As Date)
-        'Description: Adds a timestamped journal entry to a contact.
+    Public Sub Journal_Add_Entry(ByVal Message As String, ByVal Add_TimeStamp As Boolean, ByVal Entry_Time As Date, Optional ByVal Journal_0_1_2 As Integer = 0)
+        'Description: Adds a timestamped journal entry to one of a contact's three journals (0, 1 or 2).
 
         'You can add a message with or without timestamp by setting Add_Timestamp As True or False
         Dim timestamp As String = ""
         If Add_TimeStamp Then timestamp = myJournalizer.DateTimeStamp(g.Settings.Journal_DateTimeStampName, g.Settings.Journal_DateStampFormat, g.Settings.Journal_TimeStampFormat, Entry_Time)
         ' New entries are put in front, so the journal reads newest first. Adding an entry counts
         ' as a modification.
-        Me.Journal = timestamp & " " & Message & vbCr & vbLf & Me.Journal
+        Select Case Journal_0_1_2
+            Case 0
+                Me.Journal = timestamp & " " & Message & vbCr & vbLf & Me.Journal
+            Case 1
+                Me.Journal1 = timestamp & " " & Message & vbCr & vbLf & Me.Journal1
+            Case 2
+                Me.Journal2 = timestamp & " " & Message & vbCr & vbLf & Me.Journal2
+        End Select
         LastModified = Now
     End Sub
     ''' <summary>

@@ -257,7 +257,7 @@ Partial Public Class control_Contact_Display
 
             ' Journal entries are added without a redraw, since the journal is not drawn from a
             ' column here.
-            m_Kontact.Journal_Add_Entry(NewEntry, True, Now)
+            m_Kontact.Journal_Add_Entry(NewEntry, True, Now, TheJournalIndex)
             m_Kontact.LastModified = Now
         Next
 
