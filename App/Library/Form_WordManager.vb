@@ -338,20 +338,25 @@ Partial Public Class form_WordManager
             Exit Sub
         End If
 
-        ' The old pipeline object is replaced before Load runs. After a failed load the form holds
-        ' the new object, not the previous pipeline.
-        Current_Pipeline = New cls_Pipeline
+        ' Unsaved changes are saved first, as at closing. If that save fails, or the chosen file
+        ' does not load, the previous pipeline stays open.
+        If Current_Pipeline.Dirty = True AndAlso Current_Pipeline.Save() = False Then
+            MessageBoxEx.Show(Current_Pipeline.ErrorMessage, Title, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+        Dim NewPipeline As New cls_Pipeline
         Try
-            If Current_Pipeline.Load(OD.FileName) = False Then
-                MessageBoxEx.Show(Current_Pipeline.ErrorMessage, Title, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            If NewPipeline.Load(OD.FileName) = False Then
+                MessageBoxEx.Show(NewPipeline.ErrorMessage, Title, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                Exit Sub
             End If
-            ' Runs even when Load returned False, and the path setting below is updated in that
-            ' case too.
+            Current_Pipeline = NewPipeline
             rbtn_Mailing_DataRecords_First_Click(sender, e)
             g.Settings.PipelinePath = Current_Pipeline.Location
         Catch ex As Exception
+            MessageBoxEx.Show(ex.Message, Title, MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
-        ' Runs after the Try block whether or not Load succeeded or threw.
+        ' Runs after the Try block, also when showing the first record threw.
         Call Pipeline_Setup(Current_Pipeline)
 
     End Sub
