@@ -182,6 +182,7 @@ Partial Public Class form_WordManager
         editor.CurrMemo.RTFDataAdd("Labels", "Labels")
         ' Maximum equals the record count here because Value is raised once per record.
         ProgressBarItem1.Maximum = pipeline_All.ListViewEx1.Items.Count
+        ProgressBarItem1.Value = 0
         For i = 0 To pipeline_All.ListViewEx1.Items.Count - 1
             Dim tempkey As String = CStr(pipeline_All.ListViewEx1.Items(i).Tag)
             m_Current_Opp = Current_Pipeline.Opportunities(tempkey)
