@@ -194,7 +194,7 @@ Public Class RegistrySettings
         Registry.SaveSetting("User", "Telephone", UserInfo.Telephone)
         ' Settings for the SMTP server
         Registry.SaveSetting("User", "Logon", UserInfo.SMTP_Server_AccountName)
-        Registry.SaveSetting("User", "Password", UserInfo.SMTP_Server_Password)
+        Registry.SaveSetting("User", "Password", ProtectPassword(UserInfo.SMTP_Server_Password))
         Registry.SaveSetting("User", "SMTPServer", UserInfo.SMTP_Mail_Server)
         Registry.SaveSetting("User", "SMTPAuthentication", UserInfo.SMTP_ServerRequiresAuthentication)
         Registry.SaveSetting("User", "SMTPSSLEncryption", UserInfo.SMTP_EncryptedSSL)
@@ -270,7 +270,7 @@ Public Class RegistrySettings
         Me.UserInfo(4) = Registry.GetSetting("User", "Email", myDefaultUSer.Email)
         Me.UserInfo(5) = Registry.GetSetting("User", "Telephone", myDefaultUSer.Telephone)
         Me.UserInfo.SMTP_Server_AccountName = Registry.GetSetting("User", "Logon", "")
-        Me.UserInfo.SMTP_Server_Password = Registry.GetSetting("User", "Password", "")
+        Me.UserInfo.SMTP_Server_Password = UnprotectPassword(Registry.GetSetting("User", "Password", ""))
         Me.UserInfo.SMTP_Mail_Server = Registry.GetSetting("User", "SMTPServer", "")
         ' The SMTP fallbacks here are literals. A missing key therefore gives True, False and 25,
         ' whatever defaults cls_SMTPClientSetting put into the User at construction.
@@ -390,6 +390,26 @@ Public Class RegistrySettings
         End Try
     End Function
 
+
+    '''<summary>
+    ''' The SMTP password is stored under the user's own data protection, as base64. An empty
+    ''' password stays empty.
+    '''</summary>
+    Private Shared Function ProtectPassword(ByVal Password As String) As String
+        If String.IsNullOrEmpty(Password) Then Return Password
+        Return Convert.ToBase64String(System.Security.Cryptography.ProtectedData.Protect(Encoding.UTF8.GetBytes(Password), Nothing, System.Security.Cryptography.DataProtectionScope.CurrentUser))
+    End Function
+    '''<summary>
+    ''' A stored value that does not unprotect (a password saved in clear by an older version) is
+    ''' used as it is.
+    '''</summary>
+    Private Shared Function UnprotectPassword(ByVal Stored As String) As String
+        Try
+            Return Encoding.UTF8.GetString(System.Security.Cryptography.ProtectedData.Unprotect(Convert.FromBase64String(Stored), Nothing, System.Security.Cryptography.DataProtectionScope.CurrentUser))
+        Catch ex As Exception
+            Return Stored
+        End Try
+    End Function
 
     ''' <summary>
     ''' Every instance loads the settings file as it is built, so constructing one always reads from

@@ -238,6 +238,17 @@ Public Class PrefsTests
     End Sub
 
     <Fact>
+    Public Sub Settings_SmtpPassword_IsNotSavedInClear_AndReadsBack()
+        g.Settings.UserInfo.SMTP_Server_Password = "secret-Pa55"
+        g.Settings.SaveSettings()
+        Assert.DoesNotContain("secret-Pa55", File.ReadAllText(SettingsFile))
+        Assert.Equal("secret-Pa55", New RegistrySettings().UserInfo.SMTP_Server_Password)
+        ' A password an older version saved in clear still reads as it was.
+        File.WriteAllText(SettingsFile, "<dataSetRegistry xmlns=""http://tempuri.org/dataSetRegistry.xsd""><Settings><Key>User^Password</Key><Value>abcd</Value></Settings></dataSetRegistry>")
+        Assert.Equal("abcd", New RegistrySettings().UserInfo.SMTP_Server_Password)
+    End Sub
+
+    <Fact>
     Public Sub Settings_MalformedFile_GivesTheDefaults()
         Directory.CreateDirectory(Path.GetDirectoryName(SettingsFile))
         File.WriteAllText(SettingsFile, "<dataSetRegistry><Settings><Key>User^UserName")
