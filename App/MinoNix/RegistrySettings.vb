@@ -214,7 +214,7 @@ Public Class RegistrySettings
 
         ' Wheelhouse
         Registry.SaveSetting("Wheelhouse", "Name", WheelhouseName)
-        Registry.SaveSetting("Wheelhouse", "Password", WheelhousePassword)
+        Registry.SaveSetting("Wheelhouse", "Password", ProtectPassword(WheelhousePassword))
         Registry.SaveSetting("Wheelhouse", "Email", WheelHouseEmail)
 
         ' Journal
@@ -300,7 +300,7 @@ Public Class RegistrySettings
         ' Wheelhouse section
 
         Me.WheelhouseName = Registry.GetSetting("Wheelhouse", "Name", "")
-        Me.WheelhousePassword = Registry.GetSetting("Wheelhouse", "Password", "")
+        Me.WheelhousePassword = UnprotectPassword(Registry.GetSetting("Wheelhouse", "Password", ""))
         Me.WheelHouseEmail = Registry.GetSetting("Wheelhouse", "Email", "")
         myTempJournal_DateStampFormat = Registry.GetSetting("Journal", "DateFormat", "Short")
         ' Reading maps only the exact text "None" or "LongFormat". Anything else, including the
@@ -392,8 +392,8 @@ Public Class RegistrySettings
 
 
     '''<summary>
-    ''' The SMTP password is stored under the user's own data protection, as base64. An empty
-    ''' password stays empty.
+    ''' The SMTP and @Cloud passwords are stored under the user's own data protection, as base64.
+    ''' An empty password stays empty.
     '''</summary>
     Private Shared Function ProtectPassword(ByVal Password As String) As String
         If String.IsNullOrEmpty(Password) Then Return Password
