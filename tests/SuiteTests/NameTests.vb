@@ -17,4 +17,18 @@ Public Class NameTests
         c.SetNameFromFirstLast("John Johnson")
         Assert.Equal("Johnson", c.Name_Surname)
     End Sub
+
+    <Fact>
+    Public Sub DegreeAfterTheSurnameLeavesNoFragmentBehind()
+        Dim n As New cls_Name
+        For Each fullName As String In {"John Smith M.B.A.", "John Smith M B A", "John Smith MBA"}
+            Assert.Equal("Smith", n.LastName(fullName))
+        Next
+        For Each fullName As String In {"Jane Doe L.P.C.M.H", "Jane Doe L.P.C./I", "Jane Doe L.P.C.-I", "Jane Doe L P C M H", "Jane Doe LPCMH", "Jane Doe LPC/I", "Jane Doe LPC-I"}
+            Assert.Equal("Doe", n.LastName(fullName))
+        Next
+        Dim a As New cls_Address
+        Assert.Equal("Smith", a.SortableName("Smith M.B.A.", True))
+        Assert.Equal("Doe", a.SortableName("Doe L.P.C.M.H", True))
+    End Sub
 End Class
