@@ -116,10 +116,10 @@ Public Class form_TemplateEditor
                 g.Deal_Template.TemplateProperty(9) = txt_Deal_TabName_3.Text
                 g.Deal_Template.TemplateProperty(10) = txt_Deal_TabName_4.Text
 
-                g.Deal_Template.TemplateProperty(3) = txt_Contact_TabName_1.Text
-                g.Deal_Template.TemplateProperty(4) = txt_Contact_TabName_2.Text
-                g.Deal_Template.TemplateProperty(5) = txt_Contact_TabName_3.Text
-                g.Deal_Template.TemplateProperty(6) = txt_Contact_TabName_4.Text
+                g.Contact_Template.TemplateProperty(3) = txt_Contact_TabName_1.Text
+                g.Contact_Template.TemplateProperty(4) = txt_Contact_TabName_2.Text
+                g.Contact_Template.TemplateProperty(5) = txt_Contact_TabName_3.Text
+                g.Contact_Template.TemplateProperty(6) = txt_Contact_TabName_4.Text
 
                 For Each myProperty In changedProperties
                     If myProperty.IsContact Then

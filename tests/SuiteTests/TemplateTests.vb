@@ -272,6 +272,21 @@ Public Class TemplateTests
         Editor.Dispose()
     End Sub
 
+    ''' <summary>The desktop program's template editor keeps a renamed contact tab: the editor opened again shows it.</summary>
+    <Fact>
+    Public Sub DesktopTemplateEditorKeepsARenamedContactTab()
+        Dim Editor As New form_TemplateEditor
+        WithDialogs(Sub() Editor.Show(), Function(f) DialogResult.OK)
+        Part(Of Control)(Editor, "txt_TemplateName").Text = "Tabs renamed"
+        Part(Of Control)(Editor, "txt_Contact_TabName_1").Text = "Family"
+        WithDialogs(Sub() Click(Editor, "rbtn_TemplateDone_Click"), Function(f) DialogResult.OK)
+        Editor.Dispose()
+        Dim Again As New form_TemplateEditor
+        WithDialogs(Sub() Again.Show(), Function(f) DialogResult.OK)
+        Assert.Equal("Family", Part(Of Control)(Again, "txt_Contact_TabName_1").Text)
+        Again.Dispose()
+    End Sub
+
     ''' <summary>A data form's field: its property editor renames the field and installs the template.</summary>
     <Fact>
     Public Sub DataFormFieldEditorRenamesTheFieldAndInstalls()
