@@ -277,7 +277,6 @@ Public Class TemplateTests
     Public Sub DesktopTemplateEditorKeepsARenamedContactTab()
         Dim Editor As New form_TemplateEditor
         WithDialogs(Sub() Editor.Show(), Function(f) DialogResult.OK)
-        Part(Of Control)(Editor, "txt_TemplateName").Text = "Tabs renamed"
         Part(Of Control)(Editor, "txt_Contact_TabName_1").Text = "Family"
         WithDialogs(Sub() Click(Editor, "rbtn_TemplateDone_Click"), Function(f) DialogResult.OK)
         Editor.Dispose()
