@@ -338,6 +338,8 @@ Public Class control_Field
                     CType(cont, DevComponents.Editors.IntegerInput).Value = 0
                 ElseIf TypeOf cont Is control_NumericDecimal Then
                     CType(cont, control_NumericDecimal).Clear()
+                ElseIf TypeOf cont Is control_NumericCurrency Then
+                    CType(cont, control_NumericCurrency).ValueObject = Nothing
                 ElseIf TypeOf cont Is control_JournalPanel Then
                     CType(cont, control_JournalPanel).Clear()
 

@@ -211,6 +211,33 @@ Public Class ContactsTests
     End Sub
 
     <Fact>
+    Public Sub AfterChangingACurrencyFieldTheDialogShowsNoValue()
+        Dim a = NewContact("Ann", "Lee", "")
+        Dim screen = HostedContactDisplay()
+        Current_Pipeline = New cls_Pipeline
+        screen.Pipeline_Open(SavedPipeline("currency", a))
+        screen.Display_Items()
+        screen.SelectItems(New ArrayList From {a.ID})
+        ' A user field made a currency field in the template.
+        Dim User1 As cls_FieldProperty = g.Contact_Template.FieldProperties("201")
+        Dim OldType = User1.Type
+        User1.Type = cls_FieldProperty.TypeOfField.NumberCurrency
+        Try
+            Dim dialog As New form_ChangeContacts
+            dialog.ContactDisplay = screen
+            dialog.Show()
+            Dim Field = FriendMember(Of control_Field)(dialog, "Control_Field1")
+            Click(CType(FriendMember(Of Object)(dialog, "ItemPanel1").Items, IEnumerable).Cast(Of Object).Single(Function(x) x.Name = "201"))
+            Field.Text = "250"
+            Assert.NotEqual("", Field.Text)
+            Click(FriendMember(Of Object)(dialog, "rbtn_ChangeOrAppend"))
+            Assert.Equal("", Field.Text)
+        Finally
+            User1.Type = OldType
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub DeletedContactsLeaveThePipeline()
         UseTestLog()
         Dim p As New cls_Pipeline
