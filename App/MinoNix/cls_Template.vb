@@ -1039,7 +1039,7 @@ Public Class cls_Template
             "", "", False, False, False, False, "")
         _addFieldProperty(106, True, False, 100, "Mileage", cls_FieldProperty.TypeOfField.NumberInteger,
             "", "", True, False, False, False, "")
-        _addFieldProperty(106, True, False, 100, "Milestone", cls_FieldProperty.TypeOfField.Checkbox,
+        _addFieldProperty(105, True, False, 100, "Milestone", cls_FieldProperty.TypeOfField.Checkbox,
             "", "", True, False, False, False, "")
         _addFieldProperty(107, True, False, 100, "Recuring", cls_FieldProperty.TypeOfField.Checkbox,
             "", "", True, False, False, False, "")

@@ -217,7 +217,7 @@ Public Class TemplateTests
         Assert.False(g.Contact_Template.ExportToCSVFile(Path.Combine(Folder, "missing", "contact.csv")))
     End Sub
 
-    ''' <summary>The built-in templates: the summary names the template and its version, the deal Source offers its sources, and an appointment ends on a date.</summary>
+    ''' <summary>The built-in templates: the summary names the template and its version, the deal Source offers its sources, an appointment ends on a date and has its Milestone field.</summary>
     <Fact>
     Public Sub BuiltInTemplatesSummaryAndFields()
         Dim Contact As New cls_Template
@@ -230,6 +230,7 @@ Public Class TemplateTests
         Dim Appointment As New cls_Template
         Appointment.SetAppointTasklFieldProperties()
         Assert.Equal(cls_FieldProperty.TypeOfField.DateField, Appointment.Type(102))
+        Assert.Equal("Milestone", Appointment.Label(105))
     End Sub
 
     ''' <summary>The desktop program's options install a template file, and reset the template to the built-in one.</summary>
