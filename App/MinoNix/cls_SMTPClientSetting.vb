@@ -628,6 +628,7 @@ Namespace MinoNix
         Public Sub Set_Zoho()
             Set_Default(HOST_ZOHO)
             URL = "zoho.com"
+            OutGoingHost = "smtp.zoho.com"
             PORT_SMTP_AUTH = 587
             SSL = True
         End Sub
