@@ -89,6 +89,7 @@ Public Class form_TemplateEditor
 
             If txt_ContactLabel.Text <> g.Contact_Template.LabelForContacts Then blnHasBeenModified = True
             If txt_DealLabel.Text <> g.Contact_Template.LabelForDeals Then blnHasBeenModified = True
+            If txt_HelpURL.Text <> g.Contact_Template.HelpURL Then blnHasBeenModified = True
             If changedProperties.Count > 0 Then blnHasBeenModified = True
             If txt_Contact_TabName_1.Text <> g.Contact_Template.TemplateProperty(3) OrElse txt_Contact_TabName_2.Text <> g.Contact_Template.TemplateProperty(4) OrElse txt_Contact_TabName_3.Text <> g.Contact_Template.TemplateProperty(5) OrElse txt_Contact_TabName_4.Text <> g.Contact_Template.TemplateProperty(6) Then blnHasBeenModified = True
             If txt_Deal_TabName_1.Text <> g.Deal_Template.TemplateProperty(7) OrElse txt_Deal_TabName_2.Text <> g.Deal_Template.TemplateProperty(8) OrElse txt_Deal_TabName_3.Text <> g.Deal_Template.TemplateProperty(9) OrElse txt_Deal_TabName_4.Text <> g.Deal_Template.TemplateProperty(10) Then blnHasBeenModified = True

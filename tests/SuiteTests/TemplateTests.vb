@@ -287,6 +287,20 @@ Public Class TemplateTests
         Again.Dispose()
     End Sub
 
+    ''' <summary>The desktop program's template editor keeps a changed help URL: the editor opened again shows it.</summary>
+    <Fact>
+    Public Sub DesktopTemplateEditorKeepsAChangedHelpURL()
+        Dim Editor As New form_TemplateEditor
+        WithDialogs(Sub() Editor.Show(), Function(f) DialogResult.OK)
+        Part(Of Control)(Editor, "txt_HelpURL").Text = "http://help.example/ours"
+        WithDialogs(Sub() Click(Editor, "rbtn_TemplateDone_Click"), Function(f) DialogResult.OK)
+        Editor.Dispose()
+        Dim Again As New form_TemplateEditor
+        WithDialogs(Sub() Again.Show(), Function(f) DialogResult.OK)
+        Assert.Equal("http://help.example/ours", Part(Of Control)(Again, "txt_HelpURL").Text)
+        Again.Dispose()
+    End Sub
+
     ''' <summary>A data form's field: its property editor renames the field and installs the template.</summary>
     <Fact>
     Public Sub DataFormFieldEditorRenamesTheFieldAndInstalls()
