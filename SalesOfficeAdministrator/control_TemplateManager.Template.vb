@@ -97,8 +97,10 @@ Partial Public Class control_TemplateManager
         Try
             TheData.ReadXml(TheTemplatePath)
         Catch ex As Exception
-            ' A read error returns without a message. Both templates stay cleared and the failed
-            ' path stays stored.
+            ' A read error is shown and the path is cleared, as for a missing file, so Save will ask
+            ' again. Both templates stay cleared and are not redisplayed.
+            MessageBoxEx.Show("Error opening template: " & ex.Message, "O p e n  T e m p l a t e...", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            m_CurrentTemplatePath = ""
             Exit Sub
         End Try
         g.Contact_Template.ClearProperties()

@@ -122,6 +122,18 @@ Public Class TemplateTests
         Assert.True(Tm.IsDirty)
     End Sub
 
+    ''' <summary>A template file that does not parse is reported on load, and Save then asks for a file instead of writing over it.</summary>
+    <Fact>
+    Public Sub BrokenTemplateFileIsReportedAndNotSavedOver()
+        Dim File1 As String = Path.Combine(Folder, "broken.template")
+        File.WriteAllText(File1, "<broken")
+        Dim Seen = WithDialogs(Sub() Tm.LoadTemplate(File1), Function(f) DialogResult.OK)
+        Assert.Contains(Seen, Function(f) f.Text.StartsWith("O p e n"))
+        Seen = WithDialogs(Sub() Tm.Save(), Function(f) If(f.Text = "Save As", DialogResult.Cancel, DialogResult.OK))
+        Assert.Contains(Seen, Function(f) f.Text = "Save As")
+        Assert.Equal("<broken", File.ReadAllText(File1))
+    End Sub
+
     ''' <summary>Reset of a field that the built-in template lacks (deal field 215) says so and changes nothing.</summary>
     <Fact>
     Public Sub ResetOfAFieldTheDefaultsLackSaysSo()
