@@ -146,8 +146,11 @@ Public Class control_DefinitionCloudManager
             Exit Sub
         End If
         Me.ParentForm.Cursor = Cursors.WaitCursor
-        g.Campaign.Install()
-        DevComponents.DotNetBar.MessageBoxEx.Show("The campaign has been installed on this computer.", "S a v e  Ca m p a i g n ...")
+        If g.Campaign.Install() Then
+            DevComponents.DotNetBar.MessageBoxEx.Show("The campaign has been installed on this computer.", "S a v e  Ca m p a i g n ...")
+        Else
+            DevComponents.DotNetBar.MessageBoxEx.Show(g.Campaign.ErrorMessage, "I n s t a l l  C a m p a i g n ...", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
         Me.ParentForm.Cursor = Cursors.Default
     End Sub
     Public Sub Install_Template()
@@ -319,8 +322,8 @@ Public Class control_DefinitionCloudManager
         If IsNothing(Me.AdvTree1.SelectedNode.Parent) Then
             Exit Sub
         End If
-        ' Only items under the public template group are refused here, before the confirmation.
-        If Me.AdvTree1.SelectedNode.Parent Is Node_Public_Template Then
+        ' Items under the public template and campaign groups are refused here, before the confirmation.
+        If Me.AdvTree1.SelectedNode.Parent Is Node_Public_Template Or Me.AdvTree1.SelectedNode.Parent Is Node_Public_Campaign Then
             DevComponents.DotNetBar.MessageBoxEx.Show("Public items cannot be deleted.", "D e l e t e  @ C l o u d...", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         Else

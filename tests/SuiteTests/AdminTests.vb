@@ -410,6 +410,24 @@ Public Class AdminTests
         g.Settings.WheelhousePassword = ""
     End Sub
 
+    ''' <summary>The desktop program's @Cloud tree refuses to delete a public campaign, without asking to.</summary>
+    <Fact>
+    Public Sub DesktopCloudTreeRefusesToDeleteAPublicCampaign()
+        Dim Campaign As New cls_Campaign
+        Campaign.Name = "Public campaign " & Guid.NewGuid.ToString("N")
+        Assert.Equal("OK", DesktopCloudClient().Definition_Create(True, "campaign", Campaign.Name, "1", "cloud test", Campaign.ToString, "", ""))
+        Dim Host As New Form
+        Dim Manager As New MinoNix.control_DefinitionCloudManager
+        Host.Controls.Add(Manager)
+        WithDialogs(Sub() Host.Show(), Function(f) DialogResult.OK)
+        Dim List = Part(Of DevComponents.AdvTree.Node)(Manager, "Node_Public_Campaign")
+        WithDialogs(Sub() List.Checked = True, Function(f) DialogResult.OK)
+        Part(Of DevComponents.AdvTree.AdvTree)(Manager, "AdvTree1").SelectedNode = List.Nodes.Cast(Of DevComponents.AdvTree.Node).First(Function(n) n.Text = Campaign.Name)
+        Dim Seen = WithDialogs(Sub() Click(Manager, "rbtn_Delete_Click"), Function(f) DialogResult.Yes)
+        Assert.Equal({"D e l e t e  @ C l o u d..."}, Seen.Select(Function(f) f.Text).ToArray)
+        Host.Dispose()
+    End Sub
+
     ''' <summary>The @Cloud tree of both programs: ticking a private list with a refused login asks for the login once.</summary>
     <Fact>
     Public Sub PrivateListWithARefusedLoginAsksForTheLoginOnce()

@@ -72,6 +72,17 @@ Public Class CampaignTests
         End Try
     End Sub
 
+    ''' <summary>The texts of the message boxes that the code shows while Action runs; each is closed.</summary>
+    Private Shared Function MessagesShownBy(ByVal Action As Action) As List(Of String)
+        Dim Shown As New List(Of String)
+        WithDialogs(Action, Function(f)
+                                Dim Text As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                Shown.Add(If(Text Is Nothing, f.Text, CStr(Text.GetValue(f))))
+                                Return DialogResult.OK
+                            End Function)
+        Return Shown
+    End Function
+
     Private Shared Function Result(ByVal Name As String) As cls_Call_Result
         Dim R As New cls_Call_Result
         R.NameOfResult = Name
@@ -449,6 +460,17 @@ Public Class CampaignTests
         Assert.True(Installed.Load_Installed(), Installed.ErrorMessage)
         Assert.Equal("To install", Installed.Name)
     End Sub
+    ' A campaign that cannot be installed (a file stands where its folder should be) is reported
+    ' by the desktop program's @Cloud manager with the reason, not as installed.
+    <Fact>
+    Public Sub CloudManagerReportsACampaignThatCannotBeInstalled()
+        File.WriteAllText(Path.Combine(Folder, "blocked"), "")
+        cls_Campaign.InstalledFileName = Path.Combine(Folder, "blocked", "installed.campaign")
+        Dim Manager As MinoNix.control_DefinitionCloudManager = Hosted(New MinoNix.control_DefinitionCloudManager)
+        Dim Shown = MessagesShownBy(Sub() Manager.Install_Campaign())
+        Assert.StartsWith("Error installing", Assert.Single(Shown))
+    End Sub
+
     ' Web research turns to the in-panel browser, and the page's address becomes a link
     ' of the contact. (Mono's WebBrowser has no engine: it shows no page and no page title.)
     <Fact>
