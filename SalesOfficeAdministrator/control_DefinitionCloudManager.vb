@@ -220,10 +220,12 @@ Partial Public Class control_DefinitionCloudManager
         Me.ParentForm.Cursor = Cursors.WaitCursor
 
         'INSTALL...
-        TheCampaign.Install()
-
-        'DONE...
-        DevComponents.DotNetBar.MessageBoxEx.Show("The campaign has been installed on this computer.", "S a v e  Ca m p a i g n ...")
+        If TheCampaign.Install() Then
+            'DONE...
+            DevComponents.DotNetBar.MessageBoxEx.Show("The campaign has been installed on this computer.", "S a v e  Ca m p a i g n ...")
+        Else
+            DevComponents.DotNetBar.MessageBoxEx.Show(TheCampaign.ErrorMessage, "I n s t a l l  C a m p a i g n ...", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
         Me.ParentForm.Cursor = Cursors.Default
 
     End Sub

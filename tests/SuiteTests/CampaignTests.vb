@@ -471,6 +471,16 @@ Public Class CampaignTests
         Assert.StartsWith("Error installing", Assert.Single(Shown))
     End Sub
 
+    ' The same failed install in the administrator's @Cloud manager.
+    <Fact>
+    Public Sub AdministratorsCloudManagerReportsACampaignThatCannotBeInstalled()
+        File.WriteAllText(Path.Combine(Folder, "blocked"), "")
+        cls_Campaign.InstalledFileName = Path.Combine(Folder, "blocked", "installed.campaign")
+        Dim Manager As SalesOfficeAdministrator.control_DefinitionCloudManager = Hosted(New SalesOfficeAdministrator.control_DefinitionCloudManager)
+        Dim Shown = MessagesShownBy(Sub() Manager.Install_Campaign(g.Campaign))
+        Assert.StartsWith("Error installing", Assert.Single(Shown))
+    End Sub
+
     ' Web research turns to the in-panel browser, and the page's address becomes a link
     ' of the contact. (Mono's WebBrowser has no engine: it shows no page and no page title.)
     <Fact>
