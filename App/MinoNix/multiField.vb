@@ -5,7 +5,7 @@ Imports DevComponents.DotNetBar
 Namespace MinoNix
     Public Class multiField
 
-        Private m_Address As cls_Address
+        Private m_Address As New cls_Address
         Private m_IsValid As Boolean
 
         Private m_prop_Index As Integer
@@ -434,7 +434,7 @@ Namespace MinoNix
                         If Me.m_prop_Validation = cls_FieldProperty.ValidationMethod.PercentageType Then
                             ' The editor holds a fraction, so it is scaled back to whole percent
                             ' before formatting: 0.05 gives 5.
-                            strReturn = FormatCurrency(Me.myNumericDouble.Value * 100)
+                            strReturn = Format(Me.myNumericDouble.Value * 100, "0.##")
                         Else
                             strReturn = Me.myNumericDouble.Text()
                         End If
@@ -620,7 +620,7 @@ Namespace MinoNix
                 Dim strReturn As String = ""
                 Try
                     If m_prop_Type = cls_FieldProperty.TypeOfField.Text Then
-                        strReturn = m_Address.Salutation(Me.myTextBox.Text)
+                        strReturn = m_Address.Suffix(Me.myTextBox.Text)
                         Exit Try
                     ElseIf m_prop_Type = cls_FieldProperty.TypeOfField.Name Then
                         strReturn = Me.my_Namefield.Suffix

@@ -211,6 +211,28 @@ Public Class TemplateTests
         Field.Dispose()
     End Sub
 
+    ''' <summary>A percentage field reads back in whole percent, and that text sets the same percentage again.</summary>
+    <Fact>
+    Public Sub PercentageFieldReadsBackInWholePercent()
+        Dim Field As New multiField
+        Field.FieldProperties = New cls_FieldProperty(303, False, False, 1, "Discount", cls_FieldProperty.TypeOfField._Decimal, cls_FieldProperty.ValidationMethod.PercentageType, "", "")
+        Field.Text = "5%"
+        Assert.Equal("5", Field.Text)
+        Field.Text = Field.Text
+        Assert.Equal(0.05, Part(Of DevComponents.Editors.DoubleInput)(Field, "myNumericDouble").Value, 9)
+        Field.Dispose()
+    End Sub
+
+    ''' <summary>A text field holding a whole name gives its suffix, not its salutation.</summary>
+    <Fact>
+    Public Sub TextFieldGivesTheSuffixOfTheName()
+        Dim Field As New multiField
+        Field.FieldProperties = New cls_FieldProperty(304, False, False, 1, "Name", cls_FieldProperty.TypeOfField.Text, cls_FieldProperty.ValidationMethod.None, "", "")
+        Field.Text = "Dr. John Smith Ph.D."
+        Assert.Equal("Ph.D.", Field.Suffix)
+        Field.Dispose()
+    End Sub
+
     ''' <summary>The contact template exported to CSV: one quoted field definition a line.</summary>
     <Fact>
     Public Sub ContactTemplateExportsToCsv()
