@@ -243,8 +243,9 @@ Public Class cls_Name
     End Function
 
     ''' <summary>
-    ''' Replacements are case-sensitive, run in list order and match anywhere in the text. The
-    ''' result is trimmed and single-spaced, and it can be empty when the name was only a suffix.
+    ''' Replacements are case-sensitive and run in list order. Dotted forms match anywhere in the
+    ''' text; forms without periods, Atty, III and IV only as whole words, so "MARTIN" keeps its "MA".
+    ''' The result is trimmed and single-spaced, and it can be empty when the name was only a suffix.
     ''' </summary>
     Private Function Remove_Suffixes(TheName As String) As String
         Dim TheString As String
@@ -272,57 +273,57 @@ Public Class cls_Name
         TheString = Replace(TheString, "L.P.C.-I", "")
         TheString = Replace(TheString, "L.P.C.", "")
         'Remove WITHOUT PERIODS
-        TheString = Replace(TheString, "A B", "")
-        TheString = Replace(TheString, "M B A", "")
-        TheString = Replace(TheString, "B A", "")
-        TheString = Replace(TheString, "B F A", "")
-        TheString = Replace(TheString, "B Sc", "")
-        TheString = Replace(TheString, "M A", "")
-        TheString = Replace(TheString, "M F A", "")
-        TheString = Replace(TheString, "M L A", "")
-        TheString = Replace(TheString, "M D", "")
-        TheString = Replace(TheString, "J D", "")
-        TheString = Replace(TheString, "Pharm D", "")
-        TheString = Replace(TheString, "Ph D", "")
-        TheString = Replace(TheString, "D Phil", "")
-        TheString = Replace(TheString, "Eng D", "")
-        TheString = Replace(TheString, "L C P C ", "")
-        TheString = Replace(TheString, "L M H C ", "")
-        TheString = Replace(TheString, "L A C ", "")
-        TheString = Replace(TheString, "L P C M H", "")
-        TheString = Replace(TheString, "L P C/I", "")
-        TheString = Replace(TheString, "L P C-I", "")
-        TheString = Replace(TheString, "L P C ", "")
+        TheString = RemoveWord(TheString, "A B")
+        TheString = RemoveWord(TheString, "M B A")
+        TheString = RemoveWord(TheString, "B A")
+        TheString = RemoveWord(TheString, "B F A")
+        TheString = RemoveWord(TheString, "B Sc")
+        TheString = RemoveWord(TheString, "M A")
+        TheString = RemoveWord(TheString, "M F A")
+        TheString = RemoveWord(TheString, "M L A")
+        TheString = RemoveWord(TheString, "M D")
+        TheString = RemoveWord(TheString, "J D")
+        TheString = RemoveWord(TheString, "Pharm D")
+        TheString = RemoveWord(TheString, "Ph D")
+        TheString = RemoveWord(TheString, "D Phil")
+        TheString = RemoveWord(TheString, "Eng D")
+        TheString = RemoveWord(TheString, "L C P C")
+        TheString = RemoveWord(TheString, "L M H C")
+        TheString = RemoveWord(TheString, "L A C")
+        TheString = RemoveWord(TheString, "L P C M H")
+        TheString = RemoveWord(TheString, "L P C/I")
+        TheString = RemoveWord(TheString, "L P C-I")
+        TheString = RemoveWord(TheString, "L P C")
         'REMOVE WITHOUT PERIODS OR SPACES
-        TheString = Replace(TheString, "AB", "")
-        TheString = Replace(TheString, "MBA", "")
-        TheString = Replace(TheString, "BA", "")
-        TheString = Replace(TheString, "BFA", "")
-        TheString = Replace(TheString, "BSc", "")
-        TheString = Replace(TheString, "MA", "")
-        TheString = Replace(TheString, "MFA", "")
-        TheString = Replace(TheString, "MLA", "")
-        TheString = Replace(TheString, "M D", "")
-        TheString = Replace(TheString, "JD", "")
-        TheString = Replace(TheString, "PharmD", "")
-        TheString = Replace(TheString, "PhD", "")
-        TheString = Replace(TheString, "DPhil", "")
-        TheString = Replace(TheString, "EngD", "")
-        TheString = Replace(TheString, "LCPC", "")
-        TheString = Replace(TheString, "LMHC", "")
-        TheString = Replace(TheString, "LAC", "")
-        TheString = Replace(TheString, "LPCMH", "")
-        TheString = Replace(TheString, "LPC/I", "")
-        TheString = Replace(TheString, "LPC-I", "")
-        TheString = Replace(TheString, "LPC", "")
+        TheString = RemoveWord(TheString, "AB")
+        TheString = RemoveWord(TheString, "MBA")
+        TheString = RemoveWord(TheString, "BA")
+        TheString = RemoveWord(TheString, "BFA")
+        TheString = RemoveWord(TheString, "BSc")
+        TheString = RemoveWord(TheString, "MA")
+        TheString = RemoveWord(TheString, "MFA")
+        TheString = RemoveWord(TheString, "MLA")
+        TheString = RemoveWord(TheString, "MD")
+        TheString = RemoveWord(TheString, "JD")
+        TheString = RemoveWord(TheString, "PharmD")
+        TheString = RemoveWord(TheString, "PhD")
+        TheString = RemoveWord(TheString, "DPhil")
+        TheString = RemoveWord(TheString, "EngD")
+        TheString = RemoveWord(TheString, "LCPC")
+        TheString = RemoveWord(TheString, "LMHC")
+        TheString = RemoveWord(TheString, "LAC")
+        TheString = RemoveWord(TheString, "LPCMH")
+        TheString = RemoveWord(TheString, "LPC/I")
+        TheString = RemoveWord(TheString, "LPC-I")
+        TheString = RemoveWord(TheString, "LPC")
         'Other suffices
-        TheString = Replace(TheString, "Atty", "")
+        TheString = RemoveWord(TheString, "Atty")
         TheString = Replace(TheString, "Esq.", "")
         TheString = Replace(TheString, "esq.", "")
         TheString = Replace(TheString, "Jr.", "")
         TheString = Replace(TheString, "Sr.", "")
-        TheString = Replace(TheString, "III", "")
-        TheString = Replace(TheString, "IV", "")
+        TheString = RemoveWord(TheString, "III")
+        TheString = RemoveWord(TheString, "IV")
 
         Return SingleSpacesOnly(TheString, True)
 
@@ -423,6 +424,10 @@ Public Class cls_Name
 
     Private Function HasWord(TheText As String, TheWord As String) As Boolean
         Return System.Text.RegularExpressions.Regex.IsMatch(TheText, "\b" & System.Text.RegularExpressions.Regex.Escape(TheWord) & "\b")
+    End Function
+
+    Private Function RemoveWord(TheText As String, TheWord As String) As String
+        Return System.Text.RegularExpressions.Regex.Replace(TheText, "(?<!\w)" & System.Text.RegularExpressions.Regex.Escape(TheWord) & "(?!\w)", "")
     End Function
 
     ''' <summary>
