@@ -280,9 +280,10 @@ Public Class cls_Address
     End Function
 
     ''' <summary>
-    ''' Each pattern is removed wherever it occurs, not only as a whole word. Matching is
-    ''' case-sensitive and later patterns see the result of earlier ones, so the order of the lines
-    ''' matters. Gaps left behind are collapsed at the end.
+    ''' Dotted patterns are removed wherever they occur; those without periods, Atty, III and IV
+    ''' only as whole words, so "MARTIN" keeps its "MA". Matching is case-sensitive and later
+    ''' patterns see the result of earlier ones, so the order of the lines matters. Gaps left
+    ''' behind are collapsed at the end.
     ''' </summary>
     Private Function _Remove_Suffixes(ByVal TheName As String) As String
 
@@ -310,58 +311,58 @@ Public Class cls_Address
         RetVal = Replace(RetVal, "L.P.C.-I", "")   ' Licensed Professional Counsellor of Mental Health
         RetVal = Replace(RetVal, "L.P.C.", "")
 
-        RetVal = Replace(RetVal, "A B", "")       ' Bachelor of Arts
-        RetVal = Replace(RetVal, "M B A", "")     ' Master Of Business Administration
-        RetVal = Replace(RetVal, "B A", "")       ' Bachelor of Arts
-        RetVal = Replace(RetVal, "B F A", "")     ' Bachelor of Fine Arts
-        RetVal = Replace(RetVal, "B Sc", "")      ' Bachelor Of Science
-        RetVal = Replace(RetVal, "M A", "")       ' Master Of Arts
-        RetVal = Replace(RetVal, "M F A", "")     ' Master of Fine Arts
-        RetVal = Replace(RetVal, "M L A", "")     ' Master of Landscape Architecture
-        RetVal = Replace(RetVal, "M D", "")       ' Doctor of Medicine
-        RetVal = Replace(RetVal, "J D", "")       ' Doctor of Jurisprudence
-        RetVal = Replace(RetVal, "Pharm D", "")   ' Doctor of Pharmacy
-        RetVal = Replace(RetVal, "Ph D", "")      ' Doctor of Philosophy
-        RetVal = Replace(RetVal, "D Phil", "")    ' Doctor of Philosophy
-        RetVal = Replace(RetVal, "Eng D", "")     ' Doctor of Engineering
-        RetVal = Replace(RetVal, "L C P C ", "")   ' Licensed Clinical Profressional Counsellor
-        RetVal = Replace(RetVal, "L M H C ", "")   ' Licensed Mental Health Counsellor
-        RetVal = Replace(RetVal, "L A C ", "")     ' Licensed Acupuncturist
-        RetVal = Replace(RetVal, "L P C M H", "")  ' Licensed Professional Counsellor of Mental Health
-        RetVal = Replace(RetVal, "L P C/I", "")   ' Licensed Professional Counsellor of Mental Health
-        RetVal = Replace(RetVal, "L P C-I", "")   ' Licensed Professional Counsellor of Mental Health
-        RetVal = Replace(RetVal, "L P C ", "")
+        RetVal = _RemoveWord(RetVal, "A B")       ' Bachelor of Arts
+        RetVal = _RemoveWord(RetVal, "M B A")     ' Master Of Business Administration
+        RetVal = _RemoveWord(RetVal, "B A")       ' Bachelor of Arts
+        RetVal = _RemoveWord(RetVal, "B F A")     ' Bachelor of Fine Arts
+        RetVal = _RemoveWord(RetVal, "B Sc")      ' Bachelor Of Science
+        RetVal = _RemoveWord(RetVal, "M A")       ' Master Of Arts
+        RetVal = _RemoveWord(RetVal, "M F A")     ' Master of Fine Arts
+        RetVal = _RemoveWord(RetVal, "M L A")     ' Master of Landscape Architecture
+        RetVal = _RemoveWord(RetVal, "M D")       ' Doctor of Medicine
+        RetVal = _RemoveWord(RetVal, "J D")       ' Doctor of Jurisprudence
+        RetVal = _RemoveWord(RetVal, "Pharm D")   ' Doctor of Pharmacy
+        RetVal = _RemoveWord(RetVal, "Ph D")      ' Doctor of Philosophy
+        RetVal = _RemoveWord(RetVal, "D Phil")    ' Doctor of Philosophy
+        RetVal = _RemoveWord(RetVal, "Eng D")     ' Doctor of Engineering
+        RetVal = _RemoveWord(RetVal, "L C P C")   ' Licensed Clinical Profressional Counsellor
+        RetVal = _RemoveWord(RetVal, "L M H C")   ' Licensed Mental Health Counsellor
+        RetVal = _RemoveWord(RetVal, "L A C")     ' Licensed Acupuncturist
+        RetVal = _RemoveWord(RetVal, "L P C M H")  ' Licensed Professional Counsellor of Mental Health
+        RetVal = _RemoveWord(RetVal, "L P C/I")   ' Licensed Professional Counsellor of Mental Health
+        RetVal = _RemoveWord(RetVal, "L P C-I")   ' Licensed Professional Counsellor of Mental Health
+        RetVal = _RemoveWord(RetVal, "L P C")
 
-        RetVal = Replace(RetVal, "AB", "")       ' Bachelor of Arts
-        RetVal = Replace(RetVal, "MBA", "")     ' Master Of Business Administration
-        RetVal = Replace(RetVal, "BA", "")       ' Bachelor of Arts
-        RetVal = Replace(RetVal, "BFA", "")     ' Bachelor of Fine Arts
-        RetVal = Replace(RetVal, "BSc", "")      ' Bachelor Of Science
-        RetVal = Replace(RetVal, "MA", "")       ' Master Of Arts
-        RetVal = Replace(RetVal, "MFA", "")     ' Master of Fine Arts
-        RetVal = Replace(RetVal, "MLA", "")     ' Master of Landscape Architecture
-        RetVal = Replace(RetVal, "M D", "")       ' Doctor of Medicine
-        RetVal = Replace(RetVal, "JD", "")       ' Doctor of Jurisprudence
-        RetVal = Replace(RetVal, "PharmD", "")   ' Doctor of Pharmacy
-        RetVal = Replace(RetVal, "PhD", "")      ' Doctor of Philosophy
-        RetVal = Replace(RetVal, "DPhil", "")    ' Doctor of Philosophy
-        RetVal = Replace(RetVal, "EngD", "")     ' Doctor of Engineering
-        RetVal = Replace(RetVal, "LCPC", "")   ' Licensed Clinical Profressional Counsellor
-        RetVal = Replace(RetVal, "LMHC", "")   ' Licensed Mental Health Counsellor
-        RetVal = Replace(RetVal, "LAC", "")     ' Licensed Acupuncturist
-        RetVal = Replace(RetVal, "LPCMH", "")  ' Licensed Professional Counsellor of Mental Health
-        RetVal = Replace(RetVal, "LPC/I", "")   ' Licensed Professional Counsellor of Mental Health
-        RetVal = Replace(RetVal, "LPC-I", "")   ' Licensed Professional Counsellor of Mental Health
-        RetVal = Replace(RetVal, "LPC", "")
+        RetVal = _RemoveWord(RetVal, "AB")       ' Bachelor of Arts
+        RetVal = _RemoveWord(RetVal, "MBA")     ' Master Of Business Administration
+        RetVal = _RemoveWord(RetVal, "BA")       ' Bachelor of Arts
+        RetVal = _RemoveWord(RetVal, "BFA")     ' Bachelor of Fine Arts
+        RetVal = _RemoveWord(RetVal, "BSc")      ' Bachelor Of Science
+        RetVal = _RemoveWord(RetVal, "MA")       ' Master Of Arts
+        RetVal = _RemoveWord(RetVal, "MFA")     ' Master of Fine Arts
+        RetVal = _RemoveWord(RetVal, "MLA")     ' Master of Landscape Architecture
+        RetVal = _RemoveWord(RetVal, "MD")       ' Doctor of Medicine
+        RetVal = _RemoveWord(RetVal, "JD")       ' Doctor of Jurisprudence
+        RetVal = _RemoveWord(RetVal, "PharmD")   ' Doctor of Pharmacy
+        RetVal = _RemoveWord(RetVal, "PhD")      ' Doctor of Philosophy
+        RetVal = _RemoveWord(RetVal, "DPhil")    ' Doctor of Philosophy
+        RetVal = _RemoveWord(RetVal, "EngD")     ' Doctor of Engineering
+        RetVal = _RemoveWord(RetVal, "LCPC")   ' Licensed Clinical Profressional Counsellor
+        RetVal = _RemoveWord(RetVal, "LMHC")   ' Licensed Mental Health Counsellor
+        RetVal = _RemoveWord(RetVal, "LAC")     ' Licensed Acupuncturist
+        RetVal = _RemoveWord(RetVal, "LPCMH")  ' Licensed Professional Counsellor of Mental Health
+        RetVal = _RemoveWord(RetVal, "LPC/I")   ' Licensed Professional Counsellor of Mental Health
+        RetVal = _RemoveWord(RetVal, "LPC-I")   ' Licensed Professional Counsellor of Mental Health
+        RetVal = _RemoveWord(RetVal, "LPC")
 
-        RetVal = Replace(RetVal, "Atty", "")
+        RetVal = _RemoveWord(RetVal, "Atty")
         RetVal = Replace(RetVal, "Esq.", "")
         RetVal = Replace(RetVal, "esq.", "")
         RetVal = Replace(RetVal, "Jr.", "")
         RetVal = Replace(RetVal, "Sr.", "")
         ' For some odd reason we can't search for I as a Roman numeral
-        RetVal = Replace(RetVal, "III", "")
-        RetVal = Replace(RetVal, "IV", "")
+        RetVal = _RemoveWord(RetVal, "III")
+        RetVal = _RemoveWord(RetVal, "IV")
 
         Return SingleSpacesOnly(RetVal, True)
 
@@ -463,6 +464,10 @@ Public Class cls_Address
 
     Private Function _HasWord(ByVal theText As String, ByVal theWord As String) As Boolean
         Return System.Text.RegularExpressions.Regex.IsMatch(theText, "\b" & System.Text.RegularExpressions.Regex.Escape(theWord) & "\b")
+    End Function
+
+    Private Function _RemoveWord(ByVal theText As String, ByVal theWord As String) As String
+        Return System.Text.RegularExpressions.Regex.Replace(theText, "(?<!\w)" & System.Text.RegularExpressions.Regex.Escape(theWord) & "(?!\w)", "")
     End Function
 
     ''' <summary>

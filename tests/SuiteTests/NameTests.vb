@@ -31,4 +31,15 @@ Public Class NameTests
         Assert.Equal("Smith", a.SortableName("Smith M.B.A.", True))
         Assert.Equal("Doe", a.SortableName("Doe L.P.C.M.H", True))
     End Sub
+
+    <Fact>
+    Public Sub DegreeLettersInsideANameAreKept()
+        Dim n As New cls_Name
+        Assert.Equal("MARTIN", n.LastName("MARTIN, SAM", True))
+        Assert.Equal("IVAN", n.FirstName("ADAMS IVAN", True))
+        Assert.Equal("ADAMS", n.LastName("SAM ADAMS"))
+        Assert.Equal("Smith", n.LastName("John Smith MD"))
+        Dim a As New cls_Address
+        Assert.Equal("WALLACE, IVAN", a.SortableName("WALLACE IVAN", True))
+    End Sub
 End Class
