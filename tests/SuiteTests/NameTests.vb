@@ -39,7 +39,9 @@ Public Class NameTests
         Assert.Equal("IVAN", n.FirstName("ADAMS IVAN", True))
         Assert.Equal("ADAMS", n.LastName("SAM ADAMS"))
         Assert.Equal("Smith", n.LastName("John Smith MD"))
+        Assert.Equal("", n.Suffix("Sam Adams"))
         Dim a As New cls_Address
         Assert.Equal("WALLACE, IVAN", a.SortableName("WALLACE IVAN", True))
+        Assert.Equal("", a.Suffix("Jim Darby"))
     End Sub
 End Class
