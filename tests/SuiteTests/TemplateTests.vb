@@ -307,32 +307,20 @@ Public Class TemplateTests
         Editor.Dispose()
     End Sub
 
-    ''' <summary>The desktop program's template editor keeps a renamed contact tab: the editor opened again shows it.</summary>
+    ''' <summary>The desktop program's template editor keeps a renamed contact tab, or a changed help URL, each changed alone: the editor opened again shows it.</summary>
     <Fact>
-    Public Sub DesktopTemplateEditorKeepsARenamedContactTab()
-        Dim Editor As New form_TemplateEditor
-        WithDialogs(Sub() Editor.Show(), Function(f) DialogResult.OK)
-        Part(Of Control)(Editor, "txt_Contact_TabName_1").Text = "Family"
-        WithDialogs(Sub() Click(Editor, "rbtn_TemplateDone_Click"), Function(f) DialogResult.OK)
-        Editor.Dispose()
-        Dim Again As New form_TemplateEditor
-        WithDialogs(Sub() Again.Show(), Function(f) DialogResult.OK)
-        Assert.Equal("Family", Part(Of Control)(Again, "txt_Contact_TabName_1").Text)
-        Again.Dispose()
-    End Sub
-
-    ''' <summary>The desktop program's template editor keeps a changed help URL: the editor opened again shows it.</summary>
-    <Fact>
-    Public Sub DesktopTemplateEditorKeepsAChangedHelpURL()
-        Dim Editor As New form_TemplateEditor
-        WithDialogs(Sub() Editor.Show(), Function(f) DialogResult.OK)
-        Part(Of Control)(Editor, "txt_HelpURL").Text = "http://help.example/ours"
-        WithDialogs(Sub() Click(Editor, "rbtn_TemplateDone_Click"), Function(f) DialogResult.OK)
-        Editor.Dispose()
-        Dim Again As New form_TemplateEditor
-        WithDialogs(Sub() Again.Show(), Function(f) DialogResult.OK)
-        Assert.Equal("http://help.example/ours", Part(Of Control)(Again, "txt_HelpURL").Text)
-        Again.Dispose()
+    Public Sub DesktopTemplateEditorKeepsATabNameOrHelpURLChangedAlone()
+        For Each Change As String() In {New String() {"txt_Contact_TabName_1", "Family"}, New String() {"txt_HelpURL", "http://help.example/ours"}}
+            Dim Editor As New form_TemplateEditor
+            WithDialogs(Sub() Editor.Show(), Function(f) DialogResult.OK)
+            Part(Of Control)(Editor, Change(0)).Text = Change(1)
+            WithDialogs(Sub() Click(Editor, "rbtn_TemplateDone_Click"), Function(f) DialogResult.OK)
+            Editor.Dispose()
+            Dim Again As New form_TemplateEditor
+            WithDialogs(Sub() Again.Show(), Function(f) DialogResult.OK)
+            Assert.Equal(Change(1), Part(Of Control)(Again, Change(0)).Text)
+            Again.Dispose()
+        Next
     End Sub
 
     ''' <summary>A data form's field: its property editor renames the field and installs the template.</summary>
