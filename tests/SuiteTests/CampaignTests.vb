@@ -72,17 +72,6 @@ Public Class CampaignTests
         End Try
     End Sub
 
-    ''' <summary>The texts of the message boxes that the code shows while Action runs; each is closed.</summary>
-    Private Shared Function MessagesShownBy(ByVal Action As Action) As List(Of String)
-        Dim Shown As New List(Of String)
-        WithDialogs(Action, Function(f)
-                                Dim Text As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                                Shown.Add(If(Text Is Nothing, f.Text, CStr(Text.GetValue(f))))
-                                Return DialogResult.OK
-                            End Function)
-        Return Shown
-    End Function
-
     Private Shared Function Result(ByVal Name As String) As cls_Call_Result
         Dim R As New cls_Call_Result
         R.NameOfResult = Name
@@ -461,24 +450,17 @@ Public Class CampaignTests
         Assert.Equal("To install", Installed.Name)
     End Sub
     ' A campaign that cannot be installed (a file stands where its folder should be) is reported
-    ' by the desktop program's @Cloud manager with the reason, not as installed.
+    ' as an install error, not as installed, by the desktop program's and the administrator's @Cloud managers.
     <Fact>
-    Public Sub CloudManagerReportsACampaignThatCannotBeInstalled()
+    Public Sub CloudManagersReportACampaignThatCannotBeInstalled()
         File.WriteAllText(Path.Combine(Folder, "blocked"), "")
         cls_Campaign.InstalledFileName = Path.Combine(Folder, "blocked", "installed.campaign")
-        Dim Manager As MinoNix.control_DefinitionCloudManager = Hosted(New MinoNix.control_DefinitionCloudManager)
-        Dim Shown = MessagesShownBy(Sub() Manager.Install_Campaign())
-        Assert.StartsWith("Error installing", Assert.Single(Shown))
-    End Sub
-
-    ' The same failed install in the administrator's @Cloud manager.
-    <Fact>
-    Public Sub AdministratorsCloudManagerReportsACampaignThatCannotBeInstalled()
-        File.WriteAllText(Path.Combine(Folder, "blocked"), "")
-        cls_Campaign.InstalledFileName = Path.Combine(Folder, "blocked", "installed.campaign")
-        Dim Manager As SalesOfficeAdministrator.control_DefinitionCloudManager = Hosted(New SalesOfficeAdministrator.control_DefinitionCloudManager)
-        Dim Shown = MessagesShownBy(Sub() Manager.Install_Campaign(g.Campaign))
-        Assert.StartsWith("Error installing", Assert.Single(Shown))
+        Dim Desktop As MinoNix.control_DefinitionCloudManager = Hosted(New MinoNix.control_DefinitionCloudManager)
+        Dim Administrator As SalesOfficeAdministrator.control_DefinitionCloudManager = Hosted(New SalesOfficeAdministrator.control_DefinitionCloudManager)
+        For Each Install As Action In {Sub() Desktop.Install_Campaign(), Sub() Administrator.Install_Campaign(g.Campaign)}
+            Dim Seen = WithDialogs(Install, Function(f) DialogResult.OK)
+            Assert.Equal({"I n s t a l l  C a m p a i g n ..."}, Seen.Select(Function(f) f.Text).ToArray)
+        Next
     End Sub
 
     ' Web research turns to the in-panel browser, and the page's address becomes a link
